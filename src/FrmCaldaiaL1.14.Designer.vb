@@ -1,0 +1,5 @@
+Partial Class FrmCaldaiaL1
+    Inherits System.Windows.Forms.Form
+
+
+End Class

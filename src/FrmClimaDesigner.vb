@@ -1,0 +1,4 @@
+Partial Class FrmClima
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class FrmGestioneImpianto
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -110,6 +110,7 @@ RipetiCallGSM:      ' Chiamata al modem....
                         End If
                     End If
                     '' Stringa OK
+                    DCD = True
                     Chiamate.Chiamata(10, "")
                     ShowInfo(QWE(509))
                 Case "Int"
@@ -451,6 +452,7 @@ NonEseguitaErrE:
                     Wait(0.1)
                     Seriale.SP.DtrEnable = True
                 End If
+                DCD = False
                 Wait(1)
                 Chiamate.Chiamata(20, "")
                 ShowInfo(QWE(522))

@@ -622,7 +622,7 @@ check_error:
                 'provo a richiedere il comando fino a 4 volte per importanza
                 If (NumCmd = 16 OrElse NumCmd = 17 OrElse NumCmd = 19 OrElse NumCmd = 51 OrElse NumCmd = 52) AndAlso
                     Not (IsOpen("FrmGSM") AndAlso Not DCD AndAlso Not InternetConnected) Then
-                    ' These status commands are sent up to five times in all before a receive
+                    ' These firmware pages are sent up to five times in all before a receive
                     ' failure is reported, except when FrmGSM is open with neither carrier nor
                     ' internet.
                     TentRX += 1

@@ -50,7 +50,7 @@ Module CostantiCheck
     ''' <summary>
     ''' Keep this length equal to BufferSize, which is passed as nSize.
     ''' </summary>
-    Public lpBuffer As New FixedLengthString(250)
+    Public lpBuffer As New String(" "c, 250)
 
     Public Declare Function CreateMutex Lib "kernel32" Alias "CreateMutexA" (ByVal lpMutexAttributes _
      As Integer, ByVal bInitialOwner As Integer, ByVal lpName As String) As Integer

@@ -221,7 +221,7 @@ Module Firmware
         End If
         conta = 0
         Do
-            hexstr = LineInput(1)
+            hexstr = LineInput(FileNumber)
             If Mid(hexstr, 1, 2) = "S2" Then
                 ' Only the low five hex digits of the 24-bit S2 address are read, so addresses
                 ' fall in 0..&HFFFFF.
@@ -551,10 +551,10 @@ Module Firmware
         ' The file holds header bytes 32-63 (name, length, checksum, zeros) and then the packets
         ' from 74. Bytes 64-73 are never written.
         For x1 = 32 To 63 Step 1
-            FilePut(1, mflash(x1))
+            FilePut(FileNumber, mflash(x1))
         Next
         For x2 = 74 To (NumRec - 1) Step 1
-            FilePut(1, mflash(x2))
+            FilePut(FileNumber, mflash(x2))
         Next x2
 
 L1:

@@ -74,4 +74,43 @@ Partial Class Form1
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents TabModbusTableAdapter As DatabaseDataSetTableAdapters.TabModbusTableAdapter
     Friend WithEvents ssmnuModbus1 As ToolStripMenuItem
+    Friend WithEvents ssmnuModbus2 As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents VisualizzaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatoFirmwareToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FirmwareMasterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TipoMasterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NumeroSlaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DescrizioneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NazioneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CittàToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NoteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NumeroTelefonoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImeiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ComunicazioneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasswordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChiamataProgrammataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EsitoChiamataProgrammataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AllarmeRilevatoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SmnuOpenFolderDB As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SmnuEsporta As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SssmnuXml As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SmnuFW As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SsmnuFW As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SmnuCancellaEsiti As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SsmnuCancellaEsitiSel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SsmnuCancellaEsitiAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TimerKeepAlive As System.Windows.Forms.Timer
+    Friend WithEvents TimerInternetDisconnect As System.Windows.Forms.Timer
+    Friend WithEvents B1 As System.Windows.Forms.Button
+    Friend WithEvents B2 As System.Windows.Forms.Button
+    Friend WithEvents B16 As System.Windows.Forms.Button
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents TabModbusSlaveTableAdapter As lorvaDex.DatabaseDataSetTableAdapters.TabModbusSlaveTableAdapter
+    Friend WithEvents TabVaporeGestioneImpiantoTableAdapter As lorvaDex.DatabaseDataSetTableAdapters.TabVaporeGestioneImpiantoTableAdapter
+    Friend WithEvents TabVaporeFotoTableAdapter As lorvaDex.DatabaseDataSetTableAdapters.TabVaporeFotoTableAdapter
+    Friend WithEvents TabDegasatoreTableAdapter As lorvaDex.DatabaseDataSetTableAdapters.TabDegasatoreTableAdapter
 End Class

@@ -8,9 +8,9 @@ Imports System.Runtime.InteropServices
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private ListB As List(Of Button)
-    Private ListF As List(Of Control)
-    Private stw As Stopwatch
+    Private ListB As New List(Of Button)
+    Private ListF As New List(Of Control)
+    Private stw As New Stopwatch
 
     Friend WithEvents TB1 As System.Windows.Forms.TextBox
     Friend WithEvents TB2 As System.Windows.Forms.TextBox
@@ -114,7 +114,7 @@ Partial Public Class Form1
     ''' this code treats as the filter's open state. Hiding the column always hides the box. The
     ''' sender is late-bound and must expose Checked.
     ''' </summary>
-    Private Sub DescrizioneToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DescrizioneToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DescrizioneToolStripMenuItem.Click
         If sender.checked Then
             B4.Visible = True
             If B4.FlatAppearance.BorderColor = Color.Red AndAlso B4.FlatAppearance.BorderSize = 1 Then TB4.Visible = True
@@ -126,11 +126,11 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub NumeroSlaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NumeroSlaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumeroSlaveToolStripMenuItem.Click
         DGV.Columns("C5").Visible = sender.checked
     End Sub
 
-    Private Sub TipoMasterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TipoMasterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TipoMasterToolStripMenuItem.Click
         If sender.checked Then
             B6.Visible = True
             If B6.FlatAppearance.BorderColor = Color.Red AndAlso B6.FlatAppearance.BorderSize = 1 Then CLB6.Visible = True
@@ -142,23 +142,23 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ChiamataProgrammataToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ChiamataProgrammataToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChiamataProgrammataToolStripMenuItem.Click
         DGV.Columns("C7").Visible = sender.checked
     End Sub
 
-    Private Sub EsitoChiamataProgrammataToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EsitoChiamataProgrammataToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EsitoChiamataProgrammataToolStripMenuItem.Click
         DGV.Columns("C8").Visible = sender.checked
     End Sub
 
-    Private Sub AllarmeRilevatoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AllarmeRilevatoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AllarmeRilevatoToolStripMenuItem.Click
         DGV.Columns("C9").Visible = sender.checked
     End Sub
 
-    Private Sub StatoFirmwareToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StatoFirmwareToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatoFirmwareToolStripMenuItem.Click
         DGV.Columns("C10").Visible = sender.checked
     End Sub
 
-    Private Sub NazioneToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NazioneToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NazioneToolStripMenuItem.Click
         If sender.checked Then
             B11.Visible = True
             If B11.FlatAppearance.BorderColor = Color.Red AndAlso B11.FlatAppearance.BorderSize = 1 Then TB11.Visible = True
@@ -170,7 +170,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CittàToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CittàToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CittàToolStripMenuItem.Click
         If sender.checked Then
             B12.Visible = True
             If B12.FlatAppearance.BorderColor = Color.Red AndAlso B12.FlatAppearance.BorderSize = 1 Then TB12.Visible = True
@@ -182,7 +182,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub NumeroTelefonoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NumeroTelefonoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumeroTelefonoToolStripMenuItem.Click
         If sender.checked Then
             B13.Visible = True
             If B13.FlatAppearance.BorderColor = Color.Red AndAlso B13.FlatAppearance.BorderSize = 1 Then TB13.Visible = True
@@ -194,7 +194,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ImeiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ImeiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImeiToolStripMenuItem.Click
         B19.Visible = sender.checked
         ' Unlike the other handlers, this covers both states in one statement: TB19 shows only
         ' when the item is checked and B19 has the red 1-pixel border.
@@ -202,15 +202,15 @@ Partial Public Class Form1
         DGV.Columns("C19").Visible = sender.checked
     End Sub
 
-    Private Sub ComunicazioneToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComunicazioneToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComunicazioneToolStripMenuItem.Click
         DGV.Columns("C14").Visible = sender.checked
     End Sub
 
-    Private Sub PasswordToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PasswordToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasswordToolStripMenuItem.Click
         DGV.Columns("C15").Visible = sender.checked
     End Sub
 
-    Private Sub FirmwareMasterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FirmwareMasterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirmwareMasterToolStripMenuItem.Click
         If sender.checked Then
             B17.Visible = True
             If B17.FlatAppearance.BorderColor = Color.Red AndAlso B17.FlatAppearance.BorderSize = 1 Then TB17.Visible = True
@@ -222,7 +222,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub NoteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NoteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NoteToolStripMenuItem.Click
         If sender.checked Then
             B18.Visible = True
             If B18.FlatAppearance.BorderColor = Color.Red AndAlso B18.FlatAppearance.BorderSize = 1 Then TB18.Visible = True
@@ -305,7 +305,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Runs off the UI thread and reads one database. e.Result becomes a 20-element array on
+    ''' Runs off the UI thread and reads one database. e.Result becomes a 21-element array on
     ''' success or an error string on failure. The loop repeats only on OutOfMemoryException,
     ''' retrying the whole file every 100 ms with no limit.
     ''' </summary>
@@ -436,7 +436,7 @@ Partial Public Class Form1
                 ' 5 is TipoMaster, 17 is DBVersion and 19 is IMEI, so inserting a field shifts
                 ' every later index.
                 e.Result = {IDInst, IDMaster, FileName, Cond, FW, TipoMaster, NumSlave, Descrizione, Nazione, _
-                            Citta, Note, NumTelMaster, Comunicazione, Password, ChiamataProgrammata, Test, Allarme, DBVersion, Matricola, IMEI}
+                            Citta, Note, NumTelMaster, Comunicazione, Password, ChiamataProgrammata, Test, Allarme, DBVersion, Matricola, IMEI, FwStatus}
 
             Catch OUTOFMEM As System.OutOfMemoryException
                 System.Threading.Thread.Sleep(100)

@@ -6,7 +6,7 @@ Imports System.Text
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Dim LoadInstFirst As Boolean
+    Dim LoadInstFirst As Boolean = True
 
     Friend WithEvents TabVaporeTableAdapter As lorvaDex.DatabaseDataSetTableAdapters.TabVaporeTableAdapter
     Friend WithEvents C3 As System.Windows.Forms.DataGridViewTextBoxColumn
@@ -25,7 +25,7 @@ Partial Public Class Form1
 
             str_Err &= e.Result & vbNewLine
         Else
-            ' A worker returns either an error String or this 20-element array. The index order
+            ' A worker returns either an error String or this 21-element array. The index order
             ' must match the producer and the column order used in DGV.Rows.Add below.
             Dim X = DirectCast(e.Result, Object())
             Dim sPostazione = X(0)
@@ -121,7 +121,7 @@ Partial Public Class Form1
             DGV.Rows.Add(sPostazione, sIDImpianto, sNameImpianto, sVersImpianto, sAzienda, sModello, dt, dtDataCon, sstVerLng, sfwVerLng, bin_matr, spl_type_page, sLastDateImp, sfw_type, sNamePdb, bIO, sBloccoTopoint, bJOB, sInfo)
             ' The Tags go on the row just added. The C10 Tag is turned into the M/S text on CSV
             ' export.
-            DGV.Rows(DGV.RowCount - 1).Cells("C10").Tag = FwStatus
+            DGV.Rows(DGV.RowCount - 1).Cells("C10").Tag = X(20)
             DGV.Rows(DGV.RowCount - 1).Cells("C7").Tag = CBool(bo_Mod_Setpoint)
             DGV.Rows(DGV.RowCount - 1).Cells("C6").Tag = iLanguage
             If CBool(bHotFast) Then
@@ -249,7 +249,7 @@ Partial Public Class Form1
     ''' Builds a semicolon-separated text of the visible columns and rows only. Each data line ends
     ''' with a trailing ";".
     ''' </summary>
-    Private Sub SmnuEsporta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SmnuEsporta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SmnuEsporta.Click
         Dim strx As String = ""
         For Each hc As DataGridViewColumn In DGV.Columns
             If hc.Visible Then
@@ -303,6 +303,21 @@ Partial Public Class Form1
                 MsgBox(Err.Description, MsgBoxStyle.Critical)
             End Try
         End If
+    End Sub
+
+    ''' <summary>
+    ''' One Lingue item per DirLNG\*.lng, named after its file (SetMessages opens DirLNG\<Text>.lng).
+    ''' A file that fails LanguageOK is listed disabled, so LoadINI never picks it.
+    ''' </summary>
+    Private Sub CreateMnuLanguage()
+        Dim Files() As String = IO.Directory.GetFiles(DirLNG, "*.lng")
+        Array.Sort(Files)
+        For Each F As String In Files
+            Dim Item As New ToolStripMenuItem(IO.Path.GetFileNameWithoutExtension(F))
+            Item.Enabled = LanguageOK(F)
+            AddHandler Item.Click, AddressOf smnuLanguage_Click
+            mnuLanguage.DropDownItems.Add(Item)
+        Next
     End Sub
 
     ''' <summary>

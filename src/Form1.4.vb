@@ -152,7 +152,7 @@ Partial Public Class Form1
     ''' FrmCheckBusy. Any error while reading the file or showing the form counts as not busy.
     ''' </summary>
     Private Function DBisBusy() As Boolean
-        Dim F As String = DirDB & "\bsy\" & FileDBn
+        Dim F As String = DirDB & "\bsy\" & GetSdfName(DGV.CurrentRow.Cells("C1").Value, DGV.CurrentRow.Cells("C2").Value)
         If IO.File.Exists(F) Then
             Try
                 ' Closing first makes the next access create a fresh default instance with no
@@ -528,15 +528,15 @@ ERR:
     End Sub
 
     ''' <summary>
-    ''' Writes empty values through UpdateChiamataAutLast into FileDB and clears C8 and C9 only if
-    ''' that call succeeded. If it throws, the row's cells are kept.
+    ''' Writes empty values through UpdateChiamataAutLast into the selected row's database and clears
+    ''' C8 and C9 only if that call succeeded. If it throws, the row's cells are kept.
     ''' </summary>
-    Private Sub SsmnuCancellaEsitiSel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SsmnuCancellaEsitiSel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SsmnuCancellaEsitiSel.Click
         If DGV.SelectedRows.Count > 0 Then
             If DGV.Item("C8", DGV.SelectedRows.Item(0).Index).Value.ToString <> "" Then
                 Try
                     '--- aggiorno impostazioni globali del Master ---
-                    Dim S As String = "Data Source=" & DirDB & "\" & FileDB
+                    Dim S As String = "Data Source=" & DirDB & "\" & GetSdfName(DGV.Item("C1", DGV.SelectedRows.Item(0).Index).Value, DGV.Item("C2", DGV.SelectedRows.Item(0).Index).Value) & ".sdf"
                     TabAnagraficaMasterTableAdapter.Connection.ConnectionString = S
                     TabAnagraficaMasterTableAdapter.UpdateChiamataAutLast("", "")
                     TabAnagraficaMasterTableAdapter.Connection.ConnectionString = ""
@@ -555,7 +555,7 @@ ERR:
     ''' Each row's database is built from that row's own C1 and C2. A row whose update throws keeps
     ''' its C8 and C9, and the loop goes on.
     ''' </summary>
-    Private Sub SsmnuCancellaEsitiAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SsmnuCancellaEsitiAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SsmnuCancellaEsitiAll.Click
         For i = 1 To DGV.RowCount
             If DGV.Item("C8", i - 1).Value.ToString <> "" Then
                 Try

@@ -6,7 +6,10 @@ Imports System.Data.SqlServerCe
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub SsmnuPath_Click(sender As System.Object, e As System.EventArgs) Handles SsmnuXml.Click, SSmnuXlsFoto.Click, SsmnuCfg.Click, SSmnuCsvConsumi.Click
+    ' Hidden cache files of the list and grid, used only by the NewDGVload path.
+    Private FileLst, FileGrd As String
+
+    Private Sub SsmnuPath_Click(sender As System.Object, e As System.EventArgs) Handles SsmnuXml.Click, SSmnuXlsFoto.Click, SsmnuCfg.Click, SSmnuCsvConsumi.Click, SsmnuFW.Click
         Try
             ' The menu item's text itself is the path that gets opened.
             Process.Start(sender.text)
@@ -25,11 +28,11 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub SssmnuXml_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub SssmnuXml_Click(sender As System.Object, e As System.EventArgs) Handles SssmnuXml.Click
 
     End Sub
 
-    Private Sub SmnuOpenFolderDB_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub SmnuOpenFolderDB_Click(sender As System.Object, e As System.EventArgs) Handles SmnuOpenFolderDB.Click
         Try
             Process.Start(DirDB)
         Catch
@@ -154,7 +157,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ssmnuCrea_Click(sender As System.Object, e As System.EventArgs) Handles ssmnuCaldaia.Click, ssmnuGestioneImpianto.Click, ssmnuModbus1.Click
+    Private Sub ssmnuCrea_Click(sender As System.Object, e As System.EventArgs) Handles ssmnuCaldaia.Click, ssmnuGestioneImpianto.Click, ssmnuModbus1.Click, ssmnuModbus2.Click
 
         ' The menus and grid stay disabled while the offline form is open. Re-enabling them is not
         ' done here.
@@ -180,7 +183,7 @@ Partial Public Class Form1
 
 #Region "====================== KEEP ALIVE "
 
-    Private Sub TimerKeepAlive_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub TimerKeepAlive_Tick(sender As System.Object, e As System.EventArgs) Handles TimerKeepAlive.Tick
 
         Try
             ' Skipped while a command is being sent, so keep-alive bytes are not mixed into it.
@@ -196,7 +199,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub TimerInternetDisconnect_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub TimerInternetDisconnect_Tick(sender As System.Object, e As System.EventArgs) Handles TimerInternetDisconnect.Tick
 
         'disconnettere dopo un certo tempo
         If SendingCommand = False Then
@@ -214,7 +217,7 @@ Partial Public Class Form1
     ''' Saves the filter and hidden columns, deletes temp databases, then ends the process. Errors
     ''' while writing the ini files are ignored.
     ''' </summary>
-    Private Sub Form1_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Form1_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         'qua viene salvato il filtro
 
         Dim tmp(8) As String
@@ -627,7 +630,7 @@ Lab1:
 
     End Sub
 
-    Private Sub FixDBFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FixDBFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FixDBFileToolStripMenuItem.Click
 
         FrmFixDB.Show(Me)
         FrmFixDB.BringToFront()
@@ -638,6 +641,15 @@ Lab1:
 
         CreateCDsdf()
 
+    End Sub
+
+    ''' <summary>
+    ''' Makes a new installation file without asking for its IDs: it starts under a provisional
+    ''' ID, and AutoSdf lets the first read of the connected controller give the file its real
+    ''' IDs and name (FrmInstallazione).
+    ''' </summary>
+    Private Sub CreateCDsdf()
+        AutoSdf = FrmNewInst.CreateInst("", "0000000")
     End Sub
 
 End Class

@@ -1,5 +1,20 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Form1
      Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
 
     'DA QUI IN GIU': Required by Windows Form Designer
     ' Do not modify it using the code editor.
@@ -182,6 +197,7 @@ Partial Class Form1
         Me.TabVaporeTableAdapter = New DatabaseDataSetTableAdapters.TabVaporeTableAdapter
         Me.TabVaporeGestioneImpiantoTableAdapter = New DatabaseDataSetTableAdapters.TabVaporeGestioneImpiantoTableAdapter
         Me.TabVaporeFotoTableAdapter = New DatabaseDataSetTableAdapters.TabVaporeFotoTableAdapter
+        Me.TabDegasatoreTableAdapter = New DatabaseDataSetTableAdapters.TabDegasatoreTableAdapter
         Me.StatusStrip1.SuspendLayout()
         Me.MenuStrip1.SuspendLayout()
         CType(Me.DGV, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -1541,6 +1557,10 @@ Partial Class Form1
         'TabVaporeFotoTableAdapter
         '
         Me.TabVaporeFotoTableAdapter.ClearBeforeFill = True
+        '
+        'TabDegasatoreTableAdapter
+        '
+        Me.TabDegasatoreTableAdapter.ClearBeforeFill = True
         '
         'Form1
         '

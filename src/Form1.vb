@@ -19,20 +19,23 @@ Partial Public Class Form1
     Friend WithEvents C9 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents smnuAuto As System.Windows.Forms.ToolStripMenuItem
 
+    ' Livello as text, taken at load.
+    Private Lev As String = ""
+
 #Region "Form"
 
     ''' <summary>
     ''' This runs only after Load has recorded a level and Livello has changed since. Updating Lev
     ''' afterwards makes it act once per change.
     ''' </summary>
-    Private Sub Form1_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         If Lev <> "" AndAlso Lev <> Livello Then
             CloseAllForms("Form1")
             Lev = Livello
         End If
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         SetDoubleBuffered(Me)
 
         SetTabFirmware()
@@ -178,7 +181,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Form1_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         ' InitFilter has to run before LoadInst, because it fills ListB and ListF and attaches the
         ' filter handlers.
         InitFilter()
@@ -211,7 +214,7 @@ Partial Public Class Form1
     ''' full Width whether shown or not. With C1 = 100 and B1.Width = 20, TB1 starts at DGV.Left +
     ''' 25 and is 100 - 20 - 8 = 72 wide.
     ''' </summary>
-    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Timer1.Stop()
 
         B1.Left = DGV.Left + 4
@@ -428,7 +431,7 @@ Partial Public Class Form1
         If e.KeyCode = Keys.Enter Then Button_Click(ListB(ListF.IndexOf(sender)), Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         ' Only buttons with an applied filter carry this menu, so SourceControl is always a button
         ' in ListB.
         Dim MNU As ContextMenuStrip = ToolStripMenuItem1.GetCurrentParent
@@ -445,12 +448,12 @@ Partial Public Class Form1
         SetFilter()
     End Sub
 
-    Private Sub mnuFilters_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuFilters_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFilters.Click
         mnuFilters.Visible = False
         ToolStripMenuItem2_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
 
         For i = 1 To ListF.Count
             If TypeOf (ListF(i - 1)) Is TextBox Then

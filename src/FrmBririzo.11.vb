@@ -96,7 +96,7 @@ Fine:
         NoClose = False
     End Sub
 
-    Private Sub B_Modifica_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub B_Modifica_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles B_Modifica.Click
         If SlaveDetected() = False Then Exit Sub
 
         ' Locks every other action until Salva or Annulla leaves edit mode.
@@ -113,7 +113,7 @@ Fine:
         SetColumnsMod(True)
     End Sub
 
-    Private Sub B_Annulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub B_Annulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Annulla.Click
         InModifica = False
         Me.B_Modifica.Enabled = True
         Me.B_Annulla.Enabled = False
@@ -185,7 +185,7 @@ Fine:
         End If
     End Function
 
-    Private Sub B_Salva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub B_Salva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Salva.Click
         Me.B_Annulla.Enabled = False
         Me.B_Salva.Enabled = False
         Me.B_Invia_Dati.Enabled = False
@@ -312,7 +312,7 @@ Fine:
         TB_M.Enabled = B_Aggiungi.Enabled
     End Sub
 
-    Private Sub TB_I_M_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TB_I_M_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_I.EnabledChanged, TB_M.EnabledChanged
         If CB_MBUS.Checked Then Exit Sub
         ' Clears the box on any enable change. This late-bound call needs a control with a Clear
         ' method.
@@ -362,5 +362,164 @@ Fine:
             End If
         Next
     End Function
+
+    ''' <summary>
+    ''' Reads the address table back from the master (command 6, one frame per slot: serial at 7-13,
+    ''' address at 14, type at 15, SMS code at 16-22) and brings TabSlave in line with it, address by
+    ''' address in ascending order. A unit the master lists unchanged turns yellow-green; a new or
+    ''' changed one is written and turns yellow; one the master no longer lists is removed. Each
+    ''' write refills the grid, so the colours of the rows already handled are kept with GetColor
+    ''' and SetColor. The level-2 units behind each boiler master are then read with ReadLiv2: the
+    ''' count turns red where they could not be read and yellow where new ones were added.
+    ''' </summary>
+    Private Sub B_Leggi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Leggi.Click
+        If MATRICOLA_MASTER = "" Then Exit Sub
+        If InModifica Then Exit Sub
+        If MsgBox(QWE(59), MsgBoxStyle.Exclamation Or MsgBoxStyle.YesNo, QWE(60)) = MsgBoxResult.No Then Exit Sub
+
+        On Error GoTo ErrDB
+
+        NoClose = True
+        EnableTast(False)
+        CursorON(True, QWE(61))
+        DGV_Ind.ClearSelection()
+        SetDGVColor(DGV_Ind, Color.White)
+
+        If Not SendCommand(0, 6, True, True) Then
+            CursorOFF(True, True)
+            ShowMsgBoxError(QWE(62))
+            EnableTast(True)
+            NoClose = False
+            Exit Sub
+        End If
+
+        Dim Letti As New SortedDictionary(Of Byte, Byte())
+        For i As Integer = 1 To DatiRX.Count
+            Dim Data() As Byte = DatiRX(i - 1)
+            If Data.Length < 23 Then ReDim Preserve Data(22)
+            Dim MtrRX As String = VettByte_to_String(Data, 7, 7)
+            If MtrRX = "" OrElse MtrRX = MATRICOLA_NULL OrElse Data(14) = 0 Then Continue For
+            Letti(Data(14)) = Data
+        Next
+
+        Dim Indirizzi As New List(Of Byte)(Letti.Keys)
+        For I = 1 To DatabaseDataSet.TabSlave.Count
+            If Not Indirizzi.Contains(DatabaseDataSet.TabSlave(I - 1).IndSlave1) Then Indirizzi.Add(DatabaseDataSet.TabSlave(I - 1).IndSlave1)
+        Next
+        Indirizzi.Sort()
+
+        Dim IDM As String = Form1.DatabaseDataSet.TabInstallazione(0).IDMaster
+        Dim Mask As Byte = 0
+
+        For Each Ind As Byte In Indirizzi
+            ' Pos is the number of rows before this address, so it is also the row the unit takes.
+            Dim Pos As Integer = 0
+            Dim Riga As Integer = -1
+            For r As Integer = 0 To DGV_Ind.RowCount - 1
+                If DGV_Ind.Item("IndSlave1", r).Value = Ind Then Riga = r : Exit For
+                If DGV_Ind.Item("IndSlave1", r).Value < Ind Then Pos = r + 1
+            Next
+
+            Dim TipoDB As Byte = 0, MatricolaDB As String = "", CodSMSDB As String = ""
+            Dim InDB As Boolean = SlaveExist(Ind, TipoDB, MatricolaDB, CodSMSDB)
+
+            If Letti.ContainsKey(Ind) Then
+                Dim Data() As Byte = Letti(Ind)
+                Dim Mtr As String = VettByte_to_String(Data, 7, 7)
+                Dim TipoRX As Byte = Data(15)
+                Dim SMS As String = ""
+
+                ' A Modbus unit is listed as "M" + type + address + serial; the table keeps the
+                ' 3-character serial, and an untyped one the type 60 or 70 given when it was added.
+                If Mtr.StartsWith("M") Then
+                    If TipoRX = 0 Then TipoRX = Asc(Mtr(1)) * 10
+                    Mtr = Mtr.Substring(4)
+                ElseIf TipoRX > 7 Then
+                    TipoRX = 0
+                End If
+                If TipoRX = 1 OrElse TipoRX = 2 Then SMS = VettByte_to_String(Data, 16, 7)
+
+                If InDB AndAlso TipoDB = TipoRX AndAlso MatricolaDB = Mtr Then
+                    If SMS <> "" AndAlso CodSMSDB <> SMS Then
+                        Form1.TabSlaveTableAdapter.UpdateSMS(SMS, Ind, 0)
+                        DatabaseDataSet.TabSlave(Riga).SMS = SMS
+                        DatabaseDataSet.TabSlave(Riga).AcceptChanges()
+                        Mask = Mask Or 2 ^ TipoRX
+                        DGV_Ind.Item("Matricola", Riga).Style.BackColor = Color.Yellow
+                    Else
+                        DGV_Ind.Item("Matricola", Riga).Style.BackColor = Color.YellowGreen
+                    End If
+                    Continue For
+                End If
+
+                If Pos > 0 Then GetColor(Pos) Else RowsColor.Clear()
+                If InDB Then
+                    DeleteSlaveDBOnly(TipoDB, MatricolaDB, Ind, 0, False)
+                    Mask = Mask Or 2 ^ If(TipoDB > 7, 0, TipoDB)
+                End If
+                Form1.TabSlaveTableAdapter.Insert(IDM, Ind, 0, TipoRX, Mtr, "", "", SMS)
+                Select Case TipoRX
+                    Case 1, 2, 5
+                        InsertDB.InsertDB_NewSlaveBririzo(Ind, Mtr, TipoRX, SMS, 0, "", "")
+                    Case 3
+                        InsertDB.InsertDB_NewCaldaia(IDM, Ind, 0, Mtr, "")
+                    Case 4
+                        InsertDB.InsertDB_NewGestioneImpianto(IDM, Ind, 0, Mtr, "")
+                    Case 6, 7
+                        InsertDB.InsertDB_NewSlaveModbus(Ind, Mtr, TipoRX)
+                End Select
+                Mask = Mask Or 2 ^ If(TipoRX > 7, 0, TipoRX)
+
+                Form1.TabSlaveTableAdapter.FillOrdLiv1(DatabaseDataSet.TabSlave)
+                SetColor()
+                DGV_Ind.Item("Matricola", Pos).Style.BackColor = Color.Yellow
+
+            ElseIf InDB Then
+                If Pos > 0 Then GetColor(Pos) Else RowsColor.Clear()
+                DeleteSlaveDBOnly(TipoDB, MatricolaDB, Ind, 0, False)
+                Mask = Mask Or 2 ^ If(TipoDB > 7, 0, TipoDB)
+
+                Form1.TabSlaveTableAdapter.FillOrdLiv1(DatabaseDataSet.TabSlave)
+                SetColor()
+            End If
+        Next
+
+        UpdateGlobalDataset(Mask)
+        If (Mask And 2) <> 0 OrElse (Mask And 4) <> 0 OrElse (Mask And 32) <> 0 Then Form1.TabSlaveBririzoTableAdapter.FillOrdLiv1(DatabaseDataSet.TabSlaveBririzo)
+        If (Mask And 8) <> 0 Then Form1.TabCaldaiaTableAdapter.FillOrdLiv1(DatabaseDataSet.TabCaldaia)
+        If (Mask And 16) <> 0 Then Form1.TabGestioneImpiantoTableAdapter.FillOrdLiv1(DatabaseDataSet.TabGestioneImpianto)
+        RefreshData_DB(False)
+
+        Dim AL_KO As New List(Of Byte)
+        Dim AL_ATTENTION As New List(Of Byte)
+        ReadLiv2(AL_KO, AL_ATTENTION)
+        For r As Integer = 0 To DGV_Ind.RowCount - 1
+            Dim IndR As Byte = DGV_Ind.Item("IndSlave1", r).Value
+            If AL_KO.Contains(IndR) Then
+                DGV_Ind.Item("NumSlaveLiv2", r).Style.BackColor = Color.Red
+            ElseIf AL_ATTENTION.Contains(IndR) Then
+                DGV_Ind.Item("NumSlaveLiv2", r).Style.BackColor = Color.Yellow
+            End If
+        Next
+
+        TB_I.Clear()
+        TB_M.Clear()
+        Form1.DGV.Item("C5", Form1.DGV.SelectedRows(0).Index).Value = Form1.TabSlaveTableAdapter.GetNumSlaveTot()
+        UpdateXML(2, Nothing, Nothing, Nothing)
+        Chiamata(60, "")
+        CursorOFF(True, True)
+        FlashBorder(DGV_Ind, "Lime", 10, 0.5D)
+        EnableTast(True)
+        NoClose = False
+        Exit Sub
+
+ErrDB:
+        Me.Cursor = Cursors.Default
+        CursorOFF(True, True)
+        EnableTast(True)
+        NoClose = False
+        ErrorDB("")
+        Me.Close()
+    End Sub
 
 End Class

@@ -311,7 +311,7 @@ Err_:
     End Sub
 
     '''''''''''''''''''''''''''''''''''''' 
-    Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonS.Click
         ' Saving is refused while any field is marked red or a date warning is visible.
         If CheckRed() Then Exit Sub
 

@@ -402,7 +402,7 @@ A1:     Panel5.Enabled = True
 
     End Sub
 
-    Private Sub RB_485_Master_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RB_485_Master_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RB_485_Master.CheckedChanged, RB_485_Slave.CheckedChanged, RB_485_Off.CheckedChanged
         ' Not binds tighter than And, so this is (not Off) and InModifica.
         DUD_BR.Enabled = Not RB_485_Off.Checked And InModifica
         DUD_BR2.Enabled = Not RB_485_Off.Checked And InModifica
@@ -419,7 +419,7 @@ A1:     Panel5.Enabled = True
         DTP1.Enabled = P
     End Sub
 
-    Private Sub BL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutLed.Click, SmsLed.Click, InLed4.Click, InLed3.Click, InLed2.Click, InLed1.Click
+    Private Sub BL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutLed.Click, SmsLed.Click, InLed4.Click, InLed3.Click, InLed2.Click, InLed1.Click, SondaExtLed.Click, ConsumiLed.Click
 
         ' Toggles between DarkGreen and Lime. Any other colour becomes DarkGreen.
         If CType(sender.backcolor, Color) = Color.DarkGreen Then
@@ -430,7 +430,7 @@ A1:     Panel5.Enabled = True
 
     End Sub
 
-    Private Sub BL_BackColorChanged(ByVal sender As Object, ByVal e As EventArgs) Handles SmsLed.BackColorChanged, InLed4.BackColorChanged, InLed3.BackColorChanged, InLed2.BackColorChanged, InLed1.BackColorChanged
+    Private Sub BL_BackColorChanged(ByVal sender As Object, ByVal e As EventArgs) Handles SmsLed.BackColorChanged, InLed4.BackColorChanged, InLed3.BackColorChanged, InLed2.BackColorChanged, InLed1.BackColorChanged, SondaExtLed.BackColorChanged
         ' Outside edit mode, colour changes leave enabled states alone.
         If Not InModifica Then Exit Sub
         Dim R As Boolean = CType(sender.backcolor, Color) = Color.Lime
@@ -450,7 +450,7 @@ A1:     Panel5.Enabled = True
 
     End Sub
 
-    Private Sub ButtonReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonReset.Click
         If MATRICOLA_MASTER = "" Then Exit Sub
         ' Any answer other than Yes cancels.
         If MsgBox(QWE(391), CType(MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, MsgBoxStyle)) <> MsgBoxResult.Yes Then Exit Sub
@@ -492,7 +492,7 @@ A1:     Panel5.Enabled = True
         NoClose = False
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If MATRICOLA_MASTER = "" Then Exit Sub
         If MsgBox(QWE(391), CType(MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, MsgBoxStyle)) <> MsgBoxResult.Yes Then Exit Sub
         NoClose = True
@@ -550,7 +550,7 @@ A1:     Panel5.Enabled = True
         L5.BackColor = Color.White
     End Sub
 
-    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
         'Seleziona tutti i check del DataGridView
         For i As Integer = 1 To DGV_Forz.Rows.Count
             ' Row indexes are zero-based, hence i - 1.

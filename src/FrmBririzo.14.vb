@@ -119,7 +119,7 @@ Partial Public Class FrmBririzo
 
     End Sub
 
-    Private Sub BF_ON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BF_ON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BF_ON.Click
 
         'Calcolo secondi da Data inizio con 00:00:00
         Dim NS As Integer = DTP_FM.Value.Hour * 3600
@@ -259,7 +259,7 @@ continua:
         NoClose = False
     End Sub
 
-    Private Sub BF_OFF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BF_OFF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BF_OFF.Click
 
         Dim FF As Boolean = False
 
@@ -342,7 +342,7 @@ continua:
         NoClose = False
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         'Stoppo tutte le forzature e azzero le stringhe
         NoClose = True
         SetDGVColor(DGV_Forz, Color.White)
@@ -431,7 +431,7 @@ continua:
         If CB8.Checked Then CB7.Checked = False
     End Sub
 
-    Private Sub RadioButton12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged, RadioButton2.CheckedChanged
         ' The delay between boards applies only in RadioButton2 mode, so its value is editable
         ' only then.
         If RadioButton2.Checked Then
@@ -461,7 +461,7 @@ continua:
 
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Timer1.Enabled = False
         RefreshMessage()
         Try
@@ -471,7 +471,7 @@ continua:
         End Try
     End Sub
 
-    Private Sub DGV_Alm_S_Sorted(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DGV_Alm_S_Sorted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DGV_Alm_S.Sorted
         RefreshMessage()
     End Sub
 
@@ -489,7 +489,7 @@ continua:
         Next
     End Sub
 
-    Private Sub LeggiAlmIC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LeggiAlmIC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LeggiAlmIC.Click
         NoClose = True
         LeggiAlmS.Enabled = False
         LeggiAlmIC.Enabled = False

@@ -4,7 +4,7 @@ Imports System.Runtime.InteropServices
 Partial Public Class FrmBririzo
     Inherits System.Windows.Forms.Form
 
-    Private Sub LeggiAlmS_Click(sender As Object, e As EventArgs)
+    Private Sub LeggiAlmS_Click(sender As Object, e As EventArgs) Handles LeggiAlmS.Click
         ' NoClose and the disabled buttons are restored on both exit paths.
         VarGlobal.NoClose = True
         LeggiAlmS.Enabled = False
@@ -144,7 +144,7 @@ Partial Public Class FrmBririzo
         If Noselect Then Timer2.Enabled = True
     End Sub
 
-    Private Sub Timer2_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer2_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         Timer2.Enabled = False
         Noselect = False
         Try
@@ -159,7 +159,7 @@ Partial Public Class FrmBririzo
         End Try
     End Sub
 
-    Private Sub DGV_CDate_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DGV_CDate_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGV_CDate.SelectionChanged
         ' Any error jumps to L6, which reports a database error and closes the form.
         On Error GoTo L6
         If Noselect Then Return
@@ -382,7 +382,7 @@ L6:
         Noselect = False
     End Sub
 
-    Private Sub ButtonLCI_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonLCI_Click(sender As Object, e As EventArgs) Handles ButtonLCI.Click
         VarGlobal.NoClose = True
         ButtonLCI.Enabled = False
         ButtonLSC.Enabled = False

@@ -7,7 +7,7 @@ Imports System.Drawing.Printing
 Partial Public Class FrmBririzo
     Inherits System.Windows.Forms.Form
 
-    Private Sub ButtonLSC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonLSC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonLSC.Click
 
         NoClose = True
         ButtonLCI.Enabled = False
@@ -76,7 +76,7 @@ Partial Public Class FrmBririzo
         NoClose = False
 
     End Sub
-    Private Sub DGV_CDate_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub DGV_CDate_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DGV_CDate.KeyDown
         If e.Control = True AndAlso e.Alt = True AndAlso e.KeyCode = Keys.R Then
             ' Level 3 users cannot reset the device history.
             If Livello = 3 Then Exit Sub
@@ -114,7 +114,7 @@ Partial Public Class FrmBririzo
         End If
     End Sub
 
-    Public Sub DGV_CS_CellMouseDoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Sub DGV_CS_CellMouseDoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGV_CS.CellMouseDoubleClick
 
         If InModifica = True Then Exit Sub
         ' Double-clicks are ignored while ButtonMCS is lime.
@@ -130,7 +130,7 @@ Partial Public Class FrmBririzo
         CursorOFF(False, False)
     End Sub
 
-    Private Sub B_Excel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub B_Excel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Excel.Click
         Try
 
             sCreateDirectory(DirConsumption)

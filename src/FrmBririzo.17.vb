@@ -5,7 +5,7 @@ Imports System.Data.SqlServerCe
 Partial Public Class FrmBririzo
     Inherits System.Windows.Forms.Form
 
-    Private Sub DGV_CM_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DGV_CM_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV_CM.CellEndEdit
         ' Only numbers below &H1000000 (16777216), which fit in 24 bits, are kept. Anything else
         ' puts back the stored In1..In4 value for that row.
         If (Not IsNumeric(DGV_CM(e.ColumnIndex, e.RowIndex).Value)) OrElse DGV_CM(e.ColumnIndex, e.RowIndex).Value >= &H1000000 Then
@@ -25,7 +25,7 @@ Partial Public Class FrmBririzo
     ''' <summary>
     ''' A single selected cell with no back color is not editable, so the selection is cleared.
     ''' </summary>
-    Private Sub DGV_CM_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DGV_CM_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DGV_CM.SelectionChanged
         'deseleziono quando seleziono tutto
         If DGV_CM.SelectedCells.Count = 1 AndAlso DGV_CM.SelectedCells(0).Style.BackColor = Color.Empty Then DGV_CM.ClearSelection()
     End Sub
@@ -152,7 +152,7 @@ Fine:
 
 #Region "Consumi Slave"
 
-    Private Sub DGV_CS_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DGV_CS_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DGV_CS.SelectionChanged
         'deseleziono quando seleziono tutto
         If DGV_CS.SelectedCells.Count = 1 AndAlso DGV_CS.SelectedCells(0).Style.BackColor = Color.Empty Then DGV_CS.ClearSelection()
     End Sub
@@ -160,12 +160,12 @@ Fine:
     ''' <summary>
     ''' The binding source edit is cancelled so an invalid value is not kept.
     ''' </summary>
-    Private Sub DGV_CS_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    Private Sub DGV_CS_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DGV_CS.DataError
         TabConsumiSlaveBindingSource.CancelEdit()
     End Sub
 
 
-    Private Sub DGV_CS_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DGV_CS_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV_CS.CellEndEdit
 
         ' A cleared water cell becomes 0 and a cleared time cell becomes "00:00", so the row never
         ' holds an empty value.
@@ -471,7 +471,7 @@ Fine:
     End Function
 #End Region
 
-    Private Sub TP7_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TP7_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TP7.Enter
         ' A firmware transfer in progress leaves this tab's state unchanged.
         If Tx_Fw_InProgress Then Exit Sub
         'PULISCO ORDINE

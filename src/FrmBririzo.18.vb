@@ -46,7 +46,7 @@ Partial Public Class FrmBririzo
     ''' Resets labels, columns and grid, then rebuilds them for the selected type.
     ''' Label.AccessibleDescription holds the full firmware path and Label.Text its formatted form.
     ''' </summary>
-    Private Sub ComboBox1_TextChanged(sender As Object, e As EventArgs)
+    Private Sub ComboBox1_TextChanged(sender As Object, e As EventArgs) Handles ComboBox1.TextChanged
         Label1.Text = ""
         Label37.Text = ""
 
@@ -295,7 +295,7 @@ Partial Public Class FrmBririzo
     ''' Shared by ButtonSelectFW (main file, Label1) and ButtonSelectFWeKronos (second Kronos file,
     ''' Label37). sender.name picks the target.
     ''' </summary>
-    Private Sub ButtonSelectFW_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonSelectFW_Click(sender As Object, e As EventArgs) Handles ButtonSelectFW.Click, ButtonSelectFWeKronos.Click
 
         Dim OneText, RealText As String
         Dim FileNumber, VecFileNumber() As Integer
@@ -389,7 +389,7 @@ AvvisoFileErrato:
     ''' <summary>
     ''' Sending requires the main file, and also the second file when Label37 is shown (Kronos).
     ''' </summary>
-    Private Sub Label1_TextChanged(sender As Object, e As EventArgs)
+    Private Sub Label1_TextChanged(sender As Object, e As EventArgs) Handles Label1.TextChanged, Label37.TextChanged
         If Label37.Visible Then
             ButtonInviaFW.Enabled = (Label1.Text <> "" AndAlso Label37.Text <> "")
         Else

@@ -50,7 +50,7 @@ Partial Public Class FrmBririzo
         End If
     End Sub
 
-    Private Sub ButtonInviaFW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonInviaFW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonInviaFW.Click
         ' Cleared so that an earlier stop request does not abort this send.
         STOP_FW = False
 

@@ -433,7 +433,7 @@ SETTA_E_RESETTA:
 
     End Sub
 
-    Private Sub Timer5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer5.Tick
 
 
         Timer5.Enabled = False
@@ -446,7 +446,7 @@ SETTA_E_RESETTA:
     ''' This polls the board during an update, recolours rows from the slave reports, and hands over
     ''' to TimerL2 for the second level.
     ''' </summary>
-    Private Sub TimerL1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TimerL1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerL1.Tick
 
         'disabilita il timer
         TimerL1.Enabled = False
@@ -454,6 +454,8 @@ SETTA_E_RESETTA:
         Dim a, c As Byte
         Static UR As Byte
         Dim Err_Todo As Boolean
+
+        If FineMonitor Then UR = 0 : EndMonitor() : Exit Sub
 
         a = 0
         c = 0
@@ -746,6 +748,182 @@ LFail:
 
         Next
 
+    End Sub
+
+    ''' <summary>
+    ''' True ends an update and unlocks the firmware controls; False locks them for the transfer.
+    ''' Tx_Fw_InProgress always holds the inverse, and only a running transfer can be left with
+    ''' ButtonFineMonitor.
+    ''' </summary>
+    Public Sub EnableAll(Optional ByVal Par As Boolean = True)
+        Tx_Fw_InProgress = Not Par
+        ButtonInviaFW.Enabled = Par
+        ButtonSelectFW.Enabled = Par
+        ButtonSelectFWeKronos.Enabled = Par
+        ButtonSelect1.Enabled = Par
+        ButtonSelect2.Enabled = Par
+        ButtonDeselect1.Enabled = Par
+        ButtonDeselect2.Enabled = Par
+        ComboBox1.Enabled = Par
+        DGV_FW.Enabled = Par
+        ButtonFineMonitor.Enabled = Not Par
+        If Par Then
+            Timer5.Enabled = False
+        Else
+            FineMonitor = False
+            Panel2.Visible = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Index of the DGV_FW row of slave IndS. If no row matches, the function returns 0, the same
+    ''' value as a match on the first row.
+    ''' </summary>
+    Private Function GetIdxRow(ByVal IndS As Byte) As Byte
+        Dim x As Integer
+        For x = 1 To DGV_FW.RowCount
+            If DGV_FW(0, x - 1).Value = IndS Then
+                Return x - 1
+            End If
+        Next
+    End Function
+
+    ''' <summary>
+    ''' Stops watching the transfer: the next tick of the monitor timers leaves the board to finish
+    ''' on its own and unlocks the page.
+    ''' </summary>
+    Private Sub ButtonFineMonitor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonFineMonitor.Click
+        FineMonitor = True
+        ButtonFineMonitor.Enabled = False
+    End Sub
+
+    Private Sub EndMonitor()
+        CursorOFF(True, True)
+        SetDGVColor(DGV_FW, Color.White)
+        EnableAll(True)
+    End Sub
+
+    ''' <summary>
+    ''' Second-level phase of a double-level update, started by TimerL1. The board reports
+    ''' "ErrCode:3:L1:L2" for the unit being served: each level-1 unit gets a row of labels in
+    ''' Panel2, one per level-2 unit, yellow while waiting and yellow-green once passed. A ready
+    ''' board means every unit has been served.
+    ''' </summary>
+    Private Sub TimerL2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerL2.Tick
+
+        TimerL2.Enabled = False
+
+        Static L1_Now As Byte
+        Dim Err_Todo As Boolean = False
+
+        If FineMonitor Then L1_Now = 0 : EndMonitor() : Exit Sub
+
+        If Not Panel2.Visible Then
+            L1_Now = 0
+            SetLabelsL2()
+        End If
+
+LEnd:
+        If Not BoardReady() Then
+            If ERROR_CODE.Contains("ErrCode") Then
+                Try
+                    If CByte(ERROR_CODE.Substring(8, 1)) = 3 Then
+                        Dim LR() As String = ERROR_CODE.Split(":"c)
+                        Dim L1 As Byte = LR(2)
+                        Dim L2 As Byte = LR(3)
+
+                        If L1 <> L1_Now Then
+                            If L1_Now > 0 Then AllSlaveL2Green(L1_Now)
+                            L1_Now = L1
+                        End If
+                        RefreshViewSlaveL2(L1, L2)
+
+                        If STOP_FW Then
+                            STOP_FW = False
+
+                            DatiTX.Add(6)
+                            LoadString(MATRICOLA_MASTER, 7)
+
+                            If SendCommand(0, 36, False, False) Then
+                                CursorOFF(True, True)
+                                MsgBox(QWE(449), MsgBoxStyle.OkOnly)
+                                SetDGVColor(DGV_FW, Color.White)
+                                EnableAll(True)
+                                L1_Now = 0
+                                Exit Sub
+                            End If
+                        End If
+                    End If
+                Catch
+                End Try
+
+                TimerL2.Enabled = True
+                Exit Sub
+            ElseIf ERROR_CODE = "ErrRX" AndAlso Not Err_Todo Then
+                Err_Todo = True
+                Wait(5)
+                GoTo LEnd
+            End If
+
+            CursorOFF(True, True)
+            MsgBox(QWE(147) & vbCrLf & QWE(148), MsgBoxStyle.Critical + MsgBoxStyle.OkOnly)
+            SetDGVColor(DGV_FW, Color.White)
+            EnableAll(True)
+        Else
+            If L1_Now > 0 Then AllSlaveL2Green(L1_Now)
+
+            CursorOFF(True, True)
+            MsgBox(QWE(146), MsgBoxStyle.OkOnly)
+            SetDGVColor(DGV_FW, Color.White)
+            EnableAll(True)
+        End If
+
+        L1_Now = 0
+
+    End Sub
+
+    ''' <summary>
+    ''' Builds in Panel2 one row per level-1 unit checked for the second level: its address, then
+    ''' one label per level-2 unit of the chosen type behind it, named "L2_" + level-1 address
+    ''' (3 digits) + "_" + level-2 address, as AllSlaveL2Green and RefreshViewSlaveL2 expect.
+    ''' </summary>
+    Private Sub SetLabelsL2()
+        Dim TipoL2 As Byte = If(ComboBox1.Text = QWE(57), 4, 3)
+        Dim Y As Integer = Label43.Bottom + 4
+
+        For n As Integer = Panel2.Controls.Count - 1 To 0 Step -1
+            If Panel2.Controls(n) IsNot Label43 AndAlso Panel2.Controls(n) IsNot Label44 Then Panel2.Controls(n).Dispose()
+        Next
+
+        For Riga As Integer = 1 To DGV_FW.RowCount
+            If DGV_FW("Column_L2", Riga - 1).Value <> CheckState.Checked Then Continue For
+            Dim L1 As Byte = Val(DGV_FW(0, Riga - 1).Value)
+
+            Dim LB As New Label
+            LB.Name = "L1_" & Format(L1, "000")
+            LB.Text = CStr(L1)
+            LB.TextAlign = ContentAlignment.MiddleCenter
+            LB.Location = New Point(Label43.Left, Y)
+            LB.Size = New Size(Label44.Left - Label43.Left - 4, 18)
+            Panel2.Controls.Add(LB)
+
+            Dim X As Integer = Label44.Left
+            For Each R As DatabaseDataSet.TabSlaveRow In Form1.DatabaseDataSet.TabSlave.Select("IndSlave1 = " & L1 & " AND IndSlave2 > 0 AND Tipo = " & TipoL2, "IndSlave2")
+                Dim L2 As New Label
+                L2.Name = "L2_" & Format(L1, "000") & "_" & R.IndSlave2
+                L2.Text = CStr(R.IndSlave2)
+                L2.TextAlign = ContentAlignment.MiddleCenter
+                L2.BorderStyle = BorderStyle.FixedSingle
+                L2.BackColor = Color.White
+                L2.Location = New Point(X, Y)
+                L2.Size = New Size(24, 18)
+                Panel2.Controls.Add(L2)
+                X += 26
+            Next
+            Y += 22
+        Next
+
+        Panel2.Visible = True
     End Sub
 
 End Class

@@ -3,7 +3,7 @@ Partial Public Class FrmBririzo
 
 #Disable Warning IDE1006 ' Naming Styles
     '================================================================
-    Private Sub FrmMasterBririzo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrmMasterBririzo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Any error jumps to L6, which restores the cursor, reports the error and closes the form.
         On Error GoTo L6
         Cursor = Cursors.WaitCursor
@@ -228,11 +228,24 @@ L6:
         Close()
     End Sub
 
-    Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
         ' The timer is stopped before the modal message box, so the tick runs only once.
         Timer4.Stop()
         MsgBox(QWE(526), MsgBoxStyle.Exclamation)
     End Sub
 
+    Private Sub FrmBririzo_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        ' Closing is refused while a firmware transfer or any exchange with the master is running.
+        If Tx_Fw_InProgress OrElse NoClose Then e.Cancel = True
+    End Sub
+
+    Private Sub FrmBririzo_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        ' The installation window's buttons, locked in Load, and the language menu, locked by the
+        ' firmware page, are given back.
+        FrmInstallazione.PanelButtons.Enabled = True
+        Form1.mnuLanguage.Enabled = True
+    End Sub
+
 End Class
+
 #Enable Warning IDE1006 ' Naming Styles

@@ -254,7 +254,7 @@ Partial Public Class FrmBririzo
         Panel_MENO.Visible = sender.visible
     End Sub
 
-    Private Sub GroupBox10_VisibleChanged(sender As Object, e As EventArgs)
+    Private Sub GroupBox10_VisibleChanged(sender As Object, e As EventArgs) Handles GroupBox10.VisibleChanged
         Panel_PIU_dati.Visible = Not sender.visible
         Panel_MENO_dati.Visible = sender.visible
     End Sub
@@ -287,7 +287,7 @@ Partial Public Class FrmBririzo
     End Sub
 #End Region
 
-    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
         Dim A%
 
         ' This sets C_Sel on every row to the checkbox state.

@@ -60,7 +60,7 @@ Partial Public Class FrmBririzo
 
 #Region "XXX"
 
-    Private Sub EliminaSelDB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EliminaSelDB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_EliminaSelDB.Click
         Dim k As Integer
         Dim n, j As Byte
         Dim i, z As Byte
@@ -228,7 +228,7 @@ err_:
     ''' The Enter key moves focus in the visible field order; in M-Bus mode the counter serial comes
     ''' second.
     ''' </summary>
-    Private Sub TB_I_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TB_I_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TB_I.KeyDown
         If e.KeyValue = Keys.Enter Then
             If CB_MBUS.Checked Then
                 TB_MC.Focus()
@@ -238,7 +238,7 @@ err_:
         End If
     End Sub
 
-    Private Sub TB_M_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TB_M_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TB_M.KeyDown
         If e.KeyValue = Keys.Enter Then
             If CB_MBUS.Checked Then
                 ' In M-Bus mode a unit is added only when both serials are filled in.
@@ -253,7 +253,7 @@ err_:
         End If
     End Sub
 
-    Private Sub TB_MC_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TB_MC_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TB_MC.KeyDown
 
         If e.KeyValue = Keys.Enter Then
             If TB_M.Text <> "" Then
@@ -421,7 +421,7 @@ err_:
         End If
     End Sub
 
-    Private Sub CB_MODBUS_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CB_MODBUS_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_MODBUS.CheckedChanged
         If CB_MODBUS.Checked Then
             CB_MBUS.Checked = False
 

@@ -1,22 +1,6 @@
 Partial Public Class FrmBririzo
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
-    Friend WithEvents DGV_Ind As System.Windows.Forms.DataGridView
-    Friend WithEvents DatabaseDataSet As lorvaDex.DatabaseDataSet
-    Friend WithEvents C5 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents C_Sel As System.Windows.Forms.DataGridViewCheckBoxColumn
-    Friend WithEvents IndSlave1 As System.Windows.Forms.DataGridViewLinkColumn
-    Friend WithEvents Matricola As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents IDMaster As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents IndSlave2 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents Tipo As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents Locazione As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents Inquilino As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents CodiceSMS As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents NumSlaveLiv2 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents TipoSlave As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents MatricolaContatore As System.Windows.Forms.DataGridViewTextBoxColumn
 
     Private Sub ReadLiv2(ByRef AL_KO As List(Of Byte), ByRef AL_ATTENTION As List(Of Byte))
         ' These flags are declared once for the whole method and never reset. Once set, the
@@ -244,7 +228,7 @@ ERR_:
     End Sub
 
 
-    Private Sub B_InviaSel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub B_InviaSel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_InviaSel.Click
 
         On Error GoTo err_recoveryID
 

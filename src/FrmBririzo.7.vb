@@ -52,7 +52,7 @@ Partial Public Class FrmBririzo
         Return AddrX
     End Function
 
-    Private Sub B_EliminaSel_Board_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub B_EliminaSel_Board_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_EliminaSel_Board.Click
         On Error GoTo Errore
         Dim Selected As Boolean = False
         Dim Num As Byte

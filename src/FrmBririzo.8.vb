@@ -273,13 +273,13 @@ NextValBririzo:
                 ' drops.
                 If NumRossi = 0 Then
                     NumRossi = LismatRed.Count
-                    NUM = Timer + NumRossi * 4
+                    NUM = DateAndTime.Timer + NumRossi * 4
                 ElseIf NumRossi > LismatRed.Count Then
                     NumRossi = LismatRed.Count
-                    NUM = Timer + NumRossi * 4
+                    NUM = DateAndTime.Timer + NumRossi * 4
                 End If
 
-            Loop Until Timer > NUM
+            Loop Until DateAndTime.Timer > NUM
 
             '*****AGGIORNATE LE MATRICOLE MBUS IN SINGLE MODE*****
             Dim VectMBUS As New List(Of String)

@@ -2,7 +2,7 @@ Partial Public Class FrmBririzo
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub B_LeggiGenerale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub B_LeggiGenerale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_LeggiGenerale.Click
         If MATRICOLA_MASTER = "" Then Exit Sub
         If InModifica Then Exit Sub
         If Not SlaveDetected() Then Exit Sub
@@ -291,7 +291,7 @@ Error_Save:
     ''' <summary>
     ''' The form is opened at most once, and only when at least one type-5 row exists.
     ''' </summary>
-    Private Sub B_NewMbus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub B_NewMbus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_NewMbus.Click
         Dim x As Integer
 
         For x = 1 To DGV_Ind.RowCount

@@ -13,6 +13,18 @@ Partial Public Class FrmBririzo
     ''' </summary>
     Private components As System.ComponentModel.IContainer
 
+    'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
     Friend WithEvents BF_ON As System.Windows.Forms.Button
     Friend WithEvents BF_OFF As System.Windows.Forms.Button
     ''' <summary>
@@ -313,10 +325,9 @@ Partial Public Class FrmBririzo
     ''' </summary>
     Private FW_DoubleLevel As Boolean
     ''' <summary>
-    ''' Nothing until an instance is created. Items come back as Object and must be cast before
-    ''' typed use.
+    ''' Items come back as Object and must be cast before typed use.
     ''' </summary>
-    Private RowsColor As ArrayList
+    Private RowsColor As New ArrayList
     ''' <summary>
     ''' Declared as Object, so member access on it is late-bound unless it is cast first.
     ''' </summary>
@@ -338,30 +349,47 @@ Partial Public Class FrmBririzo
     Public SelectedRow As Short
     Public SelectedColumn As Short
     ''' <summary>
-    ''' The array is Nothing until ReDim. Each element holds 0 to 255, and Byte arithmetic that
-    ''' leaves that range throws OverflowException.
+    ''' Each element holds 0 to 255, and Byte arithmetic that leaves that range throws
+    ''' OverflowException.
     ''' </summary>
-    Public TipoSchema_LetturaGenerale() As Byte
+    Public TipoSchema_LetturaGenerale(255) As Byte
 
     Private InitCalls As Boolean
 
     ''' <summary>
-    ''' Nothing until created. ArrayList accepts duplicates, and Contains compares with Equals, so
-    ''' boxed values of different numeric types do not match.
+    ''' ArrayList accepts duplicates, and Contains compares with Equals, so boxed values of
+    ''' different numeric types do not match.
     ''' </summary>
-    Private KronosDetected As ArrayList
-    Private eKronosDetected As ArrayList
+    Private KronosDetected As New ArrayList
+    Private eKronosDetected As New ArrayList
     Private FoundFw623 As Boolean
 
     Private K As Object
     ''' <summary>
-    ''' Nothing until a DataSet is created. Its tables exist only in memory.
+    ''' Its tables exist only in memory.
     ''' </summary>
-    Private dsDate As DataSet
+    Private dsDate As New DataSet
     ''' <summary>
     ''' Short range again, -32768 to 32767. A scroll index above that overflows on assignment.
     ''' </summary>
     Private ScrollPos As Short
+
+    ''' <summary>
+    ''' An M-Bus concentrator (serial and address) with the meters behind it.
+    ''' </summary>
+    Private Structure TipoMBUS
+        Dim MatricolaA As String
+        Dim IndirizzoA As Byte
+        Dim Contatori As List(Of TipoCont)
+    End Structure
+
+    ''' <summary>
+    ''' One meter: its address in the table and its 8-digit serial.
+    ''' </summary>
+    Private Structure TipoCont
+        Dim IndirizzoDB As Byte
+        Dim Matricola As String
+    End Structure
 
 #End Region
 

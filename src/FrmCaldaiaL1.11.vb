@@ -83,7 +83,7 @@ Partial Public Class FrmCaldaiaL1
         End Select
     End Sub
 
-    Private Sub DTP_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DTP_OI.ValueChanged
+    Private Sub DTP_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DTP_OI.ValueChanged, DTP_IE.ValueChanged, DTP_II.ValueChanged, DTP_FI.ValueChanged, DTP_FE.ValueChanged
 
         ' Uses the text after the "DTP_" prefix, so the pickers must keep names of that form.
         Select Case sender.name.substring(4)
@@ -206,7 +206,7 @@ L1:     ButtonLeggi.Enabled = True
         x = 0
         ' 21 rows of 12 bytes fill all 252 bytes: rows 0 to 6 become the daily block (0 to 83),
         ' rows 7 to 13 Saturday (84 to 167), rows 14 to 20 holidays (168 to 251).
-        For hour = 0 To 20
+        For hour As Integer = 0 To 20
             For bin = 0 To 47 Step 4
                 ' Packs four cells into one byte with weights 1, 4, 16 and 64, so each cell must
                 ' hold 0 to 3; a larger count spills into the next cell or overflows the Byte.

@@ -206,7 +206,7 @@ Partial Public Class FrmCaldaiaL1
         End If
     End Sub
 
-    Private Sub TimerMonitor_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TimerMonitor_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerMonitor.Tick
         Dim ErroreCom As Boolean = False
 
         ' Stopping the timer keeps ticks from overlapping during a slow serial exchange; it is

@@ -118,7 +118,7 @@ Partial Public Class FrmCaldaiaL1
         GB_CA.Text = QWE(54)
     End Sub
 
-    Private Sub ButtonL_A_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonL_A.Click
+    Private Sub ButtonL_A_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonL_A.Click, ButtonL.Click
         If MATRICOLA_MASTER = vbNullString Then Exit Sub
 
         ' NoClose stays True for the whole serial exchange and every exit path reaches Fine, which

@@ -199,11 +199,11 @@ Partial Public Class FrmCaldaiaL1
         DUD_R1.Enabled = sender.checked
     End Sub
 
-    Private Sub CB_F5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CB_F5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_F5.CheckedChanged
         DUD_R2.Enabled = sender.checked
     End Sub
 
-    Private Sub CB_F6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CB_F6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_F6.CheckedChanged
         NUD_010V.Enabled = sender.checked
     End Sub
 
@@ -283,7 +283,7 @@ Partial Public Class FrmCaldaiaL1
         P_ChangeSlave.Visible = False
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         Dim I As Integer
 
         LabelMHX.Text = vbNullString
@@ -321,7 +321,7 @@ Partial Public Class FrmCaldaiaL1
         GroupBoxFW.Height = ButtonDeselectFWC.Top + ButtonDeselectFWC.Height + 10
     End Sub
 
-    Private Sub LabelMHX_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LabelMHX_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelMHX.TextChanged
         If LabelMHX.Text = vbNullString Then
             ButtonInviaFW.Enabled = False
         Else
@@ -331,7 +331,7 @@ Partial Public Class FrmCaldaiaL1
         End If
     End Sub
 
-    Private Sub ButtonSelectFW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonSelectFW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSelectFW.Click
         Dim DirFw As Integer
         Dim FileName As String
         Dim RealName As String
@@ -402,7 +402,7 @@ Bad:
         Next
     End Sub
 
-    Private Sub ButtonInviaFW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonInviaFW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonInviaFW.Click
         Dim FileName As String
         Dim FWinside(2) As Byte
         Dim IsBoiler As Boolean

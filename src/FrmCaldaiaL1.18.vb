@@ -13,7 +13,7 @@ Partial Public Class FrmCaldaiaL1
 
 #End Region
 
-    Private Sub TimerCD_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TimerCD_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerCD.Tick
         ' Ticks 1 to 4 only count, and the first request goes out on the 5th tick. A failed send
         ' re-arms the timer until ContTX reaches 30. After that, a failure runs the same closing
         ' steps as a success. ContTX goes back to 0 only there, so the Byte never nears overflow.
@@ -56,7 +56,7 @@ Partial Public Class FrmCaldaiaL1
     ''' This ends a firmware update made over the DCD link. It closes the serial port, enables the
     ''' controls again and clears the row colors.
     ''' </summary>
-    Private Sub Timer5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer5.Tick
         Timer5.Enabled = False
         Seriale.SP.Close()
 
@@ -66,7 +66,7 @@ Partial Public Class FrmCaldaiaL1
         Next
     End Sub
 
-    Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
         ' Same tick counting as TimerCD, but it stops retrying at 20. Both ending paths reset
         ' ContTX. A retry keeps it, so the next run starts from the count already reached.
         Static ContTX As Byte
@@ -113,7 +113,7 @@ Partial Public Class FrmCaldaiaL1
         End If
     End Sub
 
-    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
         Static LastColored As Byte
 
         Timer3.Enabled = False
@@ -338,12 +338,12 @@ Ripeti:
         End If
     End Sub
 
-    Private Sub ListView1_MouseUpDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ListView1_MouseUpDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListView1.MouseUp, ListView1.MouseDown
         ' da rendere visibile recuperando codice seriale, il label203 è nascosto ad elemento disattivato
         Label203.Focus()
     End Sub
 
-    Private Sub ListView1_ItemChecked(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListView1_ItemChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView1.ItemChecked
         ' During a transfer every check change is reverted. Reverting raises this event again, so
         ' ctrlbusy makes that second call do nothing. Without it the revert would undo itself.
         Static ctrlbusy As Boolean
@@ -362,7 +362,7 @@ Ripeti:
         End If
     End Sub
 
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         Timer2.Enabled = False
         ' carica dgv chiamate con eventuali chiamate attive dalla lista cortese del funzionamento server
         InitCalls = True
@@ -375,7 +375,7 @@ Ripeti:
         End If
     End Sub
 
-    Private Sub DGV_CHIAMATE_RowsAdded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs)
+    Private Sub DGV_CHIAMATE_RowsAdded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles DGV_CHIAMATE.RowsAdded
         ' verificare positivamente di non essere nella fase di caricamento della lista chimate da elenco server
         ' incrementando la chiamate al server da parte di questo utente si ha il riget delle chiamate da parte dell'utente per comunicare uno stato
         If InitCalls = False Then Exit Sub

@@ -164,7 +164,7 @@ Partial Class FrmCaldaiaL1
         If TA.Text <> "" Then
             ' Rebuilt only when TA already shows something, so an empty box stays empty.
             TA.ResetText()
-            TA.Text = GetAlmString(CfgStato.Allarmi, 4, True, False)
+            TA.Text = GetAlmString(CfgStato.Allarmi, 3, True, False)
         End If
 
         'Imposta Stagione

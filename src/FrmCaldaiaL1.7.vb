@@ -652,7 +652,7 @@ Partial Public Class FrmCaldaiaL1
                 Cfg.ConfigOutR2 = DUD21.SelectedIndex
                 If Cfg.ConfigOutR2 = 2 Then Cfg.ConfigImpiantoR2 = DUD22.SelectedIndex
                 If Cfg.ConfigOutR2 > 0 Then Cfg.AntibloccaggioPompaR2 = DUD23.SelectedIndex
-                If Cfg.ConfigOutR2 = 4 OrElse Cfg.ConfigOutR2 = 4 Then
+                If Cfg.ConfigOutR1 = 4 OrElse Cfg.ConfigOutR2 = 4 Then
                     Cfg.DifferenzialePompaSolare = NUD7.Value
                     Cfg.LimiteScaricoPuffer = NUD9.Value
                 End If

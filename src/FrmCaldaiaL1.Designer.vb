@@ -773,16 +773,17 @@ Partial Public Class FrmCaldaiaL1
 
     Dim Ind_L1 As Short
     Dim Ind_L2 As Short
+    Dim f, g, h, j As Integer
 
     Dim CheckNUD As Boolean
-    Dim C_RA As Microsoft.VisualBasic.Collection
+    Dim C_RA As New Microsoft.VisualBasic.Collection
     Dim LabelM As Label
     Dim LabelS As Label
     Dim LabelA As Label
     Dim LabelL As Label
     Dim LabelI As Label
 
-    Dim RowsColor As ArrayList
+    Dim RowsColor As New ArrayList
     Dim ActiveMonitor As Boolean
     Dim AbortRequest As Boolean
     Dim InModifica As Boolean
@@ -793,9 +794,9 @@ Partial Public Class FrmCaldaiaL1
     Public SelectedColumn As Short
 
     Dim InitCalls As Boolean
-    Dim C_Compatibility As Microsoft.VisualBasic.Collection
+    Dim C_Compatibility As New Microsoft.VisualBasic.Collection
 
-    Dim AL_SlavesOnThisLevel As ArrayList
+    Dim AL_SlavesOnThisLevel As New ArrayList
 
     Dim UpdateAlmView As Boolean
     Dim FirstSelect As Boolean
@@ -806,8 +807,8 @@ Partial Public Class FrmCaldaiaL1
     Public CfgAlm As TipoCfgAllarmi
     Public CfgProgOr As TipoProgrammazioneOraria
     Public CfgStato As TipoStato
-    Public DS_RowC As DatabaseDataSet.TabCaldaiaDataTable
-    Public DS_RowS As DatabaseDataSet.TabStatoCaldaiaDataTable
+    Public DS_RowC As New DatabaseDataSet.TabCaldaiaDataTable
+    Public DS_RowS As New DatabaseDataSet.TabStatoCaldaiaDataTable
 
     Dim OnChange As Boolean
 

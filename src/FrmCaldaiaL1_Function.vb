@@ -62,7 +62,7 @@ Partial Public Class FrmCaldaiaL1
     End Sub
 
     'Creazione Pannello per la modifica dei dati globali 130826
-    Private Sub GroupBox14_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub GroupBox14_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs) Handles GroupBox14.VisibleChanged
         'Make the Expand PB invisible when Min PB is visible 
         'and vice versa...
         Panel_PIU_dati.Visible = Not sender.visible
@@ -70,12 +70,12 @@ Partial Public Class FrmCaldaiaL1
     End Sub
 
     'Visualizzazione e Accensione Panel Piu 130720
-    Private Sub Panel_MENO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Panel_MENO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel_MENO.Click
         GroupBox10.Visible = False
         Panel_MENO.Visible = False
         Panel_PIU.Visible = True
     End Sub
-    Private Sub Panel_PIU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Panel_PIU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel_PIU.Click
         GroupBox10.Visible = True
         Panel_MENO.Visible = True
         Panel_PIU.Visible = False
@@ -83,7 +83,7 @@ Partial Public Class FrmCaldaiaL1
 
 
     'Visualizzazione e Accensione Panel Meno dati 130826
-    Private Sub Panel_MENO_dati_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Panel_MENO_dati_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel_MENO_dati.Click
         ' The data panel cannot be collapsed while editing, because that panel carries the user's
         ' answer.
         If InModifica = True Then Exit Sub
@@ -91,7 +91,7 @@ Partial Public Class FrmCaldaiaL1
         Panel_MENO_dati.Visible = False
         Panel_PIU_dati.Visible = True
     End Sub
-    Private Sub Panel_PIU_dati_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Panel_PIU_dati_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel_PIU_dati.Click
         GroupBox14.Visible = True
         Panel_MENO_dati.Visible = True
         Panel_PIU_dati.Visible = False

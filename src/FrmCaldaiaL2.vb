@@ -287,7 +287,7 @@ Partial Public Class FrmCaldaiaL1
 
 #Region "FormEvents"
 
-    Public Overridable Sub FrmCaldaiaL1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Public Overridable Sub FrmCaldaiaL1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Closing is refused while monitoring is shown, a firmware transfer is running, or NoClose
         ' is set.
         If Me.LabelMonitor.Visible = True OrElse Tx_Fw_InProgress OrElse NoClose Then
@@ -303,7 +303,7 @@ Partial Public Class FrmCaldaiaL1
         End If
     End Sub
 
-    Public Overridable Sub FrmFrmCaldaiaL1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Public Overridable Sub FrmFrmCaldaiaL1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
         ' Only one branch runs: offline mode, then direct connection, then the address-based
         ' cases. TimerCloseC and mnuLanguage are only touched in the last branch.

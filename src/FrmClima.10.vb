@@ -261,7 +261,7 @@ Partial Public Class FrmClima
 
     End Sub
 
-    Private Sub DUD_PO_Inv_SelectedItemChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DUD_PO_Inv_SelectedItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DUD_PO_Inv.SelectedItemChanged
 
         ' While not editing, changes to the ON/OFF fields leave the limit controls and colours
         ' untouched.
@@ -290,7 +290,7 @@ Partial Public Class FrmClima
 
     End Sub
 
-    Private Sub DUD_PO_Est_SelectedItemChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DUD_PO_Est_SelectedItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DUD_PO_Est.SelectedItemChanged
 
         If InModifica = False Then Exit Sub
 

@@ -109,22 +109,22 @@ Fine:   EnableButtons(True, False, False, True, True, True, True, True, True, Tr
 #End Region
 
 #Region " Slave K.s "
-    Private Sub DGV_SK_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DGV_SK_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGV_SK.SizeChanged
         ' Centres the select-all box over the check column.
         CheckBox2.Left = DGV_SK.Left + (DGV_SK.Columns(0).Width - CheckBox2.Width) / 2
     End Sub
 
-    Private Sub DGV_SK_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        DGV_SS.ClearSelection()
+    Private Sub DGV_SK_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGV_SK.SelectionChanged
+        DGV_SK.ClearSelection()
     End Sub
 
-    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
         For i As Integer = 1 To DGV_SK.Rows.Count
             DGV_SK.Item(0, i - 1).Value = CheckBox2.CheckState
         Next
     End Sub
 
-    Private Sub P_SK_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub P_SK_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles P_SK.VisibleChanged
         Dim i As Integer
 
         ' Shown without GB_Param means program mode, so the panel shrinks to the grid and is
@@ -173,7 +173,7 @@ Fine:   EnableButtons(True, False, False, True, True, True, True, True, True, Tr
     ''' One button has two roles: it closes the panel, or while a send is running it only clears the
     ''' flag, which the send loop tests before each row.
     ''' </summary>
-    Private Sub ButtonA_Ks_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonA_Ks_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonA_Ks.Click
         If Not InvioConfInCorso Then
             P_SK.Visible = False
         Else
@@ -184,7 +184,7 @@ Fine:   EnableButtons(True, False, False, True, True, True, True, True, True, Tr
         End If
     End Sub
 
-    Private Sub ButtonI_Ks_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonI_Ks_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonI_Ks.Click
         Dim r As Boolean
         Dim datiTemp As Byte
         Dim i As Integer

@@ -442,11 +442,11 @@ Fine:
         End If
     End Sub
 
-    Private Sub FrmClima_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub FrmClima_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         If Tx_Fw_InProgress OrElse NoClose Then e.Cancel = True
     End Sub
 
-    Private Sub FrmClima_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub FrmClima_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         ' Without direct connection, closing re-enables the parent form's controls.
         If Not CONN_DIR Then
             FrmBririzo.TabControl1.Enabled = True : FrmBririzo.GroupBox5.Enabled = True

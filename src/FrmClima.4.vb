@@ -12,7 +12,7 @@ Partial Public Class FrmClima
     End Sub
 
 
-    Private Sub FrmClima_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrmClima_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Any error below jumps to label e, which reports it and closes the form.
         On Error GoTo e
 

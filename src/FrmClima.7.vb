@@ -439,21 +439,21 @@ Exit_Error:
         End If
     End Sub
 
-    Private Sub DGV_SS_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DGV_SS_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGV_SS.SizeChanged
         ' Centres CheckBox1 over column 0, e.g. column width 40 and box width 14 give a left
         ' offset of 13.
         CheckBox1.Left = DGV_SS.Left + ((DGV_SS.Columns(0).Width - CheckBox1.Width) / 2)
     End Sub
-    Private Sub DGV_SS_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DGV_SS_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGV_SS.SelectionChanged
         ' Keeps rows unselected so the status colours are not hidden by the selection highlight.
         DGV_SS.ClearSelection()
     End Sub
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         For IndexRow As Integer = 1 To DGV_SS.Rows.Count
             DGV_SS(0, IndexRow - 1).Value = CheckBox1.CheckState
         Next
     End Sub
-    Private Sub P_SS_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub P_SS_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles P_SS.VisibleChanged
         If P_SS.Visible Then
             Button2.Enabled = True
 
@@ -469,7 +469,7 @@ Exit_Error:
     ''' Two roles. When idle it closes the panel. During a send it only clears InvioConfInCorso, and
     ''' the loop stops after the current unit.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
         If Not InvioConfInCorso Then
             P_SS.Visible = False
             GroupBox1.Enabled = True
@@ -481,7 +481,7 @@ Exit_Error:
         P_ChangeSlave.Enabled = True
         NoClose = False
     End Sub
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim flag_error As Boolean
         Dim IndexRow As Integer
 

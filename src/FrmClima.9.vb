@@ -225,7 +225,7 @@ GoOn:
     ''' Runs while a row label is dragged, showing Cross over another row label and No
     ''' elsewhere. The label's Left and Top turn e into TP3 coordinates.
     ''' </summary>
-    Private Sub Label_M_Down(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LabelCP1.MouseMove, LabelCP2.MouseMove, LabelCP3.MouseMove, LabelCP4.MouseMove, LabelCP9.MouseMove, LabelCP8.MouseMove
+    Private Sub Label_M_Down(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LabelCP1.MouseMove, LabelCP2.MouseMove, LabelCP3.MouseMove, LabelCP4.MouseMove, LabelCP9.MouseMove, LabelCP8.MouseMove, LabelCP5.MouseMove, LabelCP6.MouseMove, LabelCP7.MouseMove, LabelCP10.MouseMove, LabelCP11.MouseMove, LabelCP12.MouseMove, LabelCP13.MouseMove, LabelCP14.MouseMove
         If Not Pressed Then Exit Sub
 
         Dim m_X, m_Y
@@ -266,7 +266,7 @@ GoOn:
     ''' <summary>
     ''' Starts copying this row's program. Yellow marks the source until release.
     ''' </summary>
-    Private Sub Label_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LabelCP1.MouseDown, LabelCP2.MouseDown, LabelCP3.MouseDown, LabelCP4.MouseDown, LabelCP9.MouseDown, LabelCP8.MouseDown
+    Private Sub Label_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LabelCP1.MouseDown, LabelCP2.MouseDown, LabelCP3.MouseDown, LabelCP4.MouseDown, LabelCP9.MouseDown, LabelCP8.MouseDown, LabelCP5.MouseDown, LabelCP6.MouseDown, LabelCP7.MouseDown, LabelCP10.MouseDown, LabelCP11.MouseDown, LabelCP12.MouseDown, LabelCP13.MouseDown, LabelCP14.MouseDown
         Pressed = True
         LabelSource = sender
         sender.backcolor = Color.Yellow
@@ -279,7 +279,7 @@ GoOn:
     ''' Over a different row label, the source program is copied there. In every case the source
     ''' goes back to LightGray and is cleared.
     ''' </summary>
-    Private Sub Label_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LabelCP1.MouseUp, LabelCP2.MouseUp, LabelCP3.MouseUp, LabelCP4.MouseUp, LabelCP9.MouseUp, LabelCP8.MouseUp
+    Private Sub Label_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LabelCP1.MouseUp, LabelCP2.MouseUp, LabelCP3.MouseUp, LabelCP4.MouseUp, LabelCP9.MouseUp, LabelCP8.MouseUp, LabelCP5.MouseUp, LabelCP6.MouseUp, LabelCP7.MouseUp, LabelCP10.MouseUp, LabelCP11.MouseUp, LabelCP12.MouseUp, LabelCP13.MouseUp, LabelCP14.MouseUp
         Pressed = False
         Cursor = Cursors.Default
 

@@ -8,6 +8,18 @@ Partial Public Class FrmClima
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
     ''' <summary>
     ''' Because these fields are WithEvents, any Handles clause that names one is wired through the
     ''' field. Assigning a new control to the field moves those handlers onto the new control.
@@ -315,7 +327,7 @@ Partial Public Class FrmClima
     ''' Despite the name, this holds a whole TabSlaveBririzoDataTable, not one row. It is Public, so
     ''' code outside the assembly can read it or replace it.
     ''' </summary>
-    Public DS_Row As DatabaseDataSet.TabSlaveBririzoDataTable
+    Public DS_Row As New DatabaseDataSet.TabSlaveBririzoDataTable
 
     ''' <summary>
     ''' A class-level Dim is Private, so this is visible only inside FrmClima.

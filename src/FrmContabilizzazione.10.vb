@@ -31,8 +31,12 @@ Partial Public Class FrmContabilizzazione
         Public TollerAllTraf As String
     End Structure
 
+    ' Programmable outputs F1 and F2 as numbered by the forcing command (AttivaForzatura).
+    Private Const FORZ1 As Byte = 1
+    Private Const FORZ2 As Byte = 2
 
-    Private Sub ButtonInviaFW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    Private Sub ButtonInviaFW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonInviaFW.Click
         Dim i As Integer
         Dim cod As Byte
 
@@ -234,11 +238,11 @@ VIA:
         End If
     End Sub
 
-    Private Sub FrmContabilizzazione_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub FrmContabilizzazione_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         If Tx_Fw_InProgress OrElse NoClose Then e.Cancel = True
     End Sub
 
-    Private Sub FrmContabilizzazione_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub FrmContabilizzazione_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         If Not CONN_DIR Then
             FrmBririzo.TabControl1.Enabled = True
             FrmBririzo.GroupBox5.Enabled = True

@@ -3,7 +3,7 @@ Partial Public Class FrmContabilizzazione
 
 #Region "FunzioniStandard"
 
-    Private Sub FrmContabilizzazione_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FrmContabilizzazione_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call Functions.SetDoubleBuffered(Me)
         Call Functions.ResizeForm(Me, 982, 660, True)
         ' Only the steps after this line are covered by the handler; any error there closes the
@@ -217,11 +217,11 @@ L0:
     ''' <summary>
     ''' Typing is only applied on Enter; leaving the box restores the address of the loaded slave.
     ''' </summary>
-    Private Sub TB_NS_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TB_NS_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_NS.LostFocus
         TB_NS.Text = Cfg.IndSlave
     End Sub
 
-    Private Sub TB_NS_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TB_NS_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TB_NS.KeyDown
         If e.KeyValue = Keys.Enter Then
             ' The same address causes no reload.
             If Val(TB_NS.Text) = Cfg.IndSlave Then
@@ -236,7 +236,7 @@ L0:
         End If
     End Sub
 
-    Private Sub Button_First_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button_First_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_First.Click
         On Error GoTo L0
 
         ' Finds the first slave with Tipo = 1; if its address is not below the current one, this
@@ -256,7 +256,7 @@ L0:
         ErrorDB("")
     End Sub
 
-    Private Sub Button_Previous_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button_Previous_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_Previous.Click
         On Error GoTo L0
 
         ' Scanning from the end, the first Tipo 1 slave below the current address is the nearest
@@ -274,7 +274,7 @@ L0:
         ErrorDB("")
     End Sub
 
-    Private Sub Button_Next_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button_Next_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_Next.Click
         On Error GoTo L0
         For i = 1 To Form1.DatabaseDataSet.TabSlaveBririzo.Count
             ' The first Tipo 1 slave above the current address is the nearest higher one, if the
@@ -291,7 +291,7 @@ L0:
         ErrorDB("")
     End Sub
 
-    Private Sub Button_Last_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button_Last_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_Last.Click
         On Error GoTo L0
         ' If the last Tipo 1 slave is not above the current address, this is already the last.
         For i = Form1.DatabaseDataSet.TabSlaveBririzo.Count To 1 Step -1

@@ -1,7 +1,7 @@
 Partial Public Class FrmContabilizzazione
     Inherits System.Windows.Forms.Form
 
-    Private Sub BL8_BackColorChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BL8_BackColorChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BL8.BackColorChanged
 
         ' GroupBox10 follows BL8 only during editing; when DarkGreen it is disabled.
         If InModifica Then
@@ -14,7 +14,7 @@ Partial Public Class FrmContabilizzazione
 
     End Sub
 
-    Private Sub TrackBar2_ValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TrackBar2_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TrackBar2.ValueChanged
 
         If InModifica Then
             ' DUDT can be edited only while TrackBar2 is at 0; EnableAll applies the same rule.
@@ -362,18 +362,18 @@ Partial Public Class FrmContabilizzazione
 
     End Sub
 
-    Private Sub DGV_SS_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DGV_SS_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGV_SS.SizeChanged
         ' Centres the header check box over column 0; with a 40 wide column and a 15 wide box the
         ' offset is 12.5, which rounds to 12.
         CheckBox1.Left = DGV_SS.Left + (DGV_SS.Columns(0).Width - CheckBox1.Width) / 2
     End Sub
 
-    Private Sub DGV_SS_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DGV_SS_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGV_SS.SelectionChanged
         ' No row is ever left selected in this grid.
         DGV_SS.ClearSelection()
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
 
         For cont As Integer = 1 To DGV_SS.Rows.Count
             ' The CheckState is written into every cell; an Indeterminate state is not counted as
@@ -383,7 +383,7 @@ Partial Public Class FrmContabilizzazione
 
     End Sub
 
-    Private Sub P_SS_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub P_SS_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles P_SS.VisibleChanged
 
         ' Every board is selected by default each time the panel is shown.
         If P_SS.Visible Then
@@ -396,7 +396,7 @@ Partial Public Class FrmContabilizzazione
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         ' When idle this closes the panel; during a copy it only asks the loop to stop, and
         ' Button1_Click closes the panel once it ends.
@@ -413,7 +413,7 @@ Partial Public Class FrmContabilizzazione
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         Dim Selected As Boolean = False
 

@@ -1,7 +1,7 @@
 Partial Public Class FrmContabilizzazione
     Inherits System.Windows.Forms.Form
 
-    Private Sub ButtonK_L_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonK_L_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonKPO_L.Click, ButtonKL_L.Click
         Dim Tmp() As Byte
 
         ' NoClose stays set while the serial exchange runs. Every failure path jumps to EndSub so
@@ -131,7 +131,7 @@ EndSub:
         Return True
     End Function
 
-    Private Sub ButtonKPO_I_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonKPO_I_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonKPO_I.Click, ButtonKL_I.Click
         VarGlobal.NoClose = True
         EnableButtons(False, False, False, False, False, False, False, False, False, False)
         CursorON(True, QWE(262))
@@ -212,7 +212,7 @@ EndSub:
 
 #Region "Gestione OE - TA - TCr - TRi"
 
-    Private Sub DUD_PO_Inv_SelectedItemChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DUD_PO_Inv_SelectedItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DUD_PO_Inv.SelectedItemChanged
         ' Selections are ignored until edit mode is on, so loading values into the form does not
         ' toggle the limit controls.
         If Not InModifica Then Exit Sub
@@ -233,7 +233,7 @@ EndSub:
         End If
     End Sub
 
-    Private Sub DUD_PO_Est_SelectedItemChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DUD_PO_Est_SelectedItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DUD_PO_Est.SelectedItemChanged
         If Not InModifica Then Exit Sub
         If DUD_PO_Est.Text() = "ON" Then
             NUD_LC_Est.Enabled = True
@@ -249,7 +249,7 @@ EndSub:
         End If
     End Sub
 
-    Private Sub CompatibilityControl(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_LC_Est.ValueChanged, NUD_LC_Inv.ValueChanged, NUD_TR_Est_Z1.ValueChanged, NUD_TM_Z1.ValueChanged
+    Private Sub CompatibilityControl(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_LC_Est.ValueChanged, NUD_LC_Inv.ValueChanged, NUD_TR_Est_Z1.ValueChanged, NUD_TM_Z1.ValueChanged, NUD_LR_Est.ValueChanged, NUD_LR_Inv.ValueChanged, NUD_TC_Est_Z1.ValueChanged, NUD_TC_Inv_Z1.ValueChanged, NUD_TR_Inv_Z1.ValueChanged, NUD_TC_Est_Z2.ValueChanged, NUD_TC_Inv_Z2.ValueChanged, NUD_TR_Est_Z2.ValueChanged, NUD_TR_Inv_Z2.ValueChanged, NUD_TM_Z2.ValueChanged
         ' NoControl suppresses all flagging, so values can be loaded without colour changes.
         If NoControl Then Exit Sub
         If DUD_PO_Inv.Text() = "ON" Then
@@ -332,7 +332,7 @@ LR_EST:
 
 #End Region
 
-    Private Sub ButtonKM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonKM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonKM.Click
         EnableButtons(False, True, True, False, False, False, False, False, False, False)
         EnableKronos()
         InModifica = True
@@ -342,7 +342,7 @@ LR_EST:
         DUD_PO_Est_SelectedItemChanged(Nothing, Nothing)
     End Sub
 
-    Private Sub ButtonKA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonKA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonKA.Click
         EnableButtons(True, False, False, True, True, True, True, True, True, True)
         ' Cancelling rewrites the form from Cfg, which drops any unsaved edits.
         Call SendCfgKronosTo("FORM", 0, 63)
@@ -350,7 +350,7 @@ LR_EST:
         InModifica = False
     End Sub
 
-    Private Sub ButtonKS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonKS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonKS.Click
         If Not CheckValid() Then Exit Sub
         EnableButtons(True, False, False, True, True, True, True, True, True, True)
         ' Saving copies the form into Cfg first, then into the database when one exists.
@@ -362,7 +362,7 @@ LR_EST:
 
 #Region "Cerca Contabilizzatori"
 
-    Private Sub ButtonKL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonKL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonKL.Click
         Dim Found As Boolean
         VarGlobal.NoClose = True
         EnableButtons(False, False, False, False, False, False, False, False, False, False)

@@ -4,7 +4,7 @@ Imports System.Drawing.Color
 Partial Public Class FrmContabilizzazione
     Inherits System.Windows.Forms.Form
 
-    Private Sub ButtonKI_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ButtonKI_Click(sender As System.Object, e As System.EventArgs) Handles ButtonKI.Click
 
         If CheckValid() = False Then Exit Sub
 
@@ -92,17 +92,17 @@ Cont:
 
     End Sub
 
-    Private Sub DGV_SK_SizeChanged(sender As Object, e As System.EventArgs)
+    Private Sub DGV_SK_SizeChanged(sender As Object, e As System.EventArgs) Handles DGV_SK.SizeChanged
         ' Centres the select-all box over the first column. For example, a 40 px column and a 14
         ' px box give an offset of 13.
         CheckBox2.Left = DGV_SK.Left + (DGV_SK.Columns(0).Width - CheckBox2.Width) / 2
     End Sub
 
-    Private Sub DGV_SK_SelectionChanged(sender As Object, e As System.EventArgs)
-        DGV_SS.ClearSelection()
+    Private Sub DGV_SK_SelectionChanged(sender As Object, e As System.EventArgs) Handles DGV_SK.SelectionChanged
+        DGV_SK.ClearSelection()
     End Sub
 
-    Private Sub CheckBox2_CheckedChanged(sender As Object, e As System.EventArgs)
+    Private Sub CheckBox2_CheckedChanged(sender As Object, e As System.EventArgs) Handles CheckBox2.CheckedChanged
         For N = 1 To DGV_SK.Rows.Count
             DGV_SK.Item(0, N - 1).Value = CheckBox2.CheckState
         Next
@@ -152,7 +152,7 @@ Cont:
 
     End Sub
 
-    Private Sub ButtonA_Ks_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonA_Ks_Click(sender As Object, e As EventArgs) Handles ButtonA_Ks.Click
 
         ' When no send is running, this button closes the panel. During a send it only requests a
         ' stop, and the row in progress is finished first.
@@ -167,7 +167,7 @@ Cont:
 
     End Sub
 
-    Private Sub ButtonI_Ks_Click(sender As Object, e As System.EventArgs)
+    Private Sub ButtonI_Ks_Click(sender As Object, e As System.EventArgs) Handles ButtonI_Ks.Click
 
         ' At least one parameter must be ticked in K mode, and at least one row in either mode.
         ' Otherwise nothing happens.
@@ -352,7 +352,7 @@ Fine:
 
     End Sub
 
-    Private Sub ButtonMC_Click(sender As Object, e As System.EventArgs)
+    Private Sub ButtonMC_Click(sender As Object, e As System.EventArgs) Handles ButtonMC.Click
 
         Me.AccessibleName = Cfg.Matricola
 

@@ -248,7 +248,7 @@ Partial Public Class FrmContabilizzazione
         Return True
     End Function
 
-    Private Sub CB_Forz_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CB_Forz_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CB6.CheckedChanged, CB7.CheckedChanged
         Select Case sender.name
             Case "CB6"
                 DUD14.Enabled = sender.checked
@@ -257,7 +257,7 @@ Partial Public Class FrmContabilizzazione
         End Select
     End Sub
 
-    Private Sub CB_Forz_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CB_Forz_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CB6.EnabledChanged, CB7.EnabledChanged
         ' Disabling a box also unchecks it, so BF_Click never forces an output whose selector is
         ' disabled.
         If sender.enabled = False Then sender.checked = False
@@ -280,7 +280,7 @@ Partial Public Class FrmContabilizzazione
         If sender.tag.BackColor = Color.Khaki Then sender.tag.BackColor = Color.White
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If MATRICOLA_MASTER = "" Then Exit Sub
         If MsgBox(QWE(391), vbYesNo + vbCritical + vbQuestion) <> vbYes Then Exit Sub
         ' NoClose and the disabled group keep the form open and block a second request while this
@@ -359,7 +359,7 @@ POI:
         If Cfg.ImpostazioniKronos And &H1 Then ComboBox1.Items.Add("Kronos")
     End Sub
 
-    Private Sub ComboBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.TextChanged
         LabelFWN.Text = Nothing
 
         ' AccessibleDescription holds the full firmware path, while Text shows the formatted name.
@@ -390,12 +390,12 @@ POI:
 
     End Sub
 
-    Private Sub LabelFWN_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LabelFWN_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LabelFWN.TextChanged
         ' Sending is possible only while a firmware name is shown.
         ButtonInviaFW.Enabled = LabelFWN.Text <> ""
     End Sub
 
-    Private Sub ButtonSelectFW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonSelectFW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSelectFW.Click
 
         Dim Nf As Integer = FreeFile()
         Dim FWN, Ver, Dev As String

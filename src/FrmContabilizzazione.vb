@@ -8,6 +8,18 @@ Partial Public Class FrmContabilizzazione
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
     ''' <summary>
     ''' Every control below is declared WithEvents so handlers can attach through Handles clauses.
     ''' Assigning a different object to one of these fields moves those handlers to the new object
@@ -294,7 +306,7 @@ Partial Public Class FrmContabilizzazione
     ''' Despite the name, this holds a whole TabSlaveBririzoDataTable, not one row. Iterating it
     ''' covers every row in the table.
     ''' </summary>
-    Public DS_Row As DatabaseDataSet.TabSlaveBririzoDataTable
+    Public DS_Row As New DatabaseDataSet.TabSlaveBririzoDataTable
     ''' <summary>
     ''' This is Private, unlike Cfg, so only this form's own code reaches it.
     ''' </summary>

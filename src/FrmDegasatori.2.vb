@@ -26,7 +26,7 @@ Partial Public Class FrmDegasatori
         GetDimMatPar(TabControl_INF)
 
         ' MaxB and MaxP are read only after GetDimMatPar has run on all four tab controls.
-        ReDim MatPar(MaxB, MaxP)
+        ReDim Cfg.MatPar(MaxB, MaxP)
         ReDim RX(MaxB)
 
         ' SetInitPar has to follow the ReDim, because ReDim without Preserve discards whatever the
@@ -89,8 +89,8 @@ Partial Public Class FrmDegasatori
             End Try
         Else
 
-            IndSlave1 = IndV_L1
-            IndSlave2 = IndV_L2
+            Cfg.IndSlave1 = IndV_L1
+            Cfg.IndSlave2 = IndV_L2
 
             Me.ButtonOF.Visible = False
             Me.ButtonSF.Visible = False

@@ -398,6 +398,15 @@ esciLC1:
         idxRx += y.Length
     End Sub
 
+    ''' <summary>
+    ''' Converte una coppia esadecimale ("41") nel carattere corrispondente; un byte 0 dà ZeroText.
+    ''' </summary>
+    Private Function Chr2Hex(ByVal HexPair As String, ByVal ZeroText As String) As String
+        Dim b As Byte = CByte(Val("&H" & HexPair))
+        If b = 0 Then Return ZeroText
+        Return Chr(b)
+    End Function
+
 #End Region
 
 End Class

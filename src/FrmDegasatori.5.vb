@@ -24,23 +24,21 @@ Partial Public Class FrmDegasatori
         ' 11. If that fails, nothing else is written.
         If sender Is ButtonIall And Not CONN_DIR Then
             'invia il nuovo indirizzo se la conn è tramite modem
-            With Seriale
                 'invia indirizzo macchina
                 LoadString(MATRICOLA_MASTER, 7)
-                .DatiTX.Add(Cfg.IndSlave1)
-                .DatiTX.Add(12)
-                .DatiTX.Add(Cfg.IndSlave2)
-                .DatiTX.Add(0)
+                DatiTX.Add(Cfg.IndSlave1)
+                DatiTX.Add(12)
+                DatiTX.Add(Cfg.IndSlave2)
+                DatiTX.Add(0)
                 LoadString(Cfg.Matricola, 7)
-                .DatiTX.Add(0)
-                .DatiTX.Add(0)
+                DatiTX.Add(0)
+                DatiTX.Add(0)
                 LoadString(Cfg.Locazione, 15)
                 LoadNumeric(Cfg.ContatoreConfig, 2)
-                .DatiTX.Add(CostantiCheck.Livello)
-                If Not .SendCommand(0, 11, False, False) Then 'scrive configurazione variabile
+                DatiTX.Add(CostantiCheck.Livello)
+                If Not SendCommand(0, 11, False, False) Then 'scrive configurazione variabile
                     CursorOFF(True, True) : ShowMsgBoxError(QWE(38)) : GoTo EndSub
                 End If
-            End With
         End If
 
         Temp_List = New List(Of Byte)
@@ -109,12 +107,11 @@ Partial Public Class FrmDegasatori
             Next
 
             'recupera il layout della macchina
-            With Seriale
 
                 'invia indirizzo macchina
                 LoadString(MATRICOLA_MASTER, 7)
-                .DatiTX.Add(Cfg.IndSlave1)
-                .DatiTX.Add(Cfg.IndSlave2)
+                DatiTX.Add(Cfg.IndSlave1)
+                DatiTX.Add(Cfg.IndSlave2)
 
                 'effettua l'estrapolazione del layout
                 For B As Integer = 1 To MaxB
@@ -128,22 +125,21 @@ Partial Public Class FrmDegasatori
                         End If
                     Next
                 Next
-                .DatiTX.AddRange(BitConverter.GetBytes(BinMask))
+                DatiTX.AddRange(BitConverter.GetBytes(BinMask))
 
-                If Not .SendCommand(0, 69, True, False) Then 'acquisizione layout
+                If Not SendCommand(0, 69, True, False) Then 'acquisizione layout
                     CursorOFF(True, True) : ShowMsgBoxError(QWE(38)) : GoTo EndSub
                 Else
-                    For I As Integer = 1 To .DatiRX.Count
+                    For I As Integer = 1 To DatiRX.Count
                         ' Replies of 11 bytes or fewer are skipped. Otherwise byte 10 holds the
                         ' block number, and the whole reply is stored under that number in RX.
-                        If .DatiRX(I - 1).length <= 11 Then Continue For 'risposta errata
-                        Tmp_b = .DatiRX(I - 1)(10)
-                        Temp_RX = New List(Of Byte)(CType(.DatiRX(I - 1), Array))
+                        If DatiRX(I - 1).length <= 11 Then Continue For 'risposta errata
+                        Tmp_b = DatiRX(I - 1)(10)
+                        Temp_RX = New List(Of Byte)(CType(DatiRX(I - 1), Array))
                         RX(Tmp_b) = New List(Of Byte)(Temp_RX)
                     Next
                 End If
 
-            End With
         End If
 
 SkipConfigRX:
@@ -165,14 +161,13 @@ SkipConfigRX:
         For idxL As Integer = 1 To Temp_List.Count
 
             'applica l'unione schede
-            With Seriale
                 'invia indirizzo macchina
                 LoadString(MATRICOLA_MASTER, 7)
-                .DatiTX.Add(Cfg.IndSlave1)
-                .DatiTX.Add(Cfg.IndSlave2)
+                DatiTX.Add(Cfg.IndSlave1)
+                DatiTX.Add(Cfg.IndSlave2)
 
                 Dim idxB As Byte = Temp_List.Item(idxL - 1)
-                .DatiTX.Add(idxB)
+                DatiTX.Add(idxB)
                 ContTx = 0
 
                 For idxP As Integer = 1 To MaxP
@@ -193,7 +188,7 @@ SkipConfigRX:
                         ' Keeping the first DimMask bytes keeps the low-order bytes, which
                         ' BitConverter puts first on Windows. So 65521 is sent as F1 FF.
                         ReDim Preserve temp_b(DimMask - 1)
-                        .DatiTX.AddRange(temp_b)
+                        DatiTX.AddRange(temp_b)
                         ContTx += DimMask
 
                     ElseIf idxB = 1 AndAlso idxP = 5 Then    'variazione minima di timeout di ultimo cambio stato
@@ -214,7 +209,7 @@ SkipConfigRX:
                                 temp_b(I) = temp_r(I)
                             Next
                         End If
-                        .DatiTX.AddRange(temp_b)
+                        DatiTX.AddRange(temp_b)
                         ContTx += temp_b.Length
 
                     ElseIf ContTx >= DIDT_byte(idxB) Then
@@ -226,13 +221,12 @@ SkipConfigRX:
                 ' Page bytes past those built from the form are taken from RX, so the page is sent
                 ' back at its full length.
                 If ContTx < RX(idxB).Count Then
-                    .DatiTX.AddRange(RX(idxB).GetRange(ContTx, RX(idxB).Count - ContTx))
+                    DatiTX.AddRange(RX(idxB).GetRange(ContTx, RX(idxB).Count - ContTx))
                 End If
 
-                If Not .SendCommand(0, 70, False, False) Then 'scrittura pagina
+                If Not SendCommand(0, 70, False, False) Then 'scrittura pagina
                     CursorOFF(True, True) : ShowMsgBoxError(QWE(38)) : GoTo EndSub
                 End If
-            End With
 
         Next
 
@@ -275,6 +269,17 @@ EndSub:
 #Region "Gestione Aggiornamento Tx"
 
     ''' <summary>
+    ''' Lunghezza in byte della pagina del blocco secondo la DataID table (Dimensione 0 vale 1 byte).
+    ''' </summary>
+    Private Function DIDT_byte(ByVal Blocco As Byte) As Integer
+        Dim n As Integer = 0
+        For Each Idt As TipoDataIDTable In DataIDTable
+            If Idt.Blocco = Blocco Then n += IIf(Idt.Dimensione = 0, 1, Idt.Dimensione)
+        Next
+        Return n
+    End Function
+
+    ''' <summary>
     ''' True only when idip is listed in DIDT_Idx, has the form "block.param", and its position lies
     ''' inside the block's layout. A missing layout or a non-numeric block ends up False through the
     ''' Catch.
@@ -305,9 +310,7 @@ EndFunction:
         For I As Integer = 0 To temp_b.Length - 1
             temp_b(I) = CByte(Val("&H" & Cfg.MatPar(idxB, idxP).Value.Substring(I * 2, 2)))
         Next
-        With Seriale
-            .DatiTX.AddRange(temp_b)
-        End With
+            DatiTX.AddRange(temp_b)
         ContTx += temp_b.Length
 
     End Sub
@@ -321,12 +324,10 @@ EndFunction:
         If PG_cmd Then Exit Sub
         PG_cmd = True
 
-        With Seriale
-            .DatiTX.Add(0)
-            .DatiTX.Add(Cfg.IndSlave1)
-            .DatiTX.Add(Cfg.IndSlave2)
-            .DatiTX.Add(12)
-        End With
+            DatiTX.Add(0)
+            DatiTX.Add(Cfg.IndSlave1)
+            DatiTX.Add(Cfg.IndSlave2)
+            DatiTX.Add(12)
     End Sub
 
     ''' <summary>
@@ -354,12 +355,10 @@ EndFunction:
 
         DatiTX_PG()
 
-        With Seriale
-            .DatiTX.Add(ParIP.Formato)
-            .DatiTX.Add(ParIP.Blocco)
-            .DatiTX.Add(ParIP.Parametro)
-            .DatiTX.AddRange(temp_a)
-        End With
+            DatiTX.Add(ParIP.Formato)
+            DatiTX.Add(ParIP.Blocco)
+            DatiTX.Add(ParIP.Parametro)
+            DatiTX.AddRange(temp_a)
 
     End Sub
 
@@ -464,12 +463,11 @@ EndFunction:
             CursorOFF(True, True) : ShowMsgBoxError(QWE(38)) : GoTo EndSub
         End If
 
-        With Seriale
             'invia indirizzo macchina
             LoadString(MATRICOLA_MASTER, 7)
-            .DatiTX.Add(12)
-            .DatiTX.Add(Cfg.IndSlave1)
-            .DatiTX.Add(Cfg.IndSlave2)
+            DatiTX.Add(12)
+            DatiTX.Add(Cfg.IndSlave1)
+            DatiTX.Add(Cfg.IndSlave2)
 
             'imposta tempo tx
             If Start AndAlso Timeout = 0 Then Timeout = UInt16.MaxValue
@@ -496,18 +494,18 @@ EndFunction:
                         ListMax += 2 ^ ((Cnt * 2) + ListDUD.Item(Cnt).SelectedIndex)
                         ' The forced value is sent as a single byte, so it must lie between 0 and
                         ' 255.
-                        .DatiTX.Add(CByte(ListNUM.Item(Cnt).Value))
+                        DatiTX.Add(CByte(ListNUM.Item(Cnt).Value))
                     Else
                         ' 127 means the analog value is not forced. ShowForz reads 127 the same
                         ' way.
-                        .DatiTX.Add(127)
+                        DatiTX.Add(127)
                     End If
                 Next
             Else
-                For Cnt = 0 To 2 : .DatiTX.Add(127) : Next
+                For Cnt = 0 To 2 : DatiTX.Add(127) : Next
             End If
 
-            If .SendCommand(0, 12, False, False) Then
+            If SendCommand(0, 12, False, False) Then
                 Dim col As System.Drawing.Color
                 If Timeout > 0 And Start Then
                     col = Drawing.Color.Khaki
@@ -541,7 +539,6 @@ EndFunction:
                 If Timer1 Then TimerAutoRead.Start()
             End If
 
-        End With
 EndSub:
         BFstart.Enabled = True : BFstop.Enabled = True : ButtonL.Enabled = True
         NoClose = False

@@ -94,9 +94,9 @@ Partial Public Class FrmDegasatori
   Private LivDeg As Integer
   Private Cfg As FrmDegasatori.TipoCfg
   ''' <summary>
-  ''' Public, so code outside the form can replace this table. It is Nothing until assigned.
+  ''' Public, so code outside the form can replace this table.
   ''' </summary>
-  Public DS_RowD As DatabaseDataSet.TabDegasatoreDataTable
+  Public DS_RowD As New DatabaseDataSet.TabDegasatoreDataTable
   ''' <summary>
   ''' Declared without bounds, so RX is Nothing until a ReDim or assignment gives it a size. Each
   ''' slot then stays Nothing until its own List is created, so indexing a slot before that fails.

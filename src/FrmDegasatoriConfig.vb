@@ -79,9 +79,9 @@ Partial Public Class FrmDegasatori
                 Spl = Split(ToolTip, ".")
                 ' If two controls share a tooltip, the later one replaces the earlier here, while
                 ' labels accumulate in a list.
-                MatPar(Spl(0), Spl(1)).NUDT = CType(C, NumericUpDownT)
-                MatPar(Spl(0), Spl(1)).Value = CType(C, NumericUpDownT).Value
-                MatPar(Spl(0), Spl(1)).Init = True
+                Cfg.MatPar(Spl(0), Spl(1)).NUDT = CType(C, NumericUpDownT)
+                Cfg.MatPar(Spl(0), Spl(1)).Value = CType(C, NumericUpDownT).Value
+                Cfg.MatPar(Spl(0), Spl(1)).Init = True
             End If
         ElseIf TypeOf C Is LabelT Then
             ToolTip = ToolTipPar.GetToolTip(C)
@@ -89,20 +89,20 @@ Partial Public Class FrmDegasatori
                 AddHandler CType(C, LabelT).EnabledChanged, AddressOf LabelT_EnabledChanged
                 AddHandler CType(C, LabelT).VisibleChanged, AddressOf LabelT_VisibleChanged
                 Spl = Split(ToolTip, ".")
-                If MatPar(Spl(0), Spl(1)).ListLblT Is Nothing Then
-                    MatPar(Spl(0), Spl(1)).ListLblT = New List(Of LabelT)
+                If Cfg.MatPar(Spl(0), Spl(1)).ListLblT Is Nothing Then
+                    Cfg.MatPar(Spl(0), Spl(1)).ListLblT = New List(Of LabelT)
                 End If
-                MatPar(Spl(0), Spl(1)).ListLblT.Add(CType(C, LabelT))
-                MatPar(Spl(0), Spl(1)).Init = True
+                Cfg.MatPar(Spl(0), Spl(1)).ListLblT.Add(CType(C, LabelT))
+                Cfg.MatPar(Spl(0), Spl(1)).Init = True
             End If
         ElseIf TypeOf C Is Label Then
             ToolTip = ToolTipPar.GetToolTip(C)
             If (ToolTip <> "") Then
                 Spl = Split(ToolTip, ".")
-                If MatPar(Spl(0), Spl(1)).listLbl Is Nothing Then
-                    MatPar(Spl(0), Spl(1)).listLbl = New List(Of Label)
+                If Cfg.MatPar(Spl(0), Spl(1)).listLbl Is Nothing Then
+                    Cfg.MatPar(Spl(0), Spl(1)).listLbl = New List(Of Label)
                 End If
-                MatPar(Spl(0), Spl(1)).listLbl.Add(CType(C, Label))
+                Cfg.MatPar(Spl(0), Spl(1)).listLbl.Add(CType(C, Label))
             End If
         Else
             If C.HasChildren = True Then
@@ -165,9 +165,9 @@ Partial Public Class FrmDegasatori
         ' Index 0 of MatPar is never visited.
         For b As Integer = 1 To MaxB
             For p As Integer = 1 To MaxP
-                If MatPar(b, p).NUDT IsNot Nothing Then
+                If Cfg.MatPar(b, p).NUDT IsNot Nothing Then
                     ' The handler is called with Nothing as event args, so it must not rely on e.
-                    NumericUpDownT_ValueChanged(MatPar(b, p).NUDT, Nothing)
+                    NumericUpDownT_ValueChanged(Cfg.MatPar(b, p).NUDT, Nothing)
                 End If
             Next
         Next

@@ -38,7 +38,7 @@ Partial Public Class FrmGestioneImpianto
         Label23.Focus()
     End Sub
 
-    Private Sub Label_DO_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label_DO_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label_DO.TextChanged
         ' Recording is allowed only when live data is shown, meaning no stored row is selected,
         ' and a timestamp is present.
         Button_Rec.Enabled = ((DGV_R.SelectedRows.Count = 0) And (Label_DO.Text <> String.Empty))

@@ -136,7 +136,7 @@ Partial Public Class FrmGestioneImpianto
     End Sub
 
 
-    Private Sub NUD_DeT_Diff_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NUD_DeT_Diff_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_DeT_Diff.ValueChanged
 
         If InModificaOut Then
             ' Rule: the differential is never below the hysteresis. Example: with hysteresis 2.0,
@@ -153,7 +153,7 @@ Partial Public Class FrmGestioneImpianto
 
     End Sub
 
-    Private Sub NUD_SogliaSgnAn_ValLim_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NUD_SogliaSgnAn_ValLim_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_SogliaSgnAn_ValLim.ValueChanged
         If InModificaOut Then
             ' Same rule as the DeltaT pair: the limit value is never below its hysteresis.
             If NUD_SogliaSgnAn_ValLim.Value < NUD_SogliaSgnAn_Isteresi.Value Then
@@ -166,7 +166,7 @@ Partial Public Class FrmGestioneImpianto
 
     End Sub
 
-    Private Sub NUD_DeT_Isteresi_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NUD_DeT_Isteresi_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_DeT_Isteresi.ValueChanged
         If InModificaOut Then
             ' Raising the hysteresis pushes the differential up with it. Example: Diff 2.0,
             ' hysteresis set to 3.0, Diff becomes 3.0. The check runs only while InModificaOut, so
@@ -179,7 +179,7 @@ Partial Public Class FrmGestioneImpianto
 
     End Sub
 
-    Private Sub NUD_SogliaSgnAn_Isteresi_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NUD_SogliaSgnAn_Isteresi_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_SogliaSgnAn_Isteresi.ValueChanged
         If InModificaOut Then
             ' A hysteresis above the limit drags the limit up to match.
             If NUD_SogliaSgnAn_Isteresi.Value > NUD_SogliaSgnAn_ValLim.Value Then
@@ -216,7 +216,7 @@ Partial Public Class FrmGestioneImpianto
 
     End Sub
 
-    Private Sub DUD_C_DeltaT_SelectedItemChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DUD_C_DeltaT_SelectedItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DUD_C_DeltaT.SelectedItemChanged
 
         Pnl_DeltaT.Enabled = sender.selectedindex > 0
         If sender.selectedindex > 0 Then
@@ -227,7 +227,7 @@ Partial Public Class FrmGestioneImpianto
 
 
     End Sub
-    Private Sub DUD_C_SogliaT_SelectedItemChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DUD_C_SogliaT_SelectedItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DUD_C_SogliaT.SelectedItemChanged
 
         Pnl_SogliaT.Enabled = sender.selectedindex > 0
         If sender.selectedindex > 0 Then
@@ -237,7 +237,7 @@ Partial Public Class FrmGestioneImpianto
         End If
 
     End Sub
-    Private Sub DUD_C_OutBririzo_SelectedItemChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DUD_C_OutBririzo_SelectedItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DUD_C_OutBririzo.SelectedItemChanged
 
 
         Pnl_OutBririzo.Enabled = sender.selectedindex > 0
@@ -247,7 +247,7 @@ Partial Public Class FrmGestioneImpianto
             Label_OutRichBririzo.BackColor = Color.LightSteelBlue
         End If
     End Sub
-    Private Sub DUD_C_SogliaSgnAn_SelectedItemChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DUD_C_SogliaSgnAn_SelectedItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DUD_C_SogliaSgnAn.SelectedItemChanged
 
         Pnl_SogliaSgnAn.Enabled = sender.selectedindex > 0
         If sender.selectedindex > 0 Then
@@ -428,7 +428,7 @@ Partial Public Class FrmGestioneImpianto
             Label_OutPropBririzo.BackColor = Color.LightSteelBlue
         End If
     End Sub
-    Private Sub CB_SogliaT_PT1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CB_SogliaT_PT1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_SogliaT_PT1.CheckedChanged
         ' Enabling a probe threshold selects "Sup" by default, so one of the pair is set whenever
         ' the panel is enabled. Disabling it clears both buttons.
         If sender.checked Then
@@ -440,7 +440,7 @@ Partial Public Class FrmGestioneImpianto
             RB_SogliaT_PT1_Inf.Checked = False
         End If
     End Sub
-    Private Sub CB_SogliaT_PT2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CB_SogliaT_PT2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_SogliaT_PT2.CheckedChanged
         If sender.checked Then
             Panel_ST_PT2.Enabled = True
             RB_SogliaT_PT2_Sup.Checked = True
@@ -450,7 +450,7 @@ Partial Public Class FrmGestioneImpianto
             RB_SogliaT_PT2_Inf.Checked = False
         End If
     End Sub
-    Private Sub CB_SogliaT_PT3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CB_SogliaT_PT3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_SogliaT_PT3.CheckedChanged
         If sender.checked Then
             Panel_ST_PT3.Enabled = True
             RB_SogliaT_PT3_Sup.Checked = True
@@ -460,7 +460,7 @@ Partial Public Class FrmGestioneImpianto
             RB_SogliaT_PT3_Inf.Checked = False
         End If
     End Sub
-    Private Sub CB_SogliaT_NTC_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CB_SogliaT_NTC_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_SogliaT_NTC.CheckedChanged
         If sender.checked Then
             Panel_ST_NTC.Enabled = True
             RB_SogliaT_NTC_Sup.Checked = True

@@ -9,7 +9,7 @@ Partial Public Class FrmGestioneImpianto
     ''' One-shot: the timer disables itself on the first tick, so this body runs once unless
     ''' something enables the timer again.
     ''' </summary>
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Timer1.Enabled = False
         ' Defaults apply only on a direct connection with no database and no input selection yet;
         ' otherwise the controls keep the values they already hold.
@@ -62,7 +62,7 @@ Partial Public Class FrmGestioneImpianto
     ''' <summary>
     ''' Two independent checks, either of which keeps the form open.
     ''' </summary>
-    Private Sub FrmGestioneImpianto_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub FrmGestioneImpianto_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Any of these three conditions cancels the close without a message of its own.
         If LabelM.Visible OrElse Tx_Fw_InProgress OrElse NoClose Then
             e.Cancel = True
@@ -78,7 +78,7 @@ Partial Public Class FrmGestioneImpianto
     ''' Re-enables the window that matches the current mode. Only a direct connection also closes
     ''' the serial port and disconnects the database.
     ''' </summary>
-    Private Sub FrmGestioneImpianto_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub FrmGestioneImpianto_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' The offline branch returns early, so the port close and database disconnect below never
         ' run for it.
         If offline Then

@@ -744,4 +744,869 @@ Partial Class FrmGestioneImpianto
         Me.ToolStripStatusLabel8.Text = "   "
     End Sub
 
+    'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
+    'Può essere modificata in Progettazione Windows Form.  
+    'Non modificarla mediante l'editor del codice.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart5()
+        '
+        'ToolStripStatusLabel9
+        '
+        Me.ToolStripStatusLabel9.Font = New System.Drawing.Font("Verdana", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ToolStripStatusLabel9.ForeColor = System.Drawing.Color.Black
+        Me.ToolStripStatusLabel9.Name = "ToolStripStatusLabel9"
+        Me.ToolStripStatusLabel9.Size = New System.Drawing.Size(12, 39)
+        Me.ToolStripStatusLabel9.Text = "NTC"
+        '
+        'ToolStripStatusLabel10
+        '
+        Me.ToolStripStatusLabel10.Font = New System.Drawing.Font("Tahoma", 3.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ToolStripStatusLabel10.Name = "ToolStripStatusLabel10"
+        Me.ToolStripStatusLabel10.Size = New System.Drawing.Size(6, 39)
+        Me.ToolStripStatusLabel10.Text = "   "
+        '
+        'ToolStripStatusLabel11
+        '
+        Me.ToolStripStatusLabel11.Font = New System.Drawing.Font("Verdana", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ToolStripStatusLabel11.ForeColor = System.Drawing.Color.Black
+        Me.ToolStripStatusLabel11.Name = "ToolStripStatusLabel11"
+        Me.ToolStripStatusLabel11.Size = New System.Drawing.Size(12, 39)
+        Me.ToolStripStatusLabel11.Text = "0-10V"
+        '
+        'Panel5
+        '
+        Me.Panel5.Controls.Add(Me.CB_A_INDGT6_1)
+        Me.Panel5.Controls.Add(Me.CB_A_INDGT6_2)
+        Me.Panel5.Controls.Add(Me.CB_A_INDGT6_3)
+        Me.Panel5.Controls.Add(Me.CB_A_INDGT6_4)
+        Me.Panel5.Controls.Add(Me.CB_A_INDGT6_5)
+        Me.Panel5.Location = New System.Drawing.Point(714, 254)
+        Me.Panel5.Name = "Panel5"
+        Me.Panel5.Size = New System.Drawing.Size(92, 22)
+        Me.Panel5.TabIndex = 1000
+        '
+        'CB_A_INDGT6_1
+        '
+        Me.CB_A_INDGT6_1.AutoSize = True
+        Me.CB_A_INDGT6_1.Location = New System.Drawing.Point(0, 4)
+        Me.CB_A_INDGT6_1.Name = "CB_A_INDGT6_1"
+        Me.CB_A_INDGT6_1.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT6_1.TabIndex = 1001
+        Me.CB_A_INDGT6_1.UseVisualStyleBackColor = True
+        '
+        'CB_A_INDGT6_2
+        '
+        Me.CB_A_INDGT6_2.AutoSize = True
+        Me.CB_A_INDGT6_2.Location = New System.Drawing.Point(18, 4)
+        Me.CB_A_INDGT6_2.Name = "CB_A_INDGT6_2"
+        Me.CB_A_INDGT6_2.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT6_2.TabIndex = 1002
+        Me.CB_A_INDGT6_2.UseVisualStyleBackColor = True
+        '
+        'CB_A_INDGT6_3
+        '
+        Me.CB_A_INDGT6_3.AutoSize = True
+        Me.CB_A_INDGT6_3.Location = New System.Drawing.Point(36, 4)
+        Me.CB_A_INDGT6_3.Name = "CB_A_INDGT6_3"
+        Me.CB_A_INDGT6_3.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT6_3.TabIndex = 1003
+        Me.CB_A_INDGT6_3.UseVisualStyleBackColor = True
+        '
+        'CB_A_INDGT6_4
+        '
+        Me.CB_A_INDGT6_4.AutoSize = True
+        Me.CB_A_INDGT6_4.Location = New System.Drawing.Point(54, 4)
+        Me.CB_A_INDGT6_4.Name = "CB_A_INDGT6_4"
+        Me.CB_A_INDGT6_4.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT6_4.TabIndex = 1004
+        Me.CB_A_INDGT6_4.UseVisualStyleBackColor = True
+        '
+        'CB_A_INDGT6_5
+        '
+        Me.CB_A_INDGT6_5.AutoSize = True
+        Me.CB_A_INDGT6_5.Location = New System.Drawing.Point(72, 4)
+        Me.CB_A_INDGT6_5.Name = "CB_A_INDGT6_5"
+        Me.CB_A_INDGT6_5.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT6_5.TabIndex = 1005
+        Me.CB_A_INDGT6_5.UseVisualStyleBackColor = True
+        '
+        'Panel7
+        '
+        Me.Panel7.Controls.Add(Me.CB_A_INDGT5_1)
+        Me.Panel7.Controls.Add(Me.CB_A_INDGT5_2)
+        Me.Panel7.Controls.Add(Me.CB_A_INDGT5_3)
+        Me.Panel7.Controls.Add(Me.CB_A_INDGT5_4)
+        Me.Panel7.Controls.Add(Me.CB_A_INDGT5_5)
+        Me.Panel7.Location = New System.Drawing.Point(714, 226)
+        Me.Panel7.Name = "Panel7"
+        Me.Panel7.Size = New System.Drawing.Size(92, 22)
+        Me.Panel7.TabIndex = 1006
+        '
+        'CB_A_INDGT5_1
+        '
+        Me.CB_A_INDGT5_1.AutoSize = True
+        Me.CB_A_INDGT5_1.Location = New System.Drawing.Point(0, 4)
+        Me.CB_A_INDGT5_1.Name = "CB_A_INDGT5_1"
+        Me.CB_A_INDGT5_1.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT5_1.TabIndex = 1007
+        Me.CB_A_INDGT5_1.UseVisualStyleBackColor = True
+        '
+        'CB_A_INDGT5_2
+        '
+        Me.CB_A_INDGT5_2.AutoSize = True
+        Me.CB_A_INDGT5_2.Location = New System.Drawing.Point(18, 4)
+        Me.CB_A_INDGT5_2.Name = "CB_A_INDGT5_2"
+        Me.CB_A_INDGT5_2.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT5_2.TabIndex = 1008
+        Me.CB_A_INDGT5_2.UseVisualStyleBackColor = True
+        '
+        'CB_A_INDGT5_3
+        '
+        Me.CB_A_INDGT5_3.AutoSize = True
+        Me.CB_A_INDGT5_3.Location = New System.Drawing.Point(36, 4)
+        Me.CB_A_INDGT5_3.Name = "CB_A_INDGT5_3"
+        Me.CB_A_INDGT5_3.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT5_3.TabIndex = 1009
+        Me.CB_A_INDGT5_3.UseVisualStyleBackColor = True
+        '
+        'CB_A_INDGT5_4
+        '
+        Me.CB_A_INDGT5_4.AutoSize = True
+        Me.CB_A_INDGT5_4.Location = New System.Drawing.Point(54, 4)
+        Me.CB_A_INDGT5_4.Name = "CB_A_INDGT5_4"
+        Me.CB_A_INDGT5_4.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT5_4.TabIndex = 1010
+        Me.CB_A_INDGT5_4.UseVisualStyleBackColor = True
+        '
+        'CB_A_INDGT5_5
+        '
+        Me.CB_A_INDGT5_5.AutoSize = True
+        Me.CB_A_INDGT5_5.Location = New System.Drawing.Point(72, 4)
+        Me.CB_A_INDGT5_5.Name = "CB_A_INDGT5_5"
+        Me.CB_A_INDGT5_5.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT5_5.TabIndex = 1011
+        Me.CB_A_INDGT5_5.UseVisualStyleBackColor = True
+        Me.CB_A_INDGT5_5.Visible = False
+        '
+        'PA4
+        '
+        Me.PA4.Controls.Add(Me.CB_RIC_4)
+        Me.PA4.Controls.Add(Me.CB_A_P1_4)
+        Me.PA4.Controls.Add(Me.CB_A_P2_4)
+        Me.PA4.Controls.Add(Me.CB_A_P3_4)
+        Me.PA4.Controls.Add(Me.CB_A_INDGT4_1)
+        Me.PA4.Controls.Add(Me.CB_A_INDGT4_2)
+        Me.PA4.Controls.Add(Me.CB_A_INDGT4_3)
+        Me.PA4.Controls.Add(Me.CB_A_INDGT4_4)
+        Me.PA4.Controls.Add(Me.CB_A_INDGT4_5)
+        Me.PA4.Controls.Add(Me.CB_A_S4_1)
+        Me.PA4.Controls.Add(Me.CB_A_S4_2)
+        Me.PA4.Controls.Add(Me.CB_A_S4_3)
+        Me.PA4.Location = New System.Drawing.Point(545, 198)
+        Me.PA4.Name = "PA4"
+        Me.PA4.Size = New System.Drawing.Size(470, 22)
+        Me.PA4.TabIndex = 1012
+        '
+        'CB_RIC_4
+        '
+        Me.CB_RIC_4.AutoSize = True
+        Me.CB_RIC_4.Location = New System.Drawing.Point(30, 4)
+        Me.CB_RIC_4.Name = "CB_RIC_4"
+        Me.CB_RIC_4.Size = New System.Drawing.Size(15, 14)
+        Me.CB_RIC_4.TabIndex = 1013
+        Me.CB_RIC_4.UseVisualStyleBackColor = True
+        '
+        'CB_A_P1_4
+        '
+        Me.CB_A_P1_4.AutoSize = True
+        Me.CB_A_P1_4.Location = New System.Drawing.Point(97, 4)
+        Me.CB_A_P1_4.Name = "CB_A_P1_4"
+        Me.CB_A_P1_4.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_P1_4.TabIndex = 1014
+        Me.CB_A_P1_4.UseVisualStyleBackColor = True
+        '
+        'CB_A_P2_4
+        '
+        Me.CB_A_P2_4.AutoSize = True
+        Me.CB_A_P2_4.Location = New System.Drawing.Point(115, 4)
+        Me.CB_A_P2_4.Name = "CB_A_P2_4"
+        Me.CB_A_P2_4.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_P2_4.TabIndex = 1015
+        Me.CB_A_P2_4.UseVisualStyleBackColor = True
+        '
+        'CB_A_P3_4
+        '
+        Me.CB_A_P3_4.AutoSize = True
+        Me.CB_A_P3_4.Location = New System.Drawing.Point(133, 4)
+        Me.CB_A_P3_4.Name = "CB_A_P3_4"
+        Me.CB_A_P3_4.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_P3_4.TabIndex = 1016
+        Me.CB_A_P3_4.UseVisualStyleBackColor = True
+        '
+        'CB_A_INDGT4_1
+        '
+        Me.CB_A_INDGT4_1.AutoSize = True
+        Me.CB_A_INDGT4_1.Location = New System.Drawing.Point(169, 4)
+        Me.CB_A_INDGT4_1.Name = "CB_A_INDGT4_1"
+        Me.CB_A_INDGT4_1.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT4_1.TabIndex = 1017
+        Me.CB_A_INDGT4_1.UseVisualStyleBackColor = True
+        '
+        'CB_A_INDGT4_2
+        '
+        Me.CB_A_INDGT4_2.AutoSize = True
+        Me.CB_A_INDGT4_2.Location = New System.Drawing.Point(187, 4)
+        Me.CB_A_INDGT4_2.Name = "CB_A_INDGT4_2"
+        Me.CB_A_INDGT4_2.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT4_2.TabIndex = 1018
+        Me.CB_A_INDGT4_2.UseVisualStyleBackColor = True
+        '
+        'CB_A_INDGT4_3
+        '
+        Me.CB_A_INDGT4_3.AutoSize = True
+        Me.CB_A_INDGT4_3.Location = New System.Drawing.Point(205, 4)
+        Me.CB_A_INDGT4_3.Name = "CB_A_INDGT4_3"
+        Me.CB_A_INDGT4_3.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT4_3.TabIndex = 1019
+        Me.CB_A_INDGT4_3.UseVisualStyleBackColor = True
+        '
+        'CB_A_INDGT4_4
+        '
+        Me.CB_A_INDGT4_4.AutoSize = True
+        Me.CB_A_INDGT4_4.Location = New System.Drawing.Point(223, 4)
+        Me.CB_A_INDGT4_4.Name = "CB_A_INDGT4_4"
+        Me.CB_A_INDGT4_4.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT4_4.TabIndex = 1020
+        Me.CB_A_INDGT4_4.UseVisualStyleBackColor = True
+        Me.CB_A_INDGT4_4.Visible = False
+        '
+        'CB_A_INDGT4_5
+        '
+        Me.CB_A_INDGT4_5.AutoSize = True
+        Me.CB_A_INDGT4_5.Location = New System.Drawing.Point(241, 4)
+        Me.CB_A_INDGT4_5.Name = "CB_A_INDGT4_5"
+        Me.CB_A_INDGT4_5.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT4_5.TabIndex = 1021
+        Me.CB_A_INDGT4_5.UseVisualStyleBackColor = True
+        '
+        'CB_A_S4_1
+        '
+        Me.CB_A_S4_1.AutoSize = True
+        Me.CB_A_S4_1.Location = New System.Drawing.Point(298, 4)
+        Me.CB_A_S4_1.Name = "CB_A_S4_1"
+        Me.CB_A_S4_1.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_S4_1.TabIndex = 1022
+        Me.CB_A_S4_1.UseVisualStyleBackColor = True
+        '
+        'CB_A_S4_2
+        '
+        Me.CB_A_S4_2.AutoSize = True
+        Me.CB_A_S4_2.Location = New System.Drawing.Point(375, 4)
+        Me.CB_A_S4_2.Name = "CB_A_S4_2"
+        Me.CB_A_S4_2.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_S4_2.TabIndex = 1023
+        Me.CB_A_S4_2.UseVisualStyleBackColor = True
+        '
+        'CB_A_S4_3
+        '
+        Me.CB_A_S4_3.AutoSize = True
+        Me.CB_A_S4_3.Location = New System.Drawing.Point(452, 4)
+        Me.CB_A_S4_3.Name = "CB_A_S4_3"
+        Me.CB_A_S4_3.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_S4_3.TabIndex = 1024
+        Me.CB_A_S4_3.UseVisualStyleBackColor = True
+        '
+        'PA2
+        '
+        Me.PA2.Controls.Add(Me.CB_RIC_2)
+        Me.PA2.Controls.Add(Me.CB_A_P1_2)
+        Me.PA2.Controls.Add(Me.CB_A_P2_2)
+        Me.PA2.Controls.Add(Me.CB_A_P3_2)
+        Me.PA2.Controls.Add(Me.CB_A_INDGT2_1)
+        Me.PA2.Controls.Add(Me.CB_A_INDGT2_2)
+        Me.PA2.Controls.Add(Me.CB_A_INDGT2_3)
+        Me.PA2.Controls.Add(Me.CB_A_INDGT2_4)
+        Me.PA2.Controls.Add(Me.CB_A_INDGT2_5)
+        Me.PA2.Controls.Add(Me.CB_A_S2_1)
+        Me.PA2.Controls.Add(Me.CB_A_S2_2)
+        Me.PA2.Controls.Add(Me.CB_A_S2_3)
+        Me.PA2.Location = New System.Drawing.Point(545, 142)
+        Me.PA2.Name = "PA2"
+        Me.PA2.Size = New System.Drawing.Size(470, 22)
+        Me.PA2.TabIndex = 1025
+        '
+        'CB_RIC_2
+        '
+        Me.CB_RIC_2.AutoSize = True
+        Me.CB_RIC_2.Location = New System.Drawing.Point(30, 4)
+        Me.CB_RIC_2.Name = "CB_RIC_2"
+        Me.CB_RIC_2.Size = New System.Drawing.Size(15, 14)
+        Me.CB_RIC_2.TabIndex = 1026
+        Me.CB_RIC_2.UseVisualStyleBackColor = True
+        '
+        'CB_A_P1_2
+        '
+        Me.CB_A_P1_2.AutoSize = True
+        Me.CB_A_P1_2.Location = New System.Drawing.Point(97, 4)
+        Me.CB_A_P1_2.Name = "CB_A_P1_2"
+        Me.CB_A_P1_2.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_P1_2.TabIndex = 1027
+        Me.CB_A_P1_2.UseVisualStyleBackColor = True
+        '
+        'CB_A_P2_2
+        '
+        Me.CB_A_P2_2.AutoSize = True
+        Me.CB_A_P2_2.Location = New System.Drawing.Point(115, 4)
+        Me.CB_A_P2_2.Name = "CB_A_P2_2"
+        Me.CB_A_P2_2.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_P2_2.TabIndex = 1028
+        Me.CB_A_P2_2.UseVisualStyleBackColor = True
+        '
+        'CB_A_P3_2
+        '
+        Me.CB_A_P3_2.AutoSize = True
+        Me.CB_A_P3_2.Location = New System.Drawing.Point(133, 4)
+        Me.CB_A_P3_2.Name = "CB_A_P3_2"
+        Me.CB_A_P3_2.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_P3_2.TabIndex = 1029
+        Me.CB_A_P3_2.UseVisualStyleBackColor = True
+        '
+        'CB_A_INDGT2_1
+        '
+        Me.CB_A_INDGT2_1.AutoSize = True
+        Me.CB_A_INDGT2_1.Location = New System.Drawing.Point(169, 4)
+        Me.CB_A_INDGT2_1.Name = "CB_A_INDGT2_1"
+        Me.CB_A_INDGT2_1.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT2_1.TabIndex = 1030
+        Me.CB_A_INDGT2_1.UseVisualStyleBackColor = True
+        '
+        'CB_A_INDGT2_2
+        '
+        Me.CB_A_INDGT2_2.AutoSize = True
+        Me.CB_A_INDGT2_2.Location = New System.Drawing.Point(187, 4)
+        Me.CB_A_INDGT2_2.Name = "CB_A_INDGT2_2"
+        Me.CB_A_INDGT2_2.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT2_2.TabIndex = 1031
+        Me.CB_A_INDGT2_2.UseVisualStyleBackColor = True
+        Me.CB_A_INDGT2_2.Visible = False
+        '
+        'CB_A_INDGT2_3
+        '
+        Me.CB_A_INDGT2_3.AutoSize = True
+        Me.CB_A_INDGT2_3.Location = New System.Drawing.Point(205, 4)
+        Me.CB_A_INDGT2_3.Name = "CB_A_INDGT2_3"
+        Me.CB_A_INDGT2_3.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT2_3.TabIndex = 1032
+        Me.CB_A_INDGT2_3.UseVisualStyleBackColor = True
+        '
+        'CB_A_INDGT2_4
+        '
+        Me.CB_A_INDGT2_4.AutoSize = True
+        Me.CB_A_INDGT2_4.Location = New System.Drawing.Point(223, 4)
+        Me.CB_A_INDGT2_4.Name = "CB_A_INDGT2_4"
+        Me.CB_A_INDGT2_4.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT2_4.TabIndex = 1033
+        Me.CB_A_INDGT2_4.UseVisualStyleBackColor = True
+        '
+        'CB_A_INDGT2_5
+        '
+        Me.CB_A_INDGT2_5.AutoSize = True
+        Me.CB_A_INDGT2_5.Location = New System.Drawing.Point(241, 4)
+        Me.CB_A_INDGT2_5.Name = "CB_A_INDGT2_5"
+        Me.CB_A_INDGT2_5.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT2_5.TabIndex = 1034
+        Me.CB_A_INDGT2_5.UseVisualStyleBackColor = True
+        '
+        'CB_A_S2_1
+        '
+        Me.CB_A_S2_1.AutoSize = True
+        Me.CB_A_S2_1.Location = New System.Drawing.Point(298, 4)
+        Me.CB_A_S2_1.Name = "CB_A_S2_1"
+        Me.CB_A_S2_1.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_S2_1.TabIndex = 1035
+        Me.CB_A_S2_1.UseVisualStyleBackColor = True
+        '
+        'CB_A_S2_2
+        '
+        Me.CB_A_S2_2.AutoSize = True
+        Me.CB_A_S2_2.Location = New System.Drawing.Point(375, 4)
+        Me.CB_A_S2_2.Name = "CB_A_S2_2"
+        Me.CB_A_S2_2.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_S2_2.TabIndex = 1036
+        Me.CB_A_S2_2.UseVisualStyleBackColor = True
+        '
+        'CB_A_S2_3
+        '
+        Me.CB_A_S2_3.AutoSize = True
+        Me.CB_A_S2_3.Location = New System.Drawing.Point(452, 4)
+        Me.CB_A_S2_3.Name = "CB_A_S2_3"
+        Me.CB_A_S2_3.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_S2_3.TabIndex = 1037
+        Me.CB_A_S2_3.UseVisualStyleBackColor = True
+        '
+        'PA3
+        '
+        Me.PA3.Controls.Add(Me.CB_RIC_3)
+        Me.PA3.Controls.Add(Me.CB_A_S3_2)
+        Me.PA3.Controls.Add(Me.CB_A_S3_1)
+        Me.PA3.Controls.Add(Me.CB_A_INDGT3_5)
+        Me.PA3.Controls.Add(Me.CB_A_INDGT3_4)
+        Me.PA3.Controls.Add(Me.CB_A_P1_3)
+        Me.PA3.Controls.Add(Me.CB_A_S3_3)
+        Me.PA3.Controls.Add(Me.CB_A_P2_3)
+        Me.PA3.Controls.Add(Me.CB_A_INDGT3_3)
+        Me.PA3.Controls.Add(Me.CB_A_P3_3)
+        Me.PA3.Controls.Add(Me.CB_A_INDGT3_2)
+        Me.PA3.Controls.Add(Me.CB_A_INDGT3_1)
+        Me.PA3.Location = New System.Drawing.Point(545, 170)
+        Me.PA3.Name = "PA3"
+        Me.PA3.Size = New System.Drawing.Size(470, 22)
+        Me.PA3.TabIndex = 1038
+        '
+        'CB_RIC_3
+        '
+        Me.CB_RIC_3.AutoSize = True
+        Me.CB_RIC_3.Location = New System.Drawing.Point(30, 4)
+        Me.CB_RIC_3.Name = "CB_RIC_3"
+        Me.CB_RIC_3.Size = New System.Drawing.Size(15, 14)
+        Me.CB_RIC_3.TabIndex = 1039
+        Me.CB_RIC_3.UseVisualStyleBackColor = True
+        '
+        'CB_A_S3_2
+        '
+        Me.CB_A_S3_2.AutoSize = True
+        Me.CB_A_S3_2.Location = New System.Drawing.Point(375, 4)
+        Me.CB_A_S3_2.Name = "CB_A_S3_2"
+        Me.CB_A_S3_2.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_S3_2.TabIndex = 1040
+        Me.CB_A_S3_2.UseVisualStyleBackColor = True
+        '
+        'CB_A_S3_1
+        '
+        Me.CB_A_S3_1.AutoSize = True
+        Me.CB_A_S3_1.Location = New System.Drawing.Point(298, 4)
+        Me.CB_A_S3_1.Name = "CB_A_S3_1"
+        Me.CB_A_S3_1.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_S3_1.TabIndex = 1041
+        Me.CB_A_S3_1.UseVisualStyleBackColor = True
+        '
+        'CB_A_INDGT3_5
+        '
+        Me.CB_A_INDGT3_5.AutoSize = True
+        Me.CB_A_INDGT3_5.Location = New System.Drawing.Point(241, 4)
+        Me.CB_A_INDGT3_5.Name = "CB_A_INDGT3_5"
+        Me.CB_A_INDGT3_5.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT3_5.TabIndex = 1042
+        Me.CB_A_INDGT3_5.UseVisualStyleBackColor = True
+        '
+        'CB_A_INDGT3_4
+        '
+        Me.CB_A_INDGT3_4.AutoSize = True
+        Me.CB_A_INDGT3_4.Location = New System.Drawing.Point(223, 4)
+        Me.CB_A_INDGT3_4.Name = "CB_A_INDGT3_4"
+        Me.CB_A_INDGT3_4.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT3_4.TabIndex = 1043
+        Me.CB_A_INDGT3_4.UseVisualStyleBackColor = True
+        '
+        'CB_A_P1_3
+        '
+        Me.CB_A_P1_3.AutoSize = True
+        Me.CB_A_P1_3.Location = New System.Drawing.Point(97, 4)
+        Me.CB_A_P1_3.Name = "CB_A_P1_3"
+        Me.CB_A_P1_3.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_P1_3.TabIndex = 1044
+        Me.CB_A_P1_3.UseVisualStyleBackColor = True
+        '
+        'CB_A_S3_3
+        '
+        Me.CB_A_S3_3.AutoSize = True
+        Me.CB_A_S3_3.Location = New System.Drawing.Point(452, 4)
+        Me.CB_A_S3_3.Name = "CB_A_S3_3"
+        Me.CB_A_S3_3.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_S3_3.TabIndex = 1045
+        Me.CB_A_S3_3.UseVisualStyleBackColor = True
+        '
+        'CB_A_P2_3
+        '
+        Me.CB_A_P2_3.AutoSize = True
+        Me.CB_A_P2_3.Location = New System.Drawing.Point(115, 4)
+        Me.CB_A_P2_3.Name = "CB_A_P2_3"
+        Me.CB_A_P2_3.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_P2_3.TabIndex = 1046
+        Me.CB_A_P2_3.UseVisualStyleBackColor = True
+        '
+        'CB_A_INDGT3_3
+        '
+        Me.CB_A_INDGT3_3.AutoSize = True
+        Me.CB_A_INDGT3_3.Location = New System.Drawing.Point(205, 4)
+        Me.CB_A_INDGT3_3.Name = "CB_A_INDGT3_3"
+        Me.CB_A_INDGT3_3.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT3_3.TabIndex = 1047
+        Me.CB_A_INDGT3_3.UseVisualStyleBackColor = True
+        Me.CB_A_INDGT3_3.Visible = False
+        '
+        'CB_A_P3_3
+        '
+        Me.CB_A_P3_3.AutoSize = True
+        Me.CB_A_P3_3.Location = New System.Drawing.Point(133, 4)
+        Me.CB_A_P3_3.Name = "CB_A_P3_3"
+        Me.CB_A_P3_3.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_P3_3.TabIndex = 1048
+        Me.CB_A_P3_3.UseVisualStyleBackColor = True
+        '
+        'CB_A_INDGT3_2
+        '
+        Me.CB_A_INDGT3_2.AutoSize = True
+        Me.CB_A_INDGT3_2.Location = New System.Drawing.Point(187, 4)
+        Me.CB_A_INDGT3_2.Name = "CB_A_INDGT3_2"
+        Me.CB_A_INDGT3_2.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT3_2.TabIndex = 1049
+        Me.CB_A_INDGT3_2.UseVisualStyleBackColor = True
+        '
+        'CB_A_INDGT3_1
+        '
+        Me.CB_A_INDGT3_1.AutoSize = True
+        Me.CB_A_INDGT3_1.Location = New System.Drawing.Point(169, 4)
+        Me.CB_A_INDGT3_1.Name = "CB_A_INDGT3_1"
+        Me.CB_A_INDGT3_1.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT3_1.TabIndex = 1050
+        Me.CB_A_INDGT3_1.UseVisualStyleBackColor = True
+        '
+        'NUD_A_R6
+        '
+        Me.NUD_A_R6.BackColor = System.Drawing.Color.White
+        Me.NUD_A_R6.Font = New System.Drawing.Font("Verdana", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NUD_A_R6.ForeColor = System.Drawing.Color.Black
+        Me.NUD_A_R6.Location = New System.Drawing.Point(1064, 256)
+        Me.NUD_A_R6.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
+        Me.NUD_A_R6.Name = "NUD_A_R6"
+        Me.NUD_A_R6.Size = New System.Drawing.Size(60, 18)
+        Me.NUD_A_R6.TabIndex = 1051
+        Me.NUD_A_R6.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'PA1
+        '
+        Me.PA1.Controls.Add(Me.CB_RIC_1)
+        Me.PA1.Controls.Add(Me.CB_A_P1_1)
+        Me.PA1.Controls.Add(Me.CB_A_P2_1)
+        Me.PA1.Controls.Add(Me.CB_A_P3_1)
+        Me.PA1.Controls.Add(Me.CB_A_INDGT1_1)
+        Me.PA1.Controls.Add(Me.CB_A_INDGT1_2)
+        Me.PA1.Controls.Add(Me.CB_A_INDGT1_3)
+        Me.PA1.Controls.Add(Me.CB_A_INDGT1_4)
+        Me.PA1.Controls.Add(Me.CB_A_INDGT1_5)
+        Me.PA1.Controls.Add(Me.CB_A_S1_1)
+        Me.PA1.Controls.Add(Me.CB_A_S1_2)
+        Me.PA1.Controls.Add(Me.CB_A_S1_3)
+        Me.PA1.Location = New System.Drawing.Point(545, 114)
+        Me.PA1.Name = "PA1"
+        Me.PA1.Size = New System.Drawing.Size(470, 22)
+        Me.PA1.TabIndex = 1052
+        '
+        'CB_RIC_1
+        '
+        Me.CB_RIC_1.AutoSize = True
+        Me.CB_RIC_1.Location = New System.Drawing.Point(30, 4)
+        Me.CB_RIC_1.Name = "CB_RIC_1"
+        Me.CB_RIC_1.Size = New System.Drawing.Size(15, 14)
+        Me.CB_RIC_1.TabIndex = 1053
+        Me.CB_RIC_1.UseVisualStyleBackColor = True
+        '
+        'CB_A_P1_1
+        '
+        Me.CB_A_P1_1.AutoSize = True
+        Me.CB_A_P1_1.Location = New System.Drawing.Point(97, 4)
+        Me.CB_A_P1_1.Name = "CB_A_P1_1"
+        Me.CB_A_P1_1.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_P1_1.TabIndex = 1054
+        Me.CB_A_P1_1.UseVisualStyleBackColor = True
+        '
+        'CB_A_P2_1
+        '
+        Me.CB_A_P2_1.AutoSize = True
+        Me.CB_A_P2_1.Location = New System.Drawing.Point(115, 4)
+        Me.CB_A_P2_1.Name = "CB_A_P2_1"
+        Me.CB_A_P2_1.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_P2_1.TabIndex = 1055
+        Me.CB_A_P2_1.UseVisualStyleBackColor = True
+        '
+        'CB_A_P3_1
+        '
+        Me.CB_A_P3_1.AutoSize = True
+        Me.CB_A_P3_1.Location = New System.Drawing.Point(133, 4)
+        Me.CB_A_P3_1.Name = "CB_A_P3_1"
+        Me.CB_A_P3_1.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_P3_1.TabIndex = 1056
+        Me.CB_A_P3_1.UseVisualStyleBackColor = True
+        '
+        'CB_A_INDGT1_1
+        '
+        Me.CB_A_INDGT1_1.AutoSize = True
+        Me.CB_A_INDGT1_1.Location = New System.Drawing.Point(169, 4)
+        Me.CB_A_INDGT1_1.Name = "CB_A_INDGT1_1"
+        Me.CB_A_INDGT1_1.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT1_1.TabIndex = 1057
+        Me.CB_A_INDGT1_1.UseVisualStyleBackColor = True
+        Me.CB_A_INDGT1_1.Visible = False
+        '
+        'CB_A_INDGT1_2
+        '
+        Me.CB_A_INDGT1_2.AutoSize = True
+        Me.CB_A_INDGT1_2.Location = New System.Drawing.Point(187, 4)
+        Me.CB_A_INDGT1_2.Name = "CB_A_INDGT1_2"
+        Me.CB_A_INDGT1_2.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT1_2.TabIndex = 1058
+        Me.CB_A_INDGT1_2.UseVisualStyleBackColor = True
+        '
+        'CB_A_INDGT1_3
+        '
+        Me.CB_A_INDGT1_3.AutoSize = True
+        Me.CB_A_INDGT1_3.Location = New System.Drawing.Point(205, 4)
+        Me.CB_A_INDGT1_3.Name = "CB_A_INDGT1_3"
+        Me.CB_A_INDGT1_3.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT1_3.TabIndex = 1059
+        Me.CB_A_INDGT1_3.UseVisualStyleBackColor = True
+        '
+        'CB_A_INDGT1_4
+        '
+        Me.CB_A_INDGT1_4.AutoSize = True
+        Me.CB_A_INDGT1_4.Location = New System.Drawing.Point(223, 4)
+        Me.CB_A_INDGT1_4.Name = "CB_A_INDGT1_4"
+        Me.CB_A_INDGT1_4.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT1_4.TabIndex = 1060
+        Me.CB_A_INDGT1_4.UseVisualStyleBackColor = True
+        '
+        'CB_A_INDGT1_5
+        '
+        Me.CB_A_INDGT1_5.AutoSize = True
+        Me.CB_A_INDGT1_5.Location = New System.Drawing.Point(241, 4)
+        Me.CB_A_INDGT1_5.Name = "CB_A_INDGT1_5"
+        Me.CB_A_INDGT1_5.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_INDGT1_5.TabIndex = 1061
+        Me.CB_A_INDGT1_5.UseVisualStyleBackColor = True
+        '
+        'CB_A_S1_1
+        '
+        Me.CB_A_S1_1.AutoSize = True
+        Me.CB_A_S1_1.Location = New System.Drawing.Point(298, 4)
+        Me.CB_A_S1_1.Name = "CB_A_S1_1"
+        Me.CB_A_S1_1.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_S1_1.TabIndex = 1062
+        Me.CB_A_S1_1.UseVisualStyleBackColor = True
+        '
+        'CB_A_S1_2
+        '
+        Me.CB_A_S1_2.AutoSize = True
+        Me.CB_A_S1_2.Location = New System.Drawing.Point(375, 4)
+        Me.CB_A_S1_2.Name = "CB_A_S1_2"
+        Me.CB_A_S1_2.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_S1_2.TabIndex = 1063
+        Me.CB_A_S1_2.UseVisualStyleBackColor = True
+        '
+        'CB_A_S1_3
+        '
+        Me.CB_A_S1_3.AutoSize = True
+        Me.CB_A_S1_3.Location = New System.Drawing.Point(452, 4)
+        Me.CB_A_S1_3.Name = "CB_A_S1_3"
+        Me.CB_A_S1_3.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_S1_3.TabIndex = 1064
+        Me.CB_A_S1_3.UseVisualStyleBackColor = True
+        '
+        'NUD_A_R5
+        '
+        Me.NUD_A_R5.BackColor = System.Drawing.Color.White
+        Me.NUD_A_R5.Font = New System.Drawing.Font("Verdana", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NUD_A_R5.ForeColor = System.Drawing.Color.Black
+        Me.NUD_A_R5.Location = New System.Drawing.Point(1064, 228)
+        Me.NUD_A_R5.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
+        Me.NUD_A_R5.Name = "NUD_A_R5"
+        Me.NUD_A_R5.Size = New System.Drawing.Size(60, 18)
+        Me.NUD_A_R5.TabIndex = 1065
+        Me.NUD_A_R5.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'NUD_A_R4
+        '
+        Me.NUD_A_R4.BackColor = System.Drawing.Color.White
+        Me.NUD_A_R4.Font = New System.Drawing.Font("Verdana", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NUD_A_R4.ForeColor = System.Drawing.Color.Black
+        Me.NUD_A_R4.Location = New System.Drawing.Point(1064, 200)
+        Me.NUD_A_R4.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
+        Me.NUD_A_R4.Name = "NUD_A_R4"
+        Me.NUD_A_R4.Size = New System.Drawing.Size(60, 18)
+        Me.NUD_A_R4.TabIndex = 1066
+        Me.NUD_A_R4.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'NUD_A_R3
+        '
+        Me.NUD_A_R3.BackColor = System.Drawing.Color.White
+        Me.NUD_A_R3.Font = New System.Drawing.Font("Verdana", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NUD_A_R3.ForeColor = System.Drawing.Color.Black
+        Me.NUD_A_R3.Location = New System.Drawing.Point(1064, 172)
+        Me.NUD_A_R3.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
+        Me.NUD_A_R3.Name = "NUD_A_R3"
+        Me.NUD_A_R3.Size = New System.Drawing.Size(60, 18)
+        Me.NUD_A_R3.TabIndex = 1067
+        Me.NUD_A_R3.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'NUD_A_R2
+        '
+        Me.NUD_A_R2.BackColor = System.Drawing.Color.White
+        Me.NUD_A_R2.Font = New System.Drawing.Font("Verdana", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NUD_A_R2.ForeColor = System.Drawing.Color.Black
+        Me.NUD_A_R2.Location = New System.Drawing.Point(1064, 144)
+        Me.NUD_A_R2.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
+        Me.NUD_A_R2.Name = "NUD_A_R2"
+        Me.NUD_A_R2.Size = New System.Drawing.Size(60, 18)
+        Me.NUD_A_R2.TabIndex = 1068
+        Me.NUD_A_R2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'NUD_A_R1
+        '
+        Me.NUD_A_R1.BackColor = System.Drawing.Color.White
+        Me.NUD_A_R1.Font = New System.Drawing.Font("Verdana", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NUD_A_R1.ForeColor = System.Drawing.Color.Black
+        Me.NUD_A_R1.Location = New System.Drawing.Point(1064, 116)
+        Me.NUD_A_R1.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
+        Me.NUD_A_R1.Name = "NUD_A_R1"
+        Me.NUD_A_R1.Size = New System.Drawing.Size(60, 18)
+        Me.NUD_A_R1.TabIndex = 1069
+        Me.NUD_A_R1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'CB_A_S6_3
+        '
+        Me.CB_A_S6_3.AutoSize = True
+        Me.CB_A_S6_3.Location = New System.Drawing.Point(997, 258)
+        Me.CB_A_S6_3.Name = "CB_A_S6_3"
+        Me.CB_A_S6_3.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_S6_3.TabIndex = 1070
+        Me.CB_A_S6_3.UseVisualStyleBackColor = True
+        '
+        'CB_A_S5_3
+        '
+        Me.CB_A_S5_3.AutoSize = True
+        Me.CB_A_S5_3.Location = New System.Drawing.Point(997, 230)
+        Me.CB_A_S5_3.Name = "CB_A_S5_3"
+        Me.CB_A_S5_3.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_S5_3.TabIndex = 1071
+        Me.CB_A_S5_3.UseVisualStyleBackColor = True
+        '
+        'CB_A_S6_2
+        '
+        Me.CB_A_S6_2.AutoSize = True
+        Me.CB_A_S6_2.Location = New System.Drawing.Point(920, 258)
+        Me.CB_A_S6_2.Name = "CB_A_S6_2"
+        Me.CB_A_S6_2.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_S6_2.TabIndex = 1072
+        Me.CB_A_S6_2.UseVisualStyleBackColor = True
+        '
+        'CB_A_S5_2
+        '
+        Me.CB_A_S5_2.AutoSize = True
+        Me.CB_A_S5_2.Location = New System.Drawing.Point(920, 230)
+        Me.CB_A_S5_2.Name = "CB_A_S5_2"
+        Me.CB_A_S5_2.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_S5_2.TabIndex = 1073
+        Me.CB_A_S5_2.UseVisualStyleBackColor = True
+        '
+        'CB_A_S6_1
+        '
+        Me.CB_A_S6_1.AutoSize = True
+        Me.CB_A_S6_1.Location = New System.Drawing.Point(843, 258)
+        Me.CB_A_S6_1.Name = "CB_A_S6_1"
+        Me.CB_A_S6_1.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_S6_1.TabIndex = 1074
+        Me.CB_A_S6_1.UseVisualStyleBackColor = True
+        '
+        'CB_A_S5_1
+        '
+        Me.CB_A_S5_1.AutoSize = True
+        Me.CB_A_S5_1.Location = New System.Drawing.Point(843, 230)
+        Me.CB_A_S5_1.Name = "CB_A_S5_1"
+        Me.CB_A_S5_1.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_S5_1.TabIndex = 1075
+        Me.CB_A_S5_1.UseVisualStyleBackColor = True
+        '
+        'CB_A_P3_6
+        '
+        Me.CB_A_P3_6.AutoSize = True
+        Me.CB_A_P3_6.Location = New System.Drawing.Point(678, 258)
+        Me.CB_A_P3_6.Name = "CB_A_P3_6"
+        Me.CB_A_P3_6.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_P3_6.TabIndex = 1076
+        Me.CB_A_P3_6.UseVisualStyleBackColor = True
+        '
+        'CB_A_P3_5
+        '
+        Me.CB_A_P3_5.AutoSize = True
+        Me.CB_A_P3_5.Location = New System.Drawing.Point(678, 230)
+        Me.CB_A_P3_5.Name = "CB_A_P3_5"
+        Me.CB_A_P3_5.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_P3_5.TabIndex = 1077
+        Me.CB_A_P3_5.UseVisualStyleBackColor = True
+        '
+        'CB_A_P2_6
+        '
+        Me.CB_A_P2_6.AutoSize = True
+        Me.CB_A_P2_6.Location = New System.Drawing.Point(660, 258)
+        Me.CB_A_P2_6.Name = "CB_A_P2_6"
+        Me.CB_A_P2_6.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_P2_6.TabIndex = 1078
+        Me.CB_A_P2_6.UseVisualStyleBackColor = True
+        '
+        'CB_A_P2_5
+        '
+        Me.CB_A_P2_5.AutoSize = True
+        Me.CB_A_P2_5.Location = New System.Drawing.Point(660, 230)
+        Me.CB_A_P2_5.Name = "CB_A_P2_5"
+        Me.CB_A_P2_5.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_P2_5.TabIndex = 1079
+        Me.CB_A_P2_5.UseVisualStyleBackColor = True
+        '
+        'CB_A_P1_6
+        '
+        Me.CB_A_P1_6.AutoSize = True
+        Me.CB_A_P1_6.Location = New System.Drawing.Point(642, 258)
+        Me.CB_A_P1_6.Name = "CB_A_P1_6"
+        Me.CB_A_P1_6.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_P1_6.TabIndex = 1080
+        Me.CB_A_P1_6.UseVisualStyleBackColor = True
+        '
+        'CB_A_P1_5
+        '
+        Me.CB_A_P1_5.AutoSize = True
+        Me.CB_A_P1_5.Location = New System.Drawing.Point(642, 230)
+        Me.CB_A_P1_5.Name = "CB_A_P1_5"
+        Me.CB_A_P1_5.Size = New System.Drawing.Size(15, 14)
+        Me.CB_A_P1_5.TabIndex = 1081
+        Me.CB_A_P1_5.UseVisualStyleBackColor = True
+        '
+        'Label87
+        '
+        Me.Label87.AutoEllipsis = True
+        Me.Label87.Font = New System.Drawing.Font("Verdana", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label87.ForeColor = System.Drawing.Color.Black
+        Me.Label87.Location = New System.Drawing.Point(965, 86)
+        Me.Label87.Name = "Label87"
+        Me.Label87.Size = New System.Drawing.Size(78, 12)
+        Me.Label87.TabIndex = 1082
+        Me.Label87.Tag = "141"
+        Me.Label87.Text = "ESTATE"
+        Me.Label87.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label81
+        '
+        Me.Label81.AutoEllipsis = True
+        Me.Label81.BackColor = System.Drawing.Color.Gainsboro
+        Me.Label81.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label81.Font = New System.Drawing.Font("Verdana", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label81.ForeColor = System.Drawing.Color.Black
+        Me.Label81.Location = New System.Drawing.Point(1049, 33)
+        Me.Label81.Name = "Label81"
+        Me.Label81.Size = New System.Drawing.Size(90, 36)
+        Me.Label81.TabIndex = 1083
+        Me.Label81.Tag = "138"
+        Me.Label81.Text = "RITARDO"
+        Me.Label81.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+    End Sub
+
 End Class

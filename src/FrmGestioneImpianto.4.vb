@@ -9,7 +9,7 @@ Partial Public Class FrmGestioneImpianto
     '###################################################################################################################################################
     '############ CARICAMENTO FORM #####################################################################################################################
     '###################################################################################################################################################
-    Private Sub FrmGestioneImpianto_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrmGestioneImpianto_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Any run-time error in the load jumps to errorHandler, which reports it and closes the
         ' form, so the form never stays open half set up.
         On Error GoTo errorHandler
@@ -34,7 +34,7 @@ Partial Public Class FrmGestioneImpianto
         Next
         '#############################################################################################
         If Not offline AndAlso DB_Exist Then
-            TabUsciteGestioneImpiantoTableAdapter.Fill(DatabaseDataSet.TabUsciteGestioneImpianto, CfgGen.IndSlave1, CfgGen.IndSlave2)
+            Form1.TabUsciteGestioneImpiantoTableAdapter.Fill(DatabaseDataSet.TabUsciteGestioneImpianto, CfgGen.IndSlave1, CfgGen.IndSlave2)
         End If
         EnableConf(False)
 

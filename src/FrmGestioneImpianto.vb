@@ -211,8 +211,8 @@ Partial Public Class FrmGestioneImpianto
     ''' regard to case. Adding a key that is already present throws ArgumentException, and so does
     ''' looking up a key that is missing. Items come back as Object and need a cast.
     ''' </summary>
-    Private C_CG As Microsoft.VisualBasic.Collection
-    Private OutPanels As Microsoft.VisualBasic.Collection
+    Private C_CG As New Microsoft.VisualBasic.Collection
+    Private OutPanels As New Microsoft.VisualBasic.Collection
     Private InModifica As Boolean
     Private InModificaOut As Boolean
     Private ActiveMonitor As Boolean
@@ -232,23 +232,23 @@ Partial Public Class FrmGestioneImpianto
     ''' ArrayList stores Object and accepts duplicates. Contains compares with Equals, so a boxed
     ''' Byte 3 does not match a boxed Integer 3; values must be added and searched as the same type.
     ''' </summary>
-    Private AL_SlavesOnThisLevel As ArrayList                                       'usata x rilevare slave on nello strumento
-    Private CA As Microsoft.VisualBasic.Collection
+    Private AL_SlavesOnThisLevel As New ArrayList                                       'usata x rilevare slave on nello strumento
+    Private CA As New Microsoft.VisualBasic.Collection
     Private InitDUD2Def, ModOfflineExported As Boolean
     ''' <summary>
     ''' Each DS_Row_ field is typed as a whole data table, not a single row. A table can hold zero
     ''' or many rows, so code that reads one row from it must handle an empty table. All seven
     ''' output fields share the one table type TabUsciteGestioneImpiantoDataTable.
     ''' </summary>
-    Public DS_Row_CfgGen As DatabaseDataSet.TabGestioneImpiantoDataTable
-    Public DS_Row_CfgOutP1 As DatabaseDataSet.TabUsciteGestioneImpiantoDataTable
-    Public DS_Row_CfgOutP2 As DatabaseDataSet.TabUsciteGestioneImpiantoDataTable
-    Public DS_Row_CfgOutPM As DatabaseDataSet.TabUsciteGestioneImpiantoDataTable
-    Public DS_Row_CfgOutV1 As DatabaseDataSet.TabUsciteGestioneImpiantoDataTable
-    Public DS_Row_CfgOutV2 As DatabaseDataSet.TabUsciteGestioneImpiantoDataTable
-    Public DS_Row_CfgOut0_10V As DatabaseDataSet.TabUsciteGestioneImpiantoDataTable
-    Public DS_Row_CfgOut4_20mA As DatabaseDataSet.TabUsciteGestioneImpiantoDataTable
-    Public DS_Row_Stato As DatabaseDataSet.TabStatoGestioneImpiantoDataTable
+    Public DS_Row_CfgGen As New DatabaseDataSet.TabGestioneImpiantoDataTable
+    Public DS_Row_CfgOutP1 As New DatabaseDataSet.TabUsciteGestioneImpiantoDataTable
+    Public DS_Row_CfgOutP2 As New DatabaseDataSet.TabUsciteGestioneImpiantoDataTable
+    Public DS_Row_CfgOutPM As New DatabaseDataSet.TabUsciteGestioneImpiantoDataTable
+    Public DS_Row_CfgOutV1 As New DatabaseDataSet.TabUsciteGestioneImpiantoDataTable
+    Public DS_Row_CfgOutV2 As New DatabaseDataSet.TabUsciteGestioneImpiantoDataTable
+    Public DS_Row_CfgOut0_10V As New DatabaseDataSet.TabUsciteGestioneImpiantoDataTable
+    Public DS_Row_CfgOut4_20mA As New DatabaseDataSet.TabUsciteGestioneImpiantoDataTable
+    Public DS_Row_Stato As New DatabaseDataSet.TabStatoGestioneImpiantoDataTable
     Private OnChange As Boolean
 
 End Class

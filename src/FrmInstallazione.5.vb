@@ -11,8 +11,6 @@ Partial Public Class FrmInstallazione
 
     Dim ContConfMaster As Long
 
-    Private Const MSG_DISCONNETTI As Integer = 505
-    Private Const MSG_ANNULLA As Integer = 289
 
 #Region "Funzioni INVIO"
 
@@ -264,7 +262,7 @@ FINE:
         FrmInsertPassword.ShowDialog()
     End Sub
 
-    Private Sub WebReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub WebReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebReset.Click
         ' Refused while a send is running. The button is enabled again only when the command
         ' fails.
         If NoClose Then Exit Sub
@@ -285,7 +283,7 @@ FINE:
     End Sub
 
 
-    Private Sub Linketerm_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub Linketerm_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Linketerm.LinkClicked
 
         Process.Start(Linketerm.Text)
 
@@ -297,7 +295,7 @@ FINE:
 
     Dim p As Long
 
-    Private Sub TimerC_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TimerC_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerC.Tick
         Dim s() As String = Split(Me.Label30.Text, ":")
         ' Label holds mm:ss. Minutes are not capped at 59, so 99:59 becomes 100:00. Past 65535
         ' seconds the UInt16 addition overflows and throws.
@@ -307,7 +305,7 @@ FINE:
 
     End Sub
 
-    Private Sub TimerErr_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TimerErr_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerErr.Tick
         ' Stopped first so the error is reported and the form closed only once.
         Me.TimerErr.Stop()
         ErrorDB("")
@@ -330,7 +328,7 @@ FINE:
     ''' created and hidden only on the first tick. After wrapping, p restarts at 2, so that step
     ''' never repeats. Errors are ignored.
     ''' </summary>
-    Private Sub TimerBusy_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TimerBusy_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerBusy.Tick
         If p = Long.MaxValue Then p = 1
         p += 1
         Try
@@ -345,7 +343,7 @@ FINE:
 
 #End Region
 
-    Private Sub FrmInstallazione_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub FrmInstallazione_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         Dim TipoFw As Byte
 
@@ -435,7 +433,7 @@ FINE:
 
     End Sub
 
-    Private Sub FrmInstallazione_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub FrmInstallazione_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
         Form1.mnuFile.Enabled = True
         Form1.mnuComDir.Enabled = True

@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class FrmInstallazione
     Inherits System.Windows.Forms.Form
+
+    'Form esegue l'override di Dispose per pulire l'elenco dei componenti.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Richiesto da Progettazione Windows Form
+    Private components As System.ComponentModel.IContainer
 
     'NOTA: l'intera procedura che segue è richiesta da Progettazione Windows Form
     'Può essere modificata mediante Progettazione Windows Form.  
@@ -2110,4 +2126,87 @@ Partial Class FrmInstallazione
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents ButtonSalva As System.Windows.Forms.Button
+    Friend WithEvents ButtonAnnulla As System.Windows.Forms.Button
+    Friend WithEvents LabelBox2 As System.Windows.Forms.Label
+    Friend WithEvents DUD2 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents GB1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents L15 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents TB16 As System.Windows.Forms.TextBox
+    Friend WithEvents L17 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents L18 As System.Windows.Forms.Label
+    Friend WithEvents TB21 As System.Windows.Forms.TextBox
+    Friend WithEvents TB20 As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents L19 As System.Windows.Forms.Label
+    Friend WithEvents TB19 As System.Windows.Forms.TextBox
+    Friend WithEvents TB17 As System.Windows.Forms.TextBox
+    Friend WithEvents TB18 As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents TB4 As System.Windows.Forms.TextBox
+    Friend WithEvents L5 As System.Windows.Forms.Label
+    Friend WithEvents L2 As System.Windows.Forms.Label
+    Friend WithEvents TB12 As System.Windows.Forms.TextBox
+    Friend WithEvents L13 As System.Windows.Forms.Label
+    Friend WithEvents TB10 As System.Windows.Forms.TextBox
+    Friend WithEvents TB9 As System.Windows.Forms.TextBox
+    Friend WithEvents TB8 As System.Windows.Forms.TextBox
+    Friend WithEvents TB6 As System.Windows.Forms.TextBox
+    Friend WithEvents TB3 As System.Windows.Forms.TextBox
+    Friend WithEvents L12 As System.Windows.Forms.Label
+    Friend WithEvents L11 As System.Windows.Forms.Label
+    Friend WithEvents L10 As System.Windows.Forms.Label
+    Friend WithEvents L9 As System.Windows.Forms.Label
+    Friend WithEvents L8 As System.Windows.Forms.Label
+    Friend WithEvents L7 As System.Windows.Forms.Label
+    Friend WithEvents L6 As System.Windows.Forms.Label
+    Friend WithEvents L4 As System.Windows.Forms.Label
+    Friend WithEvents GB3 As System.Windows.Forms.GroupBox
+    Friend WithEvents PanelW As System.Windows.Forms.Panel
+    Friend WithEvents LabelW1 As System.Windows.Forms.Label
+    Friend WithEvents GIFW As System.Windows.Forms.PictureBox
+    Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents PanelWiFi As System.Windows.Forms.Panel
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents TextBox9 As System.Windows.Forms.TextBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents TextBox10 As System.Windows.Forms.TextBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents PanelModem As System.Windows.Forms.Panel
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents TB_IMEI As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelLAN As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents GB5 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents Label6 As System.Windows.Forms.Label
 End Class

@@ -212,7 +212,7 @@ Partial Public Class FrmInstallazione
         NumericUpDown1.Value = 0
 
     End Sub
-    Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown1.ValueChanged
         ' A Value above 255 does not fit in a Byte and throws OverflowException.
         Dim i As Byte = NumericUpDown1.Value
         If i > 0 Then
@@ -498,13 +498,13 @@ Partial Public Class FrmInstallazione
     End Sub
 
 
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         DatabaseDataSet.TabAnagraficaMaster(0).IP_URL = "www.vendor.example"
         TabAnagraficaMasterBindingSource.EndEdit()
 
     End Sub
 
-    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         DatabaseDataSet.TabAnagraficaMaster(0).NumPorta = "10051"
         TabAnagraficaMasterBindingSource.EndEdit()
     End Sub
@@ -543,5 +543,85 @@ Partial Public Class FrmInstallazione
 
     Private Sub TB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TB14.Click, TB2.Click, TB_Data.Click, TextBox4.Click, TextBox6.Click, TextBox7.Click
         If Not sender.readonly Then sender.backcolor = Color.White
+    End Sub
+
+    ''' <summary>
+    ''' The record opens locked; a new installation (TipoMaster 0) opens ready for editing. If the
+    ''' record cannot be loaded, TimerErr reports it and closes the form once it is shown.
+    ''' </summary>
+    Private Sub FrmInstallazione_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        DetectCom()
+        ' Index order is TipoMaster 1, 2, 3, 8, 11 (see LoadData); the names are those of Form1's list.
+        DUD1.Items.AddRange(New Object() {"BRIRIZO", QWE(4), "JALNELOR", QWE(551), "HWETERM"})
+        InitMessaggi()
+        LoadOperatori()
+        NumericUpDown1.Maximum = Operatori.Count
+        Try
+            LoadData()
+        Catch
+            PanelButtons.Enabled = False
+            TimerErr.Start()
+            Exit Sub
+        End Try
+        If DatabaseDataSet.TabAnagraficaMaster(0).TipoMaster = 0 Then EnableMod() Else DisableMod()
+        TimerBusy.Start()
+    End Sub
+
+    ''' <summary>
+    ''' 0 is the 3G modem, 1 to 4 the LAN/WiFi module (see LoadData); their panels share one place.
+    ''' </summary>
+    Private Sub NUDLAN_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUDLAN.ValueChanged
+        LabelLAN.Text = New String() {"Mod.3G", "LAN", "LAN-WiFi", "WiFi", "LAN-WiFi2"}(CInt(NUDLAN.Value))
+        PanelModem.Visible = (NUDLAN.Value = 0)
+        PanelWiFi.Visible = Not PanelModem.Visible
+    End Sub
+
+    Private Sub NumericUpDown2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown2.ValueChanged
+        Label21.Text = CStr(NumericUpDown2.Value)
+    End Sub
+
+    Private Sub NumericUpDown3_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown3.ValueChanged
+        Label23.Text = New String() {"WPA-TKIP", "WPA-AES"}(CInt(NumericUpDown3.Value))
+    End Sub
+
+    ''' <summary>
+    ''' Protection types 0 to 10 as sent in command 36 (9 and 10 go as "105" and "106"). EnableMod
+    ''' opens the WPA password type only when this text holds "WPA".
+    ''' </summary>
+    Private Sub NumericUpDown4_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown4.ValueChanged
+        Label26.Text = New String() {"none", "WEP-128", "WPA", "WPA/WPA2", "WPA2", "5", "6", "7", "WEP-64", "105", "106"}(CInt(NumericUpDown4.Value))
+    End Sub
+
+    Private Structure TipoOperatore
+        Dim Nome As String
+        Dim APN As String
+        Dim UserName As String
+        Dim Password As String
+    End Structure
+
+    ''' <summary>
+    ''' Mobile-operator presets for NumericUpDown1, one a line in Operatori.txt next to the program:
+    ''' "Nome;APN;UserName;Password". Without the file there are none and APN, user and password
+    ''' are typed in.
+    ''' </summary>
+    Private Operatori As New List(Of TipoOperatore)
+
+    Private Sub LoadOperatori()
+        Operatori.Clear()
+        If Not IO.File.Exists(DirApp & "\Operatori.txt") Then Exit Sub
+        For Each riga As String In IO.File.ReadAllLines(DirApp & "\Operatori.txt")
+            Dim s() As String = Split(riga, ";")
+            If s.Length < 4 Then Continue For
+            Operatori.Add(New TipoOperatore With {.Nome = s(0), .APN = s(1), .UserName = s(2), .Password = s(3)})
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Shows or clears the link state of the installation in the main window: the Internet menu and
+    ''' the status text.
+    ''' </summary>
+    Private Sub SetConnection(ByVal Connected As Boolean)
+        Form1.mnuInternet.Visible = Connected
+        If Connected Then Form1.StatusLabel.Text = QWE(618) Else Form1.StatusLabel.Text = ""
     End Sub
 End Class

@@ -39,7 +39,7 @@ Partial Public Class FrmModbus
     Friend WithEvents MoltiplicatoreDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DecimaliDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
 
-    Private Sub FrmModbus_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrmModbus_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         SetDoubleBuffered(Me)
         ResizeForm(Me, 900, 700, True)
 

@@ -73,7 +73,7 @@ Partial Public Class FrmModbus
         TabModbusBindingSource1.DataSource = Selezione
     End Sub
 
-    Private Sub TB_NS_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TB_NS_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TB_NS.KeyDown
         If e.KeyValue = 13 Then
 
             ' 247 is the highest Modbus slave address. Val gives 0 for non-numeric text, which
@@ -118,7 +118,7 @@ Partial Public Class FrmModbus
     End Sub
 
     Private Sub Button_First_Click(ByVal sender As Object, _
-     ByVal e As EventArgs)
+     ByVal e As EventArgs) Handles Button_First.Click
 
         If IndSlave = ListSlave.First Then Exit Sub
 
@@ -143,7 +143,7 @@ Partial Public Class FrmModbus
 
 
     Private Sub Button_Previous_Click(ByVal sender As Object, _
-     ByVal e As EventArgs)
+     ByVal e As EventArgs) Handles Button_Previous.Click
 
         If IndSlave = ListSlave.First Then Exit Sub
 
@@ -169,7 +169,7 @@ Partial Public Class FrmModbus
 
 
     Private Sub Button_Next_Click(ByVal sender As Object, _
-     ByVal e As EventArgs)
+     ByVal e As EventArgs) Handles Button_Next.Click
 
         If IndSlave = ListSlave.Last Then Exit Sub
 
@@ -195,7 +195,7 @@ Partial Public Class FrmModbus
 
 
     Private Sub Button_Last_Click(ByVal sender As Object, _
-     ByVal e As EventArgs)
+     ByVal e As EventArgs) Handles Button_Last.Click
 
         If IndSlave = ListSlave.Last Then Exit Sub
 
@@ -319,7 +319,7 @@ Partial Public Class FrmModbus
         NoWrite = False
     End Sub
 
-    Private Sub TB_B_LostFocus(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TB_B_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles TB_B.LostFocus
 
         ' An emptied box gets the last valid block back. With IndBlock 0 it stays empty.
         If TB_B.Text = "" AndAlso IndBlock > 0 Then TB_B.Text = IndBlock
@@ -327,7 +327,7 @@ Partial Public Class FrmModbus
     End Sub
 
 
-    Private Sub TB_B_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TB_B_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TB_B.KeyDown
 
         If e.KeyValue = 13 Then
             If IsNumeric(TB_B.Text) Then
@@ -373,7 +373,7 @@ Partial Public Class FrmModbus
 
     End Sub
 
-    Private Sub ButtonNav_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonNav_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click, Button4.Click, Button5.Click, Button6.Click
         Select Case sender.name
             Case Button3.Name
                 IndBlock = 1
@@ -406,7 +406,7 @@ Partial Public Class FrmModbus
     ''' Every switch raises CheckedChanged twice, once for the button losing its check and once for
     ''' the one gaining it. Only the second gets past the guard.
     ''' </summary>
-    Private Sub RadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBL.CheckedChanged
+    Private Sub RadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBL.CheckedChanged, RB1.CheckedChanged, RB2.CheckedChanged, RB3.CheckedChanged, RB4.CheckedChanged, RB5.CheckedChanged, RB6.CheckedChanged, RB7.CheckedChanged, RB8.CheckedChanged, RB9.CheckedChanged, RB10.CheckedChanged, RB11.CheckedChanged
 
         If NoWrite OrElse Not sender.checked Then Exit Sub
 
@@ -509,7 +509,7 @@ Partial Public Class FrmModbus
     End Sub
 
 
-    Private Sub DGV1_CellMouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub DGV1_CellMouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DGV1.CellMouseMove
         If DGV1.Columns(e.ColumnIndex).Name = CancelColumn.Name Then
             DGV1.Cursor = Cursors.Hand
         Else
@@ -517,7 +517,7 @@ Partial Public Class FrmModbus
         End If
     End Sub
 
-    Private Sub DGV1_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DGV1_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGV1.SelectionChanged
 
         If DGV1.SelectedCells.Count > 0 Then
             ' Only the first selected cell is checked. When it is read-only, the selection is
@@ -527,12 +527,12 @@ Partial Public Class FrmModbus
 
     End Sub
 
-    Private Sub DGV1_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs)
+    Private Sub DGV1_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles DGV1.Scroll
         ' Kept so Abort can restore the view after a refill.
         ScrollPos1 = DGV1.FirstDisplayedScrollingRowIndex
     End Sub
 
-    Private Sub DGV1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DGV1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV1.CellClick
         If DGV1.Columns(e.ColumnIndex).Name = CancelColumn.Name AndAlso e.RowIndex >= 0 Then
             If offline = True Then
 
@@ -666,7 +666,7 @@ Partial Public Class FrmModbus
     End Function
 
 
-    Private Sub ButtonM_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ButtonM_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonM.Click
         ' 0 means no block matched the filter, so there is nothing to edit.
         If IndBlock = 0 Then Exit Sub
         EnableEdit1(True)
@@ -674,7 +674,7 @@ Partial Public Class FrmModbus
     End Sub
 
 
-    Private Sub ButtonA_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ButtonA_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonA.Click
         EnableEdit1(False)
         SetColorEdit1(False)
 
@@ -696,7 +696,7 @@ Partial Public Class FrmModbus
     End Sub
 
 
-    Private Sub ButtonS_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ButtonS_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonS.Click
         ' If validation fails, edit mode stays on so the entries can be corrected.
         If Not CheckConf1() Then MsgBox(SetMenu.QWE(68), MsgBoxStyle.Critical) : Exit Sub
         EnableEdit1(False)

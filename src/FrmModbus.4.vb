@@ -9,6 +9,16 @@ Partial Public Class FrmModbus
     Dim TipoSlave As Byte
     Dim IndBlock As Byte  'Indice Blocco da caricare
     Dim ScrollPos2 As Byte               'Posizione dello scroll
+    Dim ScrollPos1 As Integer
+    ''' <summary>
+    ''' True while code sets the format radio buttons, so their CheckedChanged does not refilter;
+    ''' it starts True because InitializeComponent checks some of them, and Load clears it.
+    ''' </summary>
+    Dim NoWrite As Boolean = True
+    ''' <summary>
+    ''' Addresses of the slaves of this window's type, in the order Load finds them.
+    ''' </summary>
+    Dim ListSlave As New List(Of Byte)
     Dim MaxBlock As Byte
 
     Friend WithEvents GroupBoxNav As System.Windows.Forms.GroupBox
@@ -30,7 +40,7 @@ Partial Public Class FrmModbus
 
 
     'Leggi tutta configurazione
-    Private Sub ButtonL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonL.Click
         ' Block 0 is never sent; the check comes before any control is disabled, so there is
         ' nothing to restore.
         If IndBlock = 0 Then Exit Sub
@@ -169,7 +179,7 @@ Fine:
 
 
     'Invia tutta configurazione
-    Private Sub ButtonI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonI.Click
         If IndBlock = 0 Then Exit Sub
         GroupBoxNav.Enabled = False
         Panel2.Enabled = False
@@ -305,7 +315,7 @@ Fine:
     '################# DB MODBUS ###################
 
     'Tick Timer DGV2
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Stopped first so each Start gives one tick.
         Timer1.Stop()
         If offline Then
@@ -384,7 +394,7 @@ Fine:
 
     '################# DB MODBUS ###################
 
-    Private Sub DGV2_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DGV2_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGV2.SelectionChanged
         'Gestione selezione DGV
         If DGV2.SelectedCells.Count > 0 AndAlso DGV2.SelectedCells(0).Style.BackColor <> Color.Khaki Then DGV2.ClearSelection()
     End Sub
@@ -393,7 +403,7 @@ Fine:
     ''' ScrollPos2 is a Byte, so this holds only while the first shown row is below 256;
     ''' ButtonVA_Click restores it.
     ''' </summary>
-    Private Sub DGV2_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs)
+    Private Sub DGV2_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles DGV2.Scroll
         'posizione scroll DGV2 (cost modbus)
         ScrollPos2 = DGV2.FirstDisplayedScrollingRowIndex
     End Sub
@@ -534,13 +544,13 @@ Fine:
     '/////////////////////////////////////////////////////////
 
     'Modifica pagina
-    Private Sub ButtonVM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonVM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonVM.Click
         EnableEdit2(True)
         SetColorEdit2(True)
     End Sub
 
     'Annulla
-    Private Sub ButtonVA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonVA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonVA.Click
         EnableEdit2(False)
         SetColorEdit2(False)
         ' Reloading Form1's table drops unsaved edits; the grid is rebuilt and the saved scroll
@@ -554,7 +564,7 @@ Fine:
     End Sub
 
     'Salva
-    Private Sub ButtonVS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonVS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonVS.Click
         'Controlla
         If Not CheckConf2() Then
             DGV2.ClearSelection()

@@ -5,7 +5,7 @@ Imports System.Math
 Partial Public Class FrmModbus
     Inherits System.Windows.Forms.Form
 
-    Private Sub ButtonLGM_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ButtonLGM_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonLGM.Click, ButtonLG.Click
 
         ' A second press of ButtonLGM hides LabelMonitor and returns. The running monitor then
         ' stops at its next Loop While check. Any other sender runs a single pass with ButtonLGM
@@ -231,7 +231,7 @@ exitserialeok:
     End Sub
 
     'salva configurazione
-    Private Sub ButtonIG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonIG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonIG.Click
 
         If DGV2.RowCount = 0 Then Exit Sub
 
@@ -257,7 +257,7 @@ exitserialeok:
 
     End Sub
 
-    Private Sub ButtonVI_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ButtonVI_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonVI.Click
 
         If DGV2.RowCount = 0 Then Exit Sub
 
@@ -439,7 +439,7 @@ exitserialeok:
 
     End Sub
 
-    Private Sub CB1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CB1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB1.CheckedChanged
         Dim i As Integer
         For i = 1 To DGV2.RowCount
             DGV2("CBColumn2", i - 1).Value = CB1.Checked
@@ -447,7 +447,7 @@ exitserialeok:
 
     End Sub
 
-    Private Sub DGV2_ColumnWidthChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewColumnEventArgs)
+    Private Sub DGV2_ColumnWidthChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewColumnEventArgs) Handles DGV2.ColumnWidthChanged
 
         ' The position is computed from DGV2.Left, so the checkbox is centred only while CBColumn2
         ' is the first column.
@@ -456,7 +456,7 @@ exitserialeok:
     End Sub
 
     'Ripristina configurazione
-    Private Sub ButtonOF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonOF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOF.Click
 
         OpenFileDialogCFG.InitialDirectory = VarGlobal.DirSettings
 
@@ -602,7 +602,7 @@ exitserialeok:
 
     End Sub
 
-    Private Sub ButtonSF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonSF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSF.Click
 
         ' Offline edits must pass CheckConf1 before they can be saved.
         If VarGlobal.offline AndAlso Not CheckConf1() Then
@@ -642,7 +642,7 @@ exitserialeok:
 
     End Sub
 
-    Private Sub B_Excel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub B_Excel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Excel.Click
 
         If DGV2.RowCount = 0 Then Exit Sub
 

@@ -11,7 +11,7 @@ Partial Public Class FrmModbus
     ''' <summary>
     ''' A tab whose button is disabled cannot be entered, because the selection is cancelled.
     ''' </summary>
-    Private Sub TabControl1_Selecting(ByVal sender As Object, ByVal e As System.Windows.Forms.TabControlCancelEventArgs)
+    Private Sub TabControl1_Selecting(ByVal sender As Object, ByVal e As System.Windows.Forms.TabControlCancelEventArgs) Handles TabControl1.Selecting
         Dim TabName As String
         TabName = TabControl1.SelectedTab.Name
         Select Case TabName
@@ -39,7 +39,7 @@ Partial Public Class FrmModbus
         End Select
     End Sub
 
-    Private Sub FrmModbus_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub FrmModbus_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If offline = True Then
             If ModOfflineExported = False Then
                 ' MsgBox returns 2 for Cancel, so only Cancel keeps the window open. OK closes it,
@@ -56,7 +56,7 @@ Partial Public Class FrmModbus
     ''' Offline, this re-enables the main window's menus and grid, empties TabModbus and resets
     ''' offline, so the next opening starts online.
     ''' </summary>
-    Private Sub FrmModbus_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub FrmModbus_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         If offline = True Then
             Form1.mnuFile.Enabled = True
             Form1.mnuComDir.Enabled = True

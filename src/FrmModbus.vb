@@ -1,9 +1,25 @@
 Imports System.Data.SqlServerCe
 
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class FrmModbus
     Inherits System.Windows.Forms.Form
 
 #Region " Codice generato da Progettazione Windows Form "
+
+    'Form esegue l'override di Dispose per pulire l'elenco dei componenti.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Richiesto da Progettazione Windows Form
+    Private components As System.ComponentModel.IContainer
 
     'NOTA: la procedura che segue è richiesta da Progettazione Windows Form.
     'Può essere modificata in Progettazione Windows Form.  
@@ -1456,6 +1472,56 @@ Partial Public Class FrmModbus
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents L2 As System.Windows.Forms.Label
+    Friend WithEvents L1 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents TB_B As System.Windows.Forms.TextBox
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents RB4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RB5 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents RB9 As System.Windows.Forms.RadioButton
+    Friend WithEvents RB10 As System.Windows.Forms.RadioButton
+    Friend WithEvents RB11 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents RB6 As System.Windows.Forms.RadioButton
+    Friend WithEvents RB7 As System.Windows.Forms.RadioButton
+    Friend WithEvents RB8 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents RB1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RB2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RB3 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents ButtonA As System.Windows.Forms.Button
+    Friend WithEvents ButtonL As System.Windows.Forms.Button
+    Friend WithEvents ButtonI As System.Windows.Forms.Button
+    Friend WithEvents ButtonS As System.Windows.Forms.Button
+    Friend WithEvents TabModbusBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ButtonOF As System.Windows.Forms.Button
+    Friend WithEvents ButtonSF As System.Windows.Forms.Button
+    Friend WithEvents LabelMonitor As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents CB1 As System.Windows.Forms.CheckBox
+    Friend WithEvents DatabaseDataSet1 As lorvaDex.DatabaseDataSet
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TB_NS As System.Windows.Forms.TextBox
+    Friend WithEvents Button_First As System.Windows.Forms.Button
+    Friend WithEvents Button_Previous As System.Windows.Forms.Button
+    Friend WithEvents Button_Last As System.Windows.Forms.Button
+    Friend WithEvents Button_Next As System.Windows.Forms.Button
+    Friend WithEvents SaveFileDialogCFG As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents OpenFileDialogCFG As System.Windows.Forms.OpenFileDialog
 
 #End Region
 

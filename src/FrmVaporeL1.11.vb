@@ -28,7 +28,7 @@ Partial Public Class FrmVaporeL1
             Dim z As String = DGV_Ind.Item("Matricola", i - 1).Value
 
             Select Case x
-                Case TipoSlave.VAPORE_1
+                Case Global.lorvaDex.TipoSlave.VAPORE_1
                     Dim Risp() As Byte
                     Dim Riga As List(Of Byte)
                     Dim Indice As Byte
@@ -228,7 +228,7 @@ Partial Public Class FrmVaporeL1
                     DGV_Ind.Item("Locazione", i - 1).Value = Cfg.Locazione
                     DGV_Ind.Item("FW", i - 1).Value = Cfg.RevFW
 
-                Case TipoSlave.MODBUS_RTU, TipoSlave.MODBUS_ASCII
+                Case Global.lorvaDex.TipoSlave.MODBUS_RTU, Global.lorvaDex.TipoSlave.MODBUS_ASCII
                     Dim Data() As Byte
                     Dim ind As Byte
                     Dim SubInd As Byte
@@ -287,7 +287,7 @@ Partial Public Class FrmVaporeL1
                         ' All four value bytes at 255 mean no value, and Value stays empty.
                         If Data(8) <> 255 OrElse Data(9) <> 255 OrElse Data(10) <> 255 OrElse Data(11) <> 255 Then
                             Select Case x
-                                Case TipoSlave.MODBUS_RTU
+                                Case Global.lorvaDex.TipoSlave.MODBUS_RTU
                                     Select Case ind
                                         Case 1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12
                                             Value = CInt(Data(8) + Data(9) * 256)
@@ -298,7 +298,7 @@ Partial Public Class FrmVaporeL1
                                             ' 2147483649.
                                             Value = Data(8) + Data(9) * 256 + Data(10) * 65536 + Data(11) * 16777216L
                                     End Select
-                                Case TipoSlave.MODBUS_ASCII
+                                Case Global.lorvaDex.TipoSlave.MODBUS_ASCII
                                     DefFormat = ""
                                     Select Case ind
                                         Case 1, 4, 6, 9
@@ -358,9 +358,7 @@ Partial Public Class FrmVaporeL1
                     Form1.TabModbusTableAdapter.Update(Form1.DatabaseDataSet.TabModbus)
                     DGV_Ind.Item("Matricola", i - 1).Style.BackColor = Color.YellowGreen
 
-                Case TipoSlave.HMIATEX_AX
-                    ' IndV_L2 is overwritten here, so the reload after the loop uses the last
-                    ' AX unit's address.
+                Case Global.lorvaDex.TipoSlave.HMIATEX_AX
                     IndV_L2 = y
                     ' The management form is kept invisible and out of the taskbar while
                     ' ReadDB runs. Both paths close it and restore these settings.
@@ -385,7 +383,7 @@ Partial Public Class FrmVaporeL1
                         ErrSlave = True
                     End If
 
-                Case TipoSlave.FC8_IR
+                Case Global.lorvaDex.TipoSlave.FC8_IR
             End Select
 
             ' On success this skips the error handling. FC8_IR and unknown types do nothing

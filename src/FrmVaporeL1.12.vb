@@ -535,6 +535,19 @@ FINE:
 #Region "VISUALIZZAZIONE MODIFICA PAR"
 
     ''' <summary>
+    ''' Parameters whose value changes what other controls show: 01.13 the pressure unit, 07.11 the
+    ''' conductivity unit.
+    ''' </summary>
+    Private Sub NumericUpDownT_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        Select Case ToolTipPar.GetToolTip(sender)
+            Case "01.13"
+                Set_bar_PSI(sender.Value)
+            Case "07.11"
+                Set_uS_PPM(sender.Value)
+        End Select
+    End Sub
+
+    ''' <summary>
     ''' Mirrors the Enabled state onto the plain labels with the same "B.P" key. The sender's
     ''' tooltip must be in that form.
     ''' </summary>

@@ -1,9 +1,9 @@
 Partial Public Class FrmVaporeL1
     Inherits System.Windows.Forms.Form
 
-    Dim TB_0() As String
-    Dim TB_1() As String
-    Dim TB_2() As String
+    Dim TB_0() As String = {}
+    Dim TB_1() As String = {}
+    Dim TB_2() As String = {}
 
     ''' <summary>
     ''' ParS is "group.index", e.g. "07.03" gives MatPar(7, 3). A parameter has either a NUDT editor
@@ -20,7 +20,7 @@ Partial Public Class FrmVaporeL1
                 Cfg.MatPar(CInt(Splitted(0)), CInt(Splitted(1))).NUDT.Enabled = False
             End If
         Else
-            For Indice = 1 To Cfg.MatPar(CInt(Splitted(0)), CInt(Splitted(1))).ListLblT.Count
+            For Indice As Integer = 1 To Cfg.MatPar(CInt(Splitted(0)), CInt(Splitted(1))).ListLblT.Count
                 If CondizioneParM = True Then
                     SetVisEnab(Cfg.MatPar(CInt(Splitted(0)), CInt(Splitted(1))).ListLblT(Indice - 1))
                 Else
@@ -164,7 +164,7 @@ Partial Public Class FrmVaporeL1
                 nud.SetValue(CDec(intVal / (10 ^ dp)))
             End If
         Else
-            For Indice = 1 To Cfg.MatPar(CInt(Splitted(0)), CInt(Splitted(1))).ListLblT.Count
+            For Indice As Integer = 1 To Cfg.MatPar(CInt(Splitted(0)), CInt(Splitted(1))).ListLblT.Count
                 Dim lbl = Cfg.MatPar(CInt(Splitted(0)), CInt(Splitted(1))).ListLblT(Indice - 1)
                 ' A divisor of 1/mol means that with mol 10, a stored "25" is shown as 250 in the
                 ' Risoluzione format.

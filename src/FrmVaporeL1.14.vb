@@ -1,7 +1,7 @@
 Partial Public Class FrmVaporeL1
     Inherits System.Windows.Forms.Form
 
-    Private ButtonPrOrMod As System.Windows.Forms.Button
+    Private ButtonPrOrMod As New System.Windows.Forms.Button
 
     ''' <summary>
     ''' Label483 stays enabled while either of its two paired labels is enabled.
@@ -15,6 +15,42 @@ Partial Public Class FrmVaporeL1
     ''' </summary>
     Private Sub Label488_EnabledChanged(sender As Object, e As EventArgs) Handles LabelT178.EnabledChanged, LabelT177.EnabledChanged
         Label488.Enabled = (LabelT178.Enabled OrElse LabelT177.Enabled)
+    End Sub
+
+    Private Sub Label151_EnabledChanged(sender As Object, e As EventArgs) Handles LabelT198.EnabledChanged, LabelT188.EnabledChanged
+        Label151.Enabled = (LabelT188.Enabled OrElse LabelT198.Enabled)
+    End Sub
+
+    Private Sub Label169_EnabledChanged(sender As Object, e As EventArgs) Handles LabelT197.EnabledChanged, LabelT187.EnabledChanged
+        Label169.Enabled = (LabelT187.Enabled OrElse LabelT197.Enabled)
+    End Sub
+
+    Private Sub Label167_EnabledChanged(sender As Object, e As EventArgs) Handles LabelT196.EnabledChanged, LabelT186.EnabledChanged
+        Label167.Enabled = (LabelT186.Enabled OrElse LabelT196.Enabled)
+    End Sub
+
+    Private Sub Label162_EnabledChanged(sender As Object, e As EventArgs) Handles LabelT195.EnabledChanged, LabelT185.EnabledChanged
+        Label162.Enabled = (LabelT185.Enabled OrElse LabelT195.Enabled)
+    End Sub
+
+    Private Sub Label160_EnabledChanged(sender As Object, e As EventArgs) Handles LabelT194.EnabledChanged, LabelT184.EnabledChanged
+        Label160.Enabled = (LabelT184.Enabled OrElse LabelT194.Enabled)
+    End Sub
+
+    Private Sub Label165_EnabledChanged(sender As Object, e As EventArgs) Handles LabelT193.EnabledChanged, LabelT183.EnabledChanged
+        Label165.Enabled = (LabelT183.Enabled OrElse LabelT193.Enabled)
+    End Sub
+
+    Private Sub Label485_EnabledChanged(sender As Object, e As EventArgs) Handles LabelT192.EnabledChanged, LabelT182.EnabledChanged
+        Label485.Enabled = (LabelT182.Enabled OrElse LabelT192.Enabled)
+    End Sub
+
+    Private Sub Label481_EnabledChanged(sender As Object, e As EventArgs) Handles LabelT191.EnabledChanged, LabelT181.EnabledChanged
+        Label481.Enabled = (LabelT181.Enabled OrElse LabelT191.Enabled)
+    End Sub
+
+    Private Sub Label480_EnabledChanged(sender As Object, e As EventArgs) Handles LabelT190.EnabledChanged, LabelT180.EnabledChanged
+        Label480.Enabled = (LabelT180.Enabled OrElse LabelT190.Enabled)
     End Sub
 
     Public Overridable Sub TabControl1_Selecting(sender As Object, e As System.Windows.Forms.TabControlCancelEventArgs) Handles TabControl1.Selecting

@@ -5,6 +5,7 @@ Partial Public Class FrmVaporeL1
     '############### DEFINIZIONE VARIABILI PER USI VARI ###############
     '#################################################################
     Private TabPageSel As TabControl            ' Contenitore selezionato
+    Private PageSel As TabPage                  ' Tab selezionato
     Private PG_cmd As Boolean                   ' True se ho premuto uno dei bottoni per impostare qualcosa sul FW
     Private LeggiOK As Boolean                  ' True se Ho appena eseguito una ButtonL_Click() senza errori
 

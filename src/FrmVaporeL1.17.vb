@@ -106,7 +106,7 @@ Partial Public Class FrmVaporeL1
             ElseIf T_Sec > 36000 Then
                 ' Durations are capped at 36000 s.
                 T_Sec = 36000 '10 ore
-                DTP_T.Text = "10:00:00"
+                DTPF.Text = "10:00:00"
             End If
         End If
         ' NoClose and the disabled buttons stay in place until the command returns, and they are

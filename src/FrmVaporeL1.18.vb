@@ -12,8 +12,8 @@ Partial Public Class FrmVaporeL1
     Dim LabelX_max As Integer
     Dim LabelY_min As Integer
     Dim LabelY_max As Integer
-    Dim ProgrammaOrario() As Byte
-    Private ToolTipPO As ToolTip
+    Dim ProgrammaOrario(83) As Byte
+    Private ToolTipPO As New ToolTip
 
     ''' <summary>
     ''' Copies Cfg into row 0 of DS_RowV and saves it ("DB"), or fills the window's controls from

@@ -439,7 +439,7 @@ end_cycle:
         Return ss
     End Function
 
-    Private Function ButtonLIF_Click(sender As Object, e As EventArgs)
+    Private Function ButtonLIF_Click(sender As Object, e As EventArgs) Handles ButtonLIF.Click
 
         ButtonLIF_Click = False
 

@@ -96,19 +96,19 @@ Partial Public Class FrmVaporeL1
                             ' the raw mask.
                             If Cfg.MatPar(y, v).ListLblT Is Nothing Then p += z : Continue For
                         ElseIf y = 1 AndAlso v = 9 Then
-                            GetExtraPar(x, y, v, 20, p)
+                            GetExtraPar(x, y, v, 20, p, True)
                             Continue For
                         ElseIf y = 1 AndAlso v = 10 Then
-                            GetExtraPar(x, y, v, 6, p)
+                            GetExtraPar(x, y, v, 6, p, True)
                             Continue For
                         ElseIf y = 1 AndAlso v = 14 Then    '&H301
-                            GetExtraPar(x, y, v, 15, p)
+                            GetExtraPar(x, y, v, 15, p, True)
                             Continue For
                         ElseIf y = 1 AndAlso (v >= 15 AndAlso v <= 26) Then 'STAGIONALE
-                            GetExtraPar(x, y, v, 1, p)
+                            GetExtraPar(x, y, v, 1, p, True)
                             Continue For
                         ElseIf y = 2 AndAlso v = 29 Then '&H3AE 
-                            GetExtraPar(x, y, v, 84, p)
+                            GetExtraPar(x, y, v, 84, p, True)
                             Continue For
                         End If
                         ' Neither NUDT nor labels: no bytes are consumed.
@@ -360,7 +360,7 @@ Partial Public Class FrmVaporeL1
     End Sub
 
 
-    Public Overridable Sub FrmVaporeL1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Public Overridable Sub FrmVaporeL1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Closing is refused during a firmware transfer or while a snapshot download is running.
         If Tx_Fw_InProgress OrElse NoClose Then
             e.Cancel = True

@@ -24,7 +24,7 @@ Partial Public Class FrmVaporeL1
         Dim listLbl As List(Of Label)
     End Structure
 
-    Public Overridable Sub FrmVaporeL1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Public Overridable Sub FrmVaporeL1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         If sender.ToString.Contains("FrmVaporeL1") Then
             ' A direct connection had disabled the main menus and grid; closing re-enables them
             ' and clears CONN_DIR.

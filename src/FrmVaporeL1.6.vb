@@ -6,12 +6,12 @@ Partial Public Class FrmVaporeL1
     ''' runs earlier must not index it.
     ''' </summary>
     Public Cfg As TipoCfgVapore
-    Public DS_RowV As DatabaseDataSet.TabVaporeDataTable
+    Public DS_RowV As New DatabaseDataSet.TabVaporeDataTable
     Private RX() As List(Of Byte)
     Friend MaxB As Byte
     Friend MaxP As Byte
 
-    Public Overridable Sub FrmVaporeL1_Load(ByVal sender As Object, ByVal e As EventArgs)
+    Public Overridable Sub FrmVaporeL1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         SetDoubleBuffered(Me)
         ' From here on, any error jumps to Err. Err shows a message and closes the form, so a
         ' failure anywhere below leaves the form only partly loaded.

@@ -324,6 +324,14 @@ Partial Public Class FrmVaporeL1
         End If
     End Sub
 
+    'esporta su file excel
+    Private Sub B_Esporta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Esporta.Click
+        If DGV_Ind.RowCount = 0 Then Exit Sub
+        Dim Grid As New Collection
+        Grid.Add(DGV_Ind)
+        PrintCSV(Grid, True, "", False, True, False)
+    End Sub
+
     Private Sub B_Aggiungi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Aggiungi.Click
         If TB_I.Text = "" Then Exit Sub
         If TB_M.Text = "" Then Exit Sub

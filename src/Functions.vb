@@ -3,7 +3,7 @@ Imports System.Data.SqlServerCe
 Partial Module Functions
 
     Private FixConn As String
-    Public FwStatus As String
+    <ThreadStatic()> Public FwStatus As String
     Private Load_Tipo As String
 
     Function ConnectDB(ByVal Name As String) As Boolean
@@ -167,6 +167,7 @@ ReCallMe:
                 Form1.TabVaporeTableAdapter.Update(Form1.DatabaseDataSet.TabVapore)
                 Form1.TabVaporeGestioneImpiantoTableAdapter.Update(Form1.DatabaseDataSet.TabVaporeGestioneImpianto)
                 Form1.TabVaporeFotoTableAdapter.Update(Form1.DatabaseDataSet.TabVaporeFoto)
+                Form1.TabDegasatoreTableAdapter.Update(Form1.DatabaseDataSet.TabDegasatore)
 
                 'ELIMINO COPIA TEMPORANEA DEL DB
                 sFileDelete(VarGlobal.DirTemp & "\" & Name & ".sdf")
@@ -299,6 +300,7 @@ ReCallMe:
             Form1.TabVaporeTableAdapter.Connection.ConnectionString = ConnectionSTR
             Form1.TabVaporeGestioneImpiantoTableAdapter.Connection.ConnectionString = ConnectionSTR
             Form1.TabVaporeFotoTableAdapter.Connection.ConnectionString = ConnectionSTR
+            Form1.TabDegasatoreTableAdapter.Connection.ConnectionString = ConnectionSTR
 
             Return True
         Catch

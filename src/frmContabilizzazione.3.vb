@@ -450,7 +450,7 @@ Partial Public Class FrmContabilizzazione
         GroupBox13.Enabled = (BL6.BackColor = Color.Lime AndAlso BL1.BackColor = Color.Lime)
         GroupBox10.Enabled = (BL8.BackColor = Color.Lime)
     End Sub
-    Private Sub BL_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BL1.Click, BL2.Click, BL3.Click
+    Private Sub BL_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BL1.Click, BL2.Click, BL3.Click, BL6.Click, BL8.Click, BL10.Click
         ' This toggles between the two lamp colours, and reading from the form treats only Lime as
         ' on.
         If CType(sender.backcolor, Color) = Color.DarkGreen Then sender.backcolor = Color.Lime Else sender.backcolor = Color.DarkGreen
@@ -491,7 +491,7 @@ Partial Public Class FrmContabilizzazione
         End If
     End Sub
 
-    Private Sub DUD1_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DUD1_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DUD1.EnabledChanged
         If DUD1.Enabled Then
             LB2.BackColor = Color.White
         Else
@@ -499,7 +499,7 @@ Partial Public Class FrmContabilizzazione
         End If
     End Sub
 
-    Private Sub DUD1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DUD1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DUD1.TextChanged
         If TypeOf sender Is DomainUpDown Then
             LB2.Text = DUD1.Text
             If LB2.BackColor = Color.Red Then LB2.BackColor = Color.White 'remove-red-color-when-valid
@@ -516,7 +516,7 @@ Partial Public Class FrmContabilizzazione
         End If
     End Sub
 
-    Private Sub BL1_6_BackColorChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BL1.BackColorChanged
+    Private Sub BL1_6_BackColorChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BL1.BackColorChanged, BL6.BackColorChanged
         If InModifica Then
             If BL1.BackColor = Color.Lime AndAlso BL6.BackColor = Color.Lime Then
                 GroupBox13.Enabled = True ' riabilito le impostazioni

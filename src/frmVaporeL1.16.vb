@@ -122,7 +122,7 @@ Partial Public Class FrmVaporeL1
                 ' index and the first 11 bytes are dropped.
                 If DatiRX(Jx - 1).length <= 11 Then Continue For
                 Dim Ix_RX As Byte = DatiRX(Jx - 1)(10) 'indice blocco par letto
-                Dim Ix_Par As New List(Of Byte)(DatiRX(Jx - 1))
+                Dim Ix_Par As New List(Of Byte)(CType(DatiRX(Jx - 1), Byte()))
                 Ix_Par.RemoveRange(0, 11) ' rimuove primi 11 byte cmd generico
                 RX(Ix_RX) = New List(Of Byte)(Ix_Par)
             Next
@@ -367,6 +367,21 @@ riabilita_CmdTX:
                 PageSel = TabControl7.SelectedTab
         End Select
     End Sub
+
+    ''' <summary>
+    ''' ToolTipPar codes ("BB.PP") of the NumericUpDownT controls placed on Cin, at any depth.
+    ''' </summary>
+    Private Function GetListNUDT(ByVal Cin As Control) As String()
+        Dim Lst As New List(Of String)
+        For Each C As Control In Cin.Controls
+            If TypeOf C Is NumericUpDownT Then
+                If ToolTipPar.GetToolTip(C) <> "" Then Lst.Add(ToolTipPar.GetToolTip(C))
+            ElseIf C.HasChildren Then
+                Lst.AddRange(GetListNUDT(C))
+            End If
+        Next
+        Return Lst.ToArray
+    End Function
 
     Private Function CkeckSendPar(ByVal idip As String) As Boolean
         Try

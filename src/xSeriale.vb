@@ -3,6 +3,9 @@ Module xSeriale
   Private TWC As New Stopwatch
   Private WC As New Stopwatch
   Dim bRX(1) As Byte
+  ' VB6 colour values for FrmSerialView.AddText.
+  Private Const vbBlack As Integer = &H0
+  Private Const vbRed As Integer = &HFF
 
   Friend Sub ViewGeneralRead_New(BufferRX() As Byte)
 

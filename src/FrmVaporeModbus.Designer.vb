@@ -1,0 +1,125 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmVaporeModbus
+    Inherits System.Windows.Forms.Form
+
+    'Form esegue l'override di Dispose per pulire l'elenco dei componenti.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Richiesto da Progettazione Windows Form
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
+    'Può essere modificata in Progettazione Windows Form.  
+    'Non modificarla nell'editor del codice.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.L_IB2 = New System.Windows.Forms.Label()
+        Me.L_MB = New System.Windows.Forms.Label()
+        Me.L_LOC = New System.Windows.Forms.Label()
+        Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.ForeColor = System.Drawing.Color.RoyalBlue
+        Me.Label1.Location = New System.Drawing.Point(12, 15)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(70, 13)
+        Me.Label1.TabIndex = 0
+        Me.Label1.Tag = "1"
+        Me.Label1.Text = "Indirizzo"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.ForeColor = System.Drawing.Color.RoyalBlue
+        Me.Label2.Location = New System.Drawing.Point(12, 40)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(70, 13)
+        Me.Label2.TabIndex = 1
+        Me.Label2.Tag = "2"
+        Me.Label2.Text = "Matricola"
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.ForeColor = System.Drawing.Color.RoyalBlue
+        Me.Label3.Location = New System.Drawing.Point(12, 65)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(70, 13)
+        Me.Label3.TabIndex = 2
+        Me.Label3.Tag = "3"
+        Me.Label3.Text = "Locazione"
+        '
+        'L_IB2
+        '
+        Me.L_IB2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.L_IB2.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.L_IB2.Location = New System.Drawing.Point(120, 12)
+        Me.L_IB2.Name = "L_IB2"
+        Me.L_IB2.Size = New System.Drawing.Size(160, 20)
+        Me.L_IB2.TabIndex = 3
+        Me.L_IB2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'L_MB
+        '
+        Me.L_MB.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.L_MB.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.L_MB.Location = New System.Drawing.Point(120, 37)
+        Me.L_MB.Name = "L_MB"
+        Me.L_MB.Size = New System.Drawing.Size(160, 20)
+        Me.L_MB.TabIndex = 4
+        Me.L_MB.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'L_LOC
+        '
+        Me.L_LOC.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.L_LOC.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.L_LOC.Location = New System.Drawing.Point(120, 62)
+        Me.L_LOC.Name = "L_LOC"
+        Me.L_LOC.Size = New System.Drawing.Size(160, 20)
+        Me.L_LOC.TabIndex = 5
+        Me.L_LOC.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'FrmVaporeModbus
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.White
+        Me.ClientSize = New System.Drawing.Size(296, 96)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.L_IB2)
+        Me.Controls.Add(Me.L_MB)
+        Me.Controls.Add(Me.L_LOC)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.MaximizeBox = False
+        Me.Name = "FrmVaporeModbus"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents L_IB2 As System.Windows.Forms.Label
+    Friend WithEvents L_MB As System.Windows.Forms.Label
+    Friend WithEvents L_LOC As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,127 @@
+Imports System.Threading
+Imports System.Windows.Forms
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Shared test plumbing: one UI thread with a message loop (the program's default form instances
+''' and timers live there), private folders in place of the user's, and modal dialogs answered
+''' from the test thread.
+''' </summary>
+Public Module TestEnv
+
+    Private Pump As Form
+    Private ReadOnly Started As New ManualResetEvent(False)
+    Public Root As String
+
+    ''' <summary>Runs the action on the UI thread and rethrows what it throws.</summary>
+    Public Sub OnUi(ByVal a As Action)
+        Start()
+        Dim err As Exception = Nothing
+        Pump.Invoke(New Action(Sub()
+                                   Try
+                                       a()
+                                   Catch ex As Exception
+                                       err = ex
+                                   End Try
+                               End Sub))
+        If err IsNot Nothing Then Throw New Exception("On the UI thread: " & err.Message, err)
+    End Sub
+
+    Public Function OnUi(Of T)(ByVal f As Func(Of T)) As T
+        Dim r As T
+        OnUi(Sub() r = f())
+        Return r
+    End Function
+
+    ''' <summary>Starts an action on the UI thread without waiting (for code that opens a modal dialog).</summary>
+    Public Sub PostUi(ByVal a As Action)
+        Start()
+        Pump.BeginInvoke(a)
+    End Sub
+
+    ''' <summary>Polls the condition (evaluated on the UI thread) until it holds or the time is up.</summary>
+    Public Function WaitFor(ByVal cond As Func(Of Boolean), Optional ByVal seconds As Double = 10) As Boolean
+        Dim t0 = DateTime.Now
+        Do
+            If OnUi(cond) Then Return True
+            Thread.Sleep(50)
+        Loop While (DateTime.Now - t0).TotalSeconds < seconds
+        Return False
+    End Function
+
+    ''' <summary>The open form whose type name or caption contains the text, or Nothing.</summary>
+    Public Function FindForm(ByVal text As String) As Form
+        Return OnUi(Function()
+                        For Each f As Form In Application.OpenForms
+                            If f.GetType.Name.Contains(text) OrElse f.Text.Contains(text) Then Return f
+                        Next
+                        Return Nothing
+                    End Function)
+    End Function
+
+    ''' <summary>Waits for a modal message box (any dialog whose type is a message box) and answers it.</summary>
+    Public Function AnswerMessageBox(ByVal result As DialogResult, Optional ByVal seconds As Double = 10) As String
+        Dim text As String = Nothing
+        WaitFor(Function()
+                    For Each f As Form In Application.OpenForms
+                        If f.GetType.Name.Contains("MessageBox") Then
+                            text = String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text))
+                            f.DialogResult = result
+                            f.Close()
+                            Return True
+                        End If
+                    Next
+                    Return False
+                End Function, seconds)
+        Return text
+    End Function
+
+    Private Sub Start()
+        SyncLock Started
+            If Pump IsNot Nothing Then Return
+            Dim t As New Thread(Sub()
+                                    Pump = New Form()
+                                    Dim h = Pump.Handle
+                                    Started.Set()
+                                    Application.Run()
+                                End Sub)
+            t.IsBackground = True
+            t.SetApartmentState(ApartmentState.STA)
+            t.Start()
+            Started.WaitOne()
+        End SyncLock
+    End Sub
+
+    ''' <summary>
+    ''' Points the program's folders at a fresh private tree (the program's own SetFolder first,
+    ''' then the user folders moved under Root) and loads the shipped Italian texts.
+    ''' </summary>
+    Public Sub InitFolders()
+        OnUi(Sub()
+                 lorvaDex.VarGlobal.SetFolder()
+                 Root = Path.Combine(Path.GetTempPath(), "lorvaDexTests", Guid.NewGuid().ToString("N"))
+                 lorvaDex.VarGlobal.DirDocuments = Path.Combine(Root, "Documents")
+                 lorvaDex.VarGlobal.DirDB = Path.Combine(Root, "DB Files")
+                 lorvaDex.VarGlobal.DirSettings = Path.Combine(Root, "Setting Files")
+                 lorvaDex.VarGlobal.DirRegistrations = Path.Combine(Root, "Xls Files")
+                 lorvaDex.VarGlobal.DirConsumption = Path.Combine(Root, "Consumption Files")
+                 lorvaDex.VarGlobal.DirAllUsers = Path.Combine(Root, "AllUsers")
+                 lorvaDex.VarGlobal.DirTemp = Path.Combine(Root, "Temp")
+                 For Each d In {lorvaDex.VarGlobal.DirDocuments, lorvaDex.VarGlobal.DirDB, lorvaDex.VarGlobal.DirSettings, lorvaDex.VarGlobal.DirRegistrations,
+                                lorvaDex.VarGlobal.DirConsumption, lorvaDex.VarGlobal.DirAllUsers, lorvaDex.VarGlobal.DirTemp}
+                     Directory.CreateDirectory(d)
+                 Next
+                 Dim lng = Path.Combine(lorvaDex.VarGlobal.DirLNG, "Italiano.lng")
+                 If File.Exists(lng) AndAlso lorvaDex.SetMenu.LanguageOK(lng) Then lorvaDex.SetMenu.SetMessages("Italiano")
+             End Sub)
+    End Sub
+
+    ''' <summary>Copies the shipped template database into DirDB under the plant's file name.</summary>
+    Public Function NewPlantFile(ByVal idInst As String, ByVal idMaster As String) As String
+        Dim name = idInst & "_" & idMaster & ".sdf"
+        File.Copy(Path.Combine(lorvaDex.VarGlobal.DirApp, "Database.sdf"), Path.Combine(lorvaDex.VarGlobal.DirDB, name), True)
+        Return name
+    End Function
+
+End Module

@@ -558,7 +558,8 @@ Namespace System.Data.SqlServerCe
         End Sub
     End Class
 
-    ' Verify, Repair and Compact of a database file, as SQLite's integrity check and VACUUM.
+    ' Verify, Repair and Compact of a database file, as SQLite's integrity check, REINDEX (which
+    ' rebuilds the damaged indexes from the table rows) and VACUUM.
     Public Class SqlCeEngine
         Implements IDisposable
 
@@ -582,7 +583,7 @@ Namespace System.Data.SqlServerCe
         End Function
 
         Public Sub Repair(connectionString As String, options As RepairOption)
-            Run("VACUUM", If(connectionString, _connectionString))
+            Run("REINDEX", If(connectionString, _connectionString))
         End Sub
 
         Public Sub Compact(connectionString As String)

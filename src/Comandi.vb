@@ -140,7 +140,7 @@ Fine:
         FileClose(FNum)
         sFileDelete(VarGlobal.DirTemp & "\" & ImageFileName)
         ' Deletes the copy in DirTemp with the source's file name, not the path passed in.
-        sFileDelete(VarGlobal.DirTemp & "\" & FileName.Substring(FileName.LastIndexOf("\") + 1))
+        sFileDelete(VarGlobal.DirTemp & "\" & IO.Path.GetFileName(FileName))
 
         Form1.StatusPB.Value = 0
         UpdatePB2(PB2)

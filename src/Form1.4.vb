@@ -320,9 +320,9 @@ OutputDatiRX:
         Dim B() As Byte = DatiRX(0)
         Dim DevType As Byte = B(1)
         ' Types 1 to 4 are accepted from byte 1 as sent. Any other reply is accepted only if
-        ' VettByte_to_String(B, 0, 7) equals the serial that was sent and byte 8 is 8. That jumps
-        ' straight into the Case 8 body and skips the database lookup. Every other reply ends with
-        ' the unknown-device message.
+        ' VettByte_to_String(B, 0, 7) equals the serial that was sent and byte 8 is 8 or 10; 8
+        ' jumps straight into the Case 8 body and skips the database lookup. Every other reply
+        ' ends with the unknown-device message.
         Select Case DevType
             Case 1, 2, 3, 4
 
@@ -336,6 +336,7 @@ OutputDatiRX:
                             DevType = 10
                     End Select
                 End If
+                If DevType = 10 Then Exit Select
                 StatusLabel.Text = Nothing
                 StatusPB.Style = ProgressBarStyle.Blocks
                 Cursor = Cursors.Default
@@ -496,7 +497,7 @@ ERR:
         ' so a second file with the same serial is never examined. A file that fails to open or
         ' has no master row is skipped.
         For i = 0 To ListDB.Length - 1
-            Dim DB As String = ListDB(i).Replace(DirDB & "\", "")
+            Dim DB As String = IO.Path.GetFileName(ListDB(i))
             Dim S As String = "Data Source=" & DirDB & "\" & DB
             TabAnagraficaMasterTableAdapter.Connection.ConnectionString = S
             TabSlaveTableAdapter.Connection.ConnectionString = S

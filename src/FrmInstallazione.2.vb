@@ -92,6 +92,7 @@ Partial Public Class FrmInstallazione
                 If TextBox7.Text = "" Then
                     DatabaseDataSet.TabAnagraficaMaster.Item(0).NumPorta = "10051"
                 End If
+                TabAnagraficaMasterBindingSource.ResetBindings(False)
 
             End If
 

@@ -501,12 +501,14 @@ Partial Public Class FrmInstallazione
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         DatabaseDataSet.TabAnagraficaMaster(0).IP_URL = "www.vendor.example"
         TabAnagraficaMasterBindingSource.EndEdit()
+        TabAnagraficaMasterBindingSource.ResetBindings(False)
 
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         DatabaseDataSet.TabAnagraficaMaster(0).NumPorta = "10051"
         TabAnagraficaMasterBindingSource.EndEdit()
+        TabAnagraficaMasterBindingSource.ResetBindings(False)
     End Sub
 
 
@@ -554,7 +556,6 @@ Partial Public Class FrmInstallazione
         ' Index order is TipoMaster 1, 2, 3, 8, 11 (see LoadData); the names are those of Form1's list.
         DUD1.Items.AddRange(New Object() {"BRIRIZO", QWE(4), "JALNELOR", QWE(551), "HWETERM"})
         InitMessaggi()
-        LoadOperatori()
         NumericUpDown1.Maximum = Operatori.Count
         Try
             LoadData()
@@ -571,7 +572,7 @@ Partial Public Class FrmInstallazione
     ''' 0 is the 3G modem, 1 to 4 the LAN/WiFi module (see LoadData); their panels share one place.
     ''' </summary>
     Private Sub NUDLAN_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUDLAN.ValueChanged
-        LabelLAN.Text = New String() {"Mod.3G", "LAN", "LAN-WiFi", "WiFi", "LAN-WiFi2"}(CInt(NUDLAN.Value))
+        LabelLAN.Text = New String() {"Mod.3G", "LAN", "LAN-WiFi", "WiFi", "LAN(2)"}(CInt(NUDLAN.Value))
         PanelModem.Visible = (NUDLAN.Value = 0)
         PanelWiFi.Visible = Not PanelModem.Visible
     End Sub
@@ -580,41 +581,26 @@ Partial Public Class FrmInstallazione
         Label21.Text = CStr(NumericUpDown2.Value)
     End Sub
 
+    ''' <summary>
+    ''' Only type 0 has a name (the designer's); the others show their number.
+    ''' </summary>
     Private Sub NumericUpDown3_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown3.ValueChanged
-        Label23.Text = New String() {"WPA-TKIP", "WPA-AES"}(CInt(NumericUpDown3.Value))
+        If NumericUpDown3.Value = 0 Then Label23.Text = "WPA-TKIP" Else Label23.Text = CStr(NumericUpDown3.Value)
     End Sub
 
     ''' <summary>
-    ''' Protection types 0 to 10 as sent in command 36 (9 and 10 go as "105" and "106"). EnableMod
-    ''' opens the WPA password type only when this text holds "WPA".
+    ''' Only type 0 has a name (the designer's); the others show their number. EnableMod opens the
+    ''' WPA password type only when this text holds "WPA".
     ''' </summary>
     Private Sub NumericUpDown4_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown4.ValueChanged
-        Label26.Text = New String() {"none", "WEP-128", "WPA", "WPA/WPA2", "WPA2", "5", "6", "7", "WEP-64", "105", "106"}(CInt(NumericUpDown4.Value))
+        If NumericUpDown4.Value = 0 Then Label26.Text = "none" Else Label26.Text = CStr(NumericUpDown4.Value)
     End Sub
-
-    Private Structure TipoOperatore
-        Dim Nome As String
-        Dim APN As String
-        Dim UserName As String
-        Dim Password As String
-    End Structure
 
     ''' <summary>
-    ''' Mobile-operator presets for NumericUpDown1, one a line in Operatori.txt next to the program:
-    ''' "Nome;APN;UserName;Password". Without the file there are none and APN, user and password
-    ''' are typed in.
+    ''' Mobile-operator presets for NumericUpDown1. No list of them comes with the program, so it
+    ''' stays empty and APN, user and password are typed in.
     ''' </summary>
     Private Operatori As New List(Of TipoOperatore)
-
-    Private Sub LoadOperatori()
-        Operatori.Clear()
-        If Not IO.File.Exists(DirApp & "\Operatori.txt") Then Exit Sub
-        For Each riga As String In IO.File.ReadAllLines(DirApp & "\Operatori.txt")
-            Dim s() As String = Split(riga, ";")
-            If s.Length < 4 Then Continue For
-            Operatori.Add(New TipoOperatore With {.Nome = s(0), .APN = s(1), .UserName = s(2), .Password = s(3)})
-        Next
-    End Sub
 
     ''' <summary>
     ''' Shows or clears the link state of the installation in the main window: the Internet menu and

@@ -240,6 +240,7 @@ Partial Public Class FrmModbus
                     My.Forms.Form1.TabModbusTableAdapter.Update(My.Forms.Form1.DatabaseDataSet.TabModbus)
                 End If
             Next
+            My.Forms.Form1.TabModbusTableAdapter.FillOrd(My.Forms.Form1.DatabaseDataSet.TabModbus)
 
             ' FillBlock runs after the upgrade and save so the grids include the blocks just
             ' added.

@@ -7,7 +7,7 @@ Partial Public Class FrmModbus
     'Modbus
     Dim IndSlave As Byte
     Dim TipoSlave As Byte
-    Dim IndBlock As Byte  'Indice Blocco da caricare
+    Dim IndBlock As Byte = 1 'Indice Blocco da caricare
     Dim ScrollPos2 As Byte               'Posizione dello scroll
     Dim ScrollPos1 As Integer
     ''' <summary>

@@ -26,8 +26,9 @@ Partial Public Class FrmNewInst
     ''' <summary>
     ''' Makes DirDB\&lt;IDInst&gt;_&lt;IDMaster&gt;.sdf from the template DirApp\Database.sdf with its
     ''' installation row and a master row of TipoMaster 0 (type not chosen yet; every other
-    ''' field gets its empty default, as in a converted file). Then it adds the grid row, selects
-    ''' it and opens it as a double-click does. A file name already taken is refused.
+    ''' field gets its empty default, as in a converted file). Then it adds the grid row (the grid
+    ''' sized as the loader sizes it, which an empty folder leaves at its header), selects it and
+    ''' opens it as a double-click does. A file name already taken is refused.
     ''' </summary>
     Public Function CreateInst(ByVal IDInst As String, ByVal IDMaster As String) As Boolean
         Dim Name As String = GetSdfName(IDInst, IDMaster)
@@ -63,6 +64,7 @@ Partial Public Class FrmNewInst
         Form1.DGV.Rows(Row).Cells("C10").Tag = FwStatus
         Form1.DGV.Rows(Row).Cells("C7").Tag = False
         Form1.DGV.Rows(Row).Cells("C6").Tag = 0
+        Form1.DGV.Height = Form1.Height - Form1.DGV.Top - Form1.StatusStrip1.Height - 35
         Form1.DGV.CurrentCell = Form1.DGV.Rows(Row).Cells("C1")
         Form1.DGV_CellMouseDoubleClick(Form1.DGV, New DataGridViewCellMouseEventArgs(0, Row, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)))
         Return True

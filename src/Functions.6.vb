@@ -273,9 +273,8 @@ Partial Module Functions
         End If
 
         If Msg Then
-            ' Splits the path at the last backslash into file name and folder for the message.
-            Dim FN As String = FileName.Substring(FileName.LastIndexOf("\") + 1, FileName.Length - FileName.LastIndexOf("\") - 1)
-            Dim DIR As String = FileName.Substring(0, FileName.LastIndexOf("\"))
+            Dim FN As String = IO.Path.GetFileName(FileName)
+            Dim DIR As String = IO.Path.GetDirectoryName(FileName)
             MsgBox("File '" & FN & "' created in " & DIR, MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
         End If
     End Sub

@@ -145,7 +145,7 @@ FORCE_UPDATE:
         ' Characters 9 and 10 become major and minor. Characters 12 and 13 are used only when the
         ' name is longer than 11, so a 12- or 13-character name throws. For example,
         ' "ABCDEFGH_12B05_T3" gives "1.2.5 T3".
-        Dim N As String = FileName.Substring(FileName.LastIndexOf("\") + 1).Replace(".MHX", "")
+        Dim N As String = IO.Path.GetFileName(FileName.Replace("\", "/")).Replace(".MHX", "")
 
         Dim E_Kronos, RV, RV_T As String
         Dim vRv1 = N(9)

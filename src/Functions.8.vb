@@ -368,10 +368,8 @@ Partial Module Functions
     Public Function GetID_I(ByVal SdfName As String) As String
         Dim Out As String
         Try
-            Dim fn = IO.Path.GetFileNameWithoutExtension(SdfName)
-            ' The path and extension are dropped only when the base name is longer than 14
-            ' characters.
-            If fn.Length > 14 Then SdfName = fn
+            ' The path (cut at the last backslash, as the callers build it) and extension are dropped.
+            SdfName = IO.Path.GetFileNameWithoutExtension(SdfName.Substring(SdfName.LastIndexOf("\") + 1))
             If SdfName.Contains("_") AndAlso SdfName.Length >= 7 Then
                 ' This takes 7 characters after the first underscore. A name too short for that
                 ' returns "".

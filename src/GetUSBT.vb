@@ -101,6 +101,9 @@ Module GetUSBT
                 Value1 = "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Enum\" & Value2 & "\Device Parameters"
                 Value2 = CStr(Registry.GetValue(Value1, "PortName", ""))
                 If Value2 = "" Then Continue For
+                ' A port named by its device path is gone once the adapter is unplugged, even where
+                ' the registry is read from a cache (Mono).
+                If IO.Path.IsPathRooted(Value2) AndAlso Not IO.File.Exists(Value2) Then Continue For
 
                 ' Новый порт
                 LifeList.Add(Value2)

@@ -117,6 +117,31 @@ Public Module TestEnv
              End Sub)
     End Sub
 
+    ''' <summary>Runs stubs/board.sh (BOARD_SH names another copy) on the run folder of the test run (BOARD_RUN).</summary>
+    Public Sub BoardSh(ByVal args As String)
+        Dim run = Environment.GetEnvironmentVariable("BOARD_RUN")
+        Assert.False(String.IsNullOrEmpty(run), "run the tests with tests/mono.runsettings (the stand-in board's environment)")
+        Dim sh = Environment.GetEnvironmentVariable("BOARD_SH")
+        If String.IsNullOrEmpty(sh) Then
+            Dim d = New DirectoryInfo(Path.GetDirectoryName(GetType(TestEnv).Assembly.Location))
+            Do Until d Is Nothing OrElse File.Exists(Path.Combine(d.FullName, "stubs", "board.sh"))
+                d = d.Parent
+            Loop
+            sh = Path.Combine(d.FullName, "stubs", "board.sh")
+        End If
+        Using p = Process.Start(New ProcessStartInfo("bash", """" & sh & """ " & args & " --run """ & run & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+        End Using
+    End Sub
+
+    ''' <summary>(Re)starts the stand-in board from the given starting image (board.sh options may follow).</summary>
+    Public Sub StartBoard(ByVal xml As String, Optional ByVal options As String = "")
+        Dim state = Path.Combine(Root, "board.xml")
+        File.WriteAllText(state, "<?xml version=""1.0""?>" & xml)
+        BoardSh("--state """ & state & """ " & options)
+    End Sub
+
     ''' <summary>Copies the shipped template database into DirDB under the plant's file name.</summary>
     Public Function NewPlantFile(ByVal idInst As String, ByVal idMaster As String) As String
         Dim name = idInst & "_" & idMaster & ".sdf"

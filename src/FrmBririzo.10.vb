@@ -27,7 +27,7 @@ Partial Public Class FrmBririzo
         Dim Stringa As String
         Dim my_Variabile() As Byte
         Dim Buf_Float() As Byte
-        Dim var_USINT As Byte
+        Dim var_USINT As UShort
         Dim Tmp_Var As UInt16
         Dim ii, ir, i, iy As Integer
 
@@ -377,11 +377,11 @@ Partial Public Class FrmBririzo
 
                     Case 6, 7
                         DGV_Ind("Matricola", First_Row).Style.BackColor = Color.Yellow
-                        ' TabModbus is laid out in blocks of 230 rows, one block per Modbus slave,
-                        ' and only the first row of each block is checked for the address. If no
-                        ' block matches, IdxMod ends past the table, and the row access below
-                        ' throws into the outer Catch.
-                        For IdxMod = 0 To (Form1.DatabaseDataSet.TabModbus.Rows.Count - 1) Step 230
+                        ' TabModbus is laid out in blocks of 270 rows (FrmModbus' layout), one block
+                        ' per Modbus slave, and only the first row of each block is checked for the
+                        ' address. If no block matches, IdxMod ends past the table, and the row
+                        ' access below throws into the outer Catch.
+                        For IdxMod = 0 To (Form1.DatabaseDataSet.TabModbus.Rows.Count - 1) Step 270
                             If Form1.DatabaseDataSet.TabModbus(IdxMod).IndSlave = IndRif_Lin Then Exit For
                         Next
                         DatiTX.Add(0)
@@ -395,7 +395,7 @@ Partial Public Class FrmBririzo
 
                         ' The whole block is cleared first, so registers missing from the reply
                         ' end up empty instead of keeping earlier values.
-                        For iy = IdxMod To IdxMod + 229
+                        For iy = IdxMod To IdxMod + 269
                             Form1.DatabaseDataSet.TabModbus(iy).IndVariabile = ""
                             Form1.DatabaseDataSet.TabModbus(iy).Min = ""
                             Form1.DatabaseDataSet.TabModbus(iy).Max = ""
@@ -481,24 +481,13 @@ Partial Public Class FrmBririzo
                                     GoTo RevNum
                             End Select
 RevNum:
-                            ' Each slave's 230 rows are split by group. Groups 1 to 10 get 10 rows
-                            ' each (0-99), group 11 gets rows 100-149, group 12 gets rows 150-199,
-                            ' and groups 13 to 15 get ten rows each from 200 to 229. NumIndVer
-                            ' counts from 1, so group 3 index 4 lands on row 23 and group 13 index
-                            ' 1 on row 200.
-                            Select Case NumParMod
-                                Case 1 To 10
-                                    var_USINT = ((NumParMod - 1) * 10) + NumIndVer - 1
-                                Case 11
-                                    var_USINT = 100 + NumIndVer - 1
-                                Case 12
-                                    var_USINT = 150 + NumIndVer - 1
-                                Case Else
-                                    ' In group 1, a NumIndVer of 0 gives -1, which does not fit
-                                    ' the Byte var_USINT and raises an overflow caught by the
-                                    ' outer Catch.
-                                    var_USINT = 200 + ((NumParMod - 13) * 10) + NumIndVer - 1
-                            End Select
+                            ' Each slave's 270 rows are split by group as in FrmModbus: groups 1, 2,
+                            ' 6 and 7 get 20 rows, groups 11 and 12 get 50, the others 10, so the
+                            ' groups start at the rows below. NumIndVer counts from 1, so group 3
+                            ' index 4 lands on row 43 and group 13 index 1 on row 240. In group 1, a
+                            ' NumIndVer of 0 gives -1, which does not fit the UShort var_USINT, and
+                            ' a group outside 1-15 has no start row: both go to the outer Catch.
+                            var_USINT = New Integer() {0, 20, 40, 50, 60, 70, 90, 110, 120, 130, 140, 190, 240, 250, 260}(NumParMod - 1) + NumIndVer - 1
 
                             Form1.DatabaseDataSet.TabModbus(IdxMod + var_USINT).IndVariabile = CStr(IndVarMod)
                             Form1.DatabaseDataSet.TabModbus(IdxMod + var_USINT).Min = CStr(MinMod)

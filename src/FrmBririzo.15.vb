@@ -149,9 +149,9 @@ Partial Public Class FrmBririzo
         Noselect = False
         Try
             If DGV_CDate.RowCount > 0 Then
-                ' A single row may already be selected. Clearing it first makes the next line a
-                ' real change that raises SelectionChanged.
-                If DGV_CDate.RowCount = 1 Then DGV_CDate.ClearSelection()
+                ' A row may already be selected. Clearing it first makes the next line a real
+                ' change that raises SelectionChanged with the one row selected.
+                DGV_CDate.ClearSelection()
                 DGV_CDate.Rows(DGV_CDate.Rows.Count - 1).Selected = True
                 DGV_CDate.FirstDisplayedScrollingRowIndex = DGV_CDate.SelectedRows(0).Index
             End If
@@ -414,6 +414,7 @@ L6:
                 Form1.TabConsumiMasterTableAdapter.GetRow(DatabaseDataSet.TabConsumiMaster, DataLetta)
                 dsDate.Tables(0).Rows.Add(Format(DataLetta, "dd/MM/yyyy HH:mm"))
 
+                DGV_CDate.ClearSelection()
                 DGV_CDate.Rows(DGV_CDate.Rows.Count - 1).Selected = True
                 ' At level 3 the reading stays in the local dataset for display but is deleted
                 ' from the database, and its date row is removed.

@@ -51,6 +51,7 @@ Partial Public Class FrmBririzo
                 If DataCons.Count > 0 Then
                     For R As Integer = 1 To DGV_CDate.Rows.Count
                         If DGV_CDate.Rows(R - 1).Cells(0).Value = DataCons(0) Then
+                            DGV_CDate.ClearSelection()
                             DGV_CDate.Rows(R - 1).Selected = True
                             Exit For
                         End If

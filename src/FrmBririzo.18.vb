@@ -46,7 +46,7 @@ Partial Public Class FrmBririzo
     ''' Resets labels, columns and grid, then rebuilds them for the selected type.
     ''' Label.AccessibleDescription holds the full firmware path and Label.Text its formatted form.
     ''' </summary>
-    Private Sub ComboBox1_TextChanged(sender As Object, e As EventArgs) Handles ComboBox1.TextChanged
+    Private Sub ComboBox1_TextChanged(sender As Object, e As EventArgs) Handles ComboBox1.TextChanged, ComboBox1.SelectedIndexChanged
         Label1.Text = ""
         Label37.Text = ""
 
@@ -367,7 +367,7 @@ Partial Public Class FrmBririzo
         ' The folder is saved only after a file passes the check.
         FileNumber = FreeFile()
         FileOpen(FileNumber, DirAllUsers & "\" & My.Application.Info.Title & ".dfw", OpenMode.Output)
-        Print(FileNumber, OpenFileDialog1.FileName.Substring(0, OpenFileDialog1.FileName.LastIndexOf("\")))
+        Print(FileNumber, IO.Path.GetDirectoryName(OpenFileDialog1.FileName.Replace("\", "/")))
         VecFileNumber = {FileNumber}
         FileClose(VecFileNumber)
 

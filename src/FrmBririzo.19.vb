@@ -100,7 +100,7 @@ Partial Public Class FrmBririzo
                 ' Takes the file name between the last "\" and the last "." of the firmware path,
                 ' so "C:\fw\abc.dat" gives "abc". If any eKronos already reports that value, the
                 ' icon files must pass CheckFileIcons.
-                If Tab_eKronos(r2 - 1).FW = Label37.AccessibleDescription.Substring(Label37.AccessibleDescription.LastIndexOf("\") + 1, Label37.AccessibleDescription.LastIndexOf(".") - Label37.AccessibleDescription.LastIndexOf("\") - 1) Then
+                If Tab_eKronos(r2 - 1).FW = IO.Path.GetFileNameWithoutExtension(Label37.AccessibleDescription.Replace("\", "/")) Then
                     FoundFw623 = True
                     Exit For
                 End If

@@ -13,17 +13,17 @@ Partial Public Class FrmBririzo
         Dim Nome_Fw_K7x, Ver_Fw_K7x, Ver_Fw_eK7x As String
         Nome_Fw_K7x = Label1.AccessibleDescription
         ' The file name without folder and extension: "C:\fw\K7x_14.bin" gives "K7x_14".
-        Ver_Fw_K7x = Nome_Fw_K7x.Substring(Nome_Fw_K7x.LastIndexOf("\") + 1, Nome_Fw_K7x.LastIndexOf(".") - Nome_Fw_K7x.LastIndexOf("\") - 1)
+        Ver_Fw_K7x = IO.Path.GetFileNameWithoutExtension(Nome_Fw_K7x.Replace("\", "/"))
         Ver_Fw_eK7x = Label37.AccessibleDescription
         Dim Nome_Fw_eK7x As String
-        Nome_Fw_eK7x = Ver_Fw_eK7x.Substring(Ver_Fw_eK7x.LastIndexOf("\") + 1, Ver_Fw_eK7x.LastIndexOf(".") - Ver_Fw_eK7x.LastIndexOf("\") - 1)
+        Nome_Fw_eK7x = IO.Path.GetFileNameWithoutExtension(Ver_Fw_eK7x.Replace("\", "/"))
 
         Dim b, pA, pB, idx As Byte
         Dim prj7x, fw7x, MyFolder As String
         Dim CC, a, c, d As Integer
         Dim DForce() As Byte
 
-        MyFolder = Ver_Fw_eK7x.Substring(0, Ver_Fw_eK7x.LastIndexOf("\"))
+        MyFolder = IO.Path.GetDirectoryName(Ver_Fw_eK7x.Replace("\", "/"))
 
         prj7x = ""
 
@@ -771,6 +771,7 @@ LFail:
             Timer5.Enabled = False
         Else
             FineMonitor = False
+            LabelsL2 = False
             Panel2.Visible = False
         End If
     End Sub
@@ -797,6 +798,9 @@ LFail:
         ButtonFineMonitor.Enabled = False
     End Sub
 
+    ' True once the level-2 labels of the running update are in Panel2.
+    Private LabelsL2 As Boolean
+
     Private Sub EndMonitor()
         CursorOFF(True, True)
         SetDGVColor(DGV_FW, Color.White)
@@ -818,7 +822,7 @@ LFail:
 
         If FineMonitor Then L1_Now = 0 : EndMonitor() : Exit Sub
 
-        If Not Panel2.Visible Then
+        If Not LabelsL2 Then
             L1_Now = 0
             SetLabelsL2()
         End If
@@ -924,6 +928,7 @@ LEnd:
         Next
 
         Panel2.Visible = True
+        LabelsL2 = True
     End Sub
 
 End Class

@@ -323,7 +323,8 @@ Fine:
                 ' into the form; it is re-attached once the grid is settled.
                 RemoveHandler DGV_R.SelectionChanged, AddressOf DGV_R_SelectionChanged
                 For Each row As DataGridViewRow In DGV_R.SelectedRows
-                    DGV_R.Rows.Remove(row)
+                    ' Deleting the bound row removes it from grid and table (under Mono Rows.Remove leaves the table row).
+                    CType(row.DataBoundItem, DataRowView).Delete()
                 Next
                 DGV_R.ClearSelection()
                 AddHandler DGV_R.SelectionChanged, AddressOf DGV_R_SelectionChanged
@@ -433,6 +434,8 @@ Fine:
     End Sub
 
     Private Sub DGV_R_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DGV_R.RowPostPaint
+        ' Under Mono a bound grid is rebuilt without RowsAdded: a painted row means there is one to export.
+        B_Excel.Enabled = True
         ' The else branch is needed because the cell style keeps the last colour set; rows with
         ' alarms show their date in red.
         If DGV_R("AllarmiDGV", e.RowIndex).Value > 0 Then

@@ -379,7 +379,7 @@ OK:
         ' The folder is remembered only for accepted files, as the first line of the .dfw file.
         DirFw = FreeFile()
         FileOpen(DirFw, DirAllUsers & "\" & My.Application.Info.Title & ".dfw", OpenMode.Output)
-        Print(DirFw, OpenFileDialog1.FileName.Substring(0, OpenFileDialog1.FileName.LastIndexOf("\")))
+        Print(DirFw, IO.Path.GetDirectoryName(OpenFileDialog1.FileName))
         FileClose(DirFw)
 
         LabelMHX.AccessibleDescription = OpenFileDialog1.FileName

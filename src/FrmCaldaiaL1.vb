@@ -21,7 +21,9 @@ Partial Public Class FrmCaldaiaL1
 
         EnableConf(False)
         EnableConfAlm(False)
-        PanelT.Visible = True
+        'COLORAZIONE CONTROLLI (il rosso si toglie alla modifica)
+        SetHandles(TP2)
+        SetHandles(TP7)
         P_ChangeSlave.Visible = False
 
         If offline Then
@@ -31,6 +33,8 @@ Partial Public Class FrmCaldaiaL1
             TabControl1.TabPages.Remove(TP3)
             TabControl1.TabPages.Remove(TP5)
             TabControl1.TabPages.Remove(TP6)
+            ' Under Mono the page that takes the removed one's place stays hidden until shown.
+            TabControl1.SelectedTab.Show()
             ButtonL.Visible = False
             ButtonI.Visible = False
             ButtonL_A.Visible = False
@@ -230,20 +234,18 @@ errorHandler:
 
     ''' <summary>
     ''' SOURCE= "DB": stato dalla riga DS_RowS(0) (TabStatoCaldaia)
-    ''' SOURCE= "BOARD": stato dalla risposta del comando 9 (DatiRX(0)); la risposta porta anche la
-    ''' configurazione degli allarmi, che passa in CfgAlm.
-    ''' Risposta comando 9 (byte): 0 Ind1, 1 tipo (3), 2 Ind2, 3-8 aa mm gg hh mi ss, 9 stato,
-    ''' 10 InDigitali, 11-12 NTC, 13-14 PT1, 15-16 PT2, 17-18 PT3, 19 0-10V, 20 uscite digitali,
-    ''' 21-22 richieste attive, 23-30 temperature richieste (PF1, PF2, prog. orario, climatico, 0-10V,
-    ''' sanitario, valvola mix, cascata), 31 programma orario, 32-33 numero start, 34-35 ore funz.,
-    ''' 36 forzature attive, 37 tipo funzionamento, 38 set manuale, 39-40 temperatura esterna,
-    ''' 41 stadio modulazione, 42 uscita 0-10V, 43-44 / 45-46 contatori R1 / R2, 47 tipo bruciatore,
-    ''' 48-49 descrizione uscite R1 / R2, 50-51 set point mix, 52-53 temperatura mix, 54 apertura mix,
-    ''' 55-58 allarmi, 59 impostazione prog. oraria, 60 potenza GSM, 61-68 descrizioni ingressi NTC,
-    ''' PT2, PT3, 0-10V, 69-83 nome ingresso 0-10V, 84-91 unita' di misura, 92-137 configurazione
-    ''' allarmi come nel comando 44 (sonda fumi, soglie, SMS, registrazione, FlagVari, intervallo,
-    ''' allarmi per ingresso PT1, PT2, PT3, NTC, 0-10V, contatore), 138-141 / 142-145 contatore
-    ''' totale / parziale.
+    ''' SOURCE= "BOARD": stato dalla risposta del comando 9 (DatiRX(0)), che porta anche la
+    ''' configurazione degli allarmi (passa in CfgAlm). Byte: 0 Ind1, 1 tipo (3), 2 Ind2,
+    ''' 3-8 aa mm gg hh mi ss; poi i campi nell'ordine di TipoStato: 9 stato, 10 InDigitali,
+    ''' 11-12 NTC, 13-14 PT1, 15-16 PT2, 17-18 PT3, 19 0-10V, 20 uscite, 21-22 richieste attive,
+    ''' 23-30 temperature richieste, 31 programma orario, 32-33 numero start, 34-35 ore funz.,
+    ''' 36 forzature, 37 tipo funzionamento, 38 set manuale; 39-84 configurazione allarmi come la
+    ''' scrive il comando 44; 85-99 nome ingresso 0-10V, 100-107 unita' di misura, 108-109
+    ''' temperatura esterna, 110 stadio modulazione, 111 uscita 0-10V, 112-115 contatori R1 / R2,
+    ''' 116 tipo bruciatore, 117-124 descrizioni ingressi NTC, PT2, PT3, 0-10V, 125-126 descrizioni
+    ''' uscite R1 / R2, 127-128 set point mix, 129 apertura mix, 130-131 temperatura mix,
+    ''' 132-135 allarmi, 136 impostazione prog. oraria, 137 potenza GSM, 138-141 / 142-145
+    ''' contatore totale / parziale.
     ''' </summary>
     Public Sub LoadStatoFrom(ByVal Source As String)
         Select Case Source
@@ -374,68 +376,68 @@ errorHandler:
                 CfgStato.ForzatureAttive = B(36)
                 CfgStato.TipoFunzionamento = B(37)
                 CfgStato.TempSetManuale = B(38)
-                CfgStato.Temperatura_Esterna = ConvTemp(B(39), B(40), &H7FFF)
+                CfgStato.Temperatura_Esterna = ConvTemp(B(108), B(109), &H7FFF)
                 If CfgStato.Temperatura_Esterna = "" Then CfgStato.Temperatura_Esterna = "---"
-                CfgStato.Stadio_Modulazione = B(41)
-                CfgStato.P_0_10V = B(42)
-                CfgStato.ContatoreTempoAttivazioneR1 = B(43) + B(44) * 256
-                CfgStato.ContatoreTempoAttivazioneR2 = B(45) + B(46) * 256
-                CfgStato.TipoBruciatore = B(47)
-                CfgStato.DescrizioneOutR1 = B(48)
-                CfgStato.DescrizioneOutR2 = B(49)
-                CfgStato.Mix_setPoint = Complemento2_2Byte_Dec(B(50), B(51), &H7FFF)
+                CfgStato.Stadio_Modulazione = B(110)
+                CfgStato.P_0_10V = B(111)
+                CfgStato.ContatoreTempoAttivazioneR1 = B(112) + B(113) * 256
+                CfgStato.ContatoreTempoAttivazioneR2 = B(114) + B(115) * 256
+                CfgStato.TipoBruciatore = B(116)
+                CfgStato.DescrizioneOutR1 = B(125)
+                CfgStato.DescrizioneOutR2 = B(126)
+                CfgStato.Mix_setPoint = Complemento2_2Byte_Dec(B(127), B(128), &H7FFF)
                 If CfgStato.Mix_setPoint = "" Then CfgStato.Mix_setPoint = "OFF"
-                CfgStato.Mix_TempAtt = Complemento2_2Byte_Dec(B(52), B(53), &H7FFF)
+                CfgStato.Mix_TempAtt = Complemento2_2Byte_Dec(B(130), B(131), &H7FFF)
                 If CfgStato.Mix_TempAtt = "" Then CfgStato.Mix_TempAtt = "---"
-                CfgStato.Mix_Apertura = B(54)
-                CfgStato.Allarmi = CLng(B(55) + B(56) * 256 + B(57) * 65536 + B(58) * CLng(16777216))
-                CfgStato.ImpostazProgrOraria = B(59)
-                CfgStato.PotenzaSegnaleGSM = B(60)
-                CfgStato.DescrizioneInNTC = B(61) + B(62) * 256
-                CfgStato.DescrizioneInPT2 = B(63) + B(64) * 256
-                CfgStato.DescrizioneInPT3 = B(65) + B(66) * 256
-                CfgStato.DescrizioneIn010V = B(67) + B(68) * 256
-                CfgStato.NomeIn0_10V = VettByte_to_String(B, 69, 15)
-                CfgStato.UnitaMisura = VettByte_to_String(B, 84, 8)
+                CfgStato.Mix_Apertura = B(129)
+                CfgStato.Allarmi = CLng(B(132) + B(133) * 256 + B(134) * 65536 + B(135) * CLng(16777216))
+                CfgStato.ImpostazProgrOraria = B(136)
+                CfgStato.PotenzaSegnaleGSM = B(137)
+                CfgStato.DescrizioneInNTC = B(117) + B(118) * 256
+                CfgStato.DescrizioneInPT2 = B(119) + B(120) * 256
+                CfgStato.DescrizioneInPT3 = B(121) + B(122) * 256
+                CfgStato.DescrizioneIn010V = B(123) + B(124) * 256
+                CfgStato.NomeIn0_10V = VettByte_to_String(B, 85, 15)
+                CfgStato.UnitaMisura = VettByte_to_String(B, 100, 8)
 
                 'CONFIGURAZIONE ALLARMI (stesso ordine del comando 44)
-                If B(92) + B(93) * 256 = 32767 Then
+                If B(39) + B(40) * 256 = 32767 Then
                     CfgStato.Soglia_Temp_SondaFumi = "OFF"
                 Else
-                    CfgStato.Soglia_Temp_SondaFumi = CStr(B(92) + B(93) * 256)
+                    CfgStato.Soglia_Temp_SondaFumi = CStr(B(39) + B(40) * 256)
                 End If
-                CfgStato.Soglia_Alm_NTC_min = GetThreshold(B(94), "°C")
-                CfgStato.Soglia_Alm_NTC_max = GetThreshold(B(95), "°C")
-                CfgStato.Soglia_Alm_PT1_min = GetThreshold2(B(96) + B(97) * 256, "°C")
-                CfgStato.Soglia_Alm_PT1_max = GetThreshold2(B(98) + B(99) * 256, "°C")
-                CfgStato.Soglia_Alm_PT2_min = GetThreshold2(B(100) + B(101) * 256, "°C")
-                CfgStato.Soglia_Alm_PT2_max = GetThreshold2(B(102) + B(103) * 256, "°C")
-                CfgStato.Soglia_Alm_PT3_min = GetThreshold2(B(104) + B(105) * 256, "°C")
-                CfgStato.Soglia_Alm_PT3_max = GetThreshold2(B(106) + B(107) * 256, "°C")
-                CfgStato.Soglia_Alm_010V_min = GetThreshold(B(108), "%")
-                CfgStato.Soglia_Alm_010V_max = GetThreshold(B(109), "%")
-                CfgStato.Alm_SMS = B(110) + B(111) * 256
-                CfgStato.Registrazione = B(112)
-                CfgStato.FlagVari = B(114) + B(115) * 256
-                CfgStato.Int_Registrazioni = B(116) + B(117) * 256
-                CfgStato.Alm_FlagVari_PT1 = B(118)
-                CfgStato.Alm_InDgt_PT1 = B(119)
-                CfgStato.Alm_Ritardo_PT1 = B(120)
-                CfgStato.Alm_FlagVari_PT2 = B(121)
-                CfgStato.Alm_InDgt_PT2 = B(122)
-                CfgStato.Alm_Ritardo_PT2 = B(123)
-                CfgStato.Alm_FlagVari_PT3 = B(124)
-                CfgStato.Alm_InDgt_PT3 = B(125)
-                CfgStato.Alm_Ritardo_PT3 = B(126)
-                CfgStato.Alm_FlagVari_NTC = B(127)
-                CfgStato.Alm_InDgt_NTC = B(128)
-                CfgStato.Alm_Ritardo_NTC = B(129)
-                CfgStato.Alm_FlagVari_0_10V = B(130)
-                CfgStato.Alm_InDgt_0_10V = B(131)
-                CfgStato.Alm_Ritardo_0_10V = B(132)
-                CfgStato.Contatore_PesoImpulso = B(133)
-                CfgStato.Contatore_SogliaAllarme = B(134) + B(135) * 256
-                CfgStato.Contatore_TempoReset = B(136) + B(137) * 256
+                CfgStato.Soglia_Alm_NTC_min = GetThreshold(B(41), "°C")
+                CfgStato.Soglia_Alm_NTC_max = GetThreshold(B(42), "°C")
+                CfgStato.Soglia_Alm_PT1_min = GetThreshold2(B(43) + B(44) * 256, "°C")
+                CfgStato.Soglia_Alm_PT1_max = GetThreshold2(B(45) + B(46) * 256, "°C")
+                CfgStato.Soglia_Alm_PT2_min = GetThreshold2(B(47) + B(48) * 256, "°C")
+                CfgStato.Soglia_Alm_PT2_max = GetThreshold2(B(49) + B(50) * 256, "°C")
+                CfgStato.Soglia_Alm_PT3_min = GetThreshold2(B(51) + B(52) * 256, "°C")
+                CfgStato.Soglia_Alm_PT3_max = GetThreshold2(B(53) + B(54) * 256, "°C")
+                CfgStato.Soglia_Alm_010V_min = GetThreshold(B(55), "%")
+                CfgStato.Soglia_Alm_010V_max = GetThreshold(B(56), "%")
+                CfgStato.Alm_SMS = B(57) + B(58) * 256
+                CfgStato.Registrazione = B(59)
+                CfgStato.FlagVari = B(61) + B(62) * 256
+                CfgStato.Int_Registrazioni = B(63) + B(64) * 256
+                CfgStato.Alm_FlagVari_PT1 = B(65)
+                CfgStato.Alm_InDgt_PT1 = B(66)
+                CfgStato.Alm_Ritardo_PT1 = B(67)
+                CfgStato.Alm_FlagVari_PT2 = B(68)
+                CfgStato.Alm_InDgt_PT2 = B(69)
+                CfgStato.Alm_Ritardo_PT2 = B(70)
+                CfgStato.Alm_FlagVari_PT3 = B(71)
+                CfgStato.Alm_InDgt_PT3 = B(72)
+                CfgStato.Alm_Ritardo_PT3 = B(73)
+                CfgStato.Alm_FlagVari_NTC = B(74)
+                CfgStato.Alm_InDgt_NTC = B(75)
+                CfgStato.Alm_Ritardo_NTC = B(76)
+                CfgStato.Alm_FlagVari_0_10V = B(77)
+                CfgStato.Alm_InDgt_0_10V = B(78)
+                CfgStato.Alm_Ritardo_0_10V = B(79)
+                CfgStato.Contatore_PesoImpulso = B(80)
+                CfgStato.Contatore_SogliaAllarme = B(81) + B(82) * 256
+                CfgStato.Contatore_TempoReset = B(83) + B(84) * 256
                 CfgStato.Contatore_Totale = B(138) + B(139) * 256 + B(140) * 65536 + B(141) * CLng(16777216)
                 CfgStato.Contatore_Parziale = B(142) + B(143) * 256 + B(144) * 65536 + B(145) * CLng(16777216)
 
@@ -921,6 +923,11 @@ errorHandler:
     End Sub
 
 #End Region
+
+    'MENU' DEI COMANDI DELLA CONFIGURAZIONE GENERALE
+    Private Sub PanelF_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelF.Click, Panel8.Click, Panel10.Click
+        PanelT.Visible = Not PanelT.Visible
+    End Sub
 
     'CHIUSURA FORM IN CONNESSIONE DIRETTA
     Private Sub TimerCloseCD_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TimerCloseCD.Tick

@@ -171,7 +171,7 @@ Fine:
         If (Cfg.ImpostazioniKronos And 1) <> 0 Then ComboBox1.Items.Add("Kronos")
     End Sub
 
-    Private Sub ComboBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.TextChanged
+    Private Sub ComboBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.TextChanged, ComboBox1.SelectedIndexChanged
         LabelFWN.Text = Nothing
         Select Case ComboBox1.Text
             Case QWE(47)    'FW Clima
@@ -238,7 +238,7 @@ Fine:
 
             fn2 = FreeFile()
             ' The folder is saved only after the file has passed the name check.
-            FileOpen(fn2, DirAllUsers & "\" & My.Application.Info.Title & ".dfw", OpenMode.Output) : Print(fn2, OpenFileDialog1.FileName.Substring(0, OpenFileDialog1.FileName.LastIndexOf("\"))) : FileClose(fn2)
+            FileOpen(fn2, DirAllUsers & "\" & My.Application.Info.Title & ".dfw", OpenMode.Output) : Print(fn2, IO.Path.GetDirectoryName(OpenFileDialog1.FileName.Replace("\", "/"))) : FileClose(fn2)
             LabelFWN.AccessibleDescription = OpenFileDialog1.FileName
             LabelFWN.Text = FormatFW(LabelFWN.AccessibleDescription)
         End If
@@ -285,8 +285,8 @@ Fine:
             If TipoFW = 51 Then 'kronos - invio anche le icone
                 Dim RealNameFIM As String = LabelFWN.AccessibleDescription
                 'tolgo l'estensione del file da RealNameFIM e trovo il percorso
-                Dim RealNameSenzaExt As String = RealNameFIM.Substring(RealNameFIM.LastIndexOf("\") + 1, RealNameFIM.LastIndexOf(".") - RealNameFIM.LastIndexOf("\") - 1)
-                Dim DirStr As String = RealNameFIM.Substring(0, RealNameFIM.LastIndexOf("\"))
+                Dim RealNameSenzaExt As String = IO.Path.GetFileNameWithoutExtension(RealNameFIM.Replace("\", "/"))
+                Dim DirStr As String = IO.Path.GetDirectoryName(RealNameFIM.Replace("\", "/"))
 
                 'recupero il fileIC da caricare
                 Dim FileIconeStr As String = ""

@@ -97,8 +97,8 @@ Partial Public Class FrmContabilizzazione
                 Dim nome As String = LabelFWN.AccessibleDescription
                 ' This needs a backslash in the path and a dot after it. Otherwise the substring
                 ' length is negative and the call throws.
-                Dim Nome_file As String = nome.Substring(nome.LastIndexOf("\") + 1, nome.LastIndexOf(".") - nome.LastIndexOf("\") - 1)
-                Dim path As String = nome.Substring(0, nome.LastIndexOf("\"))
+                Dim Nome_file As String = IO.Path.GetFileNameWithoutExtension(nome.Replace("\", "/"))
+                Dim path As String = IO.Path.GetDirectoryName(nome.Replace("\", "/"))
                 Dim Nome_file_eKronos As String = ""
                 For i = 1 To Tab_eKronos.Count
                     If Tab_eKronos.Item(i - 1).FW = Nome_file Then

@@ -359,7 +359,7 @@ POI:
         If Cfg.ImpostazioniKronos And &H1 Then ComboBox1.Items.Add("Kronos")
     End Sub
 
-    Private Sub ComboBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.TextChanged
+    Private Sub ComboBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.TextChanged, ComboBox1.SelectedIndexChanged
         LabelFWN.Text = Nothing
 
         ' AccessibleDescription holds the full firmware path, while Text shows the formatted name.
@@ -445,7 +445,7 @@ POI:
         Nf = FreeFile()
 
         FileOpen(Nf, DirAllUsers + "\" + My.Application.Info.Title + ".dfw", OpenMode.Output)
-        Print(Nf, OpenFileDialog1.FileName.Substring(0, OpenFileDialog1.FileName.LastIndexOf("\")))
+        Print(Nf, IO.Path.GetDirectoryName(OpenFileDialog1.FileName.Replace("\", "/")))
         FileClose(Nf)
 
         LabelFWN.AccessibleDescription = OpenFileDialog1.FileName

@@ -534,7 +534,8 @@ Fine:
 
                     For Each row In DGV_R.SelectedRows
 
-                        DGV_R.Rows.Remove(row)
+                        ' Deleting the bound row removes it from grid and table (under Mono Rows.Remove leaves the table row).
+                        CType(row.DataBoundItem, DataRowView).Delete()
                     Next
                     DGV_R.ClearSelection()
                     AddHandler DGV_R.SelectionChanged, AddressOf DGV_R_SelectionChanged

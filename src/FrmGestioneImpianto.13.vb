@@ -45,6 +45,8 @@ Partial Public Class FrmGestioneImpianto
     End Sub
 
     Private Sub DGV_R_RowPostPaint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DGV_R.RowPostPaint
+        ' Under Mono a bound grid is rebuilt without RowsAdded: a painted row means there is one to export.
+        B_Excel.Enabled = True
         ' Rows with an alarm count above zero show their date in red.
         If (DGV_R.Item("AllarmiDGV", e.RowIndex).Value > 0) Then
             DGV_R.Rows(e.RowIndex).Cells("DataOraDGV").Style.ForeColor = Color.Red

@@ -242,7 +242,7 @@ Partial Public Class FrmGestioneImpianto
             FileOpen(I, DirAllUsers & "\" & My.Application.Info.Title & ".dfw", OpenMode.Output)
             ' Only the folder is stored. Example: C:\fw\a.MHX stores C:\fw. Output mode overwrites
             ' the previous content.
-            Print(I, OpenFileDialog1.FileName.Substring(0, OpenFileDialog1.FileName.LastIndexOf("\")))
+            Print(I, IO.Path.GetDirectoryName(OpenFileDialog1.FileName))
             FileClose(I)
             ' The full path is kept here for the send step, while Text holds only the formatted
             ' name.

@@ -273,7 +273,7 @@ Err_:
 
         ' Only the name part is kept for the temporary files; "C:\cfg\boiler.cfg" gives
         ' "boiler.cfg", written to DirTemp as "boiler.cfg1" to "boiler.cfg8".
-        FileName = SaveFileDialogCFG.FileName.Substring(SaveFileDialogCFG.FileName.LastIndexOf("\") + 1)
+        FileName = IO.Path.GetFileName(SaveFileDialogCFG.FileName)
 
         WriteXml(DS_Row_CfgGen, DirTemp & "\" & FileName & "1")
         WriteXml(DS_Row_CfgOutP1, DirTemp & "\" & FileName & "2")

@@ -38,7 +38,7 @@ Partial Public Class FrmGestioneImpianto
             ListFiles = Split(Entire, vbCrLf + "**************************************************" + vbCrLf)
 
             'Esporto 8 file in temp
-            FileName = OpenFileDialogCFG.FileName.Substring(OpenFileDialogCFG.FileName.LastIndexOf("\") + 1)
+            FileName = IO.Path.GetFileName(OpenFileDialogCFG.FileName)
             ' Section 1 is the general settings, sections 2 to 8 are the seven outputs in the
             ' order P1, P2, PM, V1, V2, 0_10V, 4_20mA. For "C:\cfg\plant.cfg" the temp files are
             ' plant.cfg1 to plant.cfg8 in DirTemp.

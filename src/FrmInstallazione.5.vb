@@ -354,6 +354,8 @@ FINE:
             Dim DB As Object = Form1.DGV.Rows(Form1.DGV.RowCount - 1).Cells("C3").Value
             sFileDelete(DirDB & "\" & Form1.DGV.Rows(Form1.DGV.RowCount - 1).Cells("C3").Value)
             Form1.DGV.Rows.RemoveAt(Form1.DGV.RowCount - 1) 'CANCELLO LA RIGA DAL DATAGRID VIEW
+            TimerBusy.Stop()
+            sFileDelete(Me.AccessibleName)
 
         Else
 

@@ -127,6 +127,8 @@ Partial Public Class FrmInstallazione
             Case Else
                 DUD1.SelectedIndex = DatabaseDataSet.TabAnagraficaMaster(0).TipoMaster - 1
         End Select
+        ' TipoMaster 3 is the M701 master, as the first save sets it; the flag is cleared on close.
+        M701 = DatabaseDataSet.TabAnagraficaMaster(0).TipoMaster = 3
 
         Dim B As Byte
         Dim bl As Boolean

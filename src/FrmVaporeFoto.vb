@@ -2,6 +2,7 @@ Public Class FrmVaporeFoto
     Inherits FrmVaporeL1
 
     Private Sub FrmVaporeFoto_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Me.Name = "FrmVaporeFoto"
         ' Opens 30 pixels offset from the main parameter window's default instance.
         Me.Top = My.Forms.FrmVaporeL1.Top + 30
         Me.Left = My.Forms.FrmVaporeL1.Left + 30

@@ -232,7 +232,7 @@ Partial Public Class FrmVaporeL1
                     Dim Data() As Byte
                     Dim ind As Byte
                     Dim SubInd As Byte
-                    Dim ind2 As Byte
+                    Dim ind2 As UShort
                     Dim i1, i2, i4 As Integer
                     Dim Value As String
                     Dim DefFormat As String
@@ -245,8 +245,9 @@ Partial Public Class FrmVaporeL1
                     '--------Salto in pagina giusta
                     Dim indiceModbus As Int16 = 0
                     ' TabModbus must be in FillOrd order so each unit owns one contiguous page
-                    ' of 230 rows. The page is found by the IndSlave of its first row.
-                    For indiceModbus = 0 To Form1.DatabaseDataSet.TabModbus.Rows.Count - 1 Step 230
+                    ' of 270 rows (FrmModbus' layout). The page is found by the IndSlave of its
+                    ' first row.
+                    For indiceModbus = 0 To Form1.DatabaseDataSet.TabModbus.Rows.Count - 1 Step 270
                         If Form1.DatabaseDataSet.TabModbus(indiceModbus).IndSlave = y Then
                             Exit For
                         End If
@@ -264,7 +265,7 @@ Partial Public Class FrmVaporeL1
 
                     ' The whole page is cleared so entries absent from this reply end up empty
                     ' rather than keeping old values.
-                    For n As Integer = indiceModbus To indiceModbus + 229
+                    For n As Integer = indiceModbus To indiceModbus + 269
                         Form1.DatabaseDataSet.TabModbus(n).IndVariabile = ""
                         Form1.DatabaseDataSet.TabModbus(n).Min = ""
                         Form1.DatabaseDataSet.TabModbus(n).Max = ""
@@ -328,21 +329,11 @@ Partial Public Class FrmVaporeL1
 
                         End If
 
-                        Select Case ind
-                            Case 1, 2, 3, 4, 5, 6, 7, 8, 9, 10
-                                ' Maps index and 1-based SubInd onto a row of the 230-row
-                                ' page. Indexes 1-10 get 10 rows each (0-99), 11 gets 100-149,
-                                ' 12 gets 150-199, and 13 upward get 10 rows each from 200.
-                                ' For example, ind 3 sub 4 gives row 23, and ind 14 sub 2
-                                ' gives row 211.
-                                ind2 = (ind - 1) * 10 + (SubInd - 1)
-                            Case 11
-                                ind2 = 100 + (SubInd - 1)
-                            Case 12
-                                ind2 = 150 + (SubInd - 1)
-                            Case Else
-                                ind2 = 200 + (ind - 13) * 10 + (SubInd - 1)
-                        End Select
+                        ' Maps index and 1-based SubInd onto a row of the 270-row page, with
+                        ' FrmModbus' block starts: indexes 1, 2, 6 and 7 get 20 rows, 11 and 12
+                        ' get 50, the others 10. For example, ind 3 sub 4 gives row 43, and ind
+                        ' 14 sub 2 gives row 251.
+                        ind2 = New Integer() {0, 20, 40, 50, 60, 70, 90, 110, 120, 130, 140, 190, 240, 250, 260}(ind - 1) + (SubInd - 1)
 
                         Form1.DatabaseDataSet.TabModbus(indiceModbus + ind2).IndVariabile = i1
                         Form1.DatabaseDataSet.TabModbus(indiceModbus + ind2).Min = i2

@@ -306,6 +306,7 @@ Partial Public Class FrmVaporeL1
         '
         'se sono slave, nascondo la listbox e carico la tabella slave
         If VarGlobal.CONN_DIR = False AndAlso VarGlobal.IndV_L2 = 0 Then
+            ListView1.Visible = True : ButtonSelectFWC.Visible = True : ButtonDeselectFWC.Visible = True
             Select Case ComboBox1.SelectedIndex
                 Case 0
                     For Ta As Integer = 0 To DGV_Ind.Rows.Count - 1
@@ -423,7 +424,7 @@ Partial Public Class FrmVaporeL1
         FileOpen(f, VarGlobal.DirAllUsers & "\" & My.Application.Info.Title & ".dfw", OpenMode.Output)
         ' The folder is remembered only after validation, so a rejected file does not change it.
         ' "C:\fw\a.SREC" stores "C:\fw".
-        Print(f, OpenFileDialog1.FileName.Substring(0, OpenFileDialog1.FileName.LastIndexOf("\")))
+        Print(f, IO.Path.GetDirectoryName(OpenFileDialog1.FileName.Replace("\", "/")))
         FileClose(f)
 
         ' The full path is kept here; Text holds only the formatted display form.

@@ -105,18 +105,17 @@ Module InsertDB
     End Sub
 
     ''' <summary>
-    ''' Adds the 200 register rows of a Modbus unit (Tipo 6 or 7): blocks 1 to 10 with ten
-    ''' parameters each and blocks 11 and 12 with fifty, with the formats of FrmModbus' template.
-    ''' Blocks 13 to 15 and parameters 11 to 20 of blocks 1, 2, 6 and 7 are added by the upgrades
-    ''' in FrmBririzo and FrmModbus.
+    ''' Adds the 270 register rows of a Modbus unit (Tipo 6 or 7) as FrmModbus' template and
+    ''' upgrade build them: blocks 1, 2, 6 and 7 with twenty parameters, blocks 11 and 12 with
+    ''' fifty and the others with ten, with the template's formats.
     ''' </summary>
     Public Sub InsertDB_NewSlaveModbus(ByVal IndSlave As Byte, ByVal Matricola As String, ByVal Tipo As Byte)
         Dim DT As New DatabaseDataSet.TabModbusDataTable
         Dim IDMaster As String = Form1.DatabaseDataSet.TabInstallazione(0).IDMaster
-        For I As Byte = 1 To 10
+        For I As Byte = 1 To 20
             DT.AddTabModbusRow(IDMaster, IndSlave, Matricola, Tipo, 1, I, "", "", "", "", "", 1, 0, 0.01, 2, False)
         Next
-        For I As Byte = 1 To 10
+        For I As Byte = 1 To 20
             DT.AddTabModbusRow(IDMaster, IndSlave, Matricola, Tipo, 2, I, "", "", "", "", "", 1, 0, 0.1, 1, False)
         Next
         For I As Byte = 1 To 10
@@ -128,10 +127,10 @@ Module InsertDB
         For I As Byte = 1 To 10
             DT.AddTabModbusRow(IDMaster, IndSlave, Matricola, Tipo, 5, I, "", "", "", "", "", 1, 0, 1, 2, False)
         Next
-        For I As Byte = 1 To 10
+        For I As Byte = 1 To 20
             DT.AddTabModbusRow(IDMaster, IndSlave, Matricola, Tipo, 6, I, "", "", "", "", "", 2, 0, 0.01, 2, False)
         Next
-        For I As Byte = 1 To 10
+        For I As Byte = 1 To 20
             DT.AddTabModbusRow(IDMaster, IndSlave, Matricola, Tipo, 7, I, "", "", "", "", "", 2, 0, 0.1, 1, False)
         Next
         For I As Byte = 1 To 10
@@ -148,6 +147,11 @@ Module InsertDB
         Next
         For I As Byte = 1 To 50
             DT.AddTabModbusRow(IDMaster, IndSlave, Matricola, Tipo, 12, I, "", "", "", "", "", 0, 1, 0, 0, False)
+        Next
+        For B As Byte = 13 To 15
+            For I As Byte = 1 To 10
+                DT.AddTabModbusRow(IDMaster, IndSlave, Matricola, Tipo, B, I, "", "", "", "", "", 3, 0, 1, B - 13, False)
+            Next
         Next
         Form1.TabModbusTableAdapter.Update(DT)
     End Sub

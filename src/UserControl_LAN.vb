@@ -19,6 +19,7 @@ Public Class UserControl_LAN
     ''' Shows the settings stored for the master.
     ''' </summary>
     Public Sub LoadLAN()
+        If FrmInstallazione.DatabaseDataSet.TabAnagraficaMaster.Count = 0 Then Exit Sub
         With FrmInstallazione.DatabaseDataSet.TabAnagraficaMaster(0)
             TB_IP.Text = Testo(.Item("IP_Address"))
             TB_Mask.Text = Testo(.Item("SubnetMask"))

@@ -455,6 +455,7 @@ Partial Public Class FrmCaldaiaL1
     ''' other value changes nothing.
     ''' </summary>
     Private Sub Set_NTC_StateView(AD As String)
+        DUD_S_Min2.SelectedIndex = -1   ' under Mono the list keeps its old index after Items.Clear
         Select Case AD
             Case "A"
                 DUD_S_Max2.Visible = True
@@ -473,6 +474,7 @@ Partial Public Class FrmCaldaiaL1
         End Select
     End Sub
     Private Sub Set_PT2_StateView(AD As String)
+        DUD_S_Min3.SelectedIndex = -1
         Select Case AD
             Case "A"
                 DUD_S_Max3.Visible = True
@@ -491,6 +493,7 @@ Partial Public Class FrmCaldaiaL1
         End Select
     End Sub
     Private Sub Set_PT3_StateView(AD As String)
+        DUD_S_Min4.SelectedIndex = -1
         Select Case AD
             Case "A"
                 DUD_S_Max4.Visible = True
@@ -513,6 +516,7 @@ Partial Public Class FrmCaldaiaL1
     ''' DUD_S_Max5 items must be loaded before the call.
     ''' </summary>
     Private Sub Set_0_10V_StateView(AD As String)
+        DUD_S_Min5.SelectedIndex = -1
         Select Case AD
             Case "D"
                 DUD_S_Max5.Visible = False

@@ -90,6 +90,7 @@ Public Class CommTests
                      If IsOpen(n) Then Application.OpenForms(n).Dispose()
                  Next
                  CONN_DIR = False : DCD = False
+                 Frm.Form1.TimerConnDir.Enabled = False          ' a failed direct-connection test leaves it watching
                  SP.Close()
              End Sub)
     End Sub

@@ -256,7 +256,7 @@ Public Class DataTests
                  InsertDB.InsertDB_NewSlaveModbus(3, "123", 6)
                  InsertDB.InsertDB_NewSlaveModbus(4, "124", 7)
                  tm.FillOrd(m)
-                 Assert.Equal(400, m.Count)
+                 Assert.Equal(540, m.Count)
                  Assert.Equal({3, 1, 1}, {CInt(m(0).IndSlave), m(0).Blocco, m(0).Parametro})
                  tm.FillOrdBlocco(m, 3, 11)
                  Assert.Equal(String.Join(" ", Enumerable.Range(1, 50)), Col(m, "Parametro"))
@@ -264,7 +264,7 @@ Public Class DataTests
                  Assert.Equal("1 2 3 4 5 6 7 8 9 10", Col(m, "Parametro"))
                  ' The offline twin's filter (FrmModbus.3.vb) as a query, REAL column included.
                  tm.FillOrdBloccoPar(m, 3, 2, 0, 0.1F, 1)
-                 Assert.Equal("7 7 7 7 7 7 7 7 7 7", Col(m, "Blocco"))
+                 Assert.Equal(String.Join(" ", Enumerable.Repeat(7, 20)), Col(m, "Blocco"))
                  tm.FillOrdBlocco(m, 3, 1)
                  m(0).Valore = "21.5"
                  tm.Update(m)
@@ -272,7 +272,7 @@ Public Class DataTests
                  Assert.Equal("21.5", m(0).Valore)
                  Functions.DeleteSlaveDBOnly(6, "123", 3)
                  tm.FillOrd(m)
-                 Assert.Equal(200, m.Count)
+                 Assert.Equal(270, m.Count)
                  Dim tms = Form1.TabModbusSlaveTableAdapter, ms = Form1.DatabaseDataSet.TabModbusSlave
                  tms.Insert(Mst, 0, 2, 1, 0, 1, 2)
                  tms.Insert(Mst, 1, 1, 1, 0, 1, 3)
@@ -439,7 +439,7 @@ Public Class DataTests
                  Form1.TabStatoCaldaiaTableAdapter.GetDataSlave(s, 1, 0, d)
                  Assert.Equal("9", Col(s, "Stato"))
                  Form1.TabModbusTableAdapter.FillOrdBloccoPar(Form1.DatabaseDataSet.TabModbus, 3, 1, 0, 0.01F, 2)
-                 Assert.Equal(10, Form1.DatabaseDataSet.TabModbus.Count)
+                 Assert.Equal(20, Form1.DatabaseDataSet.TabModbus.Count)
              End Sub)
         Assert.Empty(Directory.GetFiles(VarGlobal.DirTemp))
         Exec(db, "DROP TABLE TabCaldaia")

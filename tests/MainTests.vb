@@ -12,6 +12,8 @@ Imports lorvaDex
 Public Class MainTests
 
     Public Sub New()
+        ' A plant left open elsewhere goes before Plant() writes through Form1's data set, which it reads on closing.
+        OnUi(Sub() If IsOpen("FrmInstallazione") Then Frm.FrmInstallazione.Close())
         TestEnv.InitFolders()
     End Sub
 
@@ -59,12 +61,15 @@ Public Class MainTests
     ''' through Info → Cambia cartella DB; FrmSelectFolder is answered with the folder.
     ''' </summary>
     Private Shared Sub Start()
-        Dim dir = VarGlobal.DirDB
-        OnUi(Sub() If IsOpen("FrmInstallazione") Then Frm.FrmInstallazione.Close())   ' a plant left open elsewhere
+        Dim dir = VarGlobal.DirDB, started = False
         If OnUi(Function() Frm.Form1.Visible) Then
             OnUi(Sub() VarGlobal.DirDB = "")
-            PostUi(Sub() Frm.Form1.SmnuChangeFolderDB.PerformClick())
+            PostUi(Sub()
+                       Frm.Form1.SmnuChangeFolderDB.PerformClick()
+                       started = True
+                   End Sub)
         Else
+            OnUi(Sub() AddHandler Frm.Form1.Shown, Sub() started = True)       ' after Form1_Shown
             PostUi(Sub() Frm.Form1.Show())
         End If
         Assert.True(WaitFor(Function() FindForm("FrmSelectFolder") IsNot Nothing AndAlso FindForm("FrmSelectFolder").Visible))
@@ -72,6 +77,8 @@ Public Class MainTests
                  Frm.FrmSelectFolder.TB1.Text = dir
                  Frm.FrmSelectFolder.ButtonOK.PerformClick()
              End Sub)
+        ' The list is read once the dialog has returned: until then the grid is the last folder's.
+        Assert.True(WaitFor(Function() started))
     End Sub
 
     Private Shared Function Loaded(ByVal rows As Integer) As Boolean
@@ -335,6 +342,7 @@ Public Class MainTests
                      Assert.False(f.C4.Visible OrElse f.B4.Visible OrElse f.DescrizioneToolStripMenuItem.Checked)
                      f.B2.PerformClick()
                      f.TB2.Text = "0000002"
+                     f.SaveFileDialog1.InitialDirectory = TestEnv.Root        ' not the shared last folder of Mono's dialogs
                  End Sub)
             PostUi(Sub() f.SmnuEsporta.PerformClick())
             AnswerFileDialog(Function() f.SaveFileDialog1, csv)

@@ -82,18 +82,21 @@ Partial Public Class Device
             Case 6 : Return Pack(6, Registration())
             Case 37 : Return General(p)
             Case 45 : Return UnitText(p)
-            Case 7      ' difference/alarm counters: [matr][type][address][code 4] per unit in alarm
+            Case 7      ' difference/alarm counters: [matr][address][type][code 4] per unit in alarm
                 Return Pack(7, Units.Where(Function(u) u IsNot Self AndAlso u.Alarm <> 0).Select(
-                    Function(u) Pad(Matricola, 7).Concat({u.Type, If(u.Ind1 > 0, u.Ind1, u.Ind2)}).Concat(BitConverter.GetBytes(u.Alarm)).ToArray))
+                    Function(u) Pad(Matricola, 7).Concat({If(u.Ind1 > 0, u.Ind1, u.Ind2), u.Type}).Concat(BitConverter.GetBytes(u.Alarm)).ToArray))
             Case 13 : Return Pack(13, History.Select(Function(h) Pad(Matricola, 7).Concat(h).ToArray))
             Case 24     ' stop all forcings: the outputs of each level-1 unit, address at 0
                 Return Pack(24, Units.Where(Function(u) u.Ind1 > 0 AndAlso u.Ind2 = 0 AndAlso Not u.Silent).Select(Function(u) Fit({u.Ind1}, 45)))
-            Case 40
-                If p.Length > 0 AndAlso p(0) = &HFF Then History.Clear() : Return One(40, Fit(Pad(Matricola, 7), 8))
-                Return One(40, New Byte(12) {})         ' steam data log: no records (date 0 ends it)
+            Case 40     ' Bririzo-style master: consumption readings; other boards: the steam data log
+                If MasterType <> 1 AndAlso MasterType <> 3 Then Return One(40, New Byte(12) {})  ' no records (date 0 ends it)
+                If p(0) = &HFF Then Readings.Clear() : Return One(40, Fit(Pad(Matricola, 7), 8))
+                Return Pack(40, If(p(0) = 0, ReadingNow(Clock()), Readings))
             Case 12 : Return One(12, p)                 ' forcing / restart: the request comes back
             Case 28, 44, 48, 53                         ' kept as written
                 Images(cmd & "/" & String.Join("/", Slice(p, 0, Math.Min(p.Length, 11)).Skip(7))) = p
+                Counters(cmd, p)
+                If cmd = 44 AndAlso p.Length >= 13 AndAlso p(9) = 3 Then BoilerState(p)
                 Return Ack(cmd)
             Case 64, 65 : Return Param(cmd, p)
             Case 66 : Return Modbus(p)
@@ -106,9 +109,10 @@ Partial Public Class Device
 
 #Region "Master"
 
-    ''' <summary>Command 35: sub 1 (317 B), 2 (110 B), 3 (310 B), 5 (171 B) as written by 36.</summary>
+    ''' <summary>Command 35: sub 1 (317 B), 2 (110 B), 3 (310 B), 4 (50 B: the LAN settings 36 writes
+    ''' at 7-27, the interfaces' MAC/IP/link at 28-49 from the image), 5 (171 B) as written by 36.</summary>
     Private Function MasterData(s As Byte) As Byte()
-        Dim size As Integer = If(s = 1, 317, If(s = 2, 110, If(s = 3, 310, If(s = 5, 171, 0))))
+        Dim size As Integer = If(s = 1, 317, If(s = 2, 110, If(s = 3, 310, If(s = 4, 50, If(s = 5, 171, 0)))))
         If size = 0 AndAlso Img("35/" & s) Is Nothing Then Return Nothing
         Dim m As Byte() = Fit(Img("35/" & s), size)
         Put(m, 0, Pad(Matricola, 7))
@@ -131,6 +135,56 @@ Partial Public Class Device
 
 #End Region
 
+#Region "Consumption readings (40), corrections (28, 44), M-Bus meter serials (48)"
+
+    ''' <summary>Command 40 sub 0 (src/Consumi.vb): the master frame [matr][0][yy mm dd hh mi][outside
+    ''' temperature 13-14][counters 16-27] as in 41, then one 89-byte frame per level-1 unit:
+    ''' [matr][address][date][type 13][serial 14-20][meter serials 21-28][alarms 29-32][values from 33].</summary>
+    Public Function ReadingNow(d As Byte()) As List(Of Byte())
+        Dim m As Byte() = Slice(MasterStatus(), 0, 28)
+        m(7) = 0 : Put(m, 8, Slice(d, 0, 5))
+        Dim r As New List(Of Byte()) From {m}
+        For Each u As Unit In Units.Where(Function(x) x.Ind1 > 0 AndAlso x.Ind2 = 0 AndAlso Not x.Silent).OrderBy(Function(x) x.Ind1)
+            Dim f As Byte() = Fit(ReadingImg(u.Ind1), 89), c As Byte() = Fit(Img(CfgKey(u, 0)), 124)
+            Put(f, 0, Pad(Matricola, 7)) : f(7) = u.Ind1 : Put(f, 8, Slice(d, 0, 5)) : f(13) = u.Type : Put(f, 14, u.Wire)
+            Put(f, 21, Slice(c, 16, 4)) : If u.Type = 2 Then Put(f, 25, Slice(c, 96, 4))
+            Put(f, 29, BitConverter.GetBytes(u.Alarm))
+            r.Add(f)
+        Next
+        Return r
+    End Function
+
+    ''' <summary>A unit's consumption values (key 40/address, in the frame's layout); the temperatures
+    ''' read 7FFF (none) until an image gives them.</summary>
+    Private Function ReadingImg(a As Byte) As Byte()
+        If Img("40/" & a) Is Nothing Then
+            Dim m(88) As Byte
+            For i As Integer = 63 To 79 Step 2
+                m(i) = &HFF : m(i + 1) = &H7F
+            Next
+            Images("40/" & a) = m
+        End If
+        Return Images("40/" & a)
+    End Function
+
+    ''' <summary>28 [matr][address][type][serial][11×0][hot, cold, third water, heating and sanitary
+    ''' minutes, 3 bytes each] and 44 [0][matr][address][2][flow×1000][heating×10][cooling×10] correct
+    ''' the unit's readings; 48 [concentrator serial][IndAcc][address][meter serial 4] gives the meter
+    ''' at that address its serial (10 bytes 16-19).</summary>
+    Private Sub Counters(cmd As Byte, p As Byte())
+        If cmd = 28 AndAlso p.Length >= 42 Then
+            Dim m As Byte() = ReadingImg(p(7))
+            Put(m, 39, Slice(p, 27, 9)) : Put(m, 57, Slice(p, 36, 6))
+        ElseIf cmd = 44 AndAlso p.Length >= 19 AndAlso p(0) = 0 AndAlso p(9) = 2 Then
+            Dim m As Byte() = ReadingImg(p(8))
+            Put(m, 48, Slice(p, 10, 3)) : Put(m, 33, Slice(p, 13, 6))
+        ElseIf cmd = 48 AndAlso p.Length >= 13 AndAlso Find(p(8), 0) IsNot Nothing Then
+            Put(UnitCfg(Find(p(8), 0)), 16, Slice(p, 9, 4))
+        End If
+    End Sub
+
+#End Region
+
 #Region "Unit configuration, status, schedules"
 
     Private Function CfgKey(u As Unit, blk As Byte) As String
@@ -138,9 +192,10 @@ Partial Public Class Device
     End Function
 
     ''' <summary>Command 10 [matr][Ind1][Ind2][block]: the image written by 11, serial and firmware
-    ''' always the unit's own.</summary>
+    ''' always the unit's own; an M-Bus meter answers to [IndAcc][its address].</summary>
     Private Function ReadCfg(i1 As Byte, i2 As Byte, blk As Byte) As List(Of Byte())
         Dim u As Unit = Find(i1, i2)
+        If u Is Nothing AndAlso Find(i2, 0) IsNot Nothing AndAlso Find(i2, 0).Type = 5 Then u = Find(i2, 0)
         If u Is Nothing OrElse u.Silent Then Return Fail(2)
         Dim t As Byte = u.Type, w As Byte() = u.Wire, m As Byte()
         If IsNew(t) Then
@@ -159,9 +214,11 @@ Partial Public Class Device
             m = Fit(Img(CfgKey(u, blk)), 157)
             m(0) = i1 : m(1) = 4 : m(2) = i2 : m(3) = blk
             If blk = 0 Then Put(m, 4, w) : m(11) = u.Fw1 : m(12) = u.Fw2 : m(60) = u.FwT
-        Else                    ' 1 metering, 2 climate, meters and Modbus units
-            m = Fit(Img(CfgKey(u, 0)), If(t = 1, 114, 124))
-            m(0) = i1 : m(1) = t : Put(m, 2, w) : m(9) = u.Fw1 : m(10) = u.Fw2
+        Else                    ' 1 metering, 2 climate, 5 M-Bus meters (type-1 layout), Modbus units
+            m = UnitCfg(u).Clone
+            m(0) = If(t = 5, u.Ind1, i1) : m(1) = t : Put(m, 2, w) : m(9) = u.Fw1 : m(10) = u.Fw2
+            If t = 1 OrElse t = 5 Then m(88) = u.FwT
+            If t = 2 Then m(102) = u.FwT
         End If
         Return One(10, m)
     End Function
@@ -175,11 +232,56 @@ Partial Public Class Device
         If u.Type <> t Then Return Fail(4)
         If IsNew(t) Then
             Merge(CfgKey(u, p(10)), Slice(p, 0, 10).Concat(Slice(p, 11)).ToArray)
+        ElseIf t = 1 OrElse t = 2 Then
+            Images(CfgKey(u, 0)) = CfgWrite(t, cmd = 25, Slice(p, 7), UnitCfg(u))
         Else
             Merge(CfgKey(u, If(t = 4, p(10), CByte(0))), Slice(p, 7))
         End If
         Return Ack(cmd)
     End Function
+
+    ''' <summary>The stored configuration of a unit of the type-1 layout (types 1, 2, 5, Modbus units),
+    ''' made on first use with the unit's SMS code at 51.</summary>
+    Private Function UnitCfg(u As Unit) As Byte()
+        Dim k As String = CfgKey(u, 0)
+        Images(k) = Fit(If(Img(k), New Byte(50) {}.Concat(Pad(u.Sms, 7)).ToArray), If(u.Type = 1 OrElse u.Type = 5, 114, 124))
+        Return Images(k)
+    End Function
+
+    ''' <summary>
+    ''' Types 1 and 2 (frmContabilizzazione.3, FrmClima.6 SendCfgTo "BOARD" against LoadCfgFrom): the
+    ''' write frame carries a Livello byte at L (86 / 100) that the unit does not keep; the read has
+    ''' the configuration counter (2) and T (1) there and every later field 2 bytes up. Firmware 9-12,
+    ''' meter serials 16-19 (and 96-99 of type 2) and the icon revision (101-102 / 110-111) stay the
+    ''' unit's own; the counter goes up at each write. The light frame of 25 (copy to another unit)
+    ''' carries only the fields of Light, mapped here as [from, to, length]; the rest is kept.
+    ''' </summary>
+    Private Shared Function CfgWrite(t As Byte, light As Boolean, w As Byte(), r As Byte()) As Byte()
+        Dim n As Byte() = r.Clone, L As Integer = If(t = 1, 86, 100)
+        If light Then
+            Dim map As Integer() = If(t = 1, {13, 13, 3, 20, 50, 1, 21, 83, 3, 24, 89, 4, 28, 96, 5, 33, 111, 1, 34, 58, 25, 59, 112, 2},
+                                             {13, 13, 3, 20, 50, 1, 21, 83, 13, 34, 103, 4, 38, 58, 25, 63, 120, 4})
+            For i As Integer = 0 To map.Length - 1 Step 3
+                Put(n, map(i + 1), Slice(w, map(i), map(i + 2)))
+            Next
+        Else
+            Put(n, 0, Slice(w, 0, L)) : Put(n, L + 3, Slice(w, L + 1))
+            Dim own As Integer() = If(t = 1, {9, 4, 16, 4, 101, 2}, {9, 4, 16, 4, 96, 4, 110, 2})
+            For i As Integer = 0 To own.Length - 1 Step 2
+                Put(n, own(i), Slice(r, own(i), own(i + 1)))
+            Next
+        End If
+        Dim c As Integer = (r(L) + r(L + 1) * 256 + 1) And &HFFFF
+        n(L) = CByte(c And &HFF) : n(L + 1) = CByte(c >> 8)
+        Return n
+    End Function
+
+    ''' <summary>Boiler (FrmCaldaiaL1) 44 [0][matr][Ind1][3][Ind2][alarm configuration 46] goes into
+    ''' its status at 39-84; [1][matr][Ind1][3][Ind2][function][manual set point] at 37-38.</summary>
+    Private Sub BoilerState(p As Byte())
+        If p(0) = 0 Then Merge("9/" & p(8) & "/" & p(10), Slice(p, 11, 46), 39)
+        If p(0) = 1 Then Merge("9/" & p(8) & "/" & p(10), Slice(p, 11, 2), 37)
+    End Sub
 
     ''' <summary>Command 9 [matr][Ind1][Ind2][kind][index 2]: live status (kind 0) with the clock at
     ''' 3-8; stored records (kind 1, 2) are none, FF dates end the list.</summary>
@@ -190,6 +292,13 @@ Partial Public Class Device
         Dim live As Boolean = kind = 0 OrElse IsNew(u.Type)
         Dim m As Byte() = If(live, Fit(Img("9/" & i1 & "/" & i2), 163), New Byte(162) {})
         m(0) = i1 : m(1) = u.Type
+        If live AndAlso u.Type = 1 Then         ' the unit's own settings as its configuration has them (FrmContabilizzazione.9 StateView)
+            Dim c As Byte() = UnitCfg(u)
+            m(69) = CByte((m(69) And &HE5) Or (c(111) And &H18) Or If(c(94) + c(95) * 256 = 623, 2, 0)) : m(70) = c(96)
+        ElseIf live AndAlso u.Type = 2 Then     ' (FrmClima.12 StateView)
+            Dim c As Byte() = UnitCfg(u)
+            m(78) = CByte((m(78) And &HE7) Or (c(84) And &H18)) : m(79) = c(89)
+        End If
         If u.Type <> 1 AndAlso u.Type <> 2 Then
             m(2) = i2
             If live Then Put(m, 3, Clock()) Else Put(m, 3, {&HFF, &HFF, &HFF, &HFF, &HFF, &HFF})
@@ -231,7 +340,9 @@ Partial Public Class Device
 #Region "Bus: registration, level-2 lists, general read, texts"
 
     ''' <summary>Command 8: [matr][serial](FF FF) loads a slot, [matr] alone starts the scan,
-    ''' [matr][serial][address][0] asks the type, …[1] assigns the address.</summary>
+    ''' [matr][serial][address][0] puts the unit in the master's list at that address (answer: its
+    ''' type, 0 if none answers), …[1] takes that address out of the list (answer: the address;
+    ''' FrmBririzo.7 ELIMINA SEL., and FrmBririzo.6 after a KO).</summary>
     Private Function Register(p As Byte()) As List(Of Byte())
         If p.Length = 7 Then
             If Loading IsNot Nothing Then
@@ -249,10 +360,21 @@ Partial Public Class Device
             Loading.Add(w)
             Return Ack(8)
         End If
-        Dim f As Unit = FindWire(w)
-        If p(15) = 0 Then Return One(8, {If(f Is Nothing OrElse f.Silent, CByte(0), f.Type), CByte(0)})
-        If f IsNot Nothing AndAlso f IsNot Self Then MoveTo(f, p(14))
-        Return One(8, {p(14), CByte(0)})
+        Dim f As Unit = FindWire(w), a As Byte = p(14)
+        If p(15) = 0 AndAlso (f Is Nothing OrElse f.Silent) Then Return One(8, {0, 0})
+        If a > 0 Then
+            Scan = Listed()
+            Do While Scan.Count < a
+                Scan.Add(New Byte(6) {})
+            Loop
+            Scan(a - 1) = If(p(15) = 0, w, New Byte(6) {})
+            Do While Scan.Count > 0 AndAlso Scan.Last.All(Function(x) x = 0)
+                Scan.RemoveAt(Scan.Count - 1)
+            Loop
+        End If
+        If p(15) <> 0 Then Return One(8, {a, 0})
+        If f IsNot Self AndAlso f.Type <> 5 Then MoveTo(f, a)
+        Return One(8, {f.Type, 0})
     End Function
 
     Private Sub MoveTo(u As Unit, a As Byte)
@@ -261,8 +383,20 @@ Partial Public Class Device
 
     ''' <summary>Command 6 (packaged): one 23-byte frame per slot [matr][serial][slot][type][SMS].</summary>
     Private Function Registration() As List(Of Byte())
+        Dim slots As List(Of Byte()) = Listed()
+        Dim r As New List(Of Byte())
+        For k As Integer = 1 To slots.Count
+            Dim u As Unit = FindWire(slots(k - 1))
+            r.Add(Pad(Matricola, 7).Concat(slots(k - 1)).Concat({CByte(k), If(u Is Nothing OrElse u.Silent, CByte(0), u.Type)}).
+                  Concat(If(u Is Nothing, New Byte(6) {}, Slice(Texts(u), 30, 7))).ToArray)
+        Next
+        Return r
+    End Function
+
+    ''' <summary>The master's list: that of the last scan or 8 edit, else the units as they are addressed.</summary>
+    Private Function Listed() As List(Of Byte())
         Dim slots As List(Of Byte()) = Scan
-        If slots Is Nothing Then    ' no scan yet: the units as they are addressed
+        If slots Is Nothing Then
             slots = New List(Of Byte())
             Dim top As Integer = Units.Where(Function(u) u IsNot Self AndAlso If(Level2, u.Ind1 = 0, u.Ind2 = 0)).
                 Select(Function(u) CInt(If(Level2, u.Ind2, u.Ind1))).DefaultIfEmpty(0).Max
@@ -271,13 +405,7 @@ Partial Public Class Device
                 slots.Add(If(u Is Nothing, New Byte(6) {}, u.Wire))
             Next
         End If
-        Dim r As New List(Of Byte())
-        For k As Integer = 1 To slots.Count
-            Dim u As Unit = FindWire(slots(k - 1))
-            r.Add(Pad(Matricola, 7).Concat(slots(k - 1)).Concat({CByte(k), If(u Is Nothing OrElse u.Silent, CByte(0), u.Type)}).
-                  Concat(Pad(If(u Is Nothing, "", u.Sms), 7)).ToArray)
-        Next
-        Return r
+        Return slots
     End Function
 
     ''' <summary>38 [matr][boiler serial][Ind1][15 serials] sets the level-2 list of a boiler; 39 [Ind1]
@@ -310,8 +438,7 @@ Partial Public Class Device
         Dim m(64) As Byte
         m(0) = If(u.Ind1 > 0, u.Ind1, u.Ind2) : Put(m, 1, u.Wire) : m(8) = u.Type
         m(10) = u.Fw1 : m(11) = u.Fw2 : m(57) = u.FwT
-        Dim txt As Byte() = Img("45/" & u.Ind1 & "/" & u.Ind2)
-        If txt IsNot Nothing Then Put(m, 18, txt) Else Put(m, 48, Pad(u.Sms, 7))
+        Put(m, 18, Texts(u))
         Dim al As Byte() = BitConverter.GetBytes(u.Alarm)
         m(55) = al(0) : m(56) = al(1) : m(58) = al(2) : m(59) = al(3) : m(60) = 1
         Return m
@@ -334,13 +461,26 @@ Partial Public Class Device
         Return r
     End Function
 
-    ''' <summary>45 [matr][IndAcc|Ind][Ind|0][0][location 15][tenant 15][SMS 7] writes a unit's texts;
-    ''' the short form [matr][Ind1][Ind2][kind] resets its counters/alarms.</summary>
+    ''' <summary>45 [matr][IndAcc|Ind][Ind|0][0][location 15][tenant 15][SMS 7] writes a unit's texts
+    ''' (types 1, 2, 5 keep them in their configuration, 10 bytes 20-49 and 51-57); the short form
+    ''' [matr][Ind1][Ind2][kind] resets its counters/alarms.</summary>
     Private Function UnitText(p As Byte()) As List(Of Byte())
         Dim u As Unit = If(Find(p(7), p(8)), If(p.Length >= 47, Find(p(8), 0), Nothing))
         If u Is Nothing Then Return Fail(2)
-        If p.Length >= 47 Then Images("45/" & u.Ind1 & "/" & u.Ind2) = Slice(p, 10, 37) Else u.Alarm = 0
+        If p.Length < 47 Then
+            u.Alarm = 0
+        ElseIf u.Type = 1 OrElse u.Type = 2 OrElse u.Type = 5 Then
+            Put(UnitCfg(u), 20, Slice(p, 10, 30)) : Put(UnitCfg(u), 51, Slice(p, 40, 7))
+        Else
+            Images("45/" & u.Ind1 & "/" & u.Ind2) = Slice(p, 10, 37)
+        End If
         Return Ack(45)
+    End Function
+
+    ''' <summary>A unit's location 15, tenant 15 and SMS code 7 (as 45 writes them).</summary>
+    Private Function Texts(u As Unit) As Byte()
+        If u.Type = 1 OrElse u.Type = 2 OrElse u.Type = 5 Then Return Slice(UnitCfg(u), 20, 30).Concat(Slice(UnitCfg(u), 51, 7)).ToArray
+        Return If(Img("45/" & u.Ind1 & "/" & u.Ind2), New Byte(29) {}.Concat(Pad(u.Sms, 7)).ToArray)
     End Function
 
 #End Region
@@ -348,15 +488,23 @@ Partial Public Class Device
 #Region "Parameters, Modbus map, blocks, snapshots"
 
     ''' <summary>64 [0][Ind1][Ind2][type][block][param] (and 65 of that length) reads a parameter:
-    ''' [valid 0x80][Ind1][Ind2][type][value lo][value hi]. 65 with records [format][block][param]
-    ''' [value] writes; a single record is stored by its block and parameter.</summary>
+    ''' [valid 0x80][Ind1][Ind2][type][value lo][value hi]. 65 [0][Ind1][Ind2][type] + records
+    ''' [format][block][param][value of format bytes, 0 = 1] writes: each value is kept by its block
+    ''' and parameter and goes into the block image at its table position (block 100, the commands,
+    ''' has none).</summary>
     Private Function Param(cmd As Byte, p As Byte()) As List(Of Byte())
         Dim i1 As Byte = p(1), i2 As Byte = p(2)
         Dim u As Unit = Find(i1, i2)
         If u Is Nothing OrElse u.Silent Then Return Fail(2)
         Dim key As String = "par/" & i1 & "/" & i2 & "/"
         If cmd = 65 AndAlso p.Length > 6 Then
-            If p.Length <= 11 Then Images(key & p(5) & "/" & p(6)) = Slice(p, 7) Else Images("65/" & i1 & "/" & i2) = p
+            Dim k As Integer = 4, t As Integer() = Nothing
+            Do While k + 3 < p.Length
+                Dim n As Integer = Math.Max(1, CInt(p(k))), value As Byte() = Slice(p, k + 3, n)
+                Images(key & p(k + 1) & "/" & p(k + 2)) = value
+                If Table.TryGetValue(u.Type & "/" & p(k + 1) & "/" & p(k + 2), t) Then Merge("69/" & i1 & "/" & i2 & "/" & p(k + 1), Slice(value, 0, t(1)), t(0))
+                k += 3 + n
+            Loop
             Return Ack(65)
         End If
         Dim v As Byte() = Fit(Img(key & p(4) & "/" & p(5)), 2)
@@ -399,7 +547,8 @@ Partial Public Class Device
     End Function
 
     ''' <summary>70 [matr][Ind1][Ind2][block][data] writes a parameter block; 69 [matr][Ind1][Ind2]
-    ''' [64-bit mask] reads, packaged, one [matr][Ind1][type][Ind2][block][data] per mask bit.</summary>
+    ''' [64-bit mask] reads, packaged, one [matr][Ind1][type][Ind2][block][data] per mask bit, the
+    ''' data at the block's length in the parameter table (128 bytes for a block it lacks).</summary>
     Private Function Blocks(cmd As Byte, p As Byte()) As List(Of Byte())
         Dim i1 As Byte = p(7), i2 As Byte = p(8)
         Dim u As Unit = Find(i1, i2)
@@ -410,18 +559,23 @@ Partial Public Class Device
         Dim recs As New List(Of Byte())
         For b As Integer = 1 To 64
             If ((mask >> (b - 1)) And 1UL) = 0 Then Continue For
-            recs.Add(Pad(Matricola, 7).Concat({i1, u.Type, i2, CByte(b)}).Concat(Fit(Img(key & b), 128)).ToArray)
+            Dim n As Integer
+            Dim data As Byte() = If(BlockLen.TryGetValue(u.Type & "/" & b, n), Slice(Fit(Img(key & b), n), 0, n), Fit(Img(key & b), 128))
+            recs.Add(Pad(Matricola, 7).Concat({i1, u.Type, i2, CByte(b)}).Concat(data).ToArray)
         Next
         Return Pack(69, recs)
     End Function
 
-    ''' <summary>74 [matr][Ind1][Ind2][0][index] → snapshot, none kept: byte 10 = FF; sub 1 →
-    ''' packaged blocks, none.</summary>
+    ''' <summary>74 [matr][Ind1][Ind2][0][index] → the unit's snapshot of that index (board.xml):
+    ''' [matr][Ind1][type][Ind2][yy mm dd hh mi ss][AL 8][AM 4], year FF past the last; sub 1 →
+    ''' packaged [block][block data] of that snapshot.</summary>
     Private Function Snapshot(p As Byte()) As List(Of Byte())
         Dim u As Unit = Find(p(7), p(8))
         If u Is Nothing OrElse u.Silent Then Return Fail(2)
-        If p(9) = 0 Then Return One(74, Pad(Matricola, 7).Concat({p(7), u.Type, p(8), CByte(&HFF)}).ToArray)
-        Return Pack(74, New List(Of Byte()))
+        Dim mine As List(Of Snap) = Snaps.Where(Function(x) x.Ind1 = p(7) AndAlso x.Ind2 = p(8)).ToList
+        Dim s As Snap = If(p(10) < mine.Count, mine(p(10)), Nothing)
+        If p(9) <> 0 Then Return Pack(74, If(s Is Nothing, New List(Of Byte()), s.Blocks))
+        Return One(74, Pad(Matricola, 7).Concat({p(7), u.Type, p(8)}).Concat(If(s Is Nothing, {CByte(&HFF)}, s.Head)).ToArray)
     End Function
 
 #End Region

@@ -26,6 +26,14 @@ Public Class Unit
     End Function
 End Class
 
+''' <summary>A snapshot of a unit (command 74): its list entry from byte 10 (date yy mm dd hh mi ss, AL 8,
+''' AM 4) and its blocks [block][data in table layout].</summary>
+Public Class Snap
+    Public Ind1, Ind2 As Byte
+    Public Head As Byte()
+    Public Blocks As New List(Of Byte())
+End Class
+
 ''' <summary>What one link (serial line or TCP connection) remembers: the login.</summary>
 Public Class Session
     Public LoggedIn As Boolean
@@ -35,13 +43,22 @@ End Class
 Partial Public Class Device
 
     Public Matricola As String = "0000000"
+    Public TablePath As String
     Public MasterType As Byte
     Public Password As String = ""
     Public Units As New List(Of Unit)
     ''' <summary>Memory image: key (command family / addresses / block) → bytes.</summary>
     Public Images As New Dictionary(Of String, Byte())
-    ''' <summary>Alarm history for command 13: yy mm dd hh mi, level-1, level-2, code (4 bytes).</summary>
+    ''' <summary>Alarm history for command 13: yy mm dd hh mi, unit address, unit type, code (4 bytes).</summary>
     Public History As New List(Of Byte())
+    ''' <summary>Consumption readings the master has stored (command 40 sub 1): the frames of each.</summary>
+    Public Readings As New List(Of Byte())
+    ''' <summary>Snapshots (command 74) from the starting image.</summary>
+    Public Snaps As New List(Of Snap)
+    ''' <summary>Parameter table (DataID_Table n.dat, laid out as Load_DataID_Table reads it):
+    ''' "type/block/param" → {position in the block, size}; "type/block" → block length.</summary>
+    Public Table As New Dictionary(Of String, Integer())
+    Public BlockLen As New Dictionary(Of String, Integer)
     Private ClockOffset As TimeSpan
 
     Public ReadOnly Property Self As Unit
@@ -71,9 +88,30 @@ Partial Public Class Device
         For Each n As XmlElement In b.SelectNodes("alarm")
             Dim d As Date = Date.ParseExact(A(n, "date", ""), "yyyy-MM-dd HH:mm", Globalization.CultureInfo.InvariantCulture)
             Dim rec As New List(Of Byte) From {CByte(d.Year Mod 100), CByte(d.Month), CByte(d.Day), CByte(d.Hour), CByte(d.Minute)}
-            rec.Add(CByte(A(n, "ind1", "0"))) : rec.Add(CByte(A(n, "ind2", "0")))
+            Dim i1 As Byte = CByte(A(n, "ind1", "0")), i2 As Byte = CByte(A(n, "ind2", "0")), u As Unit = If(Find(i1, i2), Find(i1, 0))
+            rec.Add(If(i1 > 0, i1, i2)) : rec.Add(CByte(A(n, "type", If(u Is Nothing, "0", CStr(u.Type)))))
             rec.AddRange(BitConverter.GetBytes(CUInt(A(n, "code", "0"))))
             History.Add(rec.ToArray)
+        Next
+        If TablePath Is Nothing Then TablePath = IO.Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "DataID_Table*.dat").
+            OrderBy(Function(x) Val(IO.Path.GetFileNameWithoutExtension(x).Substring(12))).LastOrDefault
+        If TablePath IsNot Nothing Then LoadTable(TablePath)
+        For Each n As XmlElement In b.SelectNodes("reading")
+            Readings.AddRange(ReadingNow(Stamp(A(n, "date", ""), "yyyy-MM-dd HH:mm")))
+        Next
+        For Each n As XmlElement In b.SelectNodes("snapshot")
+            Dim s As New Snap With {.Ind1 = CByte(A(n, "ind1", "0")), .Ind2 = CByte(A(n, "ind2", "0"))}
+            Dim d As Byte() = Stamp(A(n, "date", ""), "yyyy-MM-dd HH:mm:ss")
+            s.Head = d.Concat(BitConverter.GetBytes(CULng(A(n, "al", "0")))).Concat(BitConverter.GetBytes(CUInt(A(n, "am", "0")))).ToArray
+            Dim u As Unit = Find(s.Ind1, s.Ind2)
+            For Each k As String In BlockLen.Keys.Where(Function(x) u IsNot Nothing AndAlso x.StartsWith(u.Type & "/")).OrderBy(Function(x) Val(x.Substring(x.IndexOf("/") + 1)))
+                Dim blk As Byte = CByte(k.Substring(k.IndexOf("/") + 1))
+                Dim own As XmlElement = CType(n.SelectSingleNode("block[@n='" & blk & "']"), XmlElement)
+                Dim data As Byte() = Slice(Fit(If(own Is Nothing, Img("69/" & s.Ind1 & "/" & s.Ind2 & "/" & blk), FromHex(own.GetAttribute("hex"))), BlockLen(k)), 0, BlockLen(k))
+                If blk = 1 Then Put(data, 0, d)
+                s.Blocks.Add(New Byte() {blk}.Concat(data).ToArray)
+            Next
+            Snaps.Add(s)
         Next
         ' Master data (command 35 sub 1): the plant ID at 10-16 and the installation ID at 17-23.
         If Not Images.ContainsKey("35/1") Then
@@ -82,6 +120,28 @@ Partial Public Class Device
             Put(m, 17, Pad(A(b, "idInst", ""), 7))
             Images("35/1") = m
         End If
+    End Sub
+
+    ''' <summary>A date of the starting image as the board sends it: yy mm dd hh mi ss.</summary>
+    Private Shared Function Stamp(s As String, fmt As String) As Byte()
+        Dim d As Date = Date.ParseExact(s, fmt, Globalization.CultureInfo.InvariantCulture)
+        Return {CByte(d.Year Mod 100), CByte(d.Month), CByte(d.Day), CByte(d.Hour), CByte(d.Minute), CByte(d.Second)}
+    End Function
+
+    ''' <summary>The parameter table as the program reads it (Load_DataID_Table): rows of 16 fields or
+    ''' more, [type][block][param]…[size 7]; a parameter's position runs on within the rows of a
+    ''' block (size 0 takes one byte).</summary>
+    Public Sub LoadTable(path As String)
+        Dim last As New Dictionary(Of String, String)
+        For Each l As String In IO.File.ReadAllLines(path)
+            Dim s() As String = l.Replace("""", "").Split(","c)
+            If s.Length < 16 OrElse Not IsNumeric(s(0)) Then Continue For
+            Dim t As String = CStr(Val(s(0))), key As String = t & "/" & Val(s(1)), n As Integer = Math.Max(1, CInt(Val(s(7))))
+            Dim pos As Integer = If(last.ContainsKey(t) AndAlso last(t) = key, BlockLen(key), 0)
+            last(t) = key
+            Table(key & "/" & Val(s(2))) = {pos, n}
+            BlockLen(key) = pos + n
+        Next
     End Sub
 
     Private Shared Function A(n As XmlElement, name As String, def As String) As String

@@ -3,6 +3,8 @@
 ' pseudo-terminal, which the program opens as its USB port — or on a given pty end, and/or on a
 ' 127.0.0.1 TCP port (the internet path). --modem puts a Hayes AT front-end (the GSM modem) before
 ' the protocol; the carrier and DTR lines are the files of stubs/ptyshim.c (PTYSHIM_CD/PTYSHIM_DTR).
+' The parameter table (steam/degasser block layouts) is the program's own DataID_Table file, copied
+' beside Board.exe by the build, or the one --table names.
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
@@ -27,6 +29,7 @@ Module Program
                     Case "--tcp" : i += 1 : tcp = CInt(args(i))
                     Case "--modem" : modem = True
                     Case "--state" : i += 1 : state = args(i)
+                    Case "--table" : i += 1 : Dev.TablePath = args(i)
                     Case "--cd-file" : i += 1 : CdFile = args(i)
                     Case "--dtr-file" : i += 1 : DtrFile = args(i)
                     Case "--log" : LogOn = True
@@ -36,7 +39,7 @@ Module Program
             If Not stdio AndAlso pty Is Nothing AndAlso tcp = 0 Then Throw New ArgumentException("no link")
         Catch ex As Exception
             Console.Error.WriteLine("Board: " & ex.Message & vbLf &
-                "usage: Board.exe (--stdio | --pty PATH) [--modem] [--tcp PORT] [--state board.xml] [--cd-file F --dtr-file F] [--log]")
+                "usage: Board.exe (--stdio | --pty PATH) [--modem] [--tcp PORT] [--state board.xml] [--table DataID_Table.dat] [--cd-file F --dtr-file F] [--log]")
             Return 2
         End Try
         Dev.Load(state)

@@ -69,10 +69,7 @@ Public Class BririzoTests
         NewBririzoPlant(units, seed)
         Try
             ShowMain(1)
-            OnUi(Sub()
-                     Frm.Form1.DGV.CurrentCell = Frm.Form1.DGV(0, 0)
-                     Frm.Form1.DGV_CellMouseDoubleClick(Frm.Form1.DGV, New DataGridViewCellMouseEventArgs(0, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)))
-                 End Sub)
+            OnUi(Sub() DoubleClickPlant(0))
             Assert.True(WaitFor(Function() FindForm("FrmInstallazione") IsNot Nothing))
             If board Is Nothing Then
                 OnUi(Sub()
@@ -92,25 +89,8 @@ Public Class BririzoTests
 
     ''' <summary>Starts the program's main window, or points it, at the test's DB folder.</summary>
     Private Shared Sub ShowMain(ByVal plants As Integer)
-        Dim dir = VarGlobal.DirDB, done = False
-        If OnUi(Function() Frm.Form1.Visible) Then
-            OnUi(Sub() VarGlobal.DirDB = "")
-            PostUi(Sub()
-                       Frm.Form1.SmnuChangeFolderDB.PerformClick()
-                       done = True
-                   End Sub)
-        Else
-            PostUi(Sub()
-                       Frm.Form1.Show()
-                       done = True
-                   End Sub)
-        End If
-        Assert.True(WaitFor(Function() FindForm("FrmSelectFolder") IsNot Nothing AndAlso FindForm("FrmSelectFolder").Visible))
-        OnUi(Sub()
-                 Frm.FrmSelectFolder.TB1.Text = dir
-                 Frm.FrmSelectFolder.ButtonOK.PerformClick()
-             End Sub)
-        Assert.True(WaitFor(Function() done AndAlso Frm.Form1.DGV.RowCount = plants AndAlso Frm.Form1.DGV.Enabled))
+        TestEnv.ShowMain()
+        Assert.True(WaitFor(Function() Frm.Form1.DGV.RowCount = plants AndAlso Frm.Form1.DGV.Enabled))
     End Sub
 
     ''' <summary>Presses a button that talks to the board, answers its questions in turn and waits until it is over.</summary>
@@ -130,11 +110,6 @@ Public Class BririzoTests
     ''' <summary>LEGGI: the address table as the master has it.</summary>
     Private Shared Sub ReadBack()
         Run(Function() Frm.FrmBririzo.B_Leggi, DialogResult.Yes)
-    End Sub
-
-    ''' <summary>Raises a control event through its protected On... method, as the user's action does.</summary>
-    Private Shared Sub Raise(ByVal c As Control, ByVal onEvent As String, ByVal e As EventArgs)
-        c.GetType.GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType}, Nothing).Invoke(c, {e})
     End Sub
 
     ''' <summary>A left click on a grid cell.</summary>
@@ -809,6 +784,110 @@ Public Class BririzoTests
                      Assert.Equal({"2", "4"}, {CStr(g("C1", 0).Value), CStr(g("C5", 0).Value)})
                      Assert.Equal(GetAlmString(4, 2, False, True), g("C4", 0).Value)
                  End Sub)
+        Finally
+            CloseAll()
+        End Try
+    End Sub
+
+    ' Kronos of a climate unit: settings read (54), edited and saved, sent (15) and read back (54),
+    ' then copied to the other unit (P_SK: 15 + 54 per unit), each kept in the database.
+    <Fact>
+    Public Sub Clima_KronosReadSendAndCopy()
+        OpenBririzo(board:=Board.Replace("</board>", "<image key=""54/2"" hex=""000000000000000000" &
+            "00C800D200AA00FFFF04011801" & "00C800D200AA0004011801" & "00000000" & "00" & "E6009600" & "00000000" & "F0002C01" & "0000"" /></board>"))
+        Try
+            ReadBack()
+            OpenUnit(1, "FrmClima")
+            OnUi(Sub()
+                     Dim f = Frm.FrmClima
+                     f.ButtonM.PerformClick()
+                     f.BL1.BackColor = Color.Lime
+                     f.DTP1.Value = #3/1/2024#
+                     f.DTP1.Value = #3/1/2024#
+                     f.NUD1.Value = 45
+                     f.NUD2.Value = 2
+                     f.ButtonS.PerformClick()
+                     f.TabControl1.SelectedTab = f.TP3
+                     Assert.Same(f.TP3, f.TabControl1.SelectedTab)
+                 End Sub)
+            Run(Function() Frm.FrmClima.ButtonKL)
+            OnUi(Sub()
+                     Dim f = Frm.FrmClima
+                     Assert.Equal(21D, f.NUD_TC_Inv_Z1.Value)
+                     f.ButtonKM.PerformClick()
+                     f.NUD_TC_Inv_Z1.Value = 21.5D
+                     f.ButtonKS.PerformClick()
+                     Assert.False(f.ButtonKS.Enabled)
+                 End Sub)
+            Run(Function() Frm.FrmClima.ButtonKI, DialogResult.Yes)
+            OnUi(Sub()
+                     Assert.True(Frm.FrmClima.P_SK.Visible)
+                     Assert.Equal(1, Frm.FrmClima.DGV_SK.RowCount)
+                 End Sub)
+            Run(Function() Frm.FrmClima.ButtonI_Ks, DialogResult.OK)
+            OnUi(Sub()
+                     Assert.False(Frm.FrmClima.P_SK.Visible)
+                     Assert.Equal({21.5F, 21.5F}, Frm.Form1.TabSlaveBririzoTableAdapter.GetData.Where(Function(r) r.IndSlave1 <= 2).OrderBy(Function(r) r.IndSlave1).Select(Function(r) r.KZ1_TempComfort_Inv).ToArray)
+                 End Sub)
+        Finally
+            CloseAll()
+        End Try
+    End Sub
+
+    ' Firmware of a metering unit by direct connection: file picked, sent in pages (17) to the
+    ' unit itself, the unit switched back (probe) and its new version read with the configuration (10).
+    <Fact>
+    Public Sub Contab_DirectFirmware()
+        ShowMain(0)
+        StartBoard("<board matricola=""0000077"" masterType=""1"" device=""1"" fw=""2.1"" />")
+        Try
+            PostUi(Sub() Frm.Form1.mnuComDir.PerformClick())
+            Assert.NotNull(AnswerMessageBox(DialogResult.OK))
+            Assert.True(WaitFor(Function() IsOpen("FrmContabilizzazione") AndAlso Frm.FrmContabilizzazione.Visible AndAlso Not Seriale.SendingCommand, 20))
+            OnUi(Sub()
+                     Dim f = Frm.FrmContabilizzazione
+                     f.TabControl1.SelectedTab = f.TP4
+                     Raise(f.TP4, "OnEnter", EventArgs.Empty)
+                 End Sub)
+            PostUi(Sub() Frm.FrmContabilizzazione.ButtonSelectFW.PerformClick())
+            AnswerFileDialog(Function() Frm.FrmContabilizzazione.OpenFileDialog1, MhxFile("FW0544AA_23_05"))
+            Assert.True(WaitFor(Function() Frm.FrmContabilizzazione.ButtonInviaFW.Enabled))
+            Run(Function() Frm.FrmContabilizzazione.ButtonInviaFW, DialogResult.OK)
+            OnUi(Sub() Frm.FrmContabilizzazione.TabControl1.SelectedTab = Frm.FrmContabilizzazione.TP1)
+            Run(Function() Frm.FrmContabilizzazione.ButtonL)
+            OnUi(Sub() Assert.Equal("2.3.5", Frm.FrmContabilizzazione.TB6.Text))
+        Finally
+            CloseAll()
+        End Try
+    End Sub
+
+    ' Firmware monitor stopped: FINE MONITOR leaves the board to finish alone; the stop of Form1's
+    ' menu during the handing out stops it on the master (36 sub 6). Both give the page back.
+    <Fact>
+    Public Sub Firmware_StopMonitorAndStopSend()
+        OpenBririzo()
+        Try
+            ReadBack()
+            OnUi(Sub()
+                     Dim f = Frm.FrmBririzo
+                     f.TabControl1.SelectedTab = f.TP7
+                     Raise(f.TP7, "OnEnter", EventArgs.Empty)
+                     f.ComboBox1.SelectedItem = QWE(47)
+                 End Sub)
+            PostUi(Sub() Frm.FrmBririzo.ButtonSelectFW.PerformClick())
+            AnswerFileDialog(Function() Frm.FrmBririzo.OpenFileDialog1, MhxFile("FW0546AA_32_05"))
+            Assert.True(WaitFor(Function() Frm.FrmBririzo.ButtonInviaFW.Enabled))
+            OnUi(Sub() Frm.FrmBririzo.DGV_FW(1, 0).Value = CheckState.Checked)
+            Run(Function() Frm.FrmBririzo.ButtonInviaFW, DialogResult.OK)
+            OnUi(Sub()
+                     Assert.False(Frm.FrmBririzo.ButtonInviaFW.Enabled)
+                     Frm.FrmBririzo.ButtonFineMonitor.PerformClick()
+                 End Sub)
+            Assert.True(WaitFor(Function() Frm.FrmBririzo.ButtonInviaFW.Enabled, 20))
+            Run(Function() Frm.FrmBririzo.ButtonInviaFW, DialogResult.OK)
+            OnUi(Sub() Frm.Form1.SmnuStopFW.PerformClick())
+            Assert.NotNull(AnswerMessageBox(DialogResult.OK, 30))
+            Assert.True(WaitFor(Function() Frm.FrmBririzo.ButtonInviaFW.Enabled AndAlso Not VarGlobal.STOP_FW, 20))
         Finally
             CloseAll()
         End Try

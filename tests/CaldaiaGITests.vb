@@ -81,8 +81,7 @@ Public Class CaldaiaGITests
         Until(Function()
                   Dim g = Frm.Form1.DGV
                   If g.RowCount <> 1 OrElse Not g.Enabled Then Return False
-                  g.CurrentCell = g(0, 0)
-                  Frm.Form1.DGV_CellMouseDoubleClick(g, New DataGridViewCellMouseEventArgs(0, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)))
+                  DoubleClickPlant(0)
                   Return True
               End Function, "plant list")
         Until(Function() FindForm("FrmInstallazione") IsNot Nothing, "plant record")
@@ -159,11 +158,6 @@ Public Class CaldaiaGITests
                  CType(t.GetField("fileNameComboBox", bf).GetValue(dlg), ComboBox).Text = path
                  t.GetMethod("OnClickOpenSaveButton", bf).Invoke(dlg, {Nothing, EventArgs.Empty})
              End Sub)
-    End Sub
-
-    ''' <summary>Raises a control event through its protected On... method, as the user's action does.</summary>
-    Private Shared Sub Raise(ByVal c As Control, ByVal onEvent As String, ByVal e As EventArgs)
-        c.GetType.GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType}, Nothing).Invoke(c, {e})
     End Sub
 
     ''' <summary>A left click on a grid cell.</summary>
@@ -630,23 +624,8 @@ Public Class CaldaiaGITests
 
     ''' <summary>Shows the main window on the test folders (the first start asks for the DB folder).</summary>
     Private Shared Sub StartMain()
-        Dim dir = VarGlobal.DirDB, listed = False       ' set once the plant list is filled from the folder
-        If OnUi(Function() Frm.Form1.Visible) Then
-            OnUi(Sub() VarGlobal.DirDB = "")
-            PostUi(Sub()
-                       Frm.Form1.SmnuChangeFolderDB.PerformClick()
-                       listed = True
-                   End Sub)
-        Else
-            OnUi(Sub() AddHandler Frm.Form1.Shown, Sub() listed = True)
-            PostUi(Sub() Frm.Form1.Show())
-        End If
-        Until(Function() FindForm("FrmSelectFolder") IsNot Nothing AndAlso FindForm("FrmSelectFolder").Visible, "DB folder")
-        OnUi(Sub()
-                 Frm.FrmSelectFolder.TB1.Text = dir
-                 Frm.FrmSelectFolder.ButtonOK.PerformClick()
-             End Sub)
-        Until(Function() listed AndAlso Frm.Form1.mnuComDir.Enabled, "main window")
+        ShowMain()
+        Until(Function() Frm.Form1.mnuComDir.Enabled, "main window")
     End Sub
 
     ' Direct connection to a boiler (22, 10, then 10 and 9 at load): the board's configuration is
@@ -797,6 +776,97 @@ Public Class CaldaiaGITests
                      f.Close()
                      Assert.True(Frm.FrmBririzo.TabControl1.Enabled)
                  End Sub)
+        Finally
+            CloseAll()
+        End Try
+    End Sub
+
+    ' Switching plant controllers: a Bririzo master's two controllers, opened from its list,
+    ' stepped through with the unit buttons (DB).
+    <Fact>
+    Public Sub GI_SwitchUnit()
+        NewPlant(1)
+        OnUi(Sub()
+                 Assert.True(Functions.ConnectDB(Inst & "_" & Mst & ".sdf"))
+                 Frm.Form1.TabMasterBririzoTableAdapter.Insert(Mst, 0, 0, 8, 0, "21/06", "21/09", "21/12", "21/03", 0, 0, 0, 0,
+                                                               "", "", "", "", 0, 0, 0, 0, 3, 32, 0)
+                 For Each i In {1, 2}
+                     Frm.Form1.TabSlaveTableAdapter.Insert(Mst, i, 0, 4, "200000" & i, "", "", "")
+                     InsertDB.InsertDB_NewSlaveBririzo(i, "200000" & i, 4, "", 0, "", "")
+                     InsertDB.InsertDB_NewGestioneImpianto(Mst, i, 0, "200000" & i, "GI " & i)
+                 Next
+                 Functions.DisConnectDB()
+             End Sub)
+        StartMain()
+        OpenPlantRow()
+        Try
+            OnUi(Sub()
+                     VarGlobal.MATRICOLA_MASTER = Matr
+                     Frm.FrmBririzo.Show(Frm.FrmInstallazione)
+                 End Sub)
+            Until(Function() IsOpen("FrmBririzo") AndAlso Frm.FrmBririzo.DGV_Ind.RowCount = 2, "Bririzo master")
+            OnUi(Sub() ClickCell(Frm.FrmBririzo.DGV_Ind, 1, 0))
+            Until(Function() IsOpen("FrmGestioneImpianto"), "plant controller window")
+            OnUi(Sub()
+                     Dim g = Frm.FrmGestioneImpianto
+                     Assert.Equal("GI 1", g.TB_Loc.Text)
+                     Assert.False(Frm.FrmBririzo.TabControl1.Enabled)
+                     g.Button_Next.PerformClick()
+                     Assert.Equal("2", g.TB_NS.Text)
+                     Assert.Equal("GI 2", g.TB_Loc.Text)
+                     g.Button_First.PerformClick()
+                     Assert.Equal("GI 1", g.TB_Loc.Text)
+                     g.Close()
+                     Assert.True(Frm.FrmBririzo.TabControl1.Enabled)
+                 End Sub)
+        Finally
+            CloseAll()
+        End Try
+    End Sub
+
+    ''' <summary>One S-record: type, address, data, with its count and checksum.</summary>
+    Private Shared Function Rec(ByVal t As Integer, ByVal addr As Integer, ByVal data As IEnumerable(Of Byte)) As String
+        Dim size = If(t = 0, 2, 3)
+        Dim b As New List(Of Byte) From {CByte(size + data.Count + 1)}
+        For k = size - 1 To 0 Step -1
+            b.Add(CByte((addr >> (8 * k)) And &HFF))
+        Next
+        b.AddRange(data)
+        b.Add(CByte(Not b.Sum(Function(x) CInt(x)) And &HFF))
+        Return "S" & t & String.Concat(b.Select(Function(x) x.ToString("X2")))
+    End Function
+
+    ' Boiler firmware: an .MHX chosen on the firmware tab goes to the checked unit (17, its mask),
+    ' the tab polls (43) while the board hands it on, and the unit then runs the new version.
+    <Fact>
+    Public Sub Boiler_FirmwareUpload()
+        Dim f = BoilerMaster()
+        Dim mhx = Path.Combine(TestEnv.Root, "FW0598AB_42.MHX")     ' the version shown is read from the name
+        File.WriteAllLines(mhx, {Rec(0, 0, "FW0598AB_42".Select(Function(c) CByte(AscW(c))))}.Concat(Enumerable.Range(0, 64).Select(
+            Function(k) Rec(2, &HF0000 + 16 * k, Enumerable.Range(0, 16).Select(Function(x) CByte((k + x) And &HFF))))).Concat({Rec(8, 0, {})}))
+        Try
+            OnUi(Sub()
+                     f.TabControl1.SelectedTab = f.TP6
+                     f.Activate()
+                     f.ListView1.Focus()                                      ' the user's click on the tab
+                     Assert.Equal(2, f.ListView1.Items.Count)              ' the master and its boiler
+                 End Sub)
+            PostUi(Sub() f.ButtonSelectFW.PerformClick())
+            AnswerFileDialog(Function() f.OpenFileDialog1, mhx)
+            Until(Function() f.LabelMHX.Text <> "", "firmware chosen")
+            OnUi(Sub()
+                     f.ListView1.Items(1).Checked = True
+                     Assert.True(f.ButtonInviaFW.Enabled)
+                 End Sub)
+            PostUi(Sub() f.ButtonInviaFW.PerformClick())
+            Answer(DialogResult.OK)                                       ' confirm the upload
+            Assert.Equal(OnUi(Function() QWE(146)), Answer(DialogResult.OK, 60))
+            OnUi(Sub()
+                     f.TabControl1.SelectedTab = f.TP1
+                     f.B_LeggiGenerale.PerformClick()
+                 End Sub)
+            Until(Function() Not NoClose, "general read", 20)
+            OnUi(Sub() Assert.Equal("4.2", f.DGV_Ind("FW", 1).Value))
         Finally
             CloseAll()
         End Try

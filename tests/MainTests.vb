@@ -56,31 +56,6 @@ Public Class MainTests
         Return p
     End Function
 
-    ''' <summary>
-    ''' Opens the main window on DirDB as the user does: the first time by starting it, later
-    ''' through Info → Cambia cartella DB; FrmSelectFolder is answered with the folder.
-    ''' </summary>
-    Private Shared Sub Start()
-        Dim dir = VarGlobal.DirDB, started = False
-        If OnUi(Function() Frm.Form1.Visible) Then
-            OnUi(Sub() VarGlobal.DirDB = "")
-            PostUi(Sub()
-                       Frm.Form1.SmnuChangeFolderDB.PerformClick()
-                       started = True
-                   End Sub)
-        Else
-            OnUi(Sub() AddHandler Frm.Form1.Shown, Sub() started = True)       ' after Form1_Shown
-            PostUi(Sub() Frm.Form1.Show())
-        End If
-        Assert.True(WaitFor(Function() FindForm("FrmSelectFolder") IsNot Nothing AndAlso FindForm("FrmSelectFolder").Visible))
-        OnUi(Sub()
-                 Frm.FrmSelectFolder.TB1.Text = dir
-                 Frm.FrmSelectFolder.ButtonOK.PerformClick()
-             End Sub)
-        ' The list is read once the dialog has returned: until then the grid is the last folder's.
-        Assert.True(WaitFor(Function() started))
-    End Sub
-
     Private Shared Function Loaded(ByVal rows As Integer) As Boolean
         Return WaitFor(Function() Frm.Form1.DGV.RowCount = rows AndAlso Frm.Form1.DGV.Enabled AndAlso Frm.Form1.MenuStrip1.Enabled)
     End Function
@@ -94,12 +69,6 @@ Public Class MainTests
     Private Shared Function RowOf(ByVal c2 As String) As Integer
         Return OnUi(Function() Frm.Form1.DGV.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("C2").Value = c2).Index)
     End Function
-
-    ''' <summary>A left double click on the row, as the grid raises it.</summary>
-    Private Shared Sub DoubleClick(ByVal row As Integer)
-        Frm.Form1.DGV.CurrentCell = Frm.Form1.DGV("C1", row)
-        Frm.Form1.DGV_CellMouseDoubleClick(Frm.Form1.DGV, New DataGridViewCellMouseEventArgs(0, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)))
-    End Sub
 
     ''' <summary>Fills in and confirms the file dialog that the form has open.</summary>
     Private Shared Sub AnswerFileDialog(ByVal dialog As Func(Of FileDialog), ByVal file As String)
@@ -134,7 +103,7 @@ Public Class MainTests
         Plant("1111111", "0000001", 1, "Scuola")
         Plant("2222222", "0000002", 2, "Ospedale")
         File.WriteAllText(Path.Combine(VarGlobal.DirDB, "rotto.sdf"), "not a database")
-        Start()
+        ShowMain()
         Assert.Contains(SetMenu.QWE(256) & "rotto.sdf", Answer(DialogResult.OK))   ' the unreadable file is reported
         Assert.True(Loaded(2))
         Assert.Equal("1111111/0000001 2222222/0000002", Shown())
@@ -151,7 +120,7 @@ Public Class MainTests
 
     <Fact>
     Public Sub NewPlant_FromTheTemplate_OpensIt_AndATakenNameIsRefused()
-        Start()                                                    ' an empty folder: the grid shrinks to its header
+        ShowMain()                                                    ' an empty folder: the grid shrinks to its header
         Assert.True(Loaded(0))
         Plant("1111111", "0000001", 1, "Scuola")
         OnUi(Sub()
@@ -196,7 +165,7 @@ Public Class MainTests
         Dim db = Plant("2222222", "0000002", 2, "Ospedale")
         Dim xml = Path.Combine(VarGlobal.DirTemp, "2222222_0000002.xml")
         File.WriteAllText(xml, "")
-        Start()
+        ShowMain()
         Assert.True(Loaded(2))
         OnUi(Sub() Frm.Form1.DGV.CurrentCell = Frm.Form1.DGV("C1", RowOf("0000002")))
         PostUi(Sub() Frm.Form1.smnuDelete.PerformClick())
@@ -213,7 +182,7 @@ Public Class MainTests
     Public Sub OpenPlant_HonoursTheBusyMarker_AndConvertsAnOldLayout()
         Dim db = Plant("5555555", "0000005", 1, "Vecchio")
         Exec(db, "ALTER TABLE TabAnagraficaMaster DROP COLUMN LAN_AbilWiFi2")
-        Start()
+        ShowMain()
         Assert.True(Loaded(1))
         ' Another session holds the plant: its marker counter moves, so the plant is not opened.
         Dim marker = Path.Combine(VarGlobal.DirDB, "bsy", "5555555_0000005")
@@ -227,13 +196,13 @@ Public Class MainTests
                                                       File.WriteAllText(marker, n.ToString)
                                                   Loop Until stopWriter.WaitOne(300)
                                               End Sub)
-        PostUi(Sub() DoubleClick(0))
+        PostUi(Sub() DoubleClickPlant(0))
         Dim msg = Answer(DialogResult.OK)
         stopWriter.Set() : writer.Wait()
         Assert.Contains(SetMenu.QWE(616), msg)
         Assert.False(OnUi(Function() IsOpen("FrmInstallazione")))
         ' A marker left behind (its counter stands still) is cleared, and the plant opens converted.
-        PostUi(Sub() DoubleClick(0))
+        PostUi(Sub() DoubleClickPlant(0))
         Assert.True(WaitFor(Function() IsOpen("FrmInstallazione"), 15))
         Try
             Assert.Equal(1L, CLng(Exec(db, "SELECT COUNT(*) FROM pragma_table_info('TabAnagraficaMaster') WHERE name = 'LAN_AbilWiFi2'")))
@@ -258,7 +227,7 @@ Public Class MainTests
         ' The failing file's installation table holds a key twice, which the program's data set refuses.
         Exec(bad, "UPDATE TabDB SET Versione = 52; CREATE TABLE T AS SELECT * FROM TabInstallazione; DROP TABLE TabInstallazione;" &
                   "CREATE TABLE TabInstallazione AS SELECT * FROM T UNION ALL SELECT * FROM T; DROP TABLE T")
-        Start()
+        ShowMain()
         Dim ask = Answer(DialogResult.Yes)
         Assert.Contains(SetMenu.QWE(48), ask)
         Assert.Contains("3333333_0000003", ask)
@@ -281,7 +250,7 @@ Public Class MainTests
         Plant("1111111", "0000001", 1, "Scuola")
         Plant("2222222", "0000002", 2, "Ospedale")
         Plant("1122334", "0000003", 3, "Scuola media")
-        Start()
+        ShowMain()
         Assert.True(Loaded(3))
         Dim f = OnUi(Function() Frm.Form1)        ' default instances are per thread
         OnUi(Sub()
@@ -332,7 +301,7 @@ Public Class MainTests
     Public Sub ColumnsAndExport_TheCsvHoldsTheVisibleRowsAndColumns()
         Plant("1111111", "0000001", 1, "Scuola")
         Plant("2222222", "0000002", 2, "Ospedale")
-        Start()
+        ShowMain()
         Assert.True(Loaded(2))
         Dim f = OnUi(Function() Frm.Form1)        ' default instances are per thread
         Dim csv = Path.Combine(TestEnv.Root, "impianti.csv")
@@ -364,7 +333,7 @@ Public Class MainTests
 
     <Fact>
     Public Sub Language_SwitchReloadsTheOpenForms_AndIsSaved()
-        Start()
+        ShowMain()
         Assert.True(Loaded(0))
         ' A second language beside the shipped one: the same file with every text marked.
         Dim lng = Path.Combine(TestEnv.Root, "Languages"), shipped = VarGlobal.DirLNG
@@ -402,7 +371,7 @@ Public Class MainTests
     <Fact>
     Public Sub Info_RegistrationShowsOnly_FixDBRunsOnTheChosenFile_AndTheFolderChanges()
         Dim db = Plant("1111111", "0000001", 1, "Scuola")
-        Start()
+        ShowMain()
         Assert.True(Loaded(1))
         Dim f = OnUi(Function() Frm.Form1)        ' default instances are per thread
         PostUi(Sub() f.SmnuInfo.PerformClick())
@@ -427,14 +396,14 @@ Public Class MainTests
         VarGlobal.DirDB = Path.Combine(TestEnv.Root, "Altri")
         Directory.CreateDirectory(VarGlobal.DirDB)
         Plant("2222222", "0000002", 2, "Ospedale")
-        Start()
+        ShowMain()
         Assert.True(Loaded(1))
         Assert.Equal("2222222/0000002", Shown())
     End Sub
 
     <Fact>
     Public Sub NewConfiguration_CaldaiaAndGestioneImpianto_OpenOffline()
-        Start()
+        ShowMain()
         Assert.True(Loaded(0))
         For Each c In {Tuple.Create(Of Func(Of ToolStripMenuItem), String)(Function() Frm.Form1.ssmnuCaldaia, "FrmCaldaiaL1"),
                        Tuple.Create(Of Func(Of ToolStripMenuItem), String)(Function() Frm.Form1.ssmnuGestioneImpianto, "FrmGestioneImpianto")}

@@ -142,6 +142,49 @@ Public Module TestEnv
         BoardSh("--state """ & state & """ " & options)
     End Sub
 
+    ''' <summary>
+    ''' Shows the main window on the test's DB folder, or changes to that folder through its menu when
+    ''' it is shown, and returns once the plant list is read from there (the folder dialog has returned,
+    ''' after Form1_Shown on the first show): until then the grid is the last folder's.
+    ''' </summary>
+    ''' <summary>The program's default form instances of the thread that asks (the UI thread's in OnUi).</summary>
+    Private ReadOnly Property Frm As Global.lorvaDex.My.MyProject.MyForms
+        Get
+            Return Global.lorvaDex.My.MyProject.Forms
+        End Get
+    End Property
+
+    Public Sub ShowMain()
+        Dim dir = lorvaDex.VarGlobal.DirDB, started = False
+        If OnUi(Function() Frm.Form1.Visible) Then
+            OnUi(Sub() lorvaDex.VarGlobal.DirDB = "")
+            PostUi(Sub()
+                       Frm.Form1.SmnuChangeFolderDB.PerformClick()
+                       started = True
+                   End Sub)
+        Else
+            OnUi(Sub() AddHandler Frm.Form1.Shown, Sub() started = True)
+            PostUi(Sub() Frm.Form1.Show())
+        End If
+        Assert.True(WaitFor(Function() FindForm("FrmSelectFolder") IsNot Nothing AndAlso FindForm("FrmSelectFolder").Visible))
+        OnUi(Sub()
+                 Frm.FrmSelectFolder.TB1.Text = dir
+                 Frm.FrmSelectFolder.ButtonOK.PerformClick()
+             End Sub)
+        Assert.True(WaitFor(Function() started))
+    End Sub
+
+    ''' <summary>Raises a control event through its protected On... method, as the user's action does.</summary>
+    Public Sub Raise(ByVal c As Control, ByVal onEvent As String, ByVal e As EventArgs)
+        c.GetType.GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType}, Nothing).Invoke(c, {e})
+    End Sub
+
+    ''' <summary>A left double click on a row of the main window's plant list, as the grid raises it (on the UI thread).</summary>
+    Public Sub DoubleClickPlant(ByVal row As Integer)
+        Frm.Form1.DGV.CurrentCell = Frm.Form1.DGV("C1", row)
+        Frm.Form1.DGV_CellMouseDoubleClick(Frm.Form1.DGV, New DataGridViewCellMouseEventArgs(0, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)))
+    End Sub
+
     ''' <summary>Copies the shipped template database into DirDB under the plant's file name.</summary>
     Public Function NewPlantFile(ByVal idInst As String, ByVal idMaster As String) As String
         Dim name = idInst & "_" & idMaster & ".sdf"

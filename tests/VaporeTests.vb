@@ -60,23 +60,8 @@ Public Class VaporeTests
     ''' ends the program); later tests point it at their folder through its "change DB folder" menu.
     ''' </summary>
     Private Shared Sub StartMain(ByVal rows As Integer)
-        Dim dir = VarGlobal.DirDB, listed = True
-        If OnUi(Function() Frm.Form1.Visible) Then
-            listed = False      ' the grid still shows the last folder until the menu's reload is over
-            OnUi(Sub() VarGlobal.DirDB = "")
-            PostUi(Sub()
-                       Frm.Form1.SmnuChangeFolderDB.PerformClick()
-                       listed = True
-                   End Sub)
-        Else
-            PostUi(Sub() Frm.Form1.Show())
-        End If
-        Assert.True(WaitFor(Function() FindForm("FrmSelectFolder") IsNot Nothing AndAlso FindForm("FrmSelectFolder").Visible))
-        OnUi(Sub()
-                 Frm.FrmSelectFolder.TB1.Text = dir
-                 Frm.FrmSelectFolder.ButtonOK.PerformClick()
-             End Sub)
-        Assert.True(WaitFor(Function() listed AndAlso Frm.Form1.DGV.RowCount = rows AndAlso Frm.Form1.DGV.Enabled))
+        ShowMain()
+        Assert.True(WaitFor(Function() Frm.Form1.DGV.RowCount = rows AndAlso Frm.Form1.DGV.Enabled))
     End Sub
 
     ''' <summary>
@@ -87,10 +72,7 @@ Public Class VaporeTests
     Private Shared Sub OpenSteamMaster(Optional ByVal slaves As Boolean = False, Optional ByVal board As String = Nothing, Optional ByVal seed As Action = Nothing)
         NewSteamPlant(slaves, seed)
         StartMain(1)
-        OnUi(Sub()
-                 Frm.Form1.DGV.CurrentCell = Frm.Form1.DGV(0, 0)
-                 Frm.Form1.DGV_CellMouseDoubleClick(Frm.Form1.DGV, New DataGridViewCellMouseEventArgs(0, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)))
-             End Sub)
+        OnUi(Sub() DoubleClickPlant(0))
         Assert.True(WaitFor(Function() FindForm("FrmInstallazione") IsNot Nothing))
         If board Is Nothing Then
             OnUi(Sub()
@@ -125,11 +107,6 @@ Public Class VaporeTests
         Next
         If Not WaitFor(Function() done, 60) Then Assert.Equal("", AnswerMessageBox(DialogResult.Cancel, 1))
         If err IsNot Nothing Then Throw New Exception(err.ToString)
-    End Sub
-
-    ''' <summary>Raises a control event through its protected On... method, as the user's action does.</summary>
-    Private Shared Sub Raise(ByVal c As Control, ByVal onEvent As String, ByVal e As EventArgs)
-        c.GetType.GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType}, Nothing).Invoke(c, {e})
     End Sub
 
     ''' <summary>A left click on a grid cell.</summary>
@@ -243,7 +220,7 @@ Public Class VaporeTests
                  End Sub)
             PostUi(Sub() ClickCell(Frm.FrmVaporeL1.DGV_Ind, "C_Delete", 4))
             Assert.NotNull(AnswerMessageBox(DialogResult.Yes))
-            Assert.Equal("8 8 9 6", types())
+            Assert.True(WaitFor(Function() types() = "8 8 9 6"), types())      ' the delete runs once the box is closed
             Run(Function() Frm.FrmVaporeL1.B_Leggi, DialogResult.Yes)
             Assert.Equal("8 8 9 6 10", types())
         Finally

@@ -23,12 +23,6 @@ Public Class BririzoTests
         TestEnv.InitFolders()
     End Sub
 
-    Private Shared ReadOnly Property Frm As Global.lorvaDex.My.MyProject.MyForms
-        Get
-            Return Global.lorvaDex.My.MyProject.Forms
-        End Get
-    End Property
-
     ''' <summary>
     ''' A Bririzo plant file as FrmInstallazione leaves it once its master is a Bririzo master; with
     ''' units as the master's address list reports them: 1 metering, 2 climate, 3 M-Bus meter.
@@ -307,17 +301,6 @@ Public Class BririzoTests
         Finally
             CloseAll()
         End Try
-    End Sub
-
-    ''' <summary>Fills in and confirms the file dialog that dlg has open.</summary>
-    Private Shared Sub AnswerFileDialog(ByVal dialog As Func(Of FileDialog), ByVal path As String)
-        Dim t = GetType(FileDialog), bf = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-        Assert.True(WaitFor(Function() Application.OpenForms.Cast(Of Form).Any(Function(x) x.GetType.Name = "DialogForm" AndAlso x.Visible)))
-        OnUi(Sub()
-                 Dim dlg = dialog()
-                 CType(t.GetField("fileNameComboBox", bf).GetValue(dlg), ComboBox).Text = path
-                 t.GetMethod("OnClickOpenSaveButton", bf).Invoke(dlg, {Nothing, EventArgs.Empty})
-             End Sub)
     End Sub
 
     ' Forcing of the units (TP3): outputs on for a time (12), off (12), state read back (24).

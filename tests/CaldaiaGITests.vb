@@ -20,12 +20,6 @@ Public Class CaldaiaGITests
         CloseAll()
     End Sub
 
-    Private Shared ReadOnly Property Frm As Global.lorvaDex.My.MyProject.MyForms
-        Get
-            Return Global.lorvaDex.My.MyProject.Forms
-        End Get
-    End Property
-
     ''' <summary>
     ''' (Re)starts the stand-in board on the run folder the test run set up (BOARD_RUN), from the
     ''' given image: units ("ind1 ind2 type serial") and stored replies.
@@ -146,17 +140,6 @@ Public Class CaldaiaGITests
                  Frm.Form1.mnuFile.Enabled = True
                  Frm.Form1.mnuComDir.Enabled = True
                  Frm.Form1.mnuChiamateAut.Enabled = True
-             End Sub)
-    End Sub
-
-    ''' <summary>Fills in and confirms the file dialog the form has open (Mono's own dialog).</summary>
-    Private Shared Sub AnswerFileDialog(ByVal dialog As Func(Of FileDialog), ByVal path As String)
-        Dim t = GetType(FileDialog), bf = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-        Until(Function() Application.OpenForms.Cast(Of Form).Any(Function(x) x.GetType.Name = "DialogForm" AndAlso x.Visible), "w4")
-        OnUi(Sub()
-                 Dim dlg = dialog()
-                 CType(t.GetField("fileNameComboBox", bf).GetValue(dlg), ComboBox).Text = path
-                 t.GetMethod("OnClickOpenSaveButton", bf).Invoke(dlg, {Nothing, EventArgs.Empty})
              End Sub)
     End Sub
 

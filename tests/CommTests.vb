@@ -24,12 +24,6 @@ Public Class CommTests
              End Sub)
     End Sub
 
-    Private Shared ReadOnly Property Frm As Global.lorvaDex.My.MyProject.MyForms
-        Get
-            Return Global.lorvaDex.My.MyProject.Forms
-        End Get
-    End Property
-
 #Region "Stand-in board, plant"
 
     ''' <summary>A boiler master whose own unit (address 0,0) is of the given type.</summary>

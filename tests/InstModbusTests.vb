@@ -13,23 +13,6 @@ Public Class InstModbusTests
         OnUi(Sub() If REVFW_534 Is Nothing Then SetTabFirmware())    ' as Form1_Load does
     End Sub
 
-    Private Shared ReadOnly Property Frm As Global.lorvaDex.My.MyProject.MyForms
-        Get
-            Return Global.lorvaDex.My.MyProject.Forms
-        End Get
-    End Property
-
-    ''' <summary>Fills in and confirms the file dialog that dlg has open.</summary>
-    Private Shared Sub AnswerFileDialog(ByVal dialog As Func(Of FileDialog), ByVal path As String)
-        Dim t = GetType(FileDialog), bf = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-        Assert.True(WaitFor(Function() Application.OpenForms.Cast(Of Form).Any(Function(x) x.GetType.Name = "DialogForm" AndAlso x.Visible)), "no file dialog for " & path)
-        OnUi(Sub()
-                 Dim dlg = dialog()
-                 CType(t.GetField("fileNameComboBox", bf).GetValue(dlg), ComboBox).Text = path
-                 t.GetMethod("OnClickOpenSaveButton", bf).Invoke(dlg, {Nothing, EventArgs.Empty})
-             End Sub)
-    End Sub
-
     ''' <summary>Opens the offline map of the given type as Form1's "Nuova configurazione" menu does.</summary>
     Private Shared Sub OpenOffline(ByVal item As Func(Of ToolStripMenuItem))
         OnUi(Sub() item().PerformClick())

@@ -17,12 +17,6 @@ Public Class MainTests
         TestEnv.InitFolders()
     End Sub
 
-    Private Shared ReadOnly Property Frm As Global.lorvaDex.My.MyProject.MyForms
-        Get
-            Return Global.lorvaDex.My.MyProject.Forms
-        End Get
-    End Property
-
     ''' <summary>The program's assembly title, which names the window and the language ini.</summary>
     Private Shared ReadOnly Title As String = CType(Attribute.GetCustomAttribute(GetType(lorvaDex.Form1).Assembly, GetType(Reflection.AssemblyTitleAttribute)), Reflection.AssemblyTitleAttribute).Title
 
@@ -69,16 +63,6 @@ Public Class MainTests
     Private Shared Function RowOf(ByVal c2 As String) As Integer
         Return OnUi(Function() Frm.Form1.DGV.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("C2").Value = c2).Index)
     End Function
-
-    ''' <summary>Fills in and confirms the file dialog that the form has open.</summary>
-    Private Shared Sub AnswerFileDialog(ByVal dialog As Func(Of FileDialog), ByVal file As String)
-        Dim t = GetType(FileDialog), bf = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-        Assert.True(WaitFor(Function() Application.OpenForms.Cast(Of Form).Any(Function(x) x.GetType.Name = "DialogForm" AndAlso x.Visible)))
-        OnUi(Sub()
-                 CType(t.GetField("fileNameComboBox", bf).GetValue(dialog()), ComboBox).Text = file
-                 t.GetMethod("OnClickOpenSaveButton", bf).Invoke(dialog(), {Nothing, EventArgs.Empty})
-             End Sub)
-    End Sub
 
     ''' <summary>Answers the message box the program shows and returns its caption and text.</summary>
     Private Shared Function Answer(ByVal result As DialogResult) As String

@@ -148,7 +148,7 @@ Public Module TestEnv
     ''' after Form1_Shown on the first show): until then the grid is the last folder's.
     ''' </summary>
     ''' <summary>The program's default form instances of the thread that asks (the UI thread's in OnUi).</summary>
-    Private ReadOnly Property Frm As Global.lorvaDex.My.MyProject.MyForms
+    Friend ReadOnly Property Frm As Global.lorvaDex.My.MyProject.MyForms
         Get
             Return Global.lorvaDex.My.MyProject.Forms
         End Get
@@ -183,6 +183,17 @@ Public Module TestEnv
     Public Sub DoubleClickPlant(ByVal row As Integer)
         Frm.Form1.DGV.CurrentCell = Frm.Form1.DGV("C1", row)
         Frm.Form1.DGV_CellMouseDoubleClick(Frm.Form1.DGV, New DataGridViewCellMouseEventArgs(0, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)))
+    End Sub
+
+    ''' <summary>Fills in and confirms the file dialog that the form has open (Mono's own dialog).</summary>
+    Public Sub AnswerFileDialog(ByVal dialog As Func(Of FileDialog), ByVal path As String)
+        Dim t = GetType(FileDialog), bf = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Assert.True(WaitFor(Function() Application.OpenForms.Cast(Of Form).Any(Function(x) x.GetType.Name = "DialogForm" AndAlso x.Visible)), "no file dialog for " & path)
+        OnUi(Sub()
+                 Dim dlg = dialog()
+                 CType(t.GetField("fileNameComboBox", bf).GetValue(dlg), ComboBox).Text = path
+                 t.GetMethod("OnClickOpenSaveButton", bf).Invoke(dlg, {Nothing, EventArgs.Empty})
+             End Sub)
     End Sub
 
     ''' <summary>Copies the shipped template database into DirDB under the plant's file name.</summary>

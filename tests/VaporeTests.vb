@@ -17,12 +17,6 @@ Public Class VaporeTests
         TestEnv.InitFolders()
     End Sub
 
-    Private Shared ReadOnly Property Frm As Global.lorvaDex.My.MyProject.MyForms
-        Get
-            Return Global.lorvaDex.My.MyProject.Forms
-        End Get
-    End Property
-
     ''' <summary>A steam plant file as FrmInstallazione leaves it once its master is a steam master.</summary>
     Private Shared Sub NewSteamPlant(Optional ByVal slaves As Boolean = False, Optional ByVal seed As Action = Nothing)
         Dim name = TestEnv.NewPlantFile(Inst, Mst)

@@ -848,8 +848,7 @@ Public Class CaldaiaGITests
                      f.TabControl1.SelectedTab = f.TP1
                      f.B_LeggiGenerale.PerformClick()
                  End Sub)
-            Until(Function() Not NoClose, "general read", 20)
-            OnUi(Sub() Assert.Equal("4.2", f.DGV_Ind("FW", 1).Value))
+            Until(Function() f.DGV_Ind.RowCount > 1 AndAlso CStr(f.DGV_Ind("FW", 1).Value) = "4.2", "general read: boiler 1 at 4.2", 20)   ' the read runs on after the click
         Finally
             CloseAll()
         End Try

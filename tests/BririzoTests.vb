@@ -74,7 +74,7 @@ Public Class BririzoTests
                 StartBoard(board)
                 PostUi(Sub() Frm.FrmInstallazione.ButtonMaster.PerformClick())
             End If
-            Assert.True(WaitFor(Function() IsOpen("FrmBririzo") AndAlso Frm.FrmBririzo.Visible, 20))
+            If Not WaitFor(Function() IsOpen("FrmBririzo") AndAlso Frm.FrmBririzo.Visible, 20) Then Assert.True(False, "master window (open: " & OpenWindows() & ")")
         Catch
             CloseAll()
             Throw
@@ -572,7 +572,7 @@ Public Class BririzoTests
             Assert.True(WaitFor(Function() Frm.FrmBririzo.Label1.Text = "3.2.5" AndAlso Frm.FrmBririzo.ButtonInviaFW.Enabled))
             OnUi(Sub() Frm.FrmBririzo.DGV_FW(1, 0).Value = CheckState.Checked)
             Run(Function() Frm.FrmBririzo.ButtonInviaFW, DialogResult.OK, DialogResult.OK)
-            OnUi(Sub() Assert.True(Frm.FrmBririzo.ButtonInviaFW.Enabled))
+            Assert.True(WaitFor(Function() Frm.FrmBririzo.ButtonInviaFW.Enabled))    ' once the timer's closing message has returned
             OnUi(Sub() Frm.FrmBririzo.TabControl1.SelectedTab = Frm.FrmBririzo.TP1)
             Run(Function() Frm.FrmBririzo.B_LeggiGenerale)
             OnUi(Sub() Assert.Equal("3.2.5", CStr(Frm.FrmBririzo.DGV_Ind("FWSlave", 1).Value)))

@@ -13,6 +13,7 @@ Public Class CaldaiaGITests
 
     Public Sub New()
         TestEnv.InitFolders()
+        CloseAll()                                          ' what a test of another class left
     End Sub
 
     ''' <summary>After each test, also one that failed before its own Finally.</summary>
@@ -112,11 +113,6 @@ Public Class CaldaiaGITests
     Private Shared Sub Until(ByVal cond As Func(Of Boolean), ByVal what As String, Optional ByVal seconds As Double = 10)
         If Not WaitFor(cond, seconds) Then Assert.True(False, what & " (open: " & OpenWindows() & ")")
     End Sub
-
-    ''' <summary>The open windows and the text of any message box, for a failed wait.</summary>
-    Private Shared Function OpenWindows() As String
-        Return OnUi(Function() String.Join("; ", Application.OpenForms.Cast(Of Form).Select(Function(f) f.GetType.Name & " " & CStr(If(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f), "")))))
-    End Function
 
     ''' <summary>
     ''' Leaves the program as a new start finds it: the unit windows and the plant record closed
@@ -611,15 +607,28 @@ Public Class CaldaiaGITests
         Until(Function() Frm.Form1.mnuComDir.Enabled, "main window")
     End Sub
 
+    ''' <summary>
+    ''' Clicks "Comunicazione diretta" and confirms its question; the function given back tells when
+    ''' the click's work is done (the timer it starts may still run from an earlier test's window).
+    ''' </summary>
+    Private Shared Function ClickComDir() As Func(Of Boolean)
+        Dim done = False
+        PostUi(Sub()
+                   Frm.Form1.mnuComDir.PerformClick()
+                   done = True
+               End Sub)
+        Answer(DialogResult.OK)
+        Return Function() done
+    End Function
+
     ' Direct connection to a boiler (22, 10, then 10 and 9 at load): the board's configuration is
     ' shown without a plant file; closing gives the main window back and closes the port.
     <Fact>
     Public Sub Boiler_DirectConnection()
         Board(2, 3)
         StartMain()
-        PostUi(Sub() Frm.Form1.mnuComDir.PerformClick())
-        Answer(DialogResult.OK)
-        Until(Function() IsOpen("FrmCaldaiaL1") AndAlso Frm.Form1.TimerConnDir.Enabled, "boiler window", 20)        ' the connection's work done
+        Dim done = ClickComDir()
+        Until(Function() done() AndAlso IsOpen("FrmCaldaiaL1"), "boiler window", 20)
         OnUi(Sub()
                  Dim f = Frm.FrmCaldaiaL1
                  Assert.True(CONN_DIR)
@@ -639,9 +648,8 @@ Public Class CaldaiaGITests
     Public Sub GI_DirectConnection()
         Board(2, 4)
         StartMain()
-        PostUi(Sub() Frm.Form1.mnuComDir.PerformClick())
-        Answer(DialogResult.OK)
-        Until(Function() IsOpen("FrmGestioneImpianto") AndAlso Frm.Form1.TimerConnDir.Enabled, "plant controller window", 20)
+        Dim done = ClickComDir()
+        Until(Function() done() AndAlso IsOpen("FrmGestioneImpianto"), "plant controller window", 20)
         OnUi(Sub()
                  Assert.True(Frm.Form1.ConnDirGI_OK)
                  Assert.Equal("0", Frm.FrmGestioneImpianto.Label_I2.Text)
@@ -844,6 +852,7 @@ Public Class CaldaiaGITests
             PostUi(Sub() f.ButtonInviaFW.PerformClick())
             Answer(DialogResult.OK)                                       ' confirm the upload
             Assert.Equal(OnUi(Function() QWE(146)), Answer(DialogResult.OK, 60))
+            Until(Function() Not Tx_Fw_InProgress, "upload ended")          ' once the closing message has returned
             OnUi(Sub()
                      f.TabControl1.SelectedTab = f.TP1
                      f.B_LeggiGenerale.PerformClick()

@@ -124,9 +124,13 @@ Public Class CommTests
         OnUi(Sub() Functions.DisConnectDB())
         StartBoard(Board(3))
         Try
-            PostUi(Sub() Frm.Form1.mnuComDir.PerformClick())
+            Dim done = False
+            PostUi(Sub()
+                       Frm.Form1.mnuComDir.PerformClick()
+                       done = True
+                   End Sub)
             AnswerMessageBox(DialogResult.OK)                    ' connect the board to the USB port
-            Assert.True(WaitFor(Function() IsOpen("FrmCaldaiaL1") AndAlso Frm.Form1.TimerConnDir.Enabled, 20))   ' connected, watching the adapter
+            Assert.True(WaitFor(Function() done AndAlso IsOpen("FrmCaldaiaL1") AndAlso Frm.Form1.TimerConnDir.Enabled, 20))   ' connected, watching the adapter
             OnUi(Sub()
                      Assert.True(CONN_DIR)
                      Assert.True(DB_Exist)

@@ -60,6 +60,11 @@ Public Module TestEnv
                     End Function)
     End Function
 
+    ''' <summary>The open windows and the text of any message box, for a failed wait.</summary>
+    Public Function OpenWindows() As String
+        Return OnUi(Function() String.Join("; ", Application.OpenForms.Cast(Of Form).Select(Function(f) f.GetType.Name & " " & CStr(If(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f), "")))))
+    End Function
+
     ''' <summary>Waits for a modal message box (any dialog whose type is a message box) and answers it.</summary>
     Public Function AnswerMessageBox(ByVal result As DialogResult, Optional ByVal seconds As Double = 10) As String
         Dim text As String = Nothing
@@ -171,7 +176,8 @@ Public Module TestEnv
                  Frm.FrmSelectFolder.TB1.Text = dir
                  Frm.FrmSelectFolder.ButtonOK.PerformClick()
              End Sub)
-        Assert.True(WaitFor(Function() started))
+        ' On the first show the read may stop at a message box (an unreadable file), which the test answers.
+        Assert.True(WaitFor(Function() started OrElse Application.OpenForms.Cast(Of Form).Any(Function(f) f.GetType.Name.Contains("MessageBox"))))
     End Sub
 
     ''' <summary>Raises a control event through its protected On... method, as the user's action does.</summary>

@@ -508,6 +508,7 @@ Public Class VaporeTests
                  End Sub)
             Run(Function() Frm.FrmVaporeL1.ButtonInviaFW)
             Assert.NotNull(AnswerMessageBox(DialogResult.OK, 120))
+            Assert.True(WaitFor(Function() Not Tx_Fw_InProgress))              ' once the closing message has returned
             OnUi(Sub() Frm.FrmVaporeL1.TabControl1.SelectedTab = Frm.FrmVaporeL1.TP_Configurazione)
             Run(Function() Frm.FrmVaporeL1.ButtonL)
             Assert.NotEqual("1.0.26", OnUi(Function() Frm.FrmVaporeL1.L_FWB.Text))

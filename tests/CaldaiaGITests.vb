@@ -815,18 +815,6 @@ Public Class CaldaiaGITests
         End Try
     End Sub
 
-    ''' <summary>One S-record: type, address, data, with its count and checksum.</summary>
-    Private Shared Function Rec(ByVal t As Integer, ByVal addr As Integer, ByVal data As IEnumerable(Of Byte)) As String
-        Dim size = If(t = 0, 2, 3)
-        Dim b As New List(Of Byte) From {CByte(size + data.Count + 1)}
-        For k = size - 1 To 0 Step -1
-            b.Add(CByte((addr >> (8 * k)) And &HFF))
-        Next
-        b.AddRange(data)
-        b.Add(CByte(Not b.Sum(Function(x) CInt(x)) And &HFF))
-        Return "S" & t & String.Concat(b.Select(Function(x) x.ToString("X2")))
-    End Function
-
     ' Boiler firmware: an .MHX chosen on the firmware tab goes to the checked unit (17, its mask),
     ' the tab polls (43) while the board hands it on, and the unit then runs the new version.
     <Fact>

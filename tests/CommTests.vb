@@ -232,18 +232,6 @@ Public Class CommTests
 
 #Region "Firmware"
 
-    ''' <summary>One S-record: type, address, data, with its count and checksum.</summary>
-    Private Shared Function Rec(ByVal t As Integer, ByVal addr As Long, ByVal data As IEnumerable(Of Byte)) As String
-        Dim size = If(t = 0 OrElse t = 1 OrElse t = 9, 2, If(t = 2 OrElse t = 8, 3, 4))
-        Dim b As New List(Of Byte) From {CByte(size + data.Count + 1)}
-        For k = size - 1 To 0 Step -1
-            b.Add(CByte((addr >> (8 * k)) And &HFF))
-        Next
-        b.AddRange(data)
-        b.Add(CByte(Not b.Sum(Function(x) CInt(x)) And &HFF))
-        Return "S" & t & String.Concat(b.Select(Function(x) x.ToString("X2")))
-    End Function
-
     Private Shared Function Ascii(ByVal s As String) As Byte()
         Return s.Select(Function(c) CByte(AscW(c))).ToArray
     End Function

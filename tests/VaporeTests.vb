@@ -471,18 +471,6 @@ Public Class VaporeTests
              End Sub)
     End Sub
 
-    ''' <summary>One S-record: type, address, data, with its count and checksum.</summary>
-    Private Shared Function Rec(ByVal t As Integer, ByVal addr As Long, ByVal data As IEnumerable(Of Byte)) As String
-        Dim size = If(t = 0 OrElse t = 1 OrElse t = 9, 2, 3)
-        Dim b As New List(Of Byte) From {CByte(size + data.Count + 1)}
-        For k = size - 1 To 0 Step -1
-            b.Add(CByte((addr >> (8 * k)) And &HFF))
-        Next
-        b.AddRange(data)
-        b.Add(CByte(Not b.Sum(Function(x) CInt(x)) And &HFF))
-        Return "S" & t & String.Concat(b.Select(Function(x) x.ToString("X2")))
-    End Function
-
     ' Firmware: a steam firmware (.SREC named FW0766A…) is picked, the boards to update are ticked
     ' in the list of steam units (the master itself here) and sent with the board mask (0x11); the
     ' board takes the new version.

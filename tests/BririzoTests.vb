@@ -380,6 +380,24 @@ Public Class BririzoTests
         End Try
     End Sub
 
+    ''' <summary>Edits the climate unit's configuration into a valid one (date, set points) and saves it.</summary>
+    Private Shared Sub SaveClimaConfig(ByVal f As FrmClima)
+        f.ButtonM.PerformClick()
+        f.BL1.BackColor = Color.Lime
+        f.DTP1.Value = #3/1/2024#
+        f.DTP1.Value = #3/1/2024#
+        f.NUD1.Value = 45
+        f.NUD2.Value = 2
+        f.ButtonS.PerformClick()
+    End Sub
+
+    ''' <summary>Comunicazione diretta to the metering unit on the port; returns once its window has read it.</summary>
+    Private Shared Sub OpenContabDirect()
+        PostUi(Sub() Frm.Form1.mnuComDir.PerformClick())
+        Assert.NotNull(AnswerMessageBox(DialogResult.OK))
+        Assert.True(WaitFor(Function() IsOpen("FrmContabilizzazione") AndAlso Frm.FrmContabilizzazione.Visible AndAlso Not Seriale.SendingCommand, 20))
+    End Sub
+
     ''' <summary>Opens the window of the unit on row r of the address table, as its link does.</summary>
     Private Shared Sub OpenUnit(ByVal r As Integer, ByVal name As String)
         OnUi(Sub() ClickCell(Frm.FrmBririzo.DGV_Ind, "IndSlave1", r))
@@ -438,13 +456,7 @@ Public Class BririzoTests
             OpenUnit(1, "FrmClima")
             OnUi(Sub()
                      Dim f = Frm.FrmClima
-                     f.ButtonM.PerformClick()
-                     f.BL1.BackColor = Color.Lime
-                     f.DTP1.Value = #3/1/2024#
-                     f.DTP1.Value = #3/1/2024#
-                     f.NUD1.Value = 45
-                     f.NUD2.Value = 2
-                     f.ButtonS.PerformClick()
+                     SaveClimaConfig(f)
                      Assert.Equal("", String.Join(",", {f.LabelDate, f.LB2, f.LB11, f.NUD1, f.NUD2, f.NUD3, f.NUD4, f.NUD5, f.NUD6, f.NUD7, f.NUD8, f.NUD15, f.NUD16, f.DUDT}.Where(Function(c) c.BackColor = Color.Red).Select(Function(c) c.Name & "=" & c.Text)))
                      Assert.False(f.ButtonS.Enabled)
                      f.TabControl1.SelectedTab = f.TP3
@@ -476,9 +488,7 @@ Public Class BririzoTests
         ShowMain(0)
         StartBoard("<board matricola=""0000077"" masterType=""1"" device=""1"" fw=""2.1"" />")
         Try
-            PostUi(Sub() Frm.Form1.mnuComDir.PerformClick())
-            Assert.NotNull(AnswerMessageBox(DialogResult.OK))
-            Assert.True(WaitFor(Function() IsOpen("FrmContabilizzazione") AndAlso Frm.FrmContabilizzazione.Visible AndAlso Not Seriale.SendingCommand, 20))
+            OpenContabDirect()
             OnUi(Sub()
                      Assert.True(CONN_DIR)
                      Assert.Equal("0000077", Frm.FrmContabilizzazione.TB4.Text)
@@ -783,13 +793,7 @@ Public Class BririzoTests
             OpenUnit(1, "FrmClima")
             OnUi(Sub()
                      Dim f = Frm.FrmClima
-                     f.ButtonM.PerformClick()
-                     f.BL1.BackColor = Color.Lime
-                     f.DTP1.Value = #3/1/2024#
-                     f.DTP1.Value = #3/1/2024#
-                     f.NUD1.Value = 45
-                     f.NUD2.Value = 2
-                     f.ButtonS.PerformClick()
+                     SaveClimaConfig(f)
                      f.TabControl1.SelectedTab = f.TP3
                      Assert.Same(f.TP3, f.TabControl1.SelectedTab)
                  End Sub)
@@ -824,9 +828,7 @@ Public Class BririzoTests
         ShowMain(0)
         StartBoard("<board matricola=""0000077"" masterType=""1"" device=""1"" fw=""2.1"" />")
         Try
-            PostUi(Sub() Frm.Form1.mnuComDir.PerformClick())
-            Assert.NotNull(AnswerMessageBox(DialogResult.OK))
-            Assert.True(WaitFor(Function() IsOpen("FrmContabilizzazione") AndAlso Frm.FrmContabilizzazione.Visible AndAlso Not Seriale.SendingCommand, 20))
+            OpenContabDirect()
             OnUi(Sub()
                      Dim f = Frm.FrmContabilizzazione
                      f.TabControl1.SelectedTab = f.TP4

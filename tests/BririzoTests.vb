@@ -89,16 +89,12 @@ Public Class BririzoTests
 
     ''' <summary>Presses a button that talks to the board, answers its questions in turn and waits until it is over.</summary>
     Private Shared Sub Run(ByVal b As Func(Of Button), ParamArray answers As DialogResult())
-        Dim done = False
         Assert.True(WaitFor(Function() Not Seriale.SendingCommand, 60))
-        PostUi(Sub()
-                   b().PerformClick()
-                   done = True
-               End Sub)
+        Dim done = PostUi(Sub() b().PerformClick())
         For Each a In answers
             Assert.NotNull(AnswerMessageBox(a, 30))
         Next
-        If Not WaitFor(Function() done, 60) Then Assert.Equal("", OnUi(Function() String.Join("|", Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name.Contains("MessageBox")).Select(Function(x) CStr(x.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(x))))))
+        If Not WaitFor(done, 60) Then Assert.Equal("", OnUi(Function() String.Join("|", Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name.Contains("MessageBox")).Select(Function(x) CStr(x.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(x))))))
     End Sub
 
     ''' <summary>LEGGI: the address table as the master has it.</summary>

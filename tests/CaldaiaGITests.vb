@@ -101,13 +101,9 @@ Public Class CaldaiaGITests
     ''' command's work is over.
     ''' </summary>
     Private Shared Sub ClickAnswered(ByVal click As Action, ByVal result As DialogResult, ByVal what As String)
-        Dim done = False
-        PostUi(Sub()
-                   click()
-                   done = True
-               End Sub)
+        Dim done = PostUi(click)
         Answer(result)
-        Until(Function() done, what, 20)
+        Until(done, what, 20)
     End Sub
 
     Private Shared Sub Until(ByVal cond As Func(Of Boolean), ByVal what As String, Optional ByVal seconds As Double = 10)
@@ -612,13 +608,9 @@ Public Class CaldaiaGITests
     ''' the click's work is done (the timer it starts may still run from an earlier test's window).
     ''' </summary>
     Private Shared Function ClickComDir() As Func(Of Boolean)
-        Dim done = False
-        PostUi(Sub()
-                   Frm.Form1.mnuComDir.PerformClick()
-                   done = True
-               End Sub)
+        Dim done = PostUi(Sub() Frm.Form1.mnuComDir.PerformClick())
         Answer(DialogResult.OK)
-        Return Function() done
+        Return done
     End Function
 
     ' Direct connection to a boiler (22, 10, then 10 and 9 at load): the board's configuration is

@@ -124,13 +124,9 @@ Public Class CommTests
         OnUi(Sub() Functions.DisConnectDB())
         StartBoard(Board(3))
         Try
-            Dim done = False
-            PostUi(Sub()
-                       Frm.Form1.mnuComDir.PerformClick()
-                       done = True
-                   End Sub)
+            Dim done = PostUi(Sub() Frm.Form1.mnuComDir.PerformClick())
             AnswerMessageBox(DialogResult.OK)                    ' connect the board to the USB port
-            Assert.True(WaitFor(Function() done AndAlso IsOpen("FrmCaldaiaL1") AndAlso Frm.Form1.TimerConnDir.Enabled, 20))   ' connected, watching the adapter
+            Assert.True(WaitFor(Function() done() AndAlso IsOpen("FrmCaldaiaL1") AndAlso Frm.Form1.TimerConnDir.Enabled, 20))   ' connected, watching the adapter
             OnUi(Sub()
                      Assert.True(CONN_DIR)
                      Assert.True(DB_Exist)
@@ -285,14 +281,11 @@ Public Class CommTests
             Assert.Equal("42.0", BoardFw())
             Dim big = Mhx("FW0598AB_53", &H80000, 4096)
             OnUi(Sub() CreaFileDat(big))
-            Dim ok As Boolean = True, done As Boolean
-            PostUi(Sub()
-                       ok = SendFW(big, 17, {0, &H80}, pb)
-                       done = True
-                   End Sub)
+            Dim ok As Boolean = True
+            Dim done = PostUi(Sub() ok = SendFW(big, 17, {0, &H80}, pb))
             Assert.True(WaitFor(Function() pb.Visible AndAlso pb.Value > 2 AndAlso pb.Value < pb.Maximum))
             OnUi(Sub() Frm.Form1.SmnuStopFW.PerformClick())
-            Assert.True(WaitFor(Function() done, 20))
+            Assert.True(WaitFor(done, 20))
             Assert.False(ok)
             Assert.False(pb.Visible)
             Assert.Equal("42.0", BoardFw())

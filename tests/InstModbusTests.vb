@@ -119,13 +119,9 @@ Public Class InstModbusTests
             For Each c In {Tuple.Create(old1000, {20, 190}), Tuple.Create(old1150, {139, 240})}
                 Dim file1 = Path.Combine(TestEnv.Root, c.Item1.Length & ".cfg")
                 File.WriteAllText(file1, String.Join(";", c.Item1))
-                Dim done = False
-                PostUi(Sub()
-                           Frm.FrmModbus.ButtonOF.PerformClick()
-                           done = True
-                       End Sub)
+                Dim done = PostUi(Sub() Frm.FrmModbus.ButtonOF.PerformClick())
                 AnswerFileDialog(Function() Frm.FrmModbus.OpenFileDialogCFG, file1)
-                Assert.True(WaitFor(Function() done))                     ' the file read after the dialog
+                Assert.True(WaitFor(done))                                ' the file read after the dialog
                 Assert.Equal(c.Item2, OnUi(Function()
                                                Dim t = Frm.Form1.DatabaseDataSet.TabModbus
                                                Return Enumerable.Range(0, 270).Where(Function(i) t(i).IndVariabile <> "").ToArray

@@ -34,11 +34,19 @@ Public Module TestEnv
         Return r
     End Function
 
-    ''' <summary>Starts an action on the UI thread without waiting (for code that opens a modal dialog).</summary>
-    Public Sub PostUi(ByVal a As Action)
+    ''' <summary>
+    ''' Starts an action on the UI thread without waiting (for code that opens a modal dialog); the
+    ''' function given back tells whether the action has returned.
+    ''' </summary>
+    Public Function PostUi(ByVal a As Action) As Func(Of Boolean)
         Start()
-        Pump.BeginInvoke(a)
-    End Sub
+        Dim done = False
+        Pump.BeginInvoke(New Action(Sub()
+                                        a()
+                                        done = True
+                                    End Sub))
+        Return Function() done
+    End Function
 
     ''' <summary>Polls the condition (evaluated on the UI thread) until it holds or the time is up.</summary>
     Public Function WaitFor(ByVal cond As Func(Of Boolean), Optional ByVal seconds As Double = 10) As Boolean
@@ -147,11 +155,6 @@ Public Module TestEnv
         BoardSh("--state """ & state & """ " & options)
     End Sub
 
-    ''' <summary>
-    ''' Shows the main window on the test's DB folder, or changes to that folder through its menu when
-    ''' it is shown, and returns once the plant list is read from there (the folder dialog has returned,
-    ''' after Form1_Shown on the first show): until then the grid is the last folder's.
-    ''' </summary>
     ''' <summary>The program's default form instances of the thread that asks (the UI thread's in OnUi).</summary>
     Friend ReadOnly Property Frm As Global.lorvaDex.My.MyProject.MyForms
         Get
@@ -159,17 +162,21 @@ Public Module TestEnv
         End Get
     End Property
 
+    ''' <summary>
+    ''' Shows the main window on the test's DB folder, or changes to that folder through its menu when
+    ''' it is shown, and returns once the plant list is read from there (the folder dialog has returned,
+    ''' after Form1_Shown on the first show): until then the grid is the last folder's.
+    ''' </summary>
     Public Sub ShowMain()
-        Dim dir = lorvaDex.VarGlobal.DirDB, started = False
+        Dim dir = lorvaDex.VarGlobal.DirDB, started As Func(Of Boolean)
         If OnUi(Function() Frm.Form1.Visible) Then
             OnUi(Sub() lorvaDex.VarGlobal.DirDB = "")
-            PostUi(Sub()
-                       Frm.Form1.SmnuChangeFolderDB.PerformClick()
-                       started = True
-                   End Sub)
+            started = PostUi(Sub() Frm.Form1.SmnuChangeFolderDB.PerformClick())
         Else
-            OnUi(Sub() AddHandler Frm.Form1.Shown, Sub() started = True)
+            Dim shown = False
+            OnUi(Sub() AddHandler Frm.Form1.Shown, Sub() shown = True)
             PostUi(Sub() Frm.Form1.Show())
+            started = Function() shown
         End If
         Assert.True(WaitFor(Function() FindForm("FrmSelectFolder") IsNot Nothing AndAlso FindForm("FrmSelectFolder").Visible))
         OnUi(Sub()
@@ -177,7 +184,7 @@ Public Module TestEnv
                  Frm.FrmSelectFolder.ButtonOK.PerformClick()
              End Sub)
         ' On the first show the read may stop at a message box (an unreadable file), which the test answers.
-        Assert.True(WaitFor(Function() started OrElse Application.OpenForms.Cast(Of Form).Any(Function(f) f.GetType.Name.Contains("MessageBox"))))
+        Assert.True(WaitFor(Function() started() OrElse Application.OpenForms.Cast(Of Form).Any(Function(f) f.GetType.Name.Contains("MessageBox"))))
     End Sub
 
     ''' <summary>Raises a control event through its protected On... method, as the user's action does.</summary>

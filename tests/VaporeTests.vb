@@ -87,19 +87,18 @@ Public Class VaporeTests
 
     ''' <summary>Runs a user action that talks to the board, answers its questions in turn and waits until it is over.</summary>
     Private Shared Sub RunAction(ByVal a As Action, ParamArray answers As DialogResult())
-        Dim done = False, err As Exception = Nothing
-        PostUi(Sub()
-                   Try
-                       a()
-                   Catch ex As Exception
-                       err = ex
-                   End Try
-                   done = True
-               End Sub)
+        Dim err As Exception = Nothing
+        Dim done = PostUi(Sub()
+                              Try
+                                  a()
+                              Catch ex As Exception
+                                  err = ex
+                              End Try
+                          End Sub)
         For Each r In answers
             Assert.True(AnswerMessageBox(r, 30) IsNot Nothing OrElse err IsNot Nothing)
         Next
-        If Not WaitFor(Function() done, 60) Then Assert.Equal("", AnswerMessageBox(DialogResult.Cancel, 1))
+        If Not WaitFor(done, 60) Then Assert.Equal("", AnswerMessageBox(DialogResult.Cancel, 1))
         If err IsNot Nothing Then Throw New Exception(err.ToString)
     End Sub
 

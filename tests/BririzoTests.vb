@@ -1,7 +1,3 @@
-Imports System.Drawing
-Imports System.Windows.Forms
-Imports lorvaDex
-
 ''' <summary>
 ''' The Bririzo master window FrmBririzo and its unit windows FrmContabilizzazione, FrmClima,
 ''' FrmMBUS (and their dialogs), as the program opens them: Form1's plant list, the plant record

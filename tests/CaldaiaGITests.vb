@@ -1,6 +1,3 @@
-Imports System.Windows.Forms
-Imports lorvaDex
-
 ''' <summary>
 ''' The boiler windows FrmCaldaiaL1/FrmCaldaiaL2 and the plant controller window
 ''' FrmGestioneImpianto, as the program opens them (Form1's plant list and menus, the plant record

@@ -1,9 +1,5 @@
-Imports System.Drawing
 Imports System.Net
 Imports System.Net.Sockets
-Imports System.Threading
-Imports System.Windows.Forms
-Imports lorvaDex
 
 ''' <summary>
 ''' The links (USB, GSM modem, internet socket), the direct connection, the serial monitor and the

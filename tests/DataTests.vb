@@ -1,6 +1,3 @@
-Imports System.Data.SqlServerCe
-Imports lorvaDex
-
 ''' <summary>
 ''' The data layer (issue 2): each adapter query family the program calls, on a plant file made
 ''' from the template and opened with ConnectDB, through Form1's adapters on the UI thread; then

@@ -1,7 +1,3 @@
-Imports System.Drawing
-Imports System.Windows.Forms
-Imports lorvaDex
-
 ''' <summary>
 ''' FrmInstallazione (the plant record) and FrmModbus (the Modbus slave map), run as the program
 ''' opens them: Form1's menus and grid, then the forms' own buttons.

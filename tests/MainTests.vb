@@ -1,8 +1,3 @@
-Imports System.Data.SqlServerCe
-Imports System.Drawing
-Imports System.Windows.Forms
-Imports lorvaDex
-
 ''' <summary>
 ''' The start and the main window (issue 4): each job through Form1 and its modules as the program
 ''' joins them, on plant files in the test folders; then the rules they rest on (the language

@@ -1,6 +1,3 @@
-Imports System.Threading
-Imports System.Windows.Forms
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>

@@ -1,6 +1,3 @@
-Imports System.Windows.Forms
-Imports lorvaDex
-
 ''' <summary>
 ''' The steam master window FrmVaporeL1 (and FrmVaporeL2, FrmVaporeFoto, its dialogs) as the program
 ''' opens it: Form1's plant list, the plant record FrmInstallazione, then the form's own controls.

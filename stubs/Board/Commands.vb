@@ -1,6 +1,6 @@
 ' Stand-in for the controller board (stubs/Board): the commands the board answers. Each is read
 ' from what the program's callers in src/ send (DatiTX) and what their parsers index in DatiRX;
-' the reply lengths are those the parsers pad to or read up to (shared/inventory/B-protocol.md §2).
+' the reply lengths are those the parsers pad to or read up to.
 Partial Public Class Device
 
     ' Commands answered without a login, and those whose request starts with the board serial

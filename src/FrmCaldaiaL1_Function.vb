@@ -97,6 +97,178 @@ Partial Public Class FrmCaldaiaL1
         Panel_PIU_dati.Visible = False
     End Sub
 
+    'Modifica dati globali (locazione) 130826
+    Private Sub B_Modifica_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Modifica.Click
+        If SlaveDetected() = False Then Exit Sub
+
+        ' Locks every other action until Salva or Annulla leaves edit mode.
+        InModifica = True
+        Me.B_Modifica.Enabled = False
+        Me.B_Annulla.Enabled = True
+        Me.B_Salva.Enabled = True
+        Me.B_Invia_Dati.Enabled = False
+        GroupBox10.Enabled = False
+        Me.B_LeggiGenerale.Enabled = False
+        Me.B_Esporta.Enabled = False
+        Me.B_AggiornaDB.Enabled = False
+        P_ChangeSlave.Enabled = False
+        SetColumnsMod(True)
+    End Sub
+
+    Private Sub B_Annulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Annulla.Click
+        InModifica = False
+        Me.B_Modifica.Enabled = True
+        Me.B_Annulla.Enabled = False
+        Me.B_Salva.Enabled = False
+        Me.B_Invia_Dati.Enabled = True
+        GroupBox10.Enabled = True
+        Me.B_LeggiGenerale.Enabled = True
+        Me.B_Esporta.Enabled = True
+        Me.B_AggiornaDB.Enabled = True
+        P_ChangeSlave.Enabled = True
+        SetColumnsMod(False)
+        CursorON(False, "")
+
+        ' Reloads from the database, which discards unsaved grid edits.
+        RefreshData_DB(True)
+        CursorOFF(True, True)
+    End Sub
+
+    Private Sub B_Salva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Salva.Click
+        Me.B_Annulla.Enabled = False
+        Me.B_Salva.Enabled = False
+        Me.B_Invia_Dati.Enabled = False
+        CursorON(True, QWE(79))
+
+        SetColumnsMod(False)
+        DGV_Ind.Refresh()
+        Try
+            ' TabSlave is written and reloaded before the boiler and plant controller tables are
+            ' updated from the grid values.
+            Form1.TabSlaveTableAdapter.Update(DatabaseDataSet.TabSlave)
+            Form1.TabSlaveTableAdapter.FillOrd(Form1.DatabaseDataSet.TabSlave)
+
+            For I = 1 To DGV_Ind.Rows.Count
+                Dim Locazione As String = ""
+                ' A null cell leaves the field as "".
+                Try : Locazione = DGV_Ind.Item("Locazione", I - 1).Value : Catch : End Try
+
+                ' Absent units (type 0) get no per-type table write.
+                Select Case DGV_Ind.Item("TipoSlaveDB", I - 1).Value
+                    Case 3 'Caldaia
+                        Form1.TabCaldaiaTableAdapter.UpdateLocazione(Locazione, Ind_L1, DGV_Ind.Item("IndSlave2", I - 1).Value)
+                    Case 4 'GestioneImpianto
+                        Form1.TabGestioneImpiantoTableAdapter.UpdateLocazione(Locazione, Ind_L1, DGV_Ind.Item("IndSlave2", I - 1).Value)
+                End Select
+            Next
+            Form1.TabCaldaiaTableAdapter.FillOrd(Form1.DatabaseDataSet.TabCaldaia)
+            Form1.TabGestioneImpiantoTableAdapter.FillOrd(Form1.DatabaseDataSet.TabGestioneImpianto)
+
+        Catch
+            Me.Cursor = System.Windows.Forms.Cursors.Default
+            ErrorDB("")
+            Close()
+        End Try
+        InModifica = False
+        Me.B_Modifica.Enabled = True
+        Me.B_Invia_Dati.Enabled = True
+        GroupBox10.Enabled = True
+        Me.B_LeggiGenerale.Enabled = True
+        Me.B_Esporta.Enabled = True
+        Me.B_AggiornaDB.Enabled = True
+        P_ChangeSlave.Enabled = True
+        CursorOFF(True, True)
+    End Sub
+
+    Private Sub SetColumnsMod(ByVal Val As Boolean)
+        If Val Then
+            SetDGVColor(DGV_Ind, Color.White)
+            ' The grid itself is read-only, which would keep the column read-only too.
+            DGV_Ind.ReadOnly = False
+            DGV_Ind.Columns("Locazione").ReadOnly = False
+            For I = 1 To DGV_Ind.Rows.Count
+                DGV_Ind.Item("Locazione", I - 1).Style.BackColor = Color.Khaki
+            Next
+        Else
+            For I = 1 To DGV_Ind.RowCount
+                DGV_Ind.Item("Locazione", I - 1).Style.BackColor = Color.White
+            Next
+            DGV_Ind.Columns("Locazione").ReadOnly = True
+            DGV_Ind.ReadOnly = True
+        End If
+    End Sub
+
+    'Invio dati globali (locazione) agli slave
+    Private Sub B_Invia_Dati_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Invia_Dati.Click
+        If SlaveDetected() = False Then Exit Sub
+
+        NoClose = True
+        EnableTast(False)
+        DGV_Ind.ClearSelection()
+        SetDGVColor(DGV_Ind, Color.White)
+        CursorON(True, QWE(76))
+        DGV_Ind.FirstDisplayedScrollingRowIndex = 0
+
+        For I = 1 To DGV_Ind.RowCount
+            If DGV_Ind.Item("TipoSlaveDB", I - 1).Value > 0 Then 'Caldaia = 3 / Gestione impianto = 4
+                ' The order of these loads builds the payload for command 45. Reordering them, or
+                ' changing the lengths 7, 15, 15 and 7, changes what is sent.
+                Call LoadString(MATRICOLA_MASTER, 7)
+                Seriale.DatiTX.Add(Ind_L1)
+                Seriale.DatiTX.Add(DGV_Ind.Item("IndSlave2", I - 1).Value)
+                Seriale.DatiTX.Add(0)
+
+                Dim ST_Locazione As String = DGV_Ind.Item("Locazione", I - 1).Value.ToString
+                Call LoadString(ST_Locazione, 15)
+
+                ' Tenant and SMS code have no column in this grid: they go as the slave table keeps
+                ' them.
+                Call LoadString(DGV_Ind.Rows(I - 1).DataBoundItem("Inq").ToString, 15)
+                Call LoadString(DGV_Ind.Rows(I - 1).DataBoundItem("SMS").ToString, 7)
+
+                Dim ErrorCode As Double = 0
+
+                If SendCommand(0, 45, False, False) Then 'Modifica dati slave
+                    DGV_Ind.Item("Locazione", I - 1).Style.BackColor = Color.YellowGreen
+
+                ElseIf ERROR_CODE.Contains("ErrCode") Then
+                    ' Parses the number after the colon, e.g. "ErrCode:2" gives 2. Val yields 0
+                    ' for non-numeric text, which matches no case, so that row is left uncoloured
+                    ' and the loop goes on.
+                    ErrorCode = Val(ERROR_CODE.Substring(ERROR_CODE.IndexOf(":") + 1))
+                    Select Case ErrorCode
+                        ' Aborts the whole send: later rows are not sent and the finishing flash
+                        ' and Chiamata(90) are skipped.
+                        Case 1 'Device already exists
+                            CursorOFF(True, True)
+                            ShowMsgBoxError(QWE(77))
+                            GoTo Fine
+
+                        ' Only this row is marked failed; the loop continues with the next device.
+                        Case 2
+                            DGV_Ind.Item("Locazione", I - 1).Style.BackColor = Color.Red
+                    End Select
+
+                Else
+                    ' Any failure without an error code resets all colours and aborts, like code
+                    ' 1.
+                    CursorOFF(True, True)
+                    ShowMsgBoxError(QWE(77))
+                    SetDGVColor(DGV_Ind, Color.White)
+                    GoTo Fine
+                End If
+            End If
+        Next
+
+        CursorOFF(True, True)
+        FlashBorder(DGV_Ind, "Lime", 10, 0.5D)
+        Chiamata(90, "")
+
+Fine:
+        EnableTast(True)
+        NoClose = False
+    End Sub
+
     'Aggiornamento Dati Form
     'Input
     '

@@ -238,6 +238,32 @@ Public Class CaldaiaGITests
         End Try
     End Sub
 
+    ' The "MODIFICA DATI" panel: a unit's location edited and saved (DB), edited again and
+    ' cancelled (the stored text back), sent to the units (45, in the board's log).
+    <Fact>
+    Public Sub Boiler_EditSaveSendLocation()
+        Dim f = BoilerMaster()
+        Try
+            OnUi(Sub()
+                     Raise(f.Panel_PIU_dati, "OnClick", EventArgs.Empty)
+                     f.B_Modifica.PerformClick()
+                     f.DGV_Ind("Locazione", 1).Value = "CALDAIA A"
+                     f.B_Salva.PerformClick()
+                     Frm.Form1.TabCaldaiaTableAdapter.FillOrd(Frm.Form1.DatabaseDataSet.TabCaldaia)
+                     Assert.Equal("CALDAIA A", Frm.Form1.DatabaseDataSet.TabCaldaia.First(Function(x) x.IndSlave2 = 1).Locazione)
+                     f.B_Modifica.PerformClick()
+                     f.DGV_Ind("Locazione", 1).Value = "ALTRO"
+                     f.B_Annulla.PerformClick()
+                     Assert.Equal("CALDAIA A", f.DGV_Ind("Locazione", 1).Value)
+                     f.B_Invia_Dati.PerformClick()
+                 End Sub)
+            Dim frame = String.Join(" ", (Matr & Chr(0) & Chr(1) & Chr(0) & "CALDAIA A").Select(Function(c) AscW(c).ToString("X2")))
+            Assert.Contains(" 00 2D " & frame & " ", File.ReadAllText(Path.Combine(Environment.GetEnvironmentVariable("BOARD_RUN"), "board-usb.log")))
+        Finally
+            CloseAll()
+        End Try
+    End Sub
+
     ''' <summary>Clicks every field the form shows in red, as a user does to put a valid value in.</summary>
     Private Shared Sub ClickRed(ByVal c As Control)
         For Each x As Control In c.Controls

@@ -844,7 +844,7 @@ errorHandler:
         SetLabelCR_TRL()
     End Sub
 
-    Private Sub DTP_CR_TR_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DTP_CR_TR.TextChanged
+    Private Sub DTP_CR_TR_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DTP_CR_TR.TextChanged, DTP_CR_TR.ValueChanged
         ' "OFF" copre il tempo di reset a 00:00 (nessun reset).
         Label276.Text = "OFF"
         Label276.BackColor = Color.White

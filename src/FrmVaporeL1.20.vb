@@ -352,8 +352,9 @@ end_cycle:
     End Sub
 
     Public Sub EnableAll(Optional ByVal Par As Boolean = True)
-        ' Tx_Fw_InProgress is always the inverse of the controls' enabled state.
+        ' Tx_Fw_InProgress and NoClose are always the inverse of the controls' enabled state.
         Tx_Fw_InProgress = Not Par
+        NoClose = Not Par
         ButtonInviaFW.Enabled = Par
         ButtonSelectFW.Enabled = Par
         ButtonSelectFWC.Enabled = Par

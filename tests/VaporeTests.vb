@@ -468,11 +468,11 @@ Public Class VaporeTests
     End Sub
 
     ' Firmware: a steam firmware (.SREC named FW0766A…) is picked, the boards to update are ticked
-    ' in the list of steam units (the master itself here) and sent with the board mask (0x11); the
-    ' board takes the new version.
+    ' in the list of steam units (the master and its steam slave) and sent with the board mask
+    ' (0x11); the board takes the new version, and the window's tabs work again.
     <Fact>
     Public Sub Firmware_SentToTheTickedBoards()
-        OpenSteamMaster(board:=Board)
+        OpenSteamMaster(True, Board)
         Try
             Dim d = Enumerable.Range(0, 16).Select(Function(x) CByte(x + 1)).ToArray
             Dim p = d.ToArray : p(3) = &H80
@@ -486,14 +486,15 @@ Public Class VaporeTests
             OnUi(Sub()
                      Dim f = Frm.FrmVaporeL1
                      Assert.True(f.ListView1.Visible)
-                     Assert.Equal({"0"}, f.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray)
-                     f.ListView1.Items(0).Checked = True
+                     Assert.Equal({"0", "1"}, f.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray)
+                     f.ButtonSelectFWC.PerformClick()
                      Assert.True(f.ButtonInviaFW.Enabled)
                  End Sub)
             Run(Function() Frm.FrmVaporeL1.ButtonInviaFW)
             Assert.NotNull(AnswerMessageBox(DialogResult.OK, 120))
             Assert.True(WaitFor(Function() Not Tx_Fw_InProgress))              ' once the closing message has returned
             OnUi(Sub() Frm.FrmVaporeL1.TabControl1.SelectedTab = Frm.FrmVaporeL1.TP_Configurazione)
+            Assert.True(OnUi(Function() Frm.FrmVaporeL1.TabControl1.SelectedTab Is Frm.FrmVaporeL1.TP_Configurazione))
             Run(Function() Frm.FrmVaporeL1.ButtonL)
             Assert.NotEqual("1.0.26", OnUi(Function() Frm.FrmVaporeL1.L_FWB.Text))
         Finally

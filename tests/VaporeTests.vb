@@ -353,13 +353,23 @@ Public Class VaporeTests
         End Try
     End Sub
 
-    ' Access level: the user label opens FrmPwdVap; no password the program can check is held for
-    ' the steam levels, so whatever is typed the level stays as it was.
+    ' Access level: at the level nothing raises (0) the parameters that the table keeps for OEM
+    ' (access code 9) are locked and the others are not; the user label opens FrmPwdVap; no
+    ' password the program can check is held for the steam levels, so whatever is typed the level
+    ' stays as it was.
     <Fact>
     Public Sub AccessLevel_PasswordDialogGrantsNothing()
         OpenSteamMaster()
         Try
             Dim before = OnUi(Function() Frm.Form1.LivelloVapore)
+            OnUi(Sub()
+                     Dim f = Frm.FrmVaporeL1
+                     Dim pars = f.Cfg.MatPar.Cast(Of FrmVaporeL1.TipoPar).Select(Function(p) p.NUDT).Where(Function(n) n IsNot Nothing).ToList
+                     Dim oem = pars.Where(Function(n) DataIDTable(Array.IndexOf(DIDT_Idx, f.ToolTipPar.GetToolTip(n))).VisLivello = 9).ToList
+                     Assert.Equal(0, CInt(before))
+                     Assert.NotEmpty(oem)
+                     Assert.True(pars.All(Function(n) n.Enabled <> oem.Contains(n)))
+                 End Sub)
             PostUi(Sub() Raise(Frm.FrmVaporeL1.LabelUser, "OnClick", EventArgs.Empty))
             Assert.True(WaitFor(Function() IsOpen("FrmPwdVap") AndAlso Frm.FrmPwdVap.Visible))
             OnUi(Sub()

@@ -148,8 +148,9 @@ Public Class FrmVaporeGestioneImpianto
     End Sub
 
     ''' <summary>
-    ''' After a direct connection the main window's menus and grid come back and CONN_DIR is
-    ''' cleared; otherwise the steam master's tabs are enabled again and IndV_L2 is cleared.
+    ''' After a direct connection the main window's menus and grid come back, CONN_DIR is cleared,
+    ''' the adapter watch stops and the port is closed; otherwise the steam master's tabs are
+    ''' enabled again and IndV_L2 is cleared.
     ''' </summary>
     Private Sub FrmVaporeGestioneImpianto_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         If CONN_DIR Then
@@ -159,6 +160,8 @@ Public Class FrmVaporeGestioneImpianto
             Form1.DGV.Enabled = True
             FrmInstallazione.PanelButtons.Enabled = True
             CONN_DIR = False
+            Form1.TimerConnDir.Enabled = False
+            Try : SP.Close() : Catch : End Try
         Else
             FrmVaporeL1.TabControl1.Enabled = True
             IndV_L2 = 0

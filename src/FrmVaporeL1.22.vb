@@ -26,8 +26,8 @@ Partial Public Class FrmVaporeL1
 
     Public Overridable Sub FrmVaporeL1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         If sender.ToString.Contains("FrmVaporeL1") Then
-            ' A direct connection had disabled the main menus and grid; closing re-enables them
-            ' and clears CONN_DIR.
+            ' A direct connection had disabled the main menus and grid; closing re-enables them,
+            ' clears CONN_DIR, stops the adapter watch and closes the port.
             If CONN_DIR Then
                 Form1.mnuFile.Enabled = True
                 Form1.mnuComDir.Enabled = True
@@ -35,6 +35,8 @@ Partial Public Class FrmVaporeL1
                 Form1.DGV.Enabled = True
                 FrmInstallazione.PanelButtons.Enabled = True
                 CONN_DIR = False
+                Form1.TimerConnDir.Enabled = False
+                Try : SP.Close() : Catch : End Try
             Else
                 If IndV_L2 > 0 Then FrmVaporeL2.Close()
                 FrmInstallazione.PanelButtons.Enabled = True

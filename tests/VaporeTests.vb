@@ -513,15 +513,21 @@ Public Class VaporeTests
     End Sub
 
     ' Direct connection (type 8 on the USB port, no plant): the window opens without the address
-    ' and LAN pages and reads the board at once; closing it gives the main window back.
+    ' and LAN pages and reads the board at once; closing it gives the main window back, and the
+    ' port too: after the board is unplugged and plugged back, a type 10 board's window reaches
+    ' it, and after that window, the type 8 one again.
     <Fact>
     Public Sub DirectConnection_OpensAndReads()
         StartMain(0)
-        StartBoard(Board)
+        Dim connect = Sub(xml As String, read As Func(Of Boolean))
+                          StartBoard(xml)
+                          Dim done = PostUi(Sub() Frm.Form1.mnuComDir.PerformClick())
+                          Assert.NotNull(AnswerMessageBox(DialogResult.OK))
+                          Assert.True(WaitFor(Function() done() AndAlso read(), 30), OpenWindows())
+                      End Sub
+        Dim steam = Function() IsOpen("FrmVaporeL1") AndAlso Frm.FrmVaporeL1.L_MB.Text = Matr
         Try
-            PostUi(Sub() Frm.Form1.mnuComDir.PerformClick())
-            Assert.NotNull(AnswerMessageBox(DialogResult.OK))
-            Assert.True(WaitFor(Function() IsOpen("FrmVaporeL1") AndAlso Frm.FrmVaporeL1.L_MB.Text = Matr, 30))
+            connect(Board, steam)
             OnUi(Sub()
                      Dim f = Frm.FrmVaporeL1
                      Assert.True(VarGlobal.CONN_DIR)
@@ -535,10 +541,14 @@ Public Class VaporeTests
                      Assert.False(VarGlobal.CONN_DIR)
                      Assert.True(Frm.Form1.mnuFile.Enabled)
                  End Sub)
+            connect("<board matricola=""0000014"" masterType=""10"" device=""10"" fw=""1.2"" />", Function() IsOpen("FrmVaporeGestioneImpianto") AndAlso Frm.FrmVaporeGestioneImpianto.L_MB.Text = "0000014")
+            OnUi(Sub() Frm.FrmVaporeGestioneImpianto.Close())
+            connect(Board, steam)
         Finally
             OnUi(Sub()
                      VarGlobal.NoClose = False
                      If IsOpen("FrmVaporeL1") Then Frm.FrmVaporeL1.Close()
+                     If IsOpen("FrmVaporeGestioneImpianto") Then Frm.FrmVaporeGestioneImpianto.Close()
                  End Sub)
         End Try
     End Sub

@@ -24,6 +24,7 @@ Public Class FrmVaporeFoto
         TabControl1.TabPages.Remove(TP_LAN)
         TabControl1.TabPages.Remove(TP_Test)
         TabControl1.TabPages.Remove(TP_Firmware)
+        TabControl1.SelectedTab.Show()    ' under Mono the page taking TP_Ind's place stays hidden until shown
 
         TabControl5.TabPages.Remove(TP_Stato_Foto)
 

@@ -584,18 +584,19 @@ Partial Public Class FrmInstallazione
     End Sub
 
     ''' <summary>
-    ''' Only type 0 has a name (the designer's); the others show their number.
+    ''' The WPA password types, 0 to Maximum (0 is the designer's).
     ''' </summary>
     Private Sub NumericUpDown3_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown3.ValueChanged
-        If NumericUpDown3.Value = 0 Then Label23.Text = "WPA-TKIP" Else Label23.Text = CStr(NumericUpDown3.Value)
+        Label23.Text = New String() {"WPA-TKIP", "WPA-AES"}(CInt(NumericUpDown3.Value))
     End Sub
 
     ''' <summary>
-    ''' Only type 0 has a name (the designer's); the others show their number. EnableMod opens the
-    ''' WPA password type only when this text holds "WPA".
+    ''' The WiFi protection types, 0 to Maximum (0 is the designer's). While editing, the password
+    ''' type opens for the WPA ones and closes for the others, as EnableMod decides.
     ''' </summary>
     Private Sub NumericUpDown4_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown4.ValueChanged
-        If NumericUpDown4.Value = 0 Then Label26.Text = "none" Else Label26.Text = CStr(NumericUpDown4.Value)
+        Label26.Text = New String() {"none", "WEP-64", "WEP-128", "WPA-PSK", "WPA2-PSK", "WPA/WPA2-PSK", "WPA3-SAE", "WPA2-PSK/WPA3-SAE", "WPA-Enterprise", "WPA2-Enterprise", "WPA3-Enterprise"}(CInt(NumericUpDown4.Value))
+        If NumericUpDown4.Enabled Then NumericUpDown3.Enabled = Label26.Text.Contains("WPA") : Label23.BackColor = If(NumericUpDown3.Enabled, Color.White, Color.Lavender)
     End Sub
 
     ''' <summary>

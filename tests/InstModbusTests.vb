@@ -373,6 +373,39 @@ Public Class InstModbusTests
         End Try
     End Sub
 
+    ' While editing, a WPA protection type opens the password type and another closes it; both
+    ' are saved, and the plant opened again offers the password type under MODIFICA.
+    <Fact>
+    Public Sub Installazione_WpaProtectionOpensThePasswordType()
+        NewPlant("I000007", "M000007")
+        Try
+            OnUi(Sub()
+                     Dim f = Frm.FrmInstallazione
+                     f.DUD1.SelectedIndex = 3
+                     Type(f.TB_Data, "14/12/2026")
+                     f.NUDLAN.Value = 2                       ' LAN + WiFi
+                     f.NumericUpDown4.Value = 1
+                     Assert.False(f.NumericUpDown3.Enabled)
+                     f.NumericUpDown4.Value = 3
+                     Assert.True(f.NumericUpDown3.Enabled)
+                     f.NumericUpDown3.Value = 1
+                     f.ButtonSalva.PerformClick()
+                 End Sub)
+            CloseInstallazione()
+            PostUi(Sub() DoubleClickPlant(Frm.Form1.DGV.CurrentRow.Index))
+            Assert.True(WaitFor(Function() IsOpen("FrmInstallazione")))
+            OnUi(Sub()
+                     Dim f = Frm.FrmInstallazione
+                     Assert.Equal("WPA-PSK|WPA-AES", f.Label26.Text & "|" & f.Label23.Text)
+                     f.ButtonModifica.PerformClick()
+                     Assert.True(f.NumericUpDown3.Enabled)
+                 End Sub)
+            CloseInstallazione()
+        Finally
+            OnUi(Sub() If IsOpen("FrmInstallazione") Then Frm.FrmInstallazione.Dispose())
+        End Try
+    End Sub
+
     ' Leggi (35) takes the board's identity, and writes the stored plant ID into it (46) when they
     ' differ and the user says so; Invia (36) sends the record, which a later Leggi brings back
     ' from the board; Master opens the master's window.

@@ -244,8 +244,9 @@ Partial Public Class FrmInstallazione
             TextBox3.BackColor = Color.White
 
         End If
-        ' Commits the row changes so the bound boxes show them.
+        ' Commits the row changes and shows them in the bound boxes.
         TabAnagraficaMasterBindingSource.EndEdit()
+        TabAnagraficaMasterBindingSource.ResetBindings(False)
     End Sub
     Private Sub EnableMod()
         ' The master type can only be chosen while none is set.
@@ -600,10 +601,19 @@ Partial Public Class FrmInstallazione
     End Sub
 
     ''' <summary>
-    ''' Mobile-operator presets for NumericUpDown1. No list of them comes with the program, so it
-    ''' stays empty and APN, user and password are typed in.
+    ''' Mobile-operator presets for NumericUpDown1: the Italian operators with their public APN,
+    ''' none of which asks for a user or a password.
     ''' </summary>
-    Private Operatori As New List(Of TipoOperatore)
+    Private Operatori As New List(Of TipoOperatore) From {
+        New TipoOperatore With {.Nome = "TIM", .APN = "ibox.tim.it", .UserName = "", .Password = ""},
+        New TipoOperatore With {.Nome = "Vodafone", .APN = "web.omnitel.it", .UserName = "", .Password = ""},
+        New TipoOperatore With {.Nome = "WindTre", .APN = "internet.it", .UserName = "", .Password = ""},
+        New TipoOperatore With {.Nome = "Iliad", .APN = "iliad", .UserName = "", .Password = ""},
+        New TipoOperatore With {.Nome = "PosteMobile", .APN = "wap.postemobile.it", .UserName = "", .Password = ""},
+        New TipoOperatore With {.Nome = "CoopVoce", .APN = "web.coopvoce.it", .UserName = "", .Password = ""},
+        New TipoOperatore With {.Nome = "Fastweb", .APN = "apn.fastweb.it", .UserName = "", .Password = ""},
+        New TipoOperatore With {.Nome = "Kena Mobile", .APN = "web.kenamobile.it", .UserName = "", .Password = ""},
+        New TipoOperatore With {.Nome = "ho. Mobile", .APN = "web.ho-mobile.it", .UserName = "", .Password = ""}}
 
     ''' <summary>
     ''' Shows or clears the link state of the installation in the main window: the Internet menu and

@@ -406,6 +406,42 @@ Public Class InstModbusTests
         End Try
     End Sub
 
+    ' The operator spinner fills APN, user and password and locks them; Salva stores them and Invia
+    ' sends them (36/5), as the read after it brings them back from the board; 0 frees the fields.
+    <Fact>
+    Public Sub Installazione_OperatorFillsTheModemSettings()
+        StartBoard(BoardBririzo())
+        NewBririzo("I000101", "M000101")
+        Try
+            Leggi()                                        ' the firmware that takes the modem settings
+            OnUi(Sub()
+                     Dim f = Frm.FrmInstallazione
+                     f.ButtonModifica.PerformClick()
+                     Type(f.TextBox5, "utente")
+                     Type(f.TextBox3, "segreta")
+                     f.NumericUpDown1.Value = f.NumericUpDown1.Maximum
+                     f.NumericUpDown1.Value -= 1
+                     Assert.Equal("Vodafone|web.omnitel.it||", String.Join("|", f.Label18.Text, f.TextBox4.Text, f.TextBox5.Text, f.TextBox3.Text))
+                     Assert.True(f.TextBox4.ReadOnly AndAlso f.TextBox5.ReadOnly AndAlso f.TextBox3.ReadOnly)
+                     f.ButtonSalva.PerformClick()
+                 End Sub)
+            Dim modem = "SELECT APN || '|' || GPRS_UserName || '|' || GPRS_Password FROM TabAnagraficaMaster"
+            Assert.Equal("web.omnitel.it||", CStr(Sql(PlantDb, modem)))
+            Assert.True(WaitFor(PostUi(Sub() Frm.FrmInstallazione.ButtonInvia.PerformClick()), 30))
+            Assert.Equal("web.omnitel.it||", CStr(Sql(PlantDb, modem)))
+            OnUi(Sub()
+                     Dim f = Frm.FrmInstallazione
+                     f.ButtonModifica.PerformClick()
+                     f.NumericUpDown1.Value = 0
+                     Assert.Equal("...|", f.Label18.Text & "|" & f.TextBox4.Text)
+                     Assert.False(f.TextBox4.ReadOnly OrElse f.TextBox5.ReadOnly OrElse f.TextBox3.ReadOnly)
+                 End Sub)
+            CloseInstallazione()
+        Finally
+            OnUi(Sub() If IsOpen("FrmInstallazione") Then Frm.FrmInstallazione.Dispose())
+        End Try
+    End Sub
+
     ' Leggi (35) takes the board's identity, and writes the stored plant ID into it (46) when they
     ' differ and the user says so; Invia (36) sends the record, which a later Leggi brings back
     ' from the board; Master opens the master's window.

@@ -101,8 +101,7 @@ Partial Public Class FrmBririzo
             Label49.Visible = True
             CB_MODBUS.Visible = True
             GB_RS485.Visible = True
-            ' This reads the first TabMasterBririzo row before the Fill below, so that row must
-            ' already be loaded in Form1's dataset.
+            ' This reads the first TabMasterBririzo row before the Fill below; ConnectDB has loaded it.
             TB_IS.Text = Form1.DatabaseDataSet.TabMasterBririzo(0).IndModbusSlave
         Else
             ' Tabs are removed by control name, so TP8 and TP9 must keep those names.

@@ -38,6 +38,7 @@ ReCallMe:
             Form1.TabInstallazioneTableAdapter.Fill(Form1.DatabaseDataSet.TabInstallazione)
             Form1.TabAnagraficaMasterTableAdapter.Fill(Form1.DatabaseDataSet.TabAnagraficaMaster)
             Form1.TabCaldaiaTableAdapter.Fill(Form1.DatabaseDataSet.TabCaldaia)
+            Form1.TabMasterBririzoTableAdapter.Fill(Form1.DatabaseDataSet.TabMasterBririzo)
 
         Catch
             ' A read failure that names one of these two columns marks a file with the old layout.

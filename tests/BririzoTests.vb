@@ -744,6 +744,23 @@ Public Class BririzoTests
         End Try
     End Sub
 
+    ' An M701 master reopened from the plant list: its master window opens on its settings.
+    <Fact>
+    Public Sub MasterConfig_M701FromList()
+        Dim m701 As Action = Sub()
+                                 Dim am = Frm.Form1.TabAnagraficaMasterTableAdapter.GetData, mb = Frm.Form1.TabMasterBririzoTableAdapter.GetData
+                                 am(0).TipoMaster = 3 : mb(0).IndModbusSlave = 5
+                                 Frm.Form1.TabAnagraficaMasterTableAdapter.Update(am)
+                                 Frm.Form1.TabMasterBririzoTableAdapter.Update(mb)
+                             End Sub
+        OpenBririzo(board:=Board.Replace("masterType=""1""", "masterType=""3"""), seed:=m701)
+        Try
+            Assert.True(WaitFor(Function() Frm.FrmBririzo.TB_IS.Text = "5"), OpenWindows())
+        Finally
+            CloseAll()
+        End Try
+    End Sub
+
     ' Alarms: the master's stored log (13) goes to the database with its decoded text; the
     ' current alarms (7) are listed unit by unit, decoded.
     <Fact>

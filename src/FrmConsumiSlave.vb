@@ -16,8 +16,8 @@ Public Class FrmConsumiSlave
         ' The date goes first and the address, the same on every row, is left out.
         For Each C As DataGridViewColumn In FrmBririzo.DGV_CS.Columns
             If C.DataPropertyName = "" OrElse C.Name = "IndSlaveColumn" Then Continue For
-            Dim NC As DataGridViewColumn = C.Clone
-            NC.Frozen = False
+            Dim NC As New DataGridViewTextBoxColumn With {.Name = C.Name, .HeaderText = C.HeaderText, .DataPropertyName = C.DataPropertyName,
+                .Width = C.Width, .Visible = C.Visible, .SortMode = C.SortMode, .DefaultCellStyle = New DataGridViewCellStyle(C.DefaultCellStyle)}
             If C.Name = "DataOraColumn" Then
                 NC.Visible = True
                 NC.DefaultCellStyle.Format = "dd/MM/yyyy HH:mm"

@@ -599,7 +599,8 @@ Public Class BririzoTests
     End Sub
 
     ' Consumption: the newest stored reading is shown; master counters corrected (29) and a unit's
-    ' consumption corrected (28), both kept in the database; a unit's readings in detail.
+    ' consumption corrected (28), both kept in the database; a unit's readings in detail, closed
+    ' with the consumption grid left whole.
     <Fact>
     Public Sub Consumption_CorrectionsAndDetail()
         OpenBririzo(seed:=AddressOf SeedReadings)
@@ -630,6 +631,11 @@ Public Class BririzoTests
                  End Sub)
             PostUi(Sub() Frm.FrmBririzo.DGV_CS_CellMouseDoubleClick(Frm.FrmBririzo.DGV_CS, New DataGridViewCellMouseEventArgs(0, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))))
             Assert.True(WaitFor(Function() IsOpen("FrmConsumiSlave") AndAlso Frm.FrmConsumiSlave.DGV.RowCount = 2))
+            OnUi(Sub()
+                     Frm.FrmConsumiSlave.Close()
+                     Frm.FrmBririzo.DGV_CS.Refresh()
+                     Assert.Equal(Frm.FrmBririzo.DGV_CS, Frm.FrmBririzo.EnRiscColumn.DataGridView)
+                 End Sub)
         Finally
             CloseAll()
         End Try

@@ -104,6 +104,15 @@ Public Class BririzoTests
         Raise(g, "OnCellMouseUp", New DataGridViewCellMouseEventArgs(g.Columns(col).Index, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
     End Sub
 
+    ''' <summary>A left mouse click in the middle of a grid cell, as the grid receives it; its edit is committed as when the focus leaves.</summary>
+    Private Shared Sub MouseClickCell(ByVal g As DataGridView, ByVal col As Integer, ByVal row As Integer)
+        Dim r = g.GetCellDisplayRectangle(col, row, False)
+        For Each m In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            Raise(g, m, New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0))
+        Next
+        g.CommitEdit(DataGridViewDataErrorContexts.Commit)
+    End Sub
+
     ''' <summary>Closes the unit windows, the master window and the plant record.</summary>
     Private Shared Sub CloseAll()
         For i = 1 To 5
@@ -554,9 +563,9 @@ Public Class BririzoTests
         Return f
     End Function
 
-    ' Firmware of the climate units: type chosen, file picked and checked, target unit ticked,
-    ' sent in pages (17) with the target mask; the board reports each unit it updates (3, error 3)
-    ' until it is done; the general read then shows the unit's new version.
+    ' Firmware of the climate units: type chosen, file picked and checked, target unit ticked with
+    ' the mouse, sent in pages (17) with the target mask; the board reports each unit it updates
+    ' (3, error 3) until it is done; the general read then shows the unit's new version.
     <Fact>
     Public Sub Firmware_SendToUnits()
         OpenBririzo()
@@ -572,7 +581,7 @@ Public Class BririzoTests
             PostUi(Sub() Frm.FrmBririzo.ButtonSelectFW.PerformClick())
             AnswerFileDialog(Function() Frm.FrmBririzo.OpenFileDialog1, MhxFile("FW0546AA_32_05"))
             Assert.True(WaitFor(Function() Frm.FrmBririzo.Label1.Text = "3.2.5" AndAlso Frm.FrmBririzo.ButtonInviaFW.Enabled))
-            OnUi(Sub() Frm.FrmBririzo.DGV_FW(1, 0).Value = CheckState.Checked)
+            OnUi(Sub() MouseClickCell(Frm.FrmBririzo.DGV_FW, 1, 0))
             Run(Function() Frm.FrmBririzo.ButtonInviaFW, DialogResult.OK, DialogResult.OK)
             Assert.True(WaitFor(Function() Frm.FrmBririzo.ButtonInviaFW.Enabled))    ' once the timer's closing message has returned
             OnUi(Sub() Frm.FrmBririzo.TabControl1.SelectedTab = Frm.FrmBririzo.TP1)

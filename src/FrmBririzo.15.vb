@@ -369,14 +369,13 @@ L6:
         For i As Integer = 1 To Form1.DatabaseDataSet.TabConsumiSlave.Count
             listOfDate.Add(Form1.DatabaseDataSet.TabConsumiSlave(i - 1).DataOra)
         Next
-        ' Dates from both tables are merged, deduplicated and sorted ascending. Display is to the
-        ' minute, so 10:15:05 and 10:15:40 give two rows both reading 10:15.
+        ' Dates from both tables are merged, deduplicated and sorted ascending.
         listOfDate = listOfDate.Distinct().ToList
         listOfDate.Sort()
         DGV_CDate.Columns(0).DataPropertyName = ""
         dsDate.Tables(0).Clear()
         For i As Integer = 1 To listOfDate.Count
-            dsDate.Tables(0).Rows.Add(Format(listOfDate(i - 1), "dd/MM/yyyy HH:mm"))
+            dsDate.Tables(0).Rows.Add(Format(listOfDate(i - 1), "dd/MM/yyyy HH:mm:ss"))
         Next
         DGV_CDate.Columns(0).DataPropertyName = "C1"
         Noselect = False
@@ -412,7 +411,7 @@ L6:
                 DataLetta = New Date(GetYear(DatiRX(0)(8), True), DatiRX(0)(9), DatiRX(0)(10), DatiRX(0)(11), DatiRX(0)(12), 0)
 
                 Form1.TabConsumiMasterTableAdapter.GetRow(DatabaseDataSet.TabConsumiMaster, DataLetta)
-                dsDate.Tables(0).Rows.Add(Format(DataLetta, "dd/MM/yyyy HH:mm"))
+                dsDate.Tables(0).Rows.Add(Format(DataLetta, "dd/MM/yyyy HH:mm:ss"))
 
                 DGV_CDate.ClearSelection()
                 DGV_CDate.Rows(DGV_CDate.Rows.Count - 1).Selected = True

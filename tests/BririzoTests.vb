@@ -592,13 +592,13 @@ Public Class BririzoTests
         End Try
     End Sub
 
-    ''' <summary>Two stored readings (1 and 2 March 2024): master counters and unit 1's consumption.</summary>
+    ''' <summary>Two stored readings (1 and 2 March 2024, 12:05): master counters and unit 1's consumption.</summary>
     Private Shared Sub SeedReadings()
         Dim tm As New DatabaseDataSet.TabConsumiMasterDataTable, ts As New DatabaseDataSet.TabConsumiSlaveDataTable
         For d = 1 To 2
-            tm.AddTabConsumiMasterRow(Mst, New Date(2024, 3, d, 12, 0, 0), "In1", "In2", "In3", "In4", 100 * d, 0, 0, 0, 5.5F, 1)
+            tm.AddTabConsumiMasterRow(Mst, New Date(2024, 3, d, 12, 5, 0), "In1", "In2", "In3", "In4", 100 * d, 0, 0, 0, 5.5F, 1)
             Dim r = ts.NewTabConsumiSlaveRow
-            r.IDMaster = Mst : r.DataOra = New Date(2024, 3, d, 12, 0, 0) : r.IndSlave = 1 : r.Matricola = "0000011"
+            r.IDMaster = Mst : r.DataOra = New Date(2024, 3, d, 12, 5, 0) : r.IndSlave = 1 : r.Matricola = "0000011"
             r.ConsumoAcquaCalda = 10 * d : r.ConsumoAcquaFredda = 0 : r.ConsumoAcqua3 = 0 : r.TempoRisc = "01:00" : r.TempoSanit = "00:30"
             r.Allarmi = 0 : r.Stagione = 1 : r.Flags = 1 : r.Ciclo = 0 : r.Ciclo_Z2 = 0 : r.TA = 0 : r.TA_Z2 = 0 : r.Flags1 = 0 : r.Flags2 = 0
             ts.AddTabConsumiSlaveRow(r)
@@ -650,7 +650,8 @@ Public Class BririzoTests
         End Try
     End Sub
 
-    ' Consumption export: the selected reading written into a copy of the template workbook.
+    ' Consumption export: the selected reading written into a copy of the template workbook named,
+    ' like its D4, with the reading's hour and minutes.
     <Fact>
     Public Sub Consumption_ExcelExport()
         OpenBririzo(seed:=AddressOf SeedReadings)
@@ -662,10 +663,9 @@ Public Class BririzoTests
                  End Sub)
             Assert.True(WaitFor(Function() Frm.FrmBririzo.DGV_CS.RowCount = 1))
             Run(Function() Frm.FrmBririzo.B_Excel, DialogResult.OK)
-            Dim xls = Directory.GetFiles(VarGlobal.DirConsumption, Inst & "_" & Mst & "_02_03_2024*.xls")
-            Assert.Equal(1, xls.Length)
-            Dim x = File.ReadAllText(xls(0))
+            Dim x = File.ReadAllText(Path.Combine(VarGlobal.DirConsumption, Inst & "_" & Mst & "_02_03_2024 12-05.xls"))
             Assert.Contains(">" & Inst & "<", x)
+            Assert.Contains(">12:05<", x)
             Assert.Contains(">0000011<", x)
         Finally
             CloseAll()

@@ -479,7 +479,8 @@ Public Class VaporeTests
 
     ' Firmware: a steam firmware (.SREC named FW0766A…) is picked, the boards to update are ticked
     ' in the list of steam units (the master and its steam slave) and sent with the board mask
-    ' (0x11); the board takes the new version, and the window's tabs work again.
+    ' (0x11); the send ends with the success message, the board takes the new version, and the
+    ' window's tabs work again.
     <Fact>
     Public Sub Firmware_SentToTheTickedBoards()
         OpenSteamMaster(True, Board)
@@ -501,7 +502,9 @@ Public Class VaporeTests
                      Assert.True(f.ButtonInviaFW.Enabled)
                  End Sub)
             Run(Function() Frm.FrmVaporeL1.ButtonInviaFW)
-            Assert.NotNull(AnswerMessageBox(DialogResult.OK, 120))
+            Assert.True(WaitFor(Function() OpenWindows().Contains("MessageBox"), 120))
+            Assert.Contains(OnUi(Function() QWE(146)), OpenWindows())            ' "Trasferimento effettuato con successo."
+            Assert.NotNull(AnswerMessageBox(DialogResult.OK))
             Assert.True(WaitFor(Function() Not Tx_Fw_InProgress))              ' once the closing message has returned
             OnUi(Sub() Frm.FrmVaporeL1.TabControl1.SelectedTab = Frm.FrmVaporeL1.TP_Configurazione)
             Assert.True(OnUi(Function() Frm.FrmVaporeL1.TabControl1.SelectedTab Is Frm.FrmVaporeL1.TP_Configurazione))

@@ -584,7 +584,7 @@ Partial Public Class Device
 
     ''' <summary>Pages [page lo][page hi][data] from 1; the closing frame [0][0](+ address mask)
     ''' checks the .dat header, updates the firmware version from the image name (16 the board,
-    ''' 17 the units of the mask) and queues the masked units for the distribution.</summary>
+    ''' 17 the units of the mask) and queues the masked units, not the board, for the distribution.</summary>
     Private Function Firmware(cmd As Byte, p As Byte()) As List(Of Byte())
         If cmd <> PagesCmd Then Pages.Clear() : PagesCmd = cmd
         Dim page As Integer = p(0) + p(1) * 256
@@ -613,7 +613,7 @@ Partial Public Class Device
             Next
         End If
         For Each a As Byte In targets
-            Distrib.Enqueue(a)
+            If a > 0 Then Distrib.Enqueue(a)      ' the board's own update follows its units' and is not reported
         Next
         Return Ack(cmd)
     End Function

@@ -440,10 +440,10 @@ AvvisoFileErrato:
     Private Sub ButtonDeselect1_Click(sender As Object, e As EventArgs) Handles ButtonDeselect1.Click
         Label23.Focus()
         For riga As Integer = 1 To DGV_FW.Rows.Count
-            If DGV_FW("Column_L1", riga - 1).Value = CheckState.Checked OrElse DGV_FW("Column_L1", riga - 1).Value = True Then
+            If Ticked(DGV_FW("Column_L1", riga - 1).Value) Then
                 DGV_FW("Column_L1", riga - 1).Value = CheckState.Unchecked
                 ' Deselecting level 1 also clears and locks level 2 for that row.
-                If DGV_FW("Column_L2", riga - 1).Value = CheckState.Checked OrElse DGV_FW("Column_L2", riga - 1).Value = True Then DGV_FW("Column_L2", riga - 1).Value = CheckState.Unchecked
+                If Ticked(DGV_FW("Column_L2", riga - 1).Value) Then DGV_FW("Column_L2", riga - 1).Value = CheckState.Unchecked
                 DGV_FW("Column_L2", riga - 1).ReadOnly = True
             End If
         Next

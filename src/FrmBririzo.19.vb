@@ -5,10 +5,15 @@ Partial Public Class FrmBririzo
 
 #Region "Firmware"
 
+    ''' <summary>A firmware target tick: the column's TrueValue, or True, which a cell clicked with the mouse holds under Mono.</summary>
+    Private Shared Function Ticked(ByVal Value As Object) As Boolean
+        Return Value = CheckState.Checked OrElse Value = True
+    End Function
+
     Private Sub ButtonDeselect2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDeselect2.Click
         Label23.Focus()
         For r As Integer = 1 To DGV_FW.Rows.Count
-            If DGV_FW("Column_L2", r - 1).Value = CheckState.Checked OrElse DGV_FW("Column_L2", r - 1).Value = True Then DGV_FW("Column_L2", r - 1).Value = CheckState.Unchecked
+            If Ticked(DGV_FW("Column_L2", r - 1).Value) Then DGV_FW("Column_L2", r - 1).Value = CheckState.Unchecked
         Next
     End Sub
 
@@ -69,7 +74,7 @@ Partial Public Class FrmBririzo
                     For r2 As Integer = 1 To DGV_FW.RowCount
                         ' One slave checked in the second-level column is enough to switch the
                         ' whole send to the 64-byte double-level mask.
-                        If DGV_FW(2, r2 - 1).Value = CheckState.Checked OrElse DGV_FW(2, r2 - 1).Value = True Then
+                        If Ticked(DGV_FW(2, r2 - 1).Value) Then
                             FW_DoubleLevel = True
                             Exit For
                         End If
@@ -82,7 +87,7 @@ Partial Public Class FrmBririzo
             'RICONTROLLO CHE CI SIA ALMENO UNO SPORTELLO SELEZIONATO
             Dim Trovato As Boolean = False      'riabilita check in seguito a lettura eventuale file\funzione Droppalepalle
             For r1 As Integer = 1 To DGV_FW.Rows.Count
-                If DGV_FW(1, r1 - 1).Value = CheckState.Checked OrElse DGV_FW(1, r1 - 1).Value = True OrElse DGV_FW(2, r1 - 1).Value = CheckState.Checked OrElse DGV_FW(2, r1 - 1).Value = True Then Trovato = True : Exit For
+                If Ticked(DGV_FW(1, r1 - 1).Value) OrElse Ticked(DGV_FW(2, r1 - 1).Value) Then Trovato = True : Exit For
             Next
             If Trovato = False Then
                 MsgBox(QWE(89), MsgBoxStyle.Critical)
@@ -141,7 +146,7 @@ Partial Public Class FrmBririzo
 
             J = 1
             For slaveair = 1 To DGV_FW.Rows.Count
-                If DGV_FW(1, slaveair - 1).Value = CheckState.Checked OrElse DGV_FW(1, slaveair - 1).Value = True Then
+                If Ticked(DGV_FW(1, slaveair - 1).Value) Then
                     ' J is not reset per row, so DatiRX is scanned only forward and replies must
                     ' come in the same order as the grid rows. If a checked slave has no reply,
                     ' the loop runs to the end and later rows find no match.
@@ -281,7 +286,7 @@ Partial Public Class FrmBririzo
             ' 32 bytes give 256 bits, one per slave address.
             ReDim ListSlaveFW(31)
             For nu As Byte = 1 To DGV_FW.Rows.Count
-                If DGV_FW(1, nu - 1).Value = CheckState.Checked OrElse DGV_FW(1, nu - 1).Value = True Then
+                If Ticked(DGV_FW(1, nu - 1).Value) Then
                     Dim n As Byte = Val(DGV_FW(0, nu - 1).Value)
                     ' Each selected slave is added to ListSlave as its number followed by a 0.
                     ListSlave.Add(n)
@@ -298,7 +303,7 @@ Partial Public Class FrmBririzo
             ' checked in column 2.
             ReDim ListSlaveFW(63)
             For nu As Byte = 1 To DGV_FW.Rows.Count
-                If DGV_FW(1, nu - 1).Value = CheckState.Checked OrElse DGV_FW(1, nu - 1).Value = True Then
+                If Ticked(DGV_FW(1, nu - 1).Value) Then
                     Dim n As Byte = Val(DGV_FW(0, nu - 1).Value)
                     ListSlave.Add(n)
                     ListSlave.Add(0)
@@ -308,7 +313,7 @@ Partial Public Class FrmBririzo
                 End If
             Next
             For nu As Byte = 1 To DGV_FW.Rows.Count
-                If DGV_FW(2, nu - 1).Value = CheckState.Checked OrElse DGV_FW(2, nu - 1).Value = True Then
+                If Ticked(DGV_FW(2, nu - 1).Value) Then
                     Dim n As Byte = Val(DGV_FW(0, nu - 1).Value)
                     Dim posiz_x As Byte = (n - 1) \ 8
                     Dim posiz_y As Byte = (n - 1) Mod 8

@@ -142,7 +142,7 @@ Partial Public Class FrmBririzo
             For a = 1 To DGV_FW.RowCount
                 ' Rows with no Tag are skipped. Only checked rows whose Tag differs from SXX get
                 ' the .fim transfer.
-                If (DGV_FW.Item(1, a - 1).Value = CheckState.Checked OrElse DGV_FW.Item(1, a - 1).Value = True) AndAlso DGV_FW.Item(1, a - 1).Tag <> "" Then
+                If Ticked(DGV_FW.Item(1, a - 1).Value) AndAlso DGV_FW.Item(1, a - 1).Tag <> "" Then
                     Dim XA As String = CStr(DGV_FW.Item(1, a - 1).Tag)
                     If XA <> SXX Then aa.Add(DGV_FW.Item(0, a - 1).Value)
                 End If
@@ -512,7 +512,7 @@ LEnd:
                                         DGV_FW.Item(0, a).Style.BackColor = Color.Yellow
                                         DGV_FW.Item(1, a).Style.BackColor = Color.Yellow
 
-                                        If DGV_FW.Item(2, a).Value = CheckState.Checked OrElse DGV_FW.Item(2, a).Value = True Then
+                                        If Ticked(DGV_FW.Item(2, a).Value) Then
                                             DGV_FW.Item(2, a).Style.BackColor = Color.Yellow
                                         End If
 
@@ -607,7 +607,7 @@ LFail:
                 ' checked row. If no row is checked, success is reported.
                 For i As Int16 = DGV_FW.Rows.Count - 1 To 0 Step -1
 
-                    If DGV_FW.Item(1, i).Value = CheckState.Checked OrElse DGV_FW.Item(1, i).Value = True Then
+                    If Ticked(DGV_FW.Item(1, i).Value) Then
 
                         If CByte(DGV_FW.Item(0, i).Value) = UR Then
                             Exit For
@@ -644,7 +644,7 @@ LFail:
                     End If
 
                     For i As Int16 = DGV_FW.Rows.Count - 1 To 0 Step -1
-                        If DGV_FW.Item(1, i).Value = CheckState.Checked OrElse DGV_FW.Item(1, i).Value = True Then
+                        If Ticked(DGV_FW.Item(1, i).Value) Then
                             If CByte(DGV_FW.Item(0, i).Value) = UR Then
                                 Exit For
                             Else
@@ -662,7 +662,7 @@ LFail:
                 ElseIf Column_L1.ThreeState AndAlso Not Column_L2.ThreeState Then
 
                     For i As Int16 = DGV_FW.Rows.Count - 1 To 0 Step -1
-                        If DGV_FW.Item(2, i).Value = CheckState.Checked OrElse DGV_FW.Item(2, i).Value = True Then
+                        If Ticked(DGV_FW.Item(2, i).Value) Then
                             If CByte(DGV_FW.Item(0, i).Value) = UR Then
                                 Exit For
                             Else
@@ -688,7 +688,7 @@ LFail:
                     End If
 
                     For i As Int16 = DGV_FW.Rows.Count - 1 To 0 Step -1
-                        If DGV_FW.Item(1, i).Value = CheckState.Checked OrElse DGV_FW.Item(1, i).Value = True OrElse DGV_FW.Item(2, i).Value = CheckState.Checked OrElse DGV_FW.Item(2, i).Value = True Then
+                        If Ticked(DGV_FW.Item(1, i).Value) OrElse Ticked(DGV_FW.Item(2, i).Value) Then
                             If CByte(DGV_FW.Item(0, i).Value) = UR Then
                                 Exit For
                             Else
@@ -900,7 +900,7 @@ LEnd:
         Next
 
         For Riga As Integer = 1 To DGV_FW.RowCount
-            If DGV_FW("Column_L2", Riga - 1).Value <> CheckState.Checked AndAlso DGV_FW("Column_L2", Riga - 1).Value <> True Then Continue For
+            If Not Ticked(DGV_FW("Column_L2", Riga - 1).Value) Then Continue For
             Dim L1 As Byte = Val(DGV_FW(0, Riga - 1).Value)
 
             Dim LB As New Label

@@ -101,31 +101,12 @@ Partial Public Class FrmCaldaiaL1
     Private Sub B_Modifica_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Modifica.Click
         If SlaveDetected() = False Then Exit Sub
 
-        ' Locks every other action until Salva or Annulla leaves edit mode.
-        InModifica = True
-        Me.B_Modifica.Enabled = False
-        Me.B_Annulla.Enabled = True
-        Me.B_Salva.Enabled = True
-        Me.B_Invia_Dati.Enabled = False
-        GroupBox10.Enabled = False
-        Me.B_LeggiGenerale.Enabled = False
-        Me.B_Esporta.Enabled = False
-        Me.B_AggiornaDB.Enabled = False
-        P_ChangeSlave.Enabled = False
+        SetModifica(True)
         SetColumnsMod(True)
     End Sub
 
     Private Sub B_Annulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Annulla.Click
-        InModifica = False
-        Me.B_Modifica.Enabled = True
-        Me.B_Annulla.Enabled = False
-        Me.B_Salva.Enabled = False
-        Me.B_Invia_Dati.Enabled = True
-        GroupBox10.Enabled = True
-        Me.B_LeggiGenerale.Enabled = True
-        Me.B_Esporta.Enabled = True
-        Me.B_AggiornaDB.Enabled = True
-        P_ChangeSlave.Enabled = True
+        SetModifica(False)
         SetColumnsMod(False)
         CursorON(False, "")
 
@@ -169,15 +150,22 @@ Partial Public Class FrmCaldaiaL1
             ErrorDB("")
             Close()
         End Try
-        InModifica = False
-        Me.B_Modifica.Enabled = True
-        Me.B_Invia_Dati.Enabled = True
-        GroupBox10.Enabled = True
-        Me.B_LeggiGenerale.Enabled = True
-        Me.B_Esporta.Enabled = True
-        Me.B_AggiornaDB.Enabled = True
-        P_ChangeSlave.Enabled = True
+        SetModifica(False)
         CursorOFF(True, True)
+    End Sub
+
+    ' Edit mode locks every other action until Salva or Annulla leaves it.
+    Private Sub SetModifica(ByVal Val As Boolean)
+        InModifica = Val
+        Me.B_Modifica.Enabled = Not Val
+        Me.B_Annulla.Enabled = Val
+        Me.B_Salva.Enabled = Val
+        Me.B_Invia_Dati.Enabled = Not Val
+        GroupBox10.Enabled = Not Val
+        Me.B_LeggiGenerale.Enabled = Not Val
+        Me.B_Esporta.Enabled = Not Val
+        Me.B_AggiornaDB.Enabled = Not Val
+        P_ChangeSlave.Enabled = Not Val
     End Sub
 
     Private Sub SetColumnsMod(ByVal Val As Boolean)

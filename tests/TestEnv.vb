@@ -100,7 +100,29 @@ Public Module TestEnv
             t.SetApartmentState(ApartmentState.STA)
             t.Start()
             Started.WaitOne()
+            AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() StopUi(t)
         End SyncLock
+    End Sub
+
+    ''' <summary>
+    ''' When the tests' domain unloads: the windows disposed (their drawing buffers freed in order)
+    ''' and the UI thread ended, before Mono finalizes all that is left in any order (a crash in
+    ''' libgdiplus otherwise, now and then, after the last test).
+    ''' </summary>
+    Private Sub StopUi(ByVal t As Thread)
+        Pump.Invoke(New Action(Sub()
+                                   For Each f In Application.OpenForms.Cast(Of Form).ToList
+                                       Try
+                                           f.Dispose()
+                                       Catch
+                                       End Try
+                                   Next
+                                   Pump.Dispose()
+                                   Application.ExitThread()
+                               End Sub))
+        t.Join(10000)
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 
     ''' <summary>
@@ -109,6 +131,10 @@ Public Module TestEnv
     ''' </summary>
     Public Sub InitFolders()
         OnUi(Sub()
+                 ' The fonts and images that the last test's windows dropped are finalized while the UI
+                 ' thread waits: libgdiplus may crash when a finalizer frees them while that thread draws.
+                 GC.Collect()
+                 GC.WaitForPendingFinalizers()
                  lorvaDex.VarGlobal.SetFolder()
                  Root = Path.Combine(Path.GetTempPath(), "lorvaDexTests", Guid.NewGuid().ToString("N"))
                  lorvaDex.VarGlobal.DirDocuments = Path.Combine(Root, "Documents")

@@ -12,6 +12,7 @@ Public Class FrmVaporeFoto
         PanelButton.Dock = DockStyle.None
         ' This puts the panel below the client area set further down, keeping it out of view.
         PanelButton.Top = TabControl1.Height + 100
+        PanelButton.Visible = False    ' Load's CheckButton shows it in a direct session, before this form has its name
 
         LabelStatusID.Visible = False
         LabelUser.Visible = False

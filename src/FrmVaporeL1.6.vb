@@ -66,6 +66,7 @@ Partial Public Class FrmVaporeL1
             TabControl1.TabPages.Remove(TP_Ind)
             TabControl1.TabPages.Remove(TP_LAN)
             TabControl1.SelectedTab.Show()    ' under Mono the page taking TP_Ind's place stays hidden until shown
+            CheckButton()    ' and raises no Selecting, so its buttons are set here
         End If
 
         ' Only looks one level deep: DomainUpDowns placed directly on the page or in nested

@@ -422,7 +422,7 @@ Public Class VaporeTests
         Try
             OnUi(Sub() ClickCell(Frm.FrmVaporeL1.DGV_Ind, "IndSlave2", 1))
             Assert.True(WaitFor(Function() Frm.FrmVaporeL2.Visible))
-            OnUi(Sub() Frm.FrmVaporeL2.TabControl1.SelectedTab = Frm.FrmVaporeL2.TP_Generatore)
+            OnUi(Sub() Assert.True(Frm.FrmVaporeL2.PanelButton.Visible))   ' the first page's buttons, with no tab click first
             Run(Function() Frm.FrmVaporeL2.ButtonL)
             OnUi(Sub()
                      Assert.Equal({"1", "0000011", "1.0.26"}, {Frm.FrmVaporeL2.L_IB2.Text, Frm.FrmVaporeL2.L_MB.Text, Frm.FrmVaporeL2.L_FWB.Text})
@@ -516,7 +516,8 @@ Public Class VaporeTests
     End Sub
 
     ' Direct connection (type 8 on the USB port, no plant): the window opens without the address
-    ' and LAN pages and reads the board at once; closing it gives the main window back, and the
+    ' and LAN pages, with its first page's button bar, and reads the board at once; a snapshot it
+    ' downloads opens in FrmVaporeFoto with no button bar; closing it gives the main window back, and the
     ' port too: after the board is unplugged and plugged back, a type 10 board's window reaches
     ' it, and after that window, the type 8 one again.
     <Fact>
@@ -530,15 +531,28 @@ Public Class VaporeTests
                       End Sub
         Dim steam = Function() IsOpen("FrmVaporeL1") AndAlso Frm.FrmVaporeL1.L_MB.Text = Matr
         Try
-            connect(Board, steam)
+            connect(SnapBoard, steam)
             OnUi(Sub()
                      Dim f = Frm.FrmVaporeL1
                      Assert.True(VarGlobal.CONN_DIR)
                      Assert.False(f.TabControl1.TabPages.Contains(f.TP_Ind) OrElse f.TabControl1.TabPages.Contains(f.TP_LAN))
+                     Assert.True(f.PanelButton.Visible)
                      Assert.False(Frm.Form1.mnuFile.Enabled)
                  End Sub)
             Assert.True(WaitFor(Function() Not VarGlobal.NoClose))
-            OnUi(Sub() Frm.FrmVaporeL1.Close())
+            ' A snapshot downloaded in the session opens in FrmVaporeFoto, which keeps no button bar.
+            OnUi(Sub()
+                     Frm.FrmVaporeL1.TabControl1.SelectedTab = Frm.FrmVaporeL1.TP_StatoAllarmi
+                     Frm.FrmVaporeL1.TabControl5.SelectedTab = Frm.FrmVaporeL1.TP_Stato_Foto
+                 End Sub)
+            Run(Function() Frm.FrmVaporeL1.ButtonLIF)
+            RunAction(Sub() Raise(Frm.FrmVaporeL1.DGVF, "OnCellClick", New DataGridViewCellEventArgs(Frm.FrmVaporeL1.DGVF.Columns("Column_Download").Index, 0)))
+            Assert.True(WaitFor(Function() IsOpen("FrmVaporeFoto") AndAlso Frm.FrmVaporeFoto.Opacity > 0))
+            OnUi(Sub()
+                     Assert.False(Frm.FrmVaporeFoto.PanelButton.Visible)
+                     Frm.FrmVaporeFoto.Close()
+                     Frm.FrmVaporeL1.Close()
+                 End Sub)
             Assert.True(WaitFor(Function() Not IsOpen("FrmVaporeL1")))
             OnUi(Sub()
                      Assert.False(VarGlobal.CONN_DIR)

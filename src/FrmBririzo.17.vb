@@ -158,10 +158,11 @@ Fine:
     End Sub
 
     ''' <summary>
-    ''' The binding source edit is cancelled so an invalid value is not kept.
+    ''' The binding source edit and the grid's own edit are cancelled so an invalid value is not kept.
     ''' </summary>
     Private Sub DGV_CS_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DGV_CS.DataError
         TabConsumiSlaveBindingSource.CancelEdit()
+        DGV_CS.CancelEdit()
     End Sub
 
 

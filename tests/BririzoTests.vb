@@ -608,8 +608,9 @@ Public Class BririzoTests
     End Sub
 
     ' Consumption: the newest stored reading is shown; master counters corrected (29) and a unit's
-    ' consumption corrected (28), both kept in the database; a unit's readings in detail, closed
-    ' with the consumption grid left whole.
+    ' consumption corrected (28), both kept in the database, "xyz" typed in a unit's cell refused
+    ' with the grid going on after the save; a unit's readings in detail, closed with the
+    ' consumption grid left whole; the correction read back from the master.
     <Fact>
     Public Sub Consumption_CorrectionsAndDetail()
         OpenBririzo(seed:=AddressOf SeedReadings)
@@ -631,11 +632,16 @@ Public Class BririzoTests
                      Dim f = Frm.FrmBririzo
                      Assert.Equal(250, Frm.Form1.TabConsumiMasterTableAdapter.GetData.First(Function(r) r.DataOra.Day = 2).In1)
                      f.ButtonMCS.PerformClick()
+                     f.DGV_CS.CurrentCell = f.DGV_CS("AcquaFreddaColumn", 0)
+                     f.DGV_CS.BeginEdit(True)
+                     f.DGV_CS.EditingControl.Text = "xyz"
+                     f.DGV_CS.EditingControl.PreProcessMessage(Message.Create(f.DGV_CS.EditingControl.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero))
                      f.DGV_CS("AcquaCaldaColumn", 0).Value = 33
                      f.TabConsumiSlaveBindingSource.EndEdit()
                  End Sub)
             Run(Function() Frm.FrmBririzo.ButtonMCS, DialogResult.Yes, DialogResult.OK)
             OnUi(Sub()
+                     MouseClickCell(Frm.FrmBririzo.DGV_CS, 0, 0)
                      Assert.Equal(33, Frm.Form1.TabConsumiSlaveTableAdapter.GetData.First(Function(r) r.DataOra.Day = 2).ConsumoAcquaCalda)
                  End Sub)
             PostUi(Sub() Frm.FrmBririzo.DGV_CS_CellMouseDoubleClick(Frm.FrmBririzo.DGV_CS, New DataGridViewCellMouseEventArgs(0, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))))
@@ -645,6 +651,8 @@ Public Class BririzoTests
                      Frm.FrmBririzo.DGV_CS.Refresh()
                      Assert.Equal(Frm.FrmBririzo.DGV_CS, Frm.FrmBririzo.EnRiscColumn.DataGridView)
                  End Sub)
+            Run(Function() Frm.FrmBririzo.ButtonLCI)
+            OnUi(Sub() Assert.Equal({"33", "0"}, {CStr(Frm.FrmBririzo.DGV_CS("AcquaCaldaColumn", 0).Value), CStr(Frm.FrmBririzo.DGV_CS("AcquaFreddaColumn", 0).Value)}))
         Finally
             CloseAll()
         End Try

@@ -23,6 +23,13 @@ Partial Public Class FrmBririzo
     End Sub
 
     ''' <summary>
+    ''' A counter that is not a number ends the grid's edit, so the cell shows its old value again.
+    ''' </summary>
+    Private Sub DGV_CM_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DGV_CM.DataError
+        DGV_CM.CancelEdit()
+    End Sub
+
+    ''' <summary>
     ''' A single selected cell with no back color is not editable, so the selection is cleared.
     ''' </summary>
     Private Sub DGV_CM_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DGV_CM.SelectionChanged

@@ -113,6 +113,14 @@ Public Class BririzoTests
         g.CommitEdit(DataGridViewDataErrorContexts.Commit)
     End Sub
 
+    ''' <summary>Text typed into a grid cell's editing control and ended with Enter.</summary>
+    Private Shared Sub TypeInCell(ByVal g As DataGridView, ByVal col As Integer, ByVal row As Integer, ByVal text As String)
+        g.CurrentCell = g(col, row)
+        g.BeginEdit(True)
+        g.EditingControl.Text = text
+        g.EditingControl.PreProcessMessage(Message.Create(g.EditingControl.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero))
+    End Sub
+
     ''' <summary>Closes the unit windows, the master window and the plant record.</summary>
     Private Shared Sub CloseAll()
         For i = 1 To 5
@@ -608,8 +616,9 @@ Public Class BririzoTests
     End Sub
 
     ' Consumption: the newest stored reading is shown; master counters corrected (29) and a unit's
-    ' consumption corrected (28), both kept in the database, "xyz" typed in a unit's cell refused
-    ' with the grid going on after the save; a unit's readings in detail, closed with the
+    ' consumption corrected (28), both kept in the database, "abc" typed in a master counter and
+    ' "xyz" in a unit's cell refused, the next value going into its own counter and the grid going
+    ' on after the save; a unit's readings in detail, closed with the
     ' consumption grid left whole; the correction read back from the master.
     <Fact>
     Public Sub Consumption_CorrectionsAndDetail()
@@ -625,17 +634,17 @@ Public Class BririzoTests
                      Dim f = Frm.FrmBririzo
                      Assert.Equal({"200", "20"}, {CStr(f.DGV_CM(2, 0).Value), CStr(f.DGV_CS("AcquaCaldaColumn", 0).Value)})
                      f.ButtonMCM.PerformClick()
-                     f.DGV_CM(2, 0).Value = 250
+                     TypeInCell(f.DGV_CM, 2, 3, "abc")
+                     Assert.Equal({"0", "False"}, {CStr(f.DGV_CM(2, 3).Value), CStr(f.DGV_CM.IsCurrentCellInEditMode)})
+                     TypeInCell(f.DGV_CM, 2, 0, "250")
                  End Sub)
             Run(Function() Frm.FrmBririzo.ButtonMCM, DialogResult.Yes, DialogResult.OK)
             OnUi(Sub()
                      Dim f = Frm.FrmBririzo
-                     Assert.Equal(250, Frm.Form1.TabConsumiMasterTableAdapter.GetData.First(Function(r) r.DataOra.Day = 2).In1)
+                     Dim m = Frm.Form1.TabConsumiMasterTableAdapter.GetData.First(Function(r) r.DataOra.Day = 2)
+                     Assert.Equal({250, 0}, {m.In1, m.In4})
                      f.ButtonMCS.PerformClick()
-                     f.DGV_CS.CurrentCell = f.DGV_CS("AcquaFreddaColumn", 0)
-                     f.DGV_CS.BeginEdit(True)
-                     f.DGV_CS.EditingControl.Text = "xyz"
-                     f.DGV_CS.EditingControl.PreProcessMessage(Message.Create(f.DGV_CS.EditingControl.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero))
+                     TypeInCell(f.DGV_CS, f.DGV_CS.Columns("AcquaFreddaColumn").Index, 0, "xyz")
                      f.DGV_CS("AcquaCaldaColumn", 0).Value = 33
                      f.TabConsumiSlaveBindingSource.EndEdit()
                  End Sub)

@@ -184,9 +184,9 @@ RipetiCallGSM:      ' Chiamata al modem....
             End If
             'Aggiornamento contatore allarmi
         Catch exx As Exception
-            ' An exception while reading the alarm counter goes to NonEseguitaErrB. It logs the
-            ' database message and returns False without hanging up.
-            GoTo NonEseguitaErrB
+            ' An exception while reading the alarm counter goes to NonEseguitaErrE, which hangs
+            ' up and closes the database.
+            GoTo NonEseguitaErrE
         End Try
 
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
@@ -433,11 +433,11 @@ NonEseguitaErrD:
             End If
 
         Catch exx As Exception
-            ' An exception anywhere in the read sequence returns False through NonEseguitaErrC.
-            ' This skips the hang-up, the row colour reset, the C8 outcome text and DisConnectDB
-            ' below.
+            ' An exception anywhere in the read sequence is logged and goes to NonEseguitaErrE,
+            ' which hangs up, resets the row colour, writes the C8 outcome text and calls
+            ' DisConnectDB.
             ShowInfo("ERROR: " & Err.Description)
-            GoTo NonEseguitaErrC
+            GoTo NonEseguitaErrE
         End Try
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''

@@ -176,13 +176,14 @@ Fine:
 
         If day = 0 Then
 
+            Dim _now As Date = Now
             ' Two-digit year, e.g. 2024 is sent as 24.
-            _year = Now.Year Mod 100
-            _month = Now.Month
-            _day = Now.Day
-            _hour = Now.Hour
-            _minute = Now.Minute
-            _second = Now.Second
+            _year = _now.Year Mod 100
+            _month = _now.Month
+            _day = _now.Day
+            _hour = _now.Hour
+            _minute = _now.Minute
+            _second = _now.Second
 
         Else
 

@@ -7,8 +7,8 @@ Public Class NumericUpDownT
 
     Public TextOOR As String
     ''' <summary>
-    ''' Captured at construction; UpdateEditText restores this colour whenever no out-of-range text
-    ''' is shown.
+    ''' Follows the control's colour while no out-of-range text is shown; UpdateEditText restores
+    ''' this colour whenever no out-of-range text is shown.
     ''' </summary>
     Private ForeColor As Color = MyBase.ForeColor
     Private Liv As Byte = 2
@@ -146,6 +146,11 @@ Public Class NumericUpDownT
         End If
     End Sub
 
+    Protected Overrides Sub OnForeColorChanged(e As EventArgs)
+        If TextOOR = "" Then ForeColor = MyBase.ForeColor
+        MyBase.OnForeColorChanged(e)
+    End Sub
+
     Protected Overrides Sub OnKeyDown(e As System.Windows.Forms.KeyEventArgs)
         If TextOOR <> "" Then
             TextOOR = ""
@@ -227,8 +232,10 @@ Public Class NumericUpDownT
     Public Sub SetDecimal(decimali As Double)
         If TextOOR <> "" Then
             TextOOR = Convert.ToDouble(CDec(TextOOR)) * 10 ^ (DecimalPlaces - decimali)
+            Dim myValue As Decimal = Value
             Minimum = Convert.ToDouble(Minimum) * 10 ^ (DecimalPlaces - decimali)
             Maximum = Convert.ToDouble(Maximum) * 10 ^ (DecimalPlaces - decimali)
+            Value = Convert.ToDouble(myValue) * 10 ^ (DecimalPlaces - decimali)
         Else
             Dim myValue As Decimal
             ' Value is saved first because rescaling Minimum or Maximum can clamp it.
@@ -337,7 +344,7 @@ Module Seriale
         Next
         ' The checksum is the sum of the address, command and payload bytes modulo 65536. For
         ' example, address 1, command 9 and payload 10h 20h give 58, sent as 3A 00.
-        Dim PacketChk As Integer = ((IndMaster + NumCmd) + tempV) And 65535
+        Dim PacketChk As Integer = ((CInt(IndMaster) + NumCmd) + tempV) And 65535
         Dim PacketChk1 As Byte = PacketChk Mod 256
         Dim PacketChk2 As Byte = PacketChk \ 256
         ' Frame: SOH, length (2 bytes), address, command, payload, checksum (2 bytes), EOT, which
@@ -524,7 +531,7 @@ start_function:
                     GoTo check_error
                 End If
 
-                Dim TempPachetChk As Integer = CodeAnswer(3) + CodeAnswer(4)
+                Dim TempPachetChk As Integer = CInt(CodeAnswer(3)) + CodeAnswer(4)
                 For NumTent = 1 To DatiReadR.Length
                     TempPachetChk += DatiReadR(NumTent - 1)
                 Next
@@ -595,7 +602,7 @@ check_error:
         Select Case ErrorString
             Case "ErrDataIntegrity"
                 ' ChiudiDorato allows a single extra attempt for the whole call, shared by the
-                ' integrity, receive, USB and remote-password retries. Once it is used, those
+                ' integrity, receive, USB, read-only and remote password retries. Once it is used, those
                 ' errors are final. With Packages no integrity retry is made.
                 If Not ChiudiDorato AndAlso Not Packages Then
                     Form1.LedRX.BackColor = Color.Yellow
@@ -681,7 +688,8 @@ check_error:
                     Case 5 'Insert password
                         If CONN_DIR Then 'password per la connessione diretta
                             If CostantiCheck.Livello = 1 Then 'Utente Read Only
-                                If SetPassword(49, "", "") = 2 Then
+                                If SetPassword(49, "", "") = 2 AndAlso Not ChiudiDorato Then
+                                    ChiudiDorato = True
                                     CursorOFF(True, False)
                                     SetPassword(50, RealPassword, "")
                                     CursorON(True, "")

@@ -208,6 +208,7 @@ Module Firmware
         'legge il primo record del file MHX
         If Mid(tline, 1, 2) <> "S0" Then
             MsgBox(SetMenu.QWE(612), MsgBoxStyle.Exclamation, SetMenu.QWE(613))
+            WrongFW = True
             FileClose(FileNumber)
             Exit Sub
         End If
@@ -547,6 +548,7 @@ Module Firmware
         ' example C:\fw\flash.mhx gives DirTemp\flash.dat.
         NomeNew = VarGlobal.DirTemp & "\" & NomeFileFW.Substring(NomeFileFW.LastIndexOf("\") + 1, Len(NomeFileFW) _
                                                                  - NomeFileFW.LastIndexOf("\") - 4) & "dat"
+        If System.IO.File.Exists(NomeNew) Then System.IO.File.Delete(NomeNew)
         FileOpen(FileNumber, NomeNew, OpenMode.Binary)
         ' The file holds header bytes 32-63 (name, length, checksum, zeros) and then the packets
         ' from 74. Bytes 64-73 are never written.
@@ -558,6 +560,7 @@ Module Firmware
         Next x2
 
 L1:
+        If Err.Number <> 0 Then WrongFW = True
         FileClose(FileNumber)
 
         sw1 = New Stopwatch
@@ -595,7 +598,7 @@ L1:
                 strt = LineInput(n)
                 ' Lines whose characters 5-6 read DF are dropped; in an S-record those hold the
                 ' leading address byte.
-                If (strt.Substring(4, 2) <> "DF") Then
+                If (Mid(strt, 5, 2) <> "DF") Then
                     If (MHXtmp = vbNullString) Then
                         MHXtmp = strt
                     Else

@@ -310,10 +310,17 @@ Partial Public Class Form1
     ''' retrying the whole file every 100 ms with no limit.
     ''' </summary>
     Private Sub BackgroundWorker_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs)
+        Dim Connessione As SqlCeConnection = Nothing
+        Dim ConnString As String = Nothing
         While True
             Dim FileName As String = ""
             Try
-                Dim Connessione As SqlCeConnection = e.Argument
+                If ConnString Is Nothing Then
+                    Connessione = e.Argument
+                    ConnString = Connessione.ConnectionString
+                Else
+                    Connessione = New SqlCeConnection(ConnString)
+                End If
                 FileName = Path.GetFileNameWithoutExtension(Connessione.DataSource)
                 Connessione.Open()
 
@@ -334,7 +341,7 @@ Partial Public Class Form1
                 ta.Fill(ds, TableName)
                 ' A database with no installation row reports an error string instead of the
                 ' array.
-                If ds.Tables(TableName).Rows.Count = 0 Then e.Result = "File Error: " & FileName : Exit Sub
+                If ds.Tables(TableName).Rows.Count = 0 Then e.Result = "File Error: " & FileName : Connessione.Close() : Connessione.Dispose() : Exit Sub
                 Dim IDInst As String = ds.Tables(TableName).Rows(0)("IDInst")
                 Dim IDMaster As String = ds.Tables(TableName).Rows(0)("IDMaster")
 
@@ -439,6 +446,7 @@ Partial Public Class Form1
                             Citta, Note, NumTelMaster, Comunicazione, Password, ChiamataProgrammata, Test, Allarme, DBVersion, Matricola, IMEI, FwStatus}
 
             Catch OUTOFMEM As System.OutOfMemoryException
+                If Connessione IsNot Nothing Then Connessione.Dispose()
                 System.Threading.Thread.Sleep(100)
                 Continue While
             Catch
@@ -453,6 +461,7 @@ Partial Public Class Form1
                         e.Result = "Error : " & Err.Description
                     End If
                 End If
+                If Connessione IsNot Nothing Then Connessione.Dispose()
             End Try
             ' Every path except the out-of-memory retry leaves the loop after one attempt.
             Exit While

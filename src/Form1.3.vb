@@ -264,7 +264,7 @@ Partial Public Class Form1
                         ' Image cells are exported from their Tag, not the image. One digit gives
                         ' the master state only, and two digits give master and slave. Any other
                         ' Tag becomes nine spaces, the same width as "M=KO S=KO".
-                        Select Case cell.Value.GetType.Name
+                        Select Case If(cell.Value, "").GetType.Name
                             Case "DataGridViewImageCell", "Bitmap"
                                 Select Case cell.Tag
                                     Case "0"

@@ -505,7 +505,10 @@ RevNum:
                 End Select
 
             Catch
+                CursorOFF(True)
                 ErrorDB()
+                EnableTast(True)
+                NoClose = False
                 Me.Close()
                 Exit Sub
             End Try
@@ -548,7 +551,10 @@ EsciErr:
             ' TabSlave is saved once, after all modules. An abort through Esci skips this.
             Form1.TabSlaveTableAdapter.Update(Me.DatabaseDataSet.TabSlave)
         Catch
+            CursorOFF(True)
             ErrorDB()
+            EnableTast(True)
+            NoClose = False
             Me.Close()
             Exit Sub
         End Try

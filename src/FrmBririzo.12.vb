@@ -413,8 +413,7 @@ Err_:
 
         Exit Sub
 Err_:
-        ErrorDB("")
-        Close()
+        Err.Raise(Err.Number, Err.Source, Err.Description)
     End Sub
 
     Private Sub ButtonL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonL.Click

@@ -39,6 +39,8 @@ Partial Public Class FrmBririzo
         ' With no eligible boards there is nothing to send to, so the override controls stay off.
         If DGV_Forz.Rows.Count = 0 Then
             GroupBox6.Enabled = False
+        Else
+            GroupBox6.Enabled = True
         End If
 
 
@@ -362,6 +364,8 @@ continua:
         CursorON(True, QWE(92))
         ' A single command clears the overrides on all boards, whatever rows are checked.
         If SendCommand(0, 24, True, False) Then
+            ' Rows after the last reply are still white and are marked red as unanswered, as
+            ' ViewGeneralRead_Old does for the rows before each reply.
             For j As Integer = DGV_Forz.Rows.Count To 1 Step -1
                 If DGV_Forz.Item("Col_Ind", j - 1).Style.BackColor <> Color.White Then
                     Exit For

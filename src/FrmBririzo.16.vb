@@ -204,7 +204,7 @@ Partial Public Class FrmBririzo
             TabControl1.Enabled = False
             Form1.StatusPB.Maximum = DGV_CS.RowCount
 
-            NoClose = False
+            NoClose = True
 
             ExcelSheet.Range("D" & 1).Value = Form1.DatabaseDataSet.TabInstallazione(0).IDInst
             ExcelSheet.Range("D" & 2).Value = Form1.DatabaseDataSet.TabInstallazione(0).IDMaster

@@ -6,9 +6,9 @@ Partial Public Class FrmBririzo
     Inherits System.Windows.Forms.Form
 
     Private Sub DGV_CM_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV_CM.CellEndEdit
-        ' Only numbers below &H1000000 (16777216), which fit in 24 bits, are kept. Anything else
-        ' puts back the stored In1..In4 value for that row.
-        If (Not IsNumeric(DGV_CM(e.ColumnIndex, e.RowIndex).Value)) OrElse DGV_CM(e.ColumnIndex, e.RowIndex).Value >= &H1000000 Then
+        ' Only numbers from 0 to below &H1000000 (16777216), which fit in 24 bits, are kept.
+        ' Anything else puts back the stored In1..In4 value for that row.
+        If (Not IsNumeric(DGV_CM(e.ColumnIndex, e.RowIndex).Value)) OrElse DGV_CM(e.ColumnIndex, e.RowIndex).Value >= &H1000000 OrElse DGV_CM(e.ColumnIndex, e.RowIndex).Value < 0 Then
             Select Case e.RowIndex
                 Case 0
                     DGV_CM(e.ColumnIndex, e.RowIndex).Value = Me.DatabaseDataSet.TabConsumiMaster(0).In1
@@ -258,14 +258,17 @@ Fine:
                             Try
                                 LoadNumeric(SelectRows.ConsumoAcquaCalda, 3)
                             Catch
+                                LoadNumeric(0, 3)
                             End Try
                             Try
                                 LoadNumeric(SelectRows.ConsumoAcquaFredda, 3)
                             Catch
+                                LoadNumeric(0, 3)
                             End Try
                             Try
                                 LoadNumeric(SelectRows.ConsumoAcqua3, 3)
                             Catch
+                                LoadNumeric(0, 3)
                             End Try
 
                             Dim ForTimeRisc As String = ""

@@ -9,7 +9,7 @@ Partial Public Class FrmBririzo
     Private Sub InviaFirmware_eKronos()
 
         ' Cancel exits before EnableAll(False), so nothing needs restoring.
-        If MsgBox(QWE(141), MsgBoxStyle.OkCancel + MsgBoxStyle.Critical + MsgBoxStyle.Question) <> MsgBoxResult.Ok Then Exit Sub 'al via l'invio?
+        If MsgBox(QWE(141), MsgBoxStyle.OkCancel + MsgBoxStyle.Question) <> MsgBoxResult.Ok Then Exit Sub 'al via l'invio?
         Dim Nome_Fw_K7x, Ver_Fw_K7x, Ver_Fw_eK7x As String
         Nome_Fw_K7x = Label1.AccessibleDescription
         ' The file name without folder and extension: "C:\fw\K7x_14.bin" gives "K7x_14".
@@ -27,7 +27,8 @@ Partial Public Class FrmBririzo
 
         prj7x = ""
 
-        ' If no Tab_eKronos entry matches the bare file name, prj7x stays empty.
+        ' If no Tab_eKronos entry matches the bare file name, prj7x stays empty and the eKronos
+        ' stage stops before sending.
         If FoundFw623 Then
             For CC = 1 To Tab_eKronos.Count
                 If Tab_eKronos(CC - 1).FW = Nome_Fw_eK7x Then
@@ -118,7 +119,7 @@ Partial Public Class FrmBririzo
                 WrongFW = True
             End Try
 
-            If WrongFW Then 'se accident
+            If WrongFW OrElse prj7x = "" Then 'se accident
                 'ripristina comandi
                 CursorOFF(True, True)
                 MsgBox(QWE(137), MsgBoxStyle.Critical)
@@ -565,6 +566,8 @@ LEnd:
                             End If
                         End If
 
+                    Else
+                        GoTo LFail
                     End If
 
                 Catch

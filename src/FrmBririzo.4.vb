@@ -313,8 +313,8 @@ Partial Public Class FrmBririzo
 
         If ReLoad Then
             ' The Allarmi values are saved before the refill and put back afterwards by position.
-            ' This assumes the refill keeps the row order and does not add rows, because a larger
-            ' count raises an error that goes to L6.
+            ' This assumes the refill keeps the row order. Rows beyond the saved count keep the
+            ' value the refill gave them.
             Dim AllEdit As New List(Of Object)
             For K = 1 To DGV_Ind.Rows.Count
                 AllEdit.Add(DGV_Ind.Item("Allarmi", K - 1).Value)
@@ -322,7 +322,7 @@ Partial Public Class FrmBririzo
 
             Form1.TabSlaveTableAdapter.FillOrdLiv1(DatabaseDataSet.TabSlave)
 
-            For K = 1 To DGV_Ind.Rows.Count
+            For K = 1 To Math.Min(DGV_Ind.Rows.Count, AllEdit.Count)
                 DGV_Ind.Item("Allarmi", K - 1).Value = AllEdit(K - 1)
             Next K
         End If
@@ -359,7 +359,7 @@ Partial Public Class FrmBririzo
 
                     Ret = Form1.TabSlaveBririzoTableAdapter.GetDataSlave(Dt, DGV_Ind.Item("IndSlave1", A - 1).Value)
 
-                    If Tp = 1 OrElse Tp = 2 Then
+                    If Ret AndAlso (Tp = 1 OrElse Tp = 2) Then
                         DGV_Ind.Item("TipoSchema", A - 1).Value = GetNameSchema(Dt(0).TipoClima, Tp)
 
                         ' The schema is cached by IndSlave1 so InitMessaggi can rebuild its name
@@ -367,9 +367,8 @@ Partial Public Class FrmBririzo
                         TipoSchema_LetturaGenerale(DGV_Ind.Item("IndSlave1", A - 1).Value) = Dt(0).TipoClima
                     End If
 
-                    If Tp <> 5 Then
-                        ' FWIciKronos is read from Dt(0) whatever Ret is. FWSlave and the serial
-                        ' are set only when Ret is True.
+                    If Ret AndAlso Tp <> 5 Then
+                        ' FWIciKronos, FWSlave and the serial are set only when Ret is True.
                         DGV_Ind.Item("FWIciKronos", A - 1).Value = GetFwKronos(Dt(0).FWKronos)
                     End If
 

@@ -175,7 +175,7 @@ err_:
         Dim T As TextBox
 
         WrongControl = New Collection
-        If Not IsNumeric(TB_I.Text) Then
+        If Not IsNumeric(TB_I.Text) OrElse Math.Round(CDbl(TB_I.Text)) < 0 OrElse Math.Round(CDbl(TB_I.Text)) > 255 Then
             WrongControl.Add(TB_I)
         Else
             For j = 1 To DGV_Ind.Rows.Count

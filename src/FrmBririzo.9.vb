@@ -95,6 +95,8 @@ Partial Public Class FrmBririzo
                                     SetDGVRowColor(DGV_Ind.Rows(x - 1), Color.YellowGreen)
                                 Else
                                     If (AllarmeI And &H40) <> 0 Then
+                                        DGV_Ind("Allarmi", x - 1).Value = My.Resources.AlarmFound
+                                        SetDGVRowColor(DGV_Ind.Rows(x - 1), If((AllarmeI And &H8000) <> 0, Color.Red, Color.YellowGreen))
                                     ElseIf (AllarmeI And &H8000) <> 0 Then
                                         ' Alarm words with bit 0x8000 turn the row red. Other
                                         ' nonzero words show the icon with the read-OK colour.

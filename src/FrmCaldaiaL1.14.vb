@@ -18,6 +18,8 @@ Partial Public Class FrmCaldaiaL1
         ' saved record.
         If Label_DO.Text = "" Then OldCfgStato.DataOra = ""
 
+        Dim XL As Object = Nothing
+        Dim WB As Object = Nothing
         Try
 
             If Functions.sCreateDirectory(VarGlobal.DirRegistrations) = True Then
@@ -59,8 +61,6 @@ Partial Public Class FrmCaldaiaL1
             Next
 
             'Apri Excel attuale (invisibile)
-            Dim XL As Object
-            Dim WB As Object
             Dim WS As Object
             XL = CreateObject("Excel.Application")
             WB = XL.Workbooks.open(VarGlobal.DirRegistrations & "\" & FileNameStorico)
@@ -260,6 +260,15 @@ Partial Public Class FrmCaldaiaL1
             CursorOFF(True, True)
             GIFW.Visible = False
             MsgBox(Err.Description, MsgBoxStyle.Critical)
+            Try
+                If WB IsNot Nothing Then WB.Save()
+            Catch
+            End Try
+            Try
+                If WB IsNot Nothing Then WB.close()
+                If XL IsNot Nothing Then XL.Quit()
+            Catch
+            End Try
         End Try
 
         ' This runs after both success and a caught error, but not after the early Exit Sub

@@ -216,10 +216,10 @@ Partial Public Class FrmCaldaiaL1
                             Dim CurrDate As Date = New DateTime(anno, mese, giorno, ora, minuto, secondo)
                             '
                             If DTPS.Checked Then
-                                ' Formatting to a day and converting back drops the time, so every
+                                ' Taking only the date part drops the time, so every
                                 ' record from the chosen day is kept. Reading stops at the first
                                 ' record older than midnight of that day.
-                                If CurrDate < CDate(Format(DTPS.Value, "dd/MM/yyyy")) Then
+                                If CurrDate < DTPS.Value.Date Then
                                     Exit While
                                 End If
                             End If
@@ -263,6 +263,8 @@ Partial Public Class FrmCaldaiaL1
                             '
                             idx += 1
                         Catch
+                            RemoveHandler DGV_R.SelectionChanged, AddressOf DGV_R_SelectionChanged
+                            AddHandler DGV_R.SelectionChanged, AddressOf DGV_R_SelectionChanged
                         End Try
                     End If
                 End If
@@ -513,9 +515,9 @@ A2:     '
             '
             If SendCommand(0, 9, False, False) = True Then
                 CursorOFF(True, True)
-                LoadStatoFrom("BOARD")
                 '
-                If CStr(Cfg.IndSlave1) = L_IB1.Text AndAlso CStr(Cfg.IndSlave2) = L_IB2.Text Then
+                If CStr(DatiRX(0)(0)) = L_IB1.Text AndAlso CStr(DatiRX(0)(2)) = L_IB2.Text Then
+                    LoadStatoFrom("BOARD")
                     SendStatoTo("FORM", True, 0, True)
                     '
                     FlashBorder(GroupBoxS, "Lime", 5, 0.5D)
@@ -535,11 +537,11 @@ A2:     '
                     '
                     Dim TMP As String = ""
                     '
-                    If CStr(Cfg.IndSlave1) <> L_IB1.Text Then
-                        TMP = QWE(252) & ": " & CStr(Cfg.IndSlave1) & " !" & vbCrLf
+                    If CStr(DatiRX(0)(0)) <> L_IB1.Text Then
+                        TMP = QWE(252) & ": " & CStr(DatiRX(0)(0)) & " !" & vbCrLf
                     End If
-                    If CStr(Cfg.IndSlave2) <> L_IB2.Text Then
-                        TMP &= QWE(253) & ": " & CStr(Cfg.IndSlave2) & " !"
+                    If CStr(DatiRX(0)(2)) <> L_IB2.Text Then
+                        TMP &= QWE(253) & ": " & CStr(DatiRX(0)(2)) & " !"
                     End If
                     MsgBox(QWE(271) & vbCrLf & TMP, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly)
                     '

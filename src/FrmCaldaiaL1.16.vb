@@ -21,7 +21,7 @@ Partial Public Class FrmCaldaiaL1
         DUD_SondaFumi.Enabled = Par
         DUD_SondaFumiSoglia.Enabled = Par
         CB_RAT.Enabled = Par
-        DTP_OI.Enabled = Par
+        DTP_OI.Enabled = Par AndAlso CB_RAT.Checked
         DUD_CR_I.Enabled = Par
         DUD_CR_LI.Enabled = Par
         NUD_CR_SA.Enabled = Par
@@ -307,6 +307,8 @@ Fine:
             If DGV_R.RowCount > 0 Then DGV_R.FirstDisplayedScrollingRowIndex = DGV_R.RowCount - 1
             B__R.Enabled = False
         Catch
+            RemoveHandler DGV_R.SelectionChanged, AddressOf DGV_R_SelectionChanged
+            AddHandler DGV_R.SelectionChanged, AddressOf DGV_R_SelectionChanged
             FlashControl(Label_DO, "Red", 0.5D)
         End Try
     End Sub
@@ -474,11 +476,12 @@ Fine:
             ' slave addresses.
             Dim DO1 As Date = DGV_R.SelectedRows(0).Cells(0).Value
 
-            ' A failing query is ignored, so LoadStatoFrom works on whatever DS_RowS already
-            ' holds.
+            ' A failing query is reported through ErrorDB and the row is not loaded.
             Try
                 Form1.TabStatoCaldaiaTableAdapter.GetDataSlave(DS_RowS, Ind_L1, Ind_L2, DO1)
             Catch
+                ErrorDB("")
+                Exit Sub
             End Try
 
             LoadStatoFrom("DB")

@@ -477,11 +477,17 @@ Bad:
             If ListView1.Items(0).Checked AndAlso IsBoiler Then
                 MsgBox(QWE(140), MsgBoxStyle.Exclamation)
             Else
-                If MsgBox(QWE(141), MsgBoxStyle.OkCancel + MsgBoxStyle.Critical + MsgBoxStyle.Question) <> MsgBoxResult.Ok Then Exit Sub
+                If MsgBox(QWE(141), MsgBoxStyle.OkCancel + MsgBoxStyle.Critical + MsgBoxStyle.Question) <> MsgBoxResult.Ok Then
+                    ListSlave.Clear()
+                    Exit Sub
+                End If
             End If
         Else
             If I = 0 Then
-                If MsgBox(QWE(141), MsgBoxStyle.OkCancel + MsgBoxStyle.Critical + MsgBoxStyle.Question) <> MsgBoxResult.Ok Then Exit Sub
+                If MsgBox(QWE(141), MsgBoxStyle.OkCancel + MsgBoxStyle.Critical + MsgBoxStyle.Question) <> MsgBoxResult.Ok Then
+                    ListSlave.Clear()
+                    Exit Sub
+                End If
             End If
         End If
 

@@ -196,7 +196,7 @@ Partial Public Class FrmCaldaiaL1
             For Each c As DomainUpDown In In_010V
                 If c.Text = "0-10V" Then c.BackColor = Color.Yellow
             Next
-            DUD15.BackColor = Color.Yellow
+            If DUD15.Text = "ON" Then DUD15.BackColor = Color.Yellow
         End If
 
         'verifica posizione sifoni

@@ -11,7 +11,7 @@ Partial Public Class FrmCaldaiaL1
 
         ' Without a master serial there is nothing to address, so nothing is sent.
         If MATRICOLA_MASTER = Nothing Then Exit Sub
-        If MsgBox(QWE(63), MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical, QWE(64)) = MsgBoxResult.No Then Exit Sub
+        If MsgBox(QWE(63), MsgBoxStyle.YesNo + MsgBoxStyle.Question, QWE(64)) = MsgBoxResult.No Then Exit Sub
 
         ' Closing the form and using its buttons stay blocked during the transfer. Every exit path
         ' (success, L0, L2) restores both.

@@ -180,7 +180,7 @@ Partial Public Class FrmCaldaiaL1
                 Exit Sub
             End If
 
-            If MsgBox(QWE(52), MsgBoxStyle.Question + MsgBoxStyle.OkCancel + MsgBoxStyle.Critical) = MsgBoxResult.Cancel Then
+            If MsgBox(QWE(52), MsgBoxStyle.Question + MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then
                 Exit Sub
             End If
 

@@ -448,14 +448,14 @@ err_Add:
     'selezione (minimoFree) dell'indirizzamento 
     Private Function MinFree() As Byte
         Dim i As Byte
-        ' Compares each row's address with its one-based position. If no row qualifies, the loop
-        ' variable ends one past Count, so Count + 1 is returned.
+        ' Compares each row's address with its zero-based position. If no row qualifies, the loop
+        ' variable ends one past Count, so Count is returned.
         For i = 1 To Me.DatabaseDataSet.TabSlave.Count
-            If Me.DatabaseDataSet.TabSlave.Item(i - 1).IndSlave2 > i Then
-                Return i
+            If Me.DatabaseDataSet.TabSlave.Item(i - 1).IndSlave2 > i - 1 Then
+                Return i - 1
             End If
         Next
-        Return i
+        Return i - 1
     End Function
     'menù della gestione next add libero + 1 (non per I=0)
     Private Function NextFree() As Byte
@@ -466,9 +466,10 @@ err_Add:
         For k = 1 To Me.DatabaseDataSet.TabSlave.Count
             IndFree(Me.DatabaseDataSet.TabSlave.Item(k - 1).IndSlave2) = True
         Next
-        For k = CByte(TB_I.Text) + 1 To CByte(IndFree.Count())
+        For k = CByte(TB_I.Text) + 1 To 15
             If IndFree(k) = False Then Return k
         Next
+        Return MinFree()
     End Function
     'Abilita disabilita UI
     Private Sub EnableTast(Optional ByVal Par As Boolean = True)

@@ -56,7 +56,7 @@ Partial Public Class FrmClima
                 Exit Sub
             End If
             buffer = GetBuffer(DatiRX(0), 84)
-            Array.ConstrainedCopy(DatiRX(0), 0, ProgrammiOrari, 84, 84)
+            Array.ConstrainedCopy(buffer, 0, ProgrammiOrari, 84, 84)
         End If
 
         ProgramsView()

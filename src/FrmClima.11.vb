@@ -355,6 +355,7 @@ Info:
         InvioConfInCorso = False
 
         ButtonI_Ks.Enabled = True
+        ButtonA_Ks.Enabled = True
         CheckBox2.Enabled = True
         DGV_SK.Columns(0).ReadOnly = False
         GB_Param.Enabled = True

@@ -7,8 +7,10 @@ Partial Public Class FrmClima
     ''' first spans y 5 to 207, the second y 216 to 596.
     ''' </summary>
     Private Sub TP3_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles TP3.Paint
-        TP3.CreateGraphics.DrawRectangle(New System.Drawing.Pen(System.Drawing.Color.RoyalBlue, 2), 4, 5, 941, 202)
-        TP3.CreateGraphics.DrawRectangle(New System.Drawing.Pen(System.Drawing.Color.RoyalBlue, 2), 4, 216, 941, 380)
+        Using p As New System.Drawing.Pen(System.Drawing.Color.RoyalBlue, 2)
+            e.Graphics.DrawRectangle(p, 4, 5, 941, 202)
+            e.Graphics.DrawRectangle(p, 4, 216, 941, 380)
+        End Using
     End Sub
 
 
@@ -96,8 +98,8 @@ Partial Public Class FrmClima
         ' 10, with LabelCP14 at 300 and 20 high, gives a range of 10 to 320.
         LabelY_max = LabelCP14.Top + LabelCP14.Height
 
-        If DB_Exist Then
-            ' This fails if TabInstallazione has no rows, which sends control to label e.
+        If DB_Exist AndAlso Form1.DatabaseDataSet.TabInstallazione.Rows.Count > 0 Then
+            ' This is skipped if TabInstallazione has no rows.
             Text = Text & "  -  (" & QWE(364) & ": " & Form1.DatabaseDataSet.TabInstallazione(0).IDInst & "  " & "-" & "  " _
                    & QWE(19) & ": " & Form1.DatabaseDataSet.TabInstallazione(0).IDMaster & ")"
         End If

@@ -473,13 +473,13 @@ Exit_Error:
         If Not InvioConfInCorso Then
             P_SS.Visible = False
             GroupBox1.Enabled = True
+            P_ChangeSlave.Enabled = True
+            NoClose = False
         Else
             Button2.Enabled = False
             Form1.StatusLabel.Text = QWE(44)
             InvioConfInCorso = False
         End If
-        P_ChangeSlave.Enabled = True
-        NoClose = False
     End Sub
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim flag_error As Boolean

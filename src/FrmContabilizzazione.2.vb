@@ -85,7 +85,7 @@ Partial Public Class FrmContabilizzazione
         LabelX_max = LabelX_min + LabelCP1.Width
         LabelY_min = LabelCP1.Top
         LabelY_max = LabelCP14.Top + LabelCP14.Height
-        If VarGlobal.DB_Exist Then
+        If VarGlobal.DB_Exist AndAlso Form1.DatabaseDataSet.TabInstallazione.Count > 0 Then
             Text &= "  -  (" & QWE(364) & ": " & Form1.DatabaseDataSet.TabInstallazione.Item(0).IDInst & "  -  " & QWE(19) & ": " & Form1.DatabaseDataSet.TabInstallazione.Item(0).IDMaster & ")"
         End If
 

@@ -403,13 +403,13 @@ Partial Public Class FrmContabilizzazione
         If Not InvioConfInCorso Then
             P_SS.Visible = False
             GroupBox1.Enabled = True
+            P_ChangeSlave.Enabled = True
+            NoClose = False
         Else
             Button2.Enabled = False
             Form1.StatusLabel.Text = QWE(44)
             InvioConfInCorso = False
         End If
-        P_ChangeSlave.Enabled = True
-        NoClose = False
 
     End Sub
 

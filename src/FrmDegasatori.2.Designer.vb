@@ -555,9 +555,9 @@ Partial Class FrmDegasatori
         Me.Label100.Size = New System.Drawing.Size(310, 16)
         Me.Label100.TabIndex = 1276
         Me.Label100.Tag = "177"
-        Me.Label100.Text = "NUMERO AZIONAMENTI VALVOLA VAPORE TORRETTA"
+        Me.Label100.Text = "NUMERO AZIONAMENTI VALVOLA SCARICO ACQUA"
         Me.Label100.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.ToolTipPar.SetToolTip(Me.Label100, "12.01")
+        Me.ToolTipPar.SetToolTip(Me.Label100, "12.07")
         '
         'Label101
         '

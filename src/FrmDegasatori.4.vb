@@ -165,6 +165,7 @@ Partial Public Class FrmDegasatori
                             RxIdx = 0
                             For j = 1 To MaxP
                                 Try
+                                    lun = 0
                                     ' Parameters beyond the received payload are tinted Tan and
                                     ' not decoded. The tint is cleared to White once data for them
                                     ' arrives again.
@@ -186,27 +187,6 @@ Partial Public Class FrmDegasatori
                                                     Cfg.MatPar(ByteNr, j).ListLblT(k).BackColor = Color.White
                                                 End If
                                             Next k
-                                            If ByteNr = 1 AndAlso j >= 1 AndAlso j <= 4 Then
-                                                tmp += 1
-                                                If tmp = 4 Then
-                                                    r = ""
-                                                    t1 = Val(Cfg.MatPar(1, 1).ListLblT(0).Text)
-                                                    p = Val(Cfg.MatPar(1, 2).ListLblT(0).Text)
-                                                    cfr = Val(Cfg.MatPar(1, 3).ListLblT(0).Text)
-                                                    q = Val(Cfg.MatPar(1, 4).ListLblT(0).Text)
-                                                    ' Example: with the third value 3 and the fourth
-                                                    ' value 2, the text gets "T03(C)" appended. A fourth
-                                                    ' value of 1 gives "(B)", and 0 adds nothing.
-                                                    r = FW_to_string(t1, p)
-                                                    If cfr > 0 Then
-                                                        r = r & "T" & cfr.ToString("00")
-                                                    End If
-                                                    If q > 0 Then
-                                                        r = r & "(" & Chr(q + 65) & ")"
-                                                    End If
-                                                    L_FWB.Text = r
-                                                End If
-                                            End If
                                         End If
                                     End If
 
@@ -331,6 +311,27 @@ scriviLbl:
                                             End With
 
                                             Cfg.MatPar(ByteNr, j).Value = v.ToString
+                                            If ByteNr = 1 AndAlso j >= 1 AndAlso j <= 4 Then
+                                                tmp += 1
+                                                If tmp = 4 Then
+                                                    r = ""
+                                                    t1 = Val(Cfg.MatPar(1, 1).ListLblT(0).Text)
+                                                    p = Val(Cfg.MatPar(1, 2).ListLblT(0).Text)
+                                                    cfr = Val(Cfg.MatPar(1, 3).ListLblT(0).Text)
+                                                    q = Val(Cfg.MatPar(1, 4).ListLblT(0).Text)
+                                                    ' Example: with the third value 3 and the fourth
+                                                    ' value 2, the text gets "T03(C)" appended. A fourth
+                                                    ' value of 1 gives "(B)", and 0 adds nothing.
+                                                    r = FW_to_string(t1, p)
+                                                    If cfr > 0 Then
+                                                        r = r & "T" & cfr.ToString("00")
+                                                    End If
+                                                    If q > 0 Then
+                                                        r = r & "(" & Chr(q + 65) & ")"
+                                                    End If
+                                                    L_FWB.Text = r
+                                                End If
+                                            End If
                                             RxIdx += lun
                                         End If
                                     End If
@@ -338,6 +339,7 @@ scriviLbl:
                                     ' Error number 5 abandons the remaining parameters of this
                                     ' block. Any other error skips only the current parameter.
                                     If Err.Number = 5 Then Exit For
+                                    RxIdx += lun
                                 End Try
                             Next j
 esciFor:

@@ -439,7 +439,7 @@ EndFunction:
         If Start AndAlso Timeout = 0 Then
             'chiede conferma se timeout = 0
             If MsgBox(QWE(538), MsgBoxStyle.OkCancel Or MsgBoxStyle.Question Or MsgBoxStyle.Critical) <> MsgBoxResult.Ok Then
-                Exit Sub
+                GoTo EndSub
             End If
         ElseIf Timeout > 36000 Then
             'ricalcola timeout max 10 ore

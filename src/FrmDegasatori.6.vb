@@ -113,7 +113,7 @@ Partial Public Class FrmDegasatori
         Next
         For bx As Integer = 1 To MaxB
             StrMat(bx) = ""
-            For px As Integer = 1 To Array(bx) - 1
+            For px As Integer = 1 To Array(bx)
                 ' Parameters with no control are written as 0 so later values keep their
                 ' positions.
                 If Cfg.MatPar(bx, px).NUDT Is Nothing Then
@@ -318,6 +318,7 @@ Fine:
             ButtonInviaFW.Enabled = True
             ButtonSelectFW.Enabled = True
             Tx_Fw_InProgress = False
+            PanelButton.Visible = True
             ' Reset so the next send starts counting from zero.
             n = 0
             NoClose = False

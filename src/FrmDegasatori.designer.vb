@@ -697,7 +697,7 @@ Partial Class FrmDegasatori
         Me.Label32.TabIndex = 510
         Me.Label32.Tag = "87"
         Me.Label32.Text = "OFFSET TEMPERATURA SONDA VASO CONDENSE (°C)"
-        Me.ToolTipPar.SetToolTip(Me.Label32, "05.01")
+        Me.ToolTipPar.SetToolTip(Me.Label32, "05.02")
         '
         'Label33
         '

@@ -325,6 +325,7 @@ Partial Public Class FrmDegasatori
         Dim b As Boolean
         If C.HasChildren Then
             For Each ChildCtrl As Control In C.Controls
+                b = False
                 For Each ChildCtrl1 In ChildCtrl.Controls
                     b = CtrlVisible(ChildCtrl1)
                     If b = True Then

@@ -18,6 +18,8 @@ Partial Public Class FrmGestioneImpianto
         ' An empty date label means no record is shown. A blank DataOra makes the end of the
         ' method clear the form instead of restoring it.
         If Label_DO.Text = "" Then CfgStatoOLD.DataOra = ""
+        Dim xl As Object = Nothing
+        Dim xlBook As Object = Nothing
         Try
             If Functions.sCreateDirectory(VarGlobal.DirRegistrations) Then
                 Form1.SSmnuXlsFoto.Text = VarGlobal.DirRegistrations
@@ -54,9 +56,7 @@ Partial Public Class FrmGestioneImpianto
                 End If
             Next
 
-            Dim xl As Object
             xl = CreateObject("Excel.Application")
-            Dim xlBook As Object
             xlBook = xl.Workbooks.open(VarGlobal.DirRegistrations & "\" & fXLS)
             Dim xlSheets As Object
             xlSheets = xlBook.Worksheets(1)
@@ -273,6 +273,14 @@ Partial Public Class FrmGestioneImpianto
             CursorOFF(True, True)
             GIFW.Visible = False
             MsgBox(Err.Description, MsgBoxStyle.Critical)
+            Try
+                If xlBook IsNot Nothing Then xlBook.close()
+            Catch
+            End Try
+            Try
+                If xl IsNot Nothing Then xl.Quit()
+            Catch
+            End Try
         End Try
         GB_Rec.Enabled = True
         Panel8.Visible = True

@@ -241,14 +241,21 @@ GoErrAgain:
                                 End If
                             Else
                                 Form1.StatusLabel.Text = QWE(356) & "   " & newDT.ToLongDateString & " - " & newDT.ToLongTimeString
-                                LoadStatoFrom("BOARD", True)
-                                ' SelectionChanged is detached while the row is added and sorted,
-                                ' so the grid changes do not load a stored sample into the form.
-                                RemoveHandler DGV_R.SelectionChanged, AddressOf DGV_R_SelectionChanged
-                                SendStatoTo("DB", True, False, type_lett, True)
-                                DGV_R.Sort(DGV_R.Columns.Item("DataOraDGV"), System.ComponentModel.ListSortDirection.Ascending)
-                                DGV_R.ClearSelection()
-                                AddHandler DGV_R.SelectionChanged, AddressOf DGV_R_SelectionChanged
+                                Try
+                                    LoadStatoFrom("BOARD", True)
+                                    ' SelectionChanged is detached while the row is added and sorted,
+                                    ' so the grid changes do not load a stored sample into the form.
+                                    RemoveHandler DGV_R.SelectionChanged, AddressOf DGV_R_SelectionChanged
+                                    Try
+                                        SendStatoTo("DB", True, False, type_lett, True)
+                                        DGV_R.Sort(DGV_R.Columns.Item("DataOraDGV"), System.ComponentModel.ListSortDirection.Ascending)
+                                        DGV_R.ClearSelection()
+                                    Finally
+                                        AddHandler DGV_R.SelectionChanged, AddressOf DGV_R_SelectionChanged
+                                    End Try
+                                Catch
+                                    GoTo ExitWithError
+                                End Try
                                 Try
                                     DGV_R.FirstDisplayedScrollingRowIndex = DGV_R.RowCount - 1
                                 Catch

@@ -305,6 +305,8 @@ Partial Public Class FrmGestioneImpianto
                     NUD__OutValvMix_F_LMaxC.Enabled = False
                     NUD__OutValvMix_F_LMinC.Enabled = False
                 Else
+                    NUD__OutValvMix_F_PFR.Enabled = False
+                    NUD__OutValvMix_F_PFC.Enabled = False
                     NUD__OutValvMix_F_TCR.Enabled = True
                     NUD__OutValvMix_F_TCC.Enabled = True
                     NUD__OutValvMix_F_LMaxC.Enabled = True
@@ -404,6 +406,8 @@ Partial Public Class FrmGestioneImpianto
                 NUD__OutValvMix_F_LMaxC.Enabled = False
                 NUD__OutValvMix_F_LMinC.Enabled = False
             Else
+                NUD__OutValvMix_F_PFR.Enabled = False
+                NUD__OutValvMix_F_PFC.Enabled = False
                 NUD__OutValvMix_F_TCR.Enabled = True
                 NUD__OutValvMix_F_TCC.Enabled = True
                 NUD__OutValvMix_F_LMaxC.Enabled = True

@@ -109,7 +109,7 @@ Partial Public Class FrmGestioneImpianto
         End If
 
         Select Case OutSelected
-            Case "V1", "V2", "0-10V", "4-20mA"
+            Case "V1", "V2", "0_10V", "4_20mA"
                 ' With a reference sensor index above 3 the climatic curve is forced OFF and the
                 ' four percentages are capped at 100.
                 If DUD_OutValvMix_SondaRif.SelectedIndex > 3 Then

@@ -371,7 +371,7 @@ Partial Public Class FrmGestioneImpianto
                     Dim WSoglia_Alm_4_20mA_min As String
                     Dim WSoglia_Alm_4_20mA_max As String
 
-                    Dim WCntrDatiConfig As Short
+                    Dim WCntrDatiConfig As Integer
 
                     Dim WValV_0V As Integer
                     Dim WValV_10V As Integer

@@ -172,6 +172,7 @@ Partial Public Class FrmGestioneImpianto
                     FrmInsertPassword.ShowDialog()
                     Exit Sub
                 End If
+                Exit Sub
             Else
                 Exit Sub
             End If

@@ -69,7 +69,7 @@ Partial Public Class FrmGestioneImpianto
         End If
         ' Short-circuiting means the message box appears only when offline and not exported.
         ' Cancel keeps the form open; OK lets it close and the unexported changes are dropped.
-        If offline AndAlso Not ModOfflineExported AndAlso MsgBox(SetMenu.QWE(550), MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical Or MsgBoxStyle.Question) = MsgBoxResult.Cancel Then
+        If offline AndAlso Not ModOfflineExported AndAlso MsgBox(SetMenu.QWE(550), MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical) = MsgBoxResult.Cancel Then
             e.Cancel = True
         End If
     End Sub

@@ -303,9 +303,11 @@ Err_:
         Next
 
         Try
-            ' Write errors are ignored, so a failed save gives no message.
+            ' A failed save shows the error and the export is not marked as done.
             System.IO.File.WriteAllText(SaveFileDialogCFG.FileName, FileContent, System.Text.Encoding.UTF8)
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Exit Sub
         End Try
 
 

@@ -31,7 +31,8 @@ Partial Public Class FrmGestioneImpianto
                 'Carico file selezionato
                 Entire = File.ReadAllText(OpenFileDialogCFG.FileName)
             Catch ex As Exception
-                ' A file that cannot be read ends the load with no message.
+                ' A file that cannot be read ends the load after showing the error.
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
                 Exit Sub
             End Try
             'e lo divido in 8 parti
@@ -44,10 +45,12 @@ Partial Public Class FrmGestioneImpianto
             ' plant.cfg1 to plant.cfg8 in DirTemp.
             For Idx = 1 To 8
                 Try
-                    ' A missing section makes ListFiles(Idx - 1) throw, and the empty Catch skips
-                    ' it, so no temp file is written for that index.
+                    ' A missing section makes ListFiles(Idx - 1) throw, and the Catch shows the
+                    ' error and ends the load.
                     File.WriteAllText(DirTemp + "\" + FileName + CStr(Idx), ListFiles(Idx - 1))
-                Catch
+                Catch ex As Exception
+                    MsgBox(ex.Message, MsgBoxStyle.Critical)
+                    Exit Sub
                 End Try
             Next
 

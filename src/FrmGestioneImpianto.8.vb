@@ -119,7 +119,7 @@ Partial Public Class FrmGestioneImpianto
                 Dim IndMex1 As Byte, IndMex2 As Byte
                 Dim Comando As Byte
                 Dim AbilitazSMS As Integer
-                Dim ContatoreCfg As Short
+                Dim ContatoreCfg As Integer
                 Dim ImpIngressi As Byte
                 Dim LinguaRx As Byte
                 Dim Dato30 As Byte

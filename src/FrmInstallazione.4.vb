@@ -374,7 +374,7 @@ Continua3:
             If MATRICOLA_MASTER <> "" Then
                 If Matricola <> MATRICOLA_MASTER Then
                     CambiataFreqRip = True
-                    If MsgBox(QWE(31), MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
+                    If MsgBox(QWE(31), MsgBoxStyle.Critical + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                         DatabaseDataSet.TabAnagraficaMaster.Item(0).MatricolaOLD = MATRICOLA_MASTER
                         MATRICOLA_MASTER = Matricola
                     Else
@@ -467,7 +467,7 @@ Cancella2:
                 End If
             Else
                 ' An empty plant ID from the controller is replaced by the stored one without
-                ' asking. If that write fails, ID_Master stays empty and the read still continues.
+                ' asking. If that write fails, the read ends before anything is written.
                 CursorON(True, "")
 
                 LoadString(MATRICOLA_MASTER, 7)
@@ -482,6 +482,10 @@ Cancella2:
                 Else
                     CursorOFF(True, True)
                     ShowMsgBoxError(QWE(35))
+                    If NuovaMatricola Then
+                        MATRICOLA_MASTER = ""
+                    End If
+                    GoTo Fine
                 End If
             End If
 

@@ -57,6 +57,8 @@ Partial Public Class FrmInstallazione
             DatiTX.Add(R5)
             DatiTX.Add(R4)
             DatiTX.Add(R3)
+            DatiTX.Add(0)
+            DatiTX.Add(0)
         End Try
 
         ' Only the last two digits of the year are sent.
@@ -212,6 +214,7 @@ CONF:
         DatiTX.AddRange(PWD_WIFI)
 
         result = SendCommand(0, 36, False, True)
+        If Not result Then GoTo ERR
 
 L3:
         Chiamata(40, "")

@@ -628,8 +628,8 @@ Partial Public Class FrmModbus
     ''' </summary>
     Private Function CheckConf1() As Boolean
         For i As Integer = 1 To DGV1.RowCount
-            If Not DGV1("MINIMOColumn", i - 1).Value.ToString & DGV1("MASSIMOColumn", i - 1).Value.ToString = "" Then
-                If DGV1("MODBUSColumn", i - 1).Value.ToString = "" Then Return False
+            If Not Convert.ToString(DGV1("MINIMOColumn", i - 1).Value) & Convert.ToString(DGV1("MASSIMOColumn", i - 1).Value) = "" Then
+                If Convert.ToString(DGV1("MODBUSColumn", i - 1).Value) = "" Then Return False
             End If
 
             Try

@@ -8,7 +8,7 @@ Partial Public Class FrmModbus
     Dim IndSlave As Byte
     Dim TipoSlave As Byte
     Dim IndBlock As Byte = 1 'Indice Blocco da caricare
-    Dim ScrollPos2 As Byte               'Posizione dello scroll
+    Dim ScrollPos2 As Integer            'Posizione dello scroll
     Dim ScrollPos1 As Integer
     ''' <summary>
     ''' True while code sets the format radio buttons, so their CheckedChanged does not refilter;
@@ -320,7 +320,7 @@ Fine:
         Timer1.Stop()
         If offline Then
             ' Offline, only rows with a non-empty IndVariabile are shown.
-            DGV2.DataSource = Form1.DatabaseDataSet.TabModbus.Select("IndVariabile <> ''")
+            DGV2.DataSource = New System.Data.DataView(Form1.DatabaseDataSet.TabModbus, "IndVariabile <> ''", "", System.Data.DataViewRowState.CurrentRows)
         Else
             'Lettura online
             FillGen()
@@ -400,7 +400,7 @@ Fine:
     End Sub
 
     ''' <summary>
-    ''' ScrollPos2 is a Byte, so this holds only while the first shown row is below 256;
+    ''' Saves the first shown row in ScrollPos2;
     ''' ButtonVA_Click restores it.
     ''' </summary>
     Private Sub DGV2_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles DGV2.Scroll

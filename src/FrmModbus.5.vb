@@ -308,29 +308,37 @@ exitserialeok:
 
                 Dim variable = DGV2("ValoreColumn2", i - 1).Value.ToString
 
-                Select Case TipoSlave
-                    Case 6 'jalneLor Autofocus
-                        ' The Autofocus value is sent as 4 numeric bytes. A text that is not a
-                        ' whole number fails the ULong conversion.
-                        Dim u_l As ULong = variable
-                        Functions.LoadNumeric(u_l, 4)
-                    Case 7 'jalneLor FPh
-                        Select Case id_block
-                            Case 1 To 5
-                                Dim b As Byte() = BitConverter.GetBytes(CSng(variable))
-                                Seriale.DatiTX.Add(b(0))
-                                Seriale.DatiTX.Add(b(1))
-                                Seriale.DatiTX.Add(b(2))
-                                Seriale.DatiTX.Add(b(3))
-                            Case 6 To 10
-                                ' Only the low two bytes of the FPh code are sent, matching the
-                                ' 2-byte read in blocks 6-10.
-                                Dim b As Byte() = BitConverter.GetBytes(Functions.Num2FPh(CDec(variable)))
-                                Seriale.DatiTX.Add(b(0))
-                                Seriale.DatiTX.Add(b(1))
-                        End Select
+                Try
+                    Select Case TipoSlave
+                        Case 6 'jalneLor Autofocus
+                            ' The Autofocus value is sent as 4 numeric bytes. A text that is not a
+                            ' whole number fails the ULong conversion.
+                            Dim u_l As ULong = variable
+                            Functions.LoadNumeric(u_l, 4)
+                        Case 7 'jalneLor FPh
+                            Select Case id_block
+                                Case 1 To 5
+                                    Dim b As Byte() = BitConverter.GetBytes(CSng(variable))
+                                    Seriale.DatiTX.Add(b(0))
+                                    Seriale.DatiTX.Add(b(1))
+                                    Seriale.DatiTX.Add(b(2))
+                                    Seriale.DatiTX.Add(b(3))
+                                Case 6 To 10
+                                    ' Only the low two bytes of the FPh code are sent, matching the
+                                    ' 2-byte read in blocks 6-10.
+                                    Dim b As Byte() = BitConverter.GetBytes(Functions.Num2FPh(CDec(variable)))
+                                    Seriale.DatiTX.Add(b(0))
+                                    Seriale.DatiTX.Add(b(1))
+                            End Select
 
-                End Select
+                    End Select
+                Catch ex As Exception
+                    Seriale.DatiTX.Clear()
+                    Functions.CursorOFF(True, True)
+                    MsgBox(ex.Message, MsgBoxStyle.Critical)
+                    Functions.SetDGVColor(DGV2, Color.White)
+                    GoTo exitserialeok
+                End Try
 
                 ' Sending stops at the first failed row. Rows already sent stay written and the
                 ' highlight is cleared.
@@ -636,6 +644,8 @@ exitserialeok:
         Try
             File.WriteAllText(SaveFileDialogCFG.FileName, str)
         Catch
+            MsgBox(Err.Description, MsgBoxStyle.Critical)
+            Exit Sub
         End Try
 
         If VarGlobal.offline Then ModOfflineExported = True

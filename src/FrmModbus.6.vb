@@ -13,7 +13,7 @@ Partial Public Class FrmModbus
     ''' </summary>
     Private Sub TabControl1_Selecting(ByVal sender As Object, ByVal e As System.Windows.Forms.TabControlCancelEventArgs) Handles TabControl1.Selecting
         Dim TabName As String
-        TabName = TabControl1.SelectedTab.Name
+        TabName = e.TabPage.Name
         Select Case TabName
             Case "TabPage1"
                 If ButtonLG.Enabled = False Then
@@ -45,7 +45,7 @@ Partial Public Class FrmModbus
                 ' MsgBox returns 2 for Cancel, so only Cancel keeps the window open. OK closes it,
                 ' and FormClosed then clears the TabModbus table, dropping the unexported offline
                 ' changes.
-                If MsgBox(QWE(550), MsgBoxStyle.Critical + MsgBoxStyle.OkCancel + MsgBoxStyle.Question) = 2 Then
+                If MsgBox(QWE(550), MsgBoxStyle.Critical + MsgBoxStyle.OkCancel) = 2 Then
                     e.Cancel = True
                 End If
             End If

@@ -115,7 +115,7 @@ RxStateMachine_Entry:
                 ' in B vanno aggiunti i soli blocchi con parametri attivi ..... 
                 '------------------------------------------------------------------------
                 If a <> 13 Then
-                    If Not Cfg.MatPar(a, p).NUDT Is Nothing OrElse Not Cfg.MatPar(a, 1).ListLblT Is Nothing Then
+                    If Not Cfg.MatPar(a, p).NUDT Is Nothing OrElse Not Cfg.MatPar(a, p).ListLblT Is Nothing Then
                         B = B Or (2 ^ (a - 1))
                         Exit For
                     End If

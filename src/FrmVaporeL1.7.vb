@@ -124,7 +124,7 @@ Partial Public Class FrmVaporeL1
         NumericUpDownT472.ItemsCP = Split(NumericUpDownT146.ItemsCP(0) & vbCrLf & "1=" & QWE(735) & vbCrLf & "2=" & QWE(736), vbCrLf)
 
         ' discripetion word       T82
-        NumericUpDownT82.ItemsCP = Split(NumericUpDownT82.ItemsCP(0) & vbCrLf & "1=" & QWE(640) & vbCrLf & "2=" & QWE(641) & vbCrLf & "3=" & QWE(642) & vbCrLf & "4=" & QWE(666) & vbCrLf & "5=" & QWE(671) & vbCrLf & "6=" & QWE(801) & vbCrLf & "6=" & QWE(801) & vbCrLf & "7=" & QWE(799) & vbCrLf & "8=" & QWE(800) & vbCrLf & "9=" & QWE(797) & vbCrLf & "10=" & QWE(798) & vbCrLf & "11=" & QWE(796), vbCrLf)
+        NumericUpDownT82.ItemsCP = Split(NumericUpDownT82.ItemsCP(0) & vbCrLf & "1=" & QWE(640) & vbCrLf & "2=" & QWE(641) & vbCrLf & "3=" & QWE(642) & vbCrLf & "4=" & QWE(666) & vbCrLf & "5=" & QWE(671) & vbCrLf & "6=" & QWE(801) & vbCrLf & "7=" & QWE(799) & vbCrLf & "8=" & QWE(800) & vbCrLf & "9=" & QWE(797) & vbCrLf & "10=" & QWE(798) & vbCrLf & "11=" & QWE(796), vbCrLf)
 
         ' tipo controllo temperatura ACQUA   T88
         NumericUpDownT88.ItemsCP = Split(NumericUpDownT88.ItemsCP(0) & vbCrLf & "1=" & QWE(643) & vbCrLf & "2=" & QWE(799) & vbCrLf & "3=" & QWE(800) & vbCrLf & "4=" & QWE(797) & vbCrLf & "5=" & QWE(798), vbCrLf)

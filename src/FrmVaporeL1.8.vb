@@ -125,7 +125,7 @@ Partial Public Class FrmVaporeL1
                         End Try
                 End Select
 
-                DGV_Ind.Item("Allarmi", i).Value = iGvInd(i)
+                DGV_Ind.Item("Allarmi", i).Value = iGvInd(DGV_Ind.Item("IndSlave2", i).Value)
 
                 ' Row 0 gets no delete link, so the first slave cannot be removed from here.
                 If i > 0 Then
@@ -390,14 +390,14 @@ Partial Public Class FrmVaporeL1
     End Sub
 
     ''' <summary>
-    ''' Returns the first gap in the slave addresses, assuming rows are in ascending address
-    ''' order from 1. For example, addresses 1,2,4 give 3. With no gap the loop ends at Count+1,
-    ''' so 1,2,3 give 4.
+    ''' Returns the first gap in the slave addresses, with rows in ascending address order and
+    ''' the master at address 0 in row 0. For example, addresses 0,1,2,4 give 3. With no gap the
+    ''' loop ends at Count, so 0,1,2,3 give 4.
     ''' </summary>
     Private Function MinFree() As Byte
         Dim i As Byte
-        For i = 1 To DatabaseDataSet.TabSlave.Count
-            If DatabaseDataSet.TabSlave(i - 1).IndSlave2 > i Then Return i
+        For i = 1 To DatabaseDataSet.TabSlave.Count - 1
+            If DatabaseDataSet.TabSlave(i).IndSlave2 > i Then Return i
         Next
         Return i
     End Function
@@ -411,9 +411,10 @@ Partial Public Class FrmVaporeL1
         For i As Byte = 1 To DatabaseDataSet.TabSlave.Count
             ind(DatabaseDataSet.TabSlave(i - 1).IndSlave2) = True
         Next
-        For i As Byte = CByte(TB_I.Text) + 1 To ind.Count
+        For i As Byte = CByte(TB_I.Text) + 1 To MAX_SLAVE - 1
             If ind(i) = False Then Return i
         Next
+        Return MinFree()
     End Function
 
 End Class

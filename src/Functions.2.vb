@@ -169,7 +169,7 @@ Partial Module Functions
         Dim ToWrite As Byte
         Try
             ' A Nothing string throws here and is sent as NumByte zeros.
-            ToWrite = S.Length
+            ToWrite = Math.Min(S.Length, CInt(NumByte))
         Catch
             ToWrite = 0
         End Try

@@ -335,7 +335,10 @@ Partial Module Functions
             Form1.TabUsciteGestioneImpiantoTableAdapter.FillOrd(Form1.DatabaseDataSet.TabUsciteGestioneImpianto)
             Form1.TabStatoGestioneImpiantoTableAdapter.FillOrd(Form1.DatabaseDataSet.TabStatoGestioneImpianto)
             ' Bit 0x08 already refills the 0x10 tables and leaves here, so the TabModbus refill
-            ' for 0x40/0x80 is skipped whenever 0x08 is set.
+            ' for 0x40/0x80 is done here before leaving.
+            If (T And &H40) OrElse (T And &H80) Then
+                Form1.TabModbusTableAdapter.FillOrd(Form1.DatabaseDataSet.TabModbus)
+            End If
             Exit Sub
 
         ElseIf (T And &H10) Then

@@ -27,10 +27,16 @@ Partial Module Functions
         ' Late-bound, so every hooked control must expose ReadOnly. Focus moves to a zero-size
         ' label added to the parent, which takes the text cursor off the field.
         If sender.readonly Then
-            Dim TempLab As New Label
-            TempLab.Width = 0
-            TempLab.Height = 0
-            sender.Parent.Controls.Add(TempLab)
+            Dim TempLab As Label
+            If sender.Parent.Controls.ContainsKey("HideCursorLab") Then
+                TempLab = sender.Parent.Controls("HideCursorLab")
+            Else
+                TempLab = New Label
+                TempLab.Name = "HideCursorLab"
+                TempLab.Width = 0
+                TempLab.Height = 0
+                sender.Parent.Controls.Add(TempLab)
+            End If
             TempLab.Focus()
         End If
     End Sub
@@ -178,7 +184,7 @@ Partial Module Functions
                                 Case "DataGridViewImageCell"
                                 Case "DataGridViewCheckBoxCell"
                                     If DGV.Columns(C.ColumnIndex).HeaderText <> "" Then
-                                        LineToWrite &= C.Value.ToString & ";"
+                                        LineToWrite &= Convert.ToString(C.Value) & ";"
                                     End If
                             End Select
                         End If
@@ -244,7 +250,7 @@ Partial Module Functions
             Dim i As Long = 0
             While i < AllText.Length
                 ' The field is the text between the semicolons on each side of the colon. Example:
-                ' "12:30" becomes 750. Replace changes every equal field in the file at once.
+                ' "12:30" becomes 750. Only this field is rewritten.
                 If AllText(i) = ":" Then
                     StrDX = i
                     StrSX = i
@@ -258,8 +264,8 @@ Partial Module Functions
                     ValoreStr = AllText.Substring(StrSX + 1, StrDX - StrSX - 1)
                     Dim NewVal As String = Val(ValoreStr.Substring(0, ValoreStr.IndexOf(":"))) * 60 +
                                 Val(ValoreStr.Substring(ValoreStr.IndexOf(":") + 1))
-                    AllText = AllText.Replace(ValoreStr, NewVal)
-                    i = StrSX + (StrDX - StrSX) - 1
+                    AllText = AllText.Substring(0, StrSX + 1) & NewVal & AllText.Substring(StrDX)
+                    i = StrSX + NewVal.Length
                 End If
                 i += 1
             End While

@@ -87,11 +87,12 @@ FORCE_UPDATE:
     Public Sub WriteLog(T As String, M As String, I1 As Byte, I2 As Byte, C As String, E As String)
         Try
             If IO.Directory.Exists(LogMonitor) Then
+                Dim MS As String = Format(CLng(M), "0000000")
                 Dim idx As Integer = FreeFile()
                 FileOpen(idx, LogMonitor & "\LogMonitor.log", OpenMode.Append)
                 ' M must be numeric; for example, "42" is logged as "0000042". A non-numeric M, a
                 ' missing log folder or any I/O error drops the entry silently.
-                WriteLine(idx, Now.ToString & " - " & T & " - " & Format(CLng(M), "0000000") & " - (" & I1 & "," & I2 & ") - " & C & " - " & E)
+                WriteLine(idx, Now.ToString & " - " & T & " - " & MS & " - (" & I1 & "," & I2 & ") - " & C & " - " & E)
                 FileClose(idx)
             End If
         Catch
@@ -233,9 +234,10 @@ FORCE_UPDATE:
 
     Public Function GetRealName(FileName As String) As String
         Dim REVFW As String = ""
+        Dim In_file As Integer = 0
 
         Try
-            Dim In_file As Integer = FreeFile()
+            In_file = FreeFile()
             FileOpen(In_file, FileName, OpenMode.Input)
             Dim S As String
             S = LineInput(In_file)
@@ -251,6 +253,7 @@ FORCE_UPDATE:
             FileClose(In_file)
             REVFW = HS
         Catch
+            If In_file > 0 Then FileClose(In_file)
         End Try
 
         Return REVFW
@@ -284,15 +287,15 @@ FORCE_UPDATE:
                                 Next
                                 ' IC must be at least 14 characters long. Only the first
                                 ' Tab_eKronos entry whose FW matches NameF is checked.
-                                If MyRev <> IC.Substring(0, 8) Then Exit For
+                                If MyRev <> IC.Substring(0, 8) Then FileClose([DIM]) : Exit For
                                 ' Seek is 1-based, so positions 17 and 23 read offsets 16 and 22,
                                 ' the same bytes GetFileFim reads as FW(0) and Revisione.
                                 Seek([DIM], 17)
                                 FileGet([DIM], RB)
-                                If RB <> Val(IC.Substring(9, 2)) Then Exit For
+                                If RB <> Val(IC.Substring(9, 2)) Then FileClose([DIM]) : Exit For
                                 Seek([DIM], 23)
                                 FileGet([DIM], RB)
-                                If RB <> Val(IC.Substring(12, 2)) Then Exit For
+                                If RB <> Val(IC.Substring(12, 2)) Then FileClose([DIM]) : Exit For
                             Catch
                                 FileClose([DIM])
                                 Exit For

@@ -221,11 +221,14 @@ Partial Module Functions
         Dim max = 0
         Dim filename = ""
         If Fi.Length = 1 Then
-            filename = Fi(0).FullName
-            Dim s = Fi(0).Name.Replace(Fi(0).Extension, "")
-            ' File names must be "DataID_Table <number>", and the number after the first space
-            ' selects the newest file.
-            i = Val(s.Split(" ")(1))
+            Try
+                Dim s = Fi(0).Name.Replace(Fi(0).Extension, "")
+                ' File names must be "DataID_Table <number>", and the number after the first space
+                ' selects the newest file.
+                i = Val(s.Split(" ")(1))
+                filename = Fi(0).FullName
+            Catch
+            End Try
         ElseIf Fi.Length > 1 Then
             For Each File In Fi
                 Try
@@ -325,14 +328,14 @@ Partial Module Functions
                 End Select
             Next
         Catch
-            DataIDTable.Clear()
+            If TEST = False Then DataIDTable.Clear()
             Return 2
         End Try
-        ' This trims the arrays to the rows kept. When n is 0 they become empty.
-        ReDim Preserve DIDT_Idx(n - 1)
-        ReDim Preserve DIDT_pos(n - 1)
+        ' Outside TEST this trims the arrays to the rows kept. When n is 0 they become empty.
+        If TEST = False Then ReDim Preserve DIDT_Idx(n - 1)
+        If TEST = False Then ReDim Preserve DIDT_pos(n - 1)
         If n = 0 Then
-            DataIDTable.Clear()
+            If TEST = False Then DataIDTable.Clear()
             Return 3
         Else
             Load_Tipo = Tipo

@@ -43,10 +43,10 @@ Partial Module Functions
         Dim sfSize As New SizeF(K, K)
         F.Scale(sfSize)
         If X > 0 Then
-            F.Width = RealWidth
+            F.Width = CInt(RealWidth * K)
         End If
         If Y > 0 Then
-            F.Height = RealHeight
+            F.Height = CInt(RealHeight * K)
         End If
 
         ' Only the form's child controls get scaled fonts; the form's own Font is left as it is.
@@ -239,12 +239,13 @@ Partial Module Functions
         If N = 0 Then ' совсем ничего не влезло
             If Root.Length = 0 And Dir.Length = 0 Then
                 SN = File
-            End If
-            SN = Path.Combine(Path.Combine(Root, "..."), File)
+            Else
+                SN = Path.Combine(Path.Combine(Root, "..."), File)
 
-            szTxt = TextRenderer.MeasureText(SN, Cntl.Font)
-            If szTxt.Width > szScreen.Width Then
-                SN = Path.Combine("...", File)
+                szTxt = TextRenderer.MeasureText(SN, Cntl.Font)
+                If szTxt.Width > szScreen.Width Then
+                    SN = Path.Combine("...", File)
+                End If
             End If
         End If
 

@@ -122,7 +122,7 @@ ReCallMe:
             WriteXml(tempDs, VarGlobal.DirTemp & "\" & Name & ".xml")
 
             'SPOSTO IL FILE DEL DB IN TEMP
-            sFileMove(VarGlobal.DirDB & "\" & Name & ".sdf", VarGlobal.DirTemp & "\" & Name & ".sdf")
+            If Not sFileMove(VarGlobal.DirDB & "\" & Name & ".sdf", VarGlobal.DirTemp & "\" & Name & ".sdf") Then Return False
 
 
             Try
@@ -364,7 +364,7 @@ ReCallMe:
 
         ' Every error is swallowed, so callers cannot tell whether the repair succeeded.
         Try
-            Dim SqlCE As New SqlCeEngine(FixConn)
+            Using SqlCE As New SqlCeEngine(FixConn)
 
             ' Repair runs only when the enhanced check fails. Compact is always attempted, and its
             ' failure is ignored.
@@ -377,7 +377,7 @@ ReCallMe:
             Catch
             End Try
 
-            SqlCE.Dispose()
+            End Using
 
         Catch
         End Try
@@ -453,12 +453,13 @@ ReCallMe:
         Try
             If System.IO.Directory.Exists(DirN) Then
                 sCreateDirectory(NewDirN)
+                Dim allMoved As Boolean = True
                 ' Only files at the top level are moved. Subfolders are deleted together with the
                 ' source folder.
                 For Each tempfiles As String In System.IO.Directory.GetFiles(DirN)
-                    sFileMove(tempfiles, NewDirN & "\" & System.IO.Path.GetFileName(tempfiles))
+                    If Not sFileMove(tempfiles, NewDirN & "\" & System.IO.Path.GetFileName(tempfiles)) Then allMoved = False
                 Next
-                sDeleteDirectory(DirN)
+                If allMoved Then sDeleteDirectory(DirN)
             End If
             Return True
         Catch
@@ -479,9 +480,10 @@ ReCallMe:
     End Function
 
     Public Function CheckCfg(ByVal NomeFile As String, ByVal Tab As String) As Boolean
+        Dim Num As Integer = 0
         Try
             'LEGGO LA RIGA (apro il file)
-            Dim Num As Integer = FreeFile()
+            Num = FreeFile()
             FileOpen(Num, NomeFile, OpenMode.Input, OpenAccess.Read)
             Dim Lettura As String = ""
             Dim cont As Integer = 1
@@ -498,6 +500,7 @@ ReCallMe:
             End If
         Catch
             ' Fewer than three lines also ends up here, because LineInput throws at end of file.
+            If Num <> 0 Then FileClose(Num)
             MsgBox(Err.Description, MsgBoxStyle.Critical)
         End Try
     End Function

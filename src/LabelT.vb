@@ -47,6 +47,10 @@ Public Class LabelT
                     ReDim Preserve wb(3)
 
                     Dim tw As Single = BitConverter.ToSingle(wb, 0)
+                    If Single.IsNaN(tw) OrElse Single.IsInfinity(tw) Then
+                        Me.Text = tw.ToString()
+                        Return
+                    End If
                     t = CDec(tw)
                 End If
                 ' With V="215", D=10 and F="0.0", the label shows "21.5".

@@ -180,6 +180,7 @@ Module Module1
 
         For i As Integer = 0 To 3
             ' The sum goes in little-endian, one byte per remembered position.
+            Flash(&H4000 + i) = SommaArray(i)
             ListF(OldPoints(i).X) = ListF(OldPoints(i).X).Remove(OldPoints(i).Y, 2)
             ListF(OldPoints(i).X) = ListF(OldPoints(i).X).Insert(OldPoints(i).Y, Right("0" & Hex(SommaArray(i)), 2))
 
@@ -239,6 +240,7 @@ Module Module1
         End Try
 
         ' Only one leading blank line is dropped.
+        If ListF.Count = 0 Then Return (False)
         If ListF.Item(0) = "" Then ListF.RemoveAt(0)
 
         If Not CheckSrec(ListF) Then Return (False)

@@ -108,6 +108,7 @@ Module SetMenu
             Exit Function
         End Try
 
+        If A.Length = 0 OrElse A.Length < NumMessaggi OrElse A(0).IndexOf(" ") < 0 Then Exit Function
         Messaggio = A(0)
         Messaggio = Messaggio.Substring(0, Messaggio.IndexOf(" "))
         ' A file whose first word is not ***Form1 returns False.
@@ -116,6 +117,7 @@ Module SetMenu
                 For I = 1 To A.Length - 1
                     Messaggio = A(I)
                     If Messaggio = "" Then
+                        If I < NumMessaggi Then GoTo ERRORE__
                         Continue For
                     End If
                     If Messaggio.StartsWith("***") Then
@@ -282,7 +284,7 @@ ERRORE__:
         Dim I, J As Integer
         Dim Y As Short
 
-        For I = 0 To NumMessaggi - 1
+        For I = 0 To ArrayControlMessages.Length - 1
             If ArrayControlMessages(I).Message = "***" + F.Name Then
                 Y = I + 1
                 Do

@@ -201,17 +201,17 @@ Module VarGlobal
         If sDay = 0 Or sMonth = 0 Or sYear < 0 Then
             now = Date.Now
         Else
-            ' An impossible date such as 31/2/2024 fails to parse and silently falls back to the
-            ' current moment. A given sHour with the default sMinute builds "10:-1", which also
-            ' fails and falls back.
+            ' An impossible date such as 31/2/2024 fails to parse and gives an empty string. A
+            ' given sHour with the default sMinute is read as minute 0.
             Try
                 If sHour < 0 Then
                     now = System.DateTime.Parse(sDay.ToString & "/" & sMonth.ToString & "/" & sYear.ToString)
                 Else
-                    now = System.DateTime.Parse(sDay.ToString & "/" & sMonth.ToString & "/" & sYear.ToString & " " & sHour.ToString & ":" & sMinute.ToString)
+                    now = System.DateTime.Parse(sDay.ToString & "/" & sMonth.ToString & "/" & sYear.ToString & " " & sHour.ToString & ":" & Math.Max(sMinute, 0).ToString)
                 End If
             Catch
-                now = Date.Now
+                Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo(cult)
+                Return ""
             End Try
         End If
 

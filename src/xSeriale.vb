@@ -233,7 +233,7 @@ Module xSeriale
 
   End Sub
 
-  Friend Sub ViewGeneralRead_Old(BufferRX() As Byte, ByVal Idx As Byte, ByVal EXTRA_TIME As Int16)
+  Friend Sub ViewGeneralRead_Old(BufferRX() As Byte, ByVal Idx As Byte, ByRef EXTRA_TIME As Int16)
 
     ' Padded to 45 bytes so indexes up to 44 read zero when the reply is short.
     If BufferRX.Length < 45 Then ReDim Preserve BufferRX(44)

@@ -408,7 +408,7 @@ Public Class MainTests
                         File.WriteAllLines(p, copy)
                         Return SetMenu.LanguageOK(p)
                     End Function
-        Assert.True(check(Sub(l) l(5) = ""))                                      ' an empty line is passed over
+        Assert.False(check(Sub(l) l(5) = ""))                                     ' an empty line within the read lines: SetMessages can't take it
         Assert.False(check(Sub(l) l(0) = "***Form2 x"))                          ' it starts with ***Form1
         Assert.False(check(Sub(l) l(58) = "***FrmInstallazione"))               ' headers at their fixed lines
         Assert.False(check(Sub(l)
@@ -418,6 +418,8 @@ Public Class MainTests
         Assert.False(check(Sub(l) l(10) = "10 senza virgolette"))
         Assert.False(check(Sub(l) l(10) = "10,""una sola"))
         Assert.False(SetMenu.LanguageOK(Path.Combine(TestEnv.Root, "Manca.lng")))
+        File.WriteAllLines(Path.Combine(TestEnv.Root, "Corto.lng"), lines.Take(3000))
+        Assert.False(SetMenu.LanguageOK(Path.Combine(TestEnv.Root, "Corto.lng")))   ' cut short before its end
     End Sub
 
     <Fact>

@@ -267,9 +267,11 @@ Public Class CommTests
                  End Sub)
             Assert.Equal("31.0", BoardFw())
             Dim small = Mhx("FW0598AB_42", &HF0000, 64)
+            Dim smallDat As Byte() = Nothing
             OnUi(Sub()
                      CreaFileDat(small)
                      Assert.False(WrongFW)
+                     smallDat = File.ReadAllBytes(Path.Combine(DirTemp, "FW0598AB.dat"))
                      Assert.True(SendFW(small, 17, {0, &H80}, pb), ERROR_CODE)
                      Assert.Empty(Directory.GetFiles(DirTemp))               ' the .dat and the copy of the .MHX
                  End Sub)
@@ -285,6 +287,16 @@ Public Class CommTests
             Assert.False(ok)
             Assert.False(pb.Visible)
             Assert.Equal("42.0", BoardFw())
+            OnUi(Sub()
+                     CreaFileDat(big)                                        ' a larger .dat left unsent under the same name
+                     CreaFileDat(Mhx("FW0598AB_42", &HF0000, 64))
+                     Assert.Equal(smallDat, File.ReadAllBytes(Path.Combine(DirTemp, "FW0598AB.dat")))
+                 End Sub)
+            File.WriteAllLines(small, File.ReadAllLines(small).Skip(1))    ' no S0 record first: refused
+            Dim conv = PostUi(Sub() CreaFileDat(small))
+            AnswerMessageBox(DialogResult.OK)
+            Assert.True(WaitFor(conv))
+            Assert.True(OnUi(Function() WrongFW))
         Finally
             CloseAll()
         End Try
@@ -317,6 +329,7 @@ Public Class CommTests
         Assert.Equal(1, CInt(dat(24)))
         Assert.Equal(New Byte() {0, 0, 8, 0, &H1C, 0, 0, &H80, 1, 2, 3, &H80}, dat.Skip(32).Take(12).ToArray)
         Assert.Equal(0, CInt(dat(32 + 136 + 4)))
+        Assert.Equal(New Byte() {0, 0, 0, 0, 5}, dat.Skip(32 + 112 * 136 + 8).Take(5).ToArray)   ' 0x4000: the sum (no range listed: 0)
         Assert.Equal(New Byte() {0, 1, 0, 0, 1, 0, 0, &H80, 1}, dat.Skip(32 + 113 * 136).Take(9).ToArray)
         Assert.Equal(New Byte() {&HFF, &HFF, &HFF, &HFF, 0, 0, 0, 0, &HFF}, dat.Skip(32 + body - 8).Take(9).ToArray)
         Dim badCount = good.ToList : badCount(1) = "S114" & badCount(1).Substring(4)

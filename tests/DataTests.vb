@@ -252,6 +252,9 @@ Public Class DataTests
                  Dim tm = Form1.TabModbusTableAdapter, m = Form1.DatabaseDataSet.TabModbus
                  InsertDB.InsertDB_NewSlaveModbus(3, "123", 6)
                  InsertDB.InsertDB_NewSlaveModbus(4, "124", 7)
+                 ' A scan mask with the boiler bit (0x08) refills the Modbus rows (0x40, 0x80) too.
+                 Functions.UpdateGlobalDataset(&HC8)
+                 Assert.Equal(540, m.Count)
                  tm.FillOrd(m)
                  Assert.Equal(540, m.Count)
                  Assert.Equal({3, 1, 1}, {CInt(m(0).IndSlave), m(0).Blocco, m(0).Parametro})
@@ -448,6 +451,15 @@ Public Class DataTests
              End Sub)
         Assert.True(File.Exists(db))
         Assert.False(File.Exists(Path.Combine(VarGlobal.DirDB, "missing.sdf")))
+        ' An old layout that can't be moved aside (no temp folder) is left in place with its data.
+        Exec(db, "ALTER TABLE TabAnagraficaMaster DROP COLUMN LAN_AbilWiFi2")
+        Directory.Delete(VarGlobal.DirTemp, True)
+        Try
+            OnUi(Sub() Assert.False(Functions.ConnectDB(name)))
+        Finally
+            Directory.CreateDirectory(VarGlobal.DirTemp)
+        End Try
+        Assert.Equal("0000042", Exec(db, "SELECT Matricola FROM TabAnagraficaMaster"))
     End Sub
 
     ''' <summary>Form1.2.vb's per-file reader, as LoadInst's workers run it.</summary>

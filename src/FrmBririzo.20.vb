@@ -860,6 +860,8 @@ LEnd:
                                 Exit Sub
                             End If
                         End If
+                    Else
+                        GoTo LFail
                     End If
                 Catch
                 End Try
@@ -872,6 +874,7 @@ LEnd:
                 GoTo LEnd
             End If
 
+LFail:
             CursorOFF(True, True)
             MsgBox(QWE(147) & vbCrLf & QWE(148), MsgBoxStyle.Critical + MsgBoxStyle.OkOnly)
             SetDGVColor(DGV_FW, Color.White)

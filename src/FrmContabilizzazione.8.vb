@@ -329,6 +329,7 @@ Fine:
 
         Me.InvioConfInCorso = False
         Me.ButtonI_Ks.Enabled = True
+        Me.ButtonA_Ks.Enabled = True
         Me.CheckBox2.Enabled = True
         DGV_SK.Columns(0).ReadOnly = False
         GB_Param.Enabled = True

@@ -140,6 +140,15 @@ Public Class BririzoTests
     Public Sub AddressTable_AddAndDeleteFromDB()
         OpenBririzo(board:=Nothing)
         Try
+            ' An address above 255 is refused by the check, not by an error that closes the window.
+            Dim added = PostUi(Sub()
+                                   Frm.FrmBririzo.TB_I.Text = "300"
+                                   Frm.FrmBririzo.TB_M.Text = "78"
+                                   Frm.FrmBririzo.B_Aggiungi.PerformClick()
+                               End Sub)
+            Assert.Null(AnswerMessageBox(DialogResult.OK, 2))
+            Assert.True(WaitFor(added))
+            Assert.True(OnUi(Function() IsOpen("FrmBririzo")))
             OnUi(Sub()
                      Dim f = Frm.FrmBririzo
                      Assert.Equal(0, f.DGV_Ind.RowCount)
@@ -317,12 +326,21 @@ Public Class BririzoTests
     Public Sub Forcing_UnitsOnOffAndState()
         OpenBririzo()
         Try
+            ' Entered first with no units: the override controls are off until units are there.
+            OnUi(Sub()
+                     Dim f = Frm.FrmBririzo
+                     f.TabControl1.SelectedTab = f.TP3
+                     Raise(f.TP3, "OnEnter", EventArgs.Empty)
+                     Assert.False(f.GroupBox6.Enabled)
+                     f.TabControl1.SelectedTab = f.TP1
+                 End Sub)
             ReadBack()
             OnUi(Sub()
                      Dim f = Frm.FrmBririzo
                      f.TabControl1.SelectedTab = f.TP3
                      Raise(f.TP3, "OnEnter", EventArgs.Empty)
                      Assert.Equal(2, f.DGV_Forz.RowCount)
+                     Assert.True(f.GroupBox6.Enabled)
                      f.DGV_Forz("Col_Check", 1).Value = True
                      f.CB1.Checked = True
                      f.CB3.Checked = True
@@ -636,6 +654,8 @@ Public Class BririzoTests
                      f.ButtonMCM.PerformClick()
                      TypeInCell(f.DGV_CM, 2, 3, "abc")
                      Assert.Equal({"0", "False"}, {CStr(f.DGV_CM(2, 3).Value), CStr(f.DGV_CM.IsCurrentCellInEditMode)})
+                     TypeInCell(f.DGV_CM, 2, 2, "-5")
+                     Assert.Equal("0", CStr(f.DGV_CM(2, 2).Value))
                      TypeInCell(f.DGV_CM, 2, 0, "250")
                  End Sub)
             Run(Function() Frm.FrmBririzo.ButtonMCM, DialogResult.Yes, DialogResult.OK)

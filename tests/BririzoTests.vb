@@ -877,6 +877,13 @@ Public Class BririzoTests
                      Assert.False(Frm.FrmClima.P_SK.Visible)
                      Assert.Equal({21.5F, 21.5F}, Frm.Form1.TabSlaveBririzoTableAdapter.GetData.Where(Function(r) r.IndSlave1 <= 2).OrderBy(Function(r) r.IndSlave1).Select(Function(r) r.KZ1_TempComfort_Inv).ToArray)
                  End Sub)
+            ' A copy stopped while it runs leaves the panel's stop/close button working next time.
+            Run(Function() Frm.FrmClima.ButtonKI, DialogResult.Yes)
+            Dim sent = PostUi(Sub() Frm.FrmClima.ButtonI_Ks.PerformClick())
+            PostUi(Sub() Frm.FrmClima.ButtonA_Ks.PerformClick())
+            Assert.True(WaitFor(sent, 60))
+            Run(Function() Frm.FrmClima.ButtonKI, DialogResult.Yes)
+            OnUi(Sub() Assert.True(Frm.FrmClima.ButtonA_Ks.Enabled))
         Finally
             CloseAll()
         End Try

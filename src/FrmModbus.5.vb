@@ -604,7 +604,7 @@ exitserialeok:
             End If
         Else
             ' Offline, the grid lists only rows that have an IndVariabile.
-            DGV2.DataSource = Form1.DatabaseDataSet.TabModbus.Select("IndVariabile <> ''")
+            DGV2.DataSource = New System.Data.DataView(Form1.DatabaseDataSet.TabModbus, "IndVariabile <> ''", "", System.Data.DataViewRowState.CurrentRows)
         End If
 
 

@@ -16,7 +16,7 @@ Partial Public Class FrmBririzo
         If VarGlobal.MATRICOLA_MASTER = Nothing Then Exit Sub
 
         'conferma
-        If MsgBox(QWE(63), MsgBoxStyle.Question + MsgBoxStyle.Critical + MsgBoxStyle.YesNo, QWE(64)) = MsgBoxResult.No Then Exit Sub
+        If MsgBox(QWE(63), MsgBoxStyle.Question + MsgBoxStyle.YesNo, QWE(64)) = MsgBoxResult.No Then Exit Sub
 
         VarGlobal.NoClose = True
         EnableTast(False)

@@ -852,6 +852,8 @@ Public Class CaldaiaGITests
                      f.ListView1.Items(1).Checked = True
                      Assert.True(f.ButtonInviaFW.Enabled)
                  End Sub)
+            ClickAnswered(Sub() f.ButtonInviaFW.PerformClick(), DialogResult.Cancel, "not now")
+            OnUi(Sub() Assert.Empty(Chiamate.ListSlave))                  ' no unit kept for the call log
             PostUi(Sub() f.ButtonInviaFW.PerformClick())
             Answer(DialogResult.OK)                                       ' confirm the upload
             Assert.Equal(OnUi(Function() QWE(146)), Answer(DialogResult.OK, 60))

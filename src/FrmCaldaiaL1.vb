@@ -754,7 +754,12 @@ errorHandler:
         DS_RowC(0).Matricola = ""
         DS_RowC(0).RevFW = ""
 
-        WriteXml(DS_RowC, SaveFileDialogCFG.FileName)
+        Try
+            DS_RowC.WriteXml(SaveFileDialogCFG.FileName)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Exit Sub
+        End Try
 
         ' Set only in offline mode, and only by this export.
         If offline Then ModOfflineExported = True

@@ -526,6 +526,28 @@ Public Class CaldaiaGITests
         End Try
     End Sub
 
+    ' Plant controller whose configuration counter (block 0, bytes 28-29) is above 32767: read
+    ' (10 by block) as the board keeps it.
+    <Fact>
+    Public Sub GI_ConfigCounterAbove32767()
+        BoardImages(2, 3, "<image key=""10/0/2/0"" hex=""" & String.Concat(Enumerable.Repeat("00", 28)) & "409C""/>", "0 1 3 2000001", "0 2 4 2000002")
+        OpenMaster(2)
+        Until(Function() IsOpen("FrmCaldaiaL1") AndAlso Frm.FrmInstallazione.PanelButtons.Enabled, "master window", 20)
+        PostUi(Sub() Frm.FrmCaldaiaL1.B_Leggi.PerformClick())
+        AnswerMessageBox(DialogResult.Yes)
+        Until(Function() Frm.FrmCaldaiaL1.DGV_Ind.RowCount = 3 AndAlso Not NoClose, "w6", 20)
+        OnUi(Sub() ClickCell(Frm.FrmCaldaiaL1.DGV_Ind, 0, 2))
+        Until(Function() IsOpen("FrmGestioneImpianto"), "plant controller window")
+        Try
+            Dim g = OnUi(Function() Frm.FrmGestioneImpianto)
+            OnUi(Sub() g.ButtonL.PerformClick())
+            Until(Function() Not NoClose, "read", 20)
+            Assert.Equal(40000L, OnUi(Function() g.CfgGen.ContatoreConfig))
+        Finally
+            CloseAll()
+        End Try
+    End Sub
+
     ' Plant controller outputs: one output's configuration modified, saved (DB), written (11)
     ' and read back (10).
     <Fact>
@@ -559,6 +581,7 @@ Public Class CaldaiaGITests
         Dim g = PlantController()
         Try
             OnUi(Sub() g.TabControl1.SelectedTab = g.TabPage1)
+            Until(PostUi(Sub() Raise(g.TabControl1, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.Alt Or Keys.W))), "Ctrl+Alt+W: nothing sent", 5)
             ClickAnswered(Sub() g.Button_Funz_OFF.PerformClick(), DialogResult.Yes, "off")
             Assert.Equal("OFF", OnUi(Function() g.Label_Funz.Text))
             ClickAnswered(Sub() g.Button_Funz_RUN.PerformClick(), DialogResult.Yes, "run")
@@ -728,6 +751,9 @@ Public Class CaldaiaGITests
                      g.ButtonS.PerformClick()
                      Assert.True(g.ButtonSF.Enabled)                          ' saved, out of edit mode
                  End Sub)
+            PostUi(Sub() Frm.FrmGestioneImpianto.ButtonSF.PerformClick())    ' a file that can't be written: told
+            AnswerFileDialog(Function() Frm.FrmGestioneImpianto.SaveFileDialogCFG, "/proc/off.cfg")
+            Answer(DialogResult.OK)
             PostUi(Sub() Frm.FrmGestioneImpianto.ButtonSF.PerformClick())
             AnswerFileDialog(Function() Frm.FrmGestioneImpianto.SaveFileDialogCFG, cfg)
             Until(Function() File.Exists(cfg) AndAlso File.ReadAllText(cfg).Contains("<Locazione>OFFLINE</Locazione>"), "exported")

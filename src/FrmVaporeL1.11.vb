@@ -80,7 +80,7 @@ Partial Public Class FrmVaporeL1
                     DatiTX.Add(Cfg.IndSlave2)
                     For j = 1 To MaxB
                         For k = 1 To MaxP
-                            If (Cfg.MatPar(j, k).NUDT IsNot Nothing OrElse Cfg.MatPar(j, 1).ListLblT IsNot Nothing) Then
+                            If (Cfg.MatPar(j, k).NUDT IsNot Nothing OrElse Cfg.MatPar(j, k).ListLblT IsNot Nothing) Then
                                 ' Bit j-1 is set when block j has any control, so only those
                                 ' blocks are requested. The mask is sent as the 8 bytes of a
                                 ' ULong in machine byte order.

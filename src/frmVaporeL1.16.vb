@@ -100,7 +100,7 @@ Partial Public Class FrmVaporeL1
             Dim Flag2Byte As UInt64
             For idxb = 1 To MaxB
                 For idxp = 1 To MaxP
-                    If Cfg.MatPar(idxb, idxp).NUDT IsNot Nothing OrElse Cfg.MatPar(idxb, 1).ListLblT IsNot Nothing Then
+                    If Cfg.MatPar(idxb, idxp).NUDT IsNot Nothing OrElse Cfg.MatPar(idxb, idxp).ListLblT IsNot Nothing Then
                         ' Sets bit (idxb - 1) for every block that has at least one control, e.g.
                         ' block 3 sets 4. The 8 bytes of the UInt64 are sent as the mask of blocks
                         ' to read.

@@ -593,6 +593,14 @@ Public Class VaporeTests
             Assert.NotNull(AnswerMessageBox(DialogResult.Yes))
             Assert.True(WaitFor(Function() Frm.FrmVaporeL1.DGV_Ind.RowCount = 1))
             OnUi(Sub() Assert.Equal("0", CStr(Frm.Form1.DGV("C5", 0).Value)))
+            ' Slaves at 31, then 30: the address proposed next is the lowest free one, 1.
+            OnUi(Sub()
+                     Dim f = Frm.FrmVaporeL1
+                     For Each a In {"31", "30"}
+                         f.TB_M.Text = a : f.TB_I.Text = a : f.B_Aggiungi.PerformClick()
+                         Assert.Equal("1", f.TB_I.Text)
+                     Next
+                 End Sub)
         Finally
             CloseAll()
         End Try

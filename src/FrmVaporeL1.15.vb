@@ -153,6 +153,7 @@ RxStateMachine_Entry:
             ' processed in order.
             Dim Add_pnum As Byte = 0    ' indirizzo del parametro nel messaggio ricevuto
             For p = 1 To MaxP
+                Dim DimPar As Byte = 0
                 Try
                     ' Parameters past the end of the payload are tinted Tan to mark them as not
                     ' received, and parsing skips them.
@@ -192,7 +193,7 @@ RxStateMachine_Entry:
                         ' allows negatives, then shifted by myOffset and scaled by DecimalPlaces.
                         ' With 2 bytes 38 FF, offset 0 and 1 decimal: 65336 > 32767, so 65336 -
                         ' 65536 = -200, shown as -20.0.
-                        Dim DimPar As Byte = tmp.myDimValue
+                        DimPar = tmp.myDimValue
                         Dim Val As Decimal = 0
                         For v = 0 To DimPar - 1
                             ' A payload cut short inside a parameter abandons the rest of this
@@ -260,7 +261,7 @@ RxStateMachine_Entry:
                     '--------------------------------------------------------------------------------
                     If Not Cfg.MatPar(Add_bnum, p).ListLblT Is Nothing Then
                         Dim tmp As List(Of LabelT) = Cfg.MatPar(Add_bnum, p).ListLblT
-                        Dim DimPar As Byte = tmp(0).myDimValue
+                        DimPar = tmp(0).myDimValue
                         Dim Val As Int64 = 0
                         For v = 0 To DimPar - 1
                             If Add_pnum + v >= l.Count Then GoTo NextBlock
@@ -289,8 +290,9 @@ RxStateMachine_Entry:
                     End If
                 Catch ex As Exception
                     ' Error number 5 stops parsing this block. Any other error goes on to the next
-                    ' parameter without moving the offset.
+                    ' parameter, past the bytes of the failed one.
                     If Err.Number = 5 Then Exit For
+                    Add_pnum += DimPar
                 End Try
 NextParameter:
                 ' se il blocco 21 è stato letto fino al parametro 48, i bit delle uscite 5V sono già aggiornati

@@ -61,12 +61,13 @@ Partial Public Class FrmInstallazione
             DatiTX.Add(0)
         End Try
 
+        Dim _now As Date = Now
         ' Only the last two digits of the year are sent.
-        DatiTX.Add(CByte(Now.Year Mod 100))
-        DatiTX.Add(CByte(Now.Month))
-        DatiTX.Add(CByte(Now.Day))
-        DatiTX.Add(CByte(Now.Hour))
-        DatiTX.Add(CByte(Now.Minute))
+        DatiTX.Add(CByte(_now.Year Mod 100))
+        DatiTX.Add(CByte(_now.Month))
+        DatiTX.Add(CByte(_now.Day))
+        DatiTX.Add(CByte(_now.Hour))
+        DatiTX.Add(CByte(_now.Minute))
 
         LoadString(Me.DatabaseDataSet.TabAnagraficaMaster.Item(0).Descrizione, 30)
         LoadString(Me.DatabaseDataSet.TabAnagraficaMaster.Item(0).Indirizzo, 30)

@@ -499,14 +499,15 @@ Fine:
     ' BUTTON Carica data e ora del dispositivo con dati di PC
     '###############################################################
     Private Sub ButtonIdpct_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonIdpct.Click
-        Cfg.MatPar(1, 2).NUDT.SetValue(Now.Year)         ' YearRT
-        Cfg.MatPar(1, 3).NUDT.SetValue(Now.Month)        ' monthRT
-        Cfg.MatPar(1, 4).NUDT.SetValue(Now.Day)          ' dayRT
-        Cfg.MatPar(1, 5).NUDT.SetValue(Now.Hour)         ' hourRT
-        Cfg.MatPar(1, 6).NUDT.SetValue(Now.Minute)       ' minuteRT
-        Cfg.MatPar(1, 7).NUDT.SetValue(Now.Second)       ' secondRT
+        Dim _now As Date = Now
+        Cfg.MatPar(1, 2).NUDT.SetValue(_now.Year)        ' YearRT
+        Cfg.MatPar(1, 3).NUDT.SetValue(_now.Month)       ' monthRT
+        Cfg.MatPar(1, 4).NUDT.SetValue(_now.Day)         ' dayRT
+        Cfg.MatPar(1, 5).NUDT.SetValue(_now.Hour)        ' hourRT
+        Cfg.MatPar(1, 6).NUDT.SetValue(_now.Minute)      ' minuteRT
+        Cfg.MatPar(1, 7).NUDT.SetValue(_now.Second)      ' secondRT
         ' Parameter 8 receives 255 when the PC clock is in daylight-saving time and 0 otherwise.
-        Cfg.MatPar(1, 8).NUDT.SetValue(IIf(Now.IsDaylightSavingTime, 255, 0))
+        Cfg.MatPar(1, 8).NUDT.SetValue(IIf(_now.IsDaylightSavingTime, 255, 0))
         ' Sends the values just set through the same command 65 path.
         ButtonIdt_Click(sender, e)
     End Sub

@@ -63,6 +63,7 @@ Partial Public Class FrmVaporeL1
                 p = 0
                 Dim z As Byte
                 For v As Integer = 1 To MaxP
+                    Dim DimPar As Byte = 0
                     Try
                         If Cfg.MatPar(y, v).NUDT IsNot Nothing Then
                             If y = 1 AndAlso v = 13 Then FrmVaporeFoto.Cfg.MatPar(y, v).NUDT.SetValue(CInt(x.Item(p)))
@@ -117,6 +118,7 @@ Partial Public Class FrmVaporeL1
                         ' Width and offset come from the first label and apply to every label of
                         ' the mask.
                         Dim [byTe] As Byte = lbl.Item(0).myDimValue
+                        DimPar = [byTe]
                         Dim risulBit As Long = 0
                         For j As Integer = 0 To [byTe] - 1
                             risulBit += x.Item(p + j) * (256 ^ j)
@@ -142,9 +144,10 @@ Partial Public Class FrmVaporeL1
                         FrmVaporeFoto.Cfg.MatPar(y, v).Value = risulBit
                         p += [byTe]
                     Catch ex As Exception
-                        ' Err.Number 5 ends this block; any other error skips only the current
-                        ' parameter.
+                        ' Err.Number 5 ends this block; any other error skips the current
+                        ' parameter, past its bytes.
                         If Err.Number = 5 Then Exit For
+                        p += DimPar
                     End Try
                 Next
             Next

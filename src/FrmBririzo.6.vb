@@ -552,6 +552,7 @@ err_:
 err_recoveryID:
         Me.Cursor = Cursors.Default
         ErrorDB("")
+        NoClose = False
         Close()
 
     End Sub

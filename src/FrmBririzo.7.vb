@@ -356,6 +356,7 @@ ErrCom:
 Errore:
         Me.Cursor = Cursors.Default
         Call ErrorDB("")
+        NoClose = False
         Me.Close()
 
     End Sub

@@ -403,10 +403,11 @@ refreshView:
         EnableTast(True)
         VarGlobal.NoClose = False
         Exit Sub
-' Unlike the other exits, this one leaves the buttons and NoClose as they are and closes the form.
+' Unlike the other exits, this one leaves the buttons as they are and closes the form.
 ErrDB:
         Me.Cursor = Cursors.Default
         ErrorDB("")
+        VarGlobal.NoClose = False
         Me.Close()
 
     End Sub

@@ -79,7 +79,7 @@ Public Class DataTests
                  Assert.Equal("ALM 5", am.GetChiamataAut_LastAlarm())
                  am.UpdatePassword("1234")
                  Assert.Equal("1234", am.GetPassword())
-                 ' A new master address goes into each table that carries it (Form1.3.vb).
+                 ' A new master address goes into each table that carries it (Form1.RunWorkerCompletedLanguage.vb).
                  Form1.TabInstallazioneTableAdapter.UpdateIDMaster("9999999")
                  am.UpdateIDMaster("9999999")
                  Assert.True(Functions.ConnectDB(name))
@@ -462,7 +462,7 @@ Public Class DataTests
         Assert.Equal("0000042", Exec(db, "SELECT Matricola FROM TabAnagraficaMaster"))
     End Sub
 
-    ''' <summary>Form1.2.vb's per-file reader, as LoadInst's workers run it.</summary>
+    ''' <summary>Form1.SetFilterBackgroundWorker.vb's per-file reader, as LoadInst's workers run it.</summary>
     Private Shared Function LoadFile(ByVal db As String) As Object
         Return OnUi(Function()
                         Dim e As New ComponentModel.DoWorkEventArgs(New SqlCeConnection("Data Source=" & db))

@@ -331,7 +331,7 @@ Public Class DataTests
                  Form1.TabChiamateTableAdapter.Insert(Mst, d1, 1, "00:02", 0, "", "")
                  Form1.TabChiamateTableAdapter.FillOrd(Form1.DatabaseDataSet.TabChiamate)
                  Assert.Equal(d1 & " " & d2, Col(Form1.DatabaseDataSet.TabChiamate, "DataOra"))
-                 ' The newest alarm is the last row (FrmBririzo.15.vb).
+                 ' The newest alarm is the last row (FrmBririzo.LeggiAlmViewCons.vb).
                  Form1.TabAllarmiTableAdapter.Insert(Mst, 1, 0, d2, 3, 7)
                  Form1.TabAllarmiTableAdapter.Insert(Mst, 1, 0, d1, 3, 8)
                  Form1.TabAllarmiTableAdapter.FillOrd(Form1.DatabaseDataSet.TabAllarmi)

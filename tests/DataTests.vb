@@ -262,7 +262,7 @@ Public Class DataTests
                  Assert.Equal(String.Join(" ", Enumerable.Range(1, 50)), Col(m, "Parametro"))
                  tm.FillOrdBloccoRid(m, 3, 11)
                  Assert.Equal("1 2 3 4 5 6 7 8 9 10", Col(m, "Parametro"))
-                 ' The offline twin's filter (FrmModbus.3.vb) as a query, REAL column included.
+                 ' The offline twin's filter (FrmModbus.ButtonNavDGV1.vb) as a query, REAL column included.
                  tm.FillOrdBloccoPar(m, 3, 2, 0, 0.1F, 1)
                  Assert.Equal(String.Join(" ", Enumerable.Repeat(7, 20)), Col(m, "Blocco"))
                  tm.FillOrdBlocco(m, 3, 1)

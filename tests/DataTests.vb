@@ -127,7 +127,7 @@ Public Class DataTests
                  ta.Update(t)
                  ta.FillOrdLiv2(t, 1)
                  Assert.Equal("Rossi", t(0).Inq)
-                 ' The deletes of Functions.5.vb.
+                 ' The deletes of Functions.DeleteSlave.vb.
                  Functions.DeleteSlaveMod(1, 2)
                  Assert.Equal("0-0 1-0 1-1 1-2 2-0", Keys(t))
                  Assert.Equal({"0", ""}, {CStr(t(4).Tipo), t(4).Loc})
@@ -185,7 +185,7 @@ Public Class DataTests
                  Assert.Equal(7, u.Count)
                  tu.GetDataOut(u, 1, 2, "4_20mA")
                  Assert.Equal("4_20mA", Col(u, "Out"))
-                 ' The deletes of Functions.5.vb, per type and level.
+                 ' The deletes of Functions.DeleteSlave.vb, per type and level.
                  Functions.DeleteSlave(4, "12", 1, 2)
                  Assert.Equal({0, 0}, {g.Count, u.Count})
                  Functions.DeleteSlave(3, "11", 1, 1)

@@ -117,7 +117,7 @@ Public Class DataTests
                  ta.UpdateData("Loc", "Inq", "S1", 2, 0)
                  ta.UpdateSMS("S2", 1, 1)
                  ta.UpdateMatricola("0000099", 1, 2)
-                 ' The long Update form of FrmCaldaiaL1.4.vb, then a grid edit written back with Update(table).
+                 ' The long Update form of FrmCaldaiaL1.InviaIndirizzamento.vb, then a grid edit written back with Update(table).
                  ta.Update(Mst, 1, 0, 5, "0000010", "Centrale", "", "", 1, 0, "0000010")
                  ta.FillOrd(t)
                  Assert.Equal({"Loc", "Inq", "S1"}, {t(4).Loc, t(4).Inq, t(4).SMS})
@@ -170,7 +170,7 @@ Public Class DataTests
                  Assert.Equal({"2.1", "Sala"}, {c(0).RevFW, c(0).Locazione})
                  tc.GetDataSlave(c, 2, 0)
                  Assert.Equal({"0000099", "Tetto"}, {c(0).Matricola, c(0).Locazione})
-                 ' A form's edit written back with Update(row) (FrmCaldaiaL1.11.vb).
+                 ' A form's edit written back with Update(row) (FrmCaldaiaL1.SendProgOrDataOra.vb).
                  c(0).Lingua = 2
                  tc.Update(c(0))
                  tc.GetDataSlave(c, 2, 0)
@@ -221,7 +221,7 @@ Public Class DataTests
                  For Each t As DataTable In {s, g}
                      Assert.Equal(d & " " & d.AddHours(2), Col(t, "DataOra"))
                  Next
-                 ' A state edited and written back, then read by its date (FrmCaldaiaL1.16.vb, .14.vb).
+                 ' A state edited and written back, then read by its date (FrmCaldaiaL1.ConfigurazioneAllarmi.vb, .14.vb).
                  s(1).Stato = 9
                  ts.Update(s)
                  ts.GetDataSlave(s, 1, 0, d.AddHours(2))

@@ -362,7 +362,7 @@ Public Class DataTests
                  tvg.Delete(0, 2)
                  tvg.FillOrd(vg)
                  Assert.Equal(0, vg.Count)
-                 ' Snapshots as FrmVaporeL1.21.vb stores and finds them.
+                 ' Snapshots as FrmVaporeL1.FotoCellClick.vb stores and finds them.
                  Dim d = #5/1/2024 8:00:00 AM#
                  For Each t In {d.AddMinutes(5), d}
                      Dim args As New List(Of Object) From {Mst, 0S, 1S, t, "0000031", 1L, 2L}

@@ -221,7 +221,7 @@ Public Class DataTests
                  For Each t As DataTable In {s, g}
                      Assert.Equal(d & " " & d.AddHours(2), Col(t, "DataOra"))
                  Next
-                 ' A state edited and written back, then read by its date (FrmCaldaiaL1.ConfigurazioneAllarmi.vb, .14.vb).
+                 ' A state edited and written back, then read by its date (FrmCaldaiaL1.ConfigurazioneAllarmi.vb, FrmCaldaiaL1.EsportaExcel.vb).
                  s(1).Stato = 9
                  ts.Update(s)
                  ts.GetDataSlave(s, 1, 0, d.AddHours(2))

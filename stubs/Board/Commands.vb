@@ -249,7 +249,7 @@ Partial Public Class Device
     End Function
 
     ''' <summary>
-    ''' Types 1 and 2 (frmContabilizzazione.3, FrmClima.6 SendCfgTo "BOARD" against LoadCfgFrom): the
+    ''' Types 1 and 2 (FrmContabilizzazione.LoadSendCfg.vb, FrmClima.SendCfgTo.vb: SendCfgTo "BOARD" against LoadCfgFrom): the
     ''' write frame carries a Livello byte at L (86 / 100) that the unit does not keep; the read has
     ''' the configuration counter (2) and T (1) there and every later field 2 bytes up. Firmware 9-12,
     ''' meter serials 16-19 (and 96-99 of type 2) and the icon revision (101-102 / 110-111) stay the
@@ -292,10 +292,10 @@ Partial Public Class Device
         Dim live As Boolean = kind = 0 OrElse IsNew(u.Type)
         Dim m As Byte() = If(live, Fit(Img("9/" & i1 & "/" & i2), 163), New Byte(162) {})
         m(0) = i1 : m(1) = u.Type
-        If live AndAlso u.Type = 1 Then         ' the unit's own settings as its configuration has them (FrmContabilizzazione.9 StateView)
+        If live AndAlso u.Type = 1 Then         ' the unit's own settings as its configuration has them (FrmContabilizzazione.StateView.vb)
             Dim c As Byte() = UnitCfg(u)
             m(69) = CByte((m(69) And &HE5) Or (c(111) And &H18) Or If(c(94) + c(95) * 256 = 623, 2, 0)) : m(70) = c(96)
-        ElseIf live AndAlso u.Type = 2 Then     ' (FrmClima.12 StateView)
+        ElseIf live AndAlso u.Type = 2 Then     ' (FrmClima.StateView.vb)
             Dim c As Byte() = UnitCfg(u)
             m(78) = CByte((m(78) And &HE7) Or (c(84) And &H18)) : m(79) = c(89)
         End If
@@ -342,7 +342,7 @@ Partial Public Class Device
     ''' <summary>Command 8: [matr][serial](FF FF) loads a slot, [matr] alone starts the scan,
     ''' [matr][serial][address][0] puts the unit in the master's list at that address (answer: its
     ''' type, 0 if none answers), …[1] takes that address out of the list (answer: the address;
-    ''' FrmBririzo.7 ELIMINA SEL., and FrmBririzo.6 after a KO).</summary>
+    ''' FrmBririzo.EliminaSelBoard.vb ELIMINA SEL., and FrmBririzo.ReadLiv2InviaSel.vb after a KO).</summary>
     Private Function Register(p As Byte()) As List(Of Byte())
         If p.Length = 7 Then
             If Loading IsNot Nothing Then

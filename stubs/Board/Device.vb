@@ -15,7 +15,7 @@ Public Class Unit
 
     ''' <summary>
     ''' The 7 serial bytes as on the wire. Modbus units (types 6, 7, 9) given with a 3-character
-    ''' serial go as "M", the type, two hex digits of the address and the serial (FrmBririzo.6).
+    ''' serial go as "M", the type, two hex digits of the address and the serial (FrmBririzo.ReadLiv2InviaSel.vb).
     ''' </summary>
     Public Function Wire() As Byte()
         Dim s As String = Serial

@@ -44,12 +44,12 @@ Partial Public Class FrmGestioneImpianto
                 End If
                 DatiTX.Add(0)
                 DatiTX.Add(CfgProgOr.ImpostazProgOraria)
-                ' The PC date string is read at fixed offsets: year at 0, month at 3, day at 8,
-                ' hour at 11, minute at 14, second at 17. It is sent as day, month, year and then
-                ' hour, minute, second.
-                P_DD = CByte(CfgProgOr.DataOraProgOraria_PC.Substring(8, 2))
+                ' The PC date string (dd/MM/yyyy HH:mm:ss) is read at fixed offsets: day at 0,
+                ' month at 3, the year's last two digits at 8, hour at 11, minute at 14, second at
+                ' 17. It is sent as year, month, day and then hour, minute, second.
+                P_YY = CByte(CfgProgOr.DataOraProgOraria_PC.Substring(8, 2))
                 P_MM = CByte(CfgProgOr.DataOraProgOraria_PC.Substring(3, 2))
-                P_YY = CByte(CfgProgOr.DataOraProgOraria_PC.Substring(0, 2))
+                P_DD = CByte(CfgProgOr.DataOraProgOraria_PC.Substring(0, 2))
 
                 P_Ora = CByte(CfgProgOr.DataOraProgOraria_PC.Substring(11, 2))
                 P_Min = CByte(CfgProgOr.DataOraProgOraria_PC.Substring(14, 2))
@@ -69,9 +69,9 @@ Partial Public Class FrmGestioneImpianto
 
                 GG_FE = CByte(CfgProgOr.DataFineInverno.Substring(3, 2))
                 MM_FE = CByte(CfgProgOr.DataFineInverno.Substring(0, 2))
-                DatiTX.Add(P_DD)            'Prima e il GIORNO, il MESE  e l'ANNO
+                DatiTX.Add(P_YY)            'Prima e l'ANNO, il MESE  e il GIORNO
                 DatiTX.Add(P_MM)
-                DatiTX.Add(P_YY)
+                DatiTX.Add(P_DD)
 
                 DatiTX.Add(P_Ora)           'Poi sono le ORE, i MINUTI e i SECONDI DELL'IMPIANTO
                 DatiTX.Add(P_Min)

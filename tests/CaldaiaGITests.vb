@@ -138,9 +138,12 @@ Public Class CaldaiaGITests
         Raise(g, "OnCellMouseUp", New DataGridViewCellMouseEventArgs(col, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
     End Sub
 
-    ''' <summary>The generic master's window with its address list read from the board.</summary>
-    Private Shared Function BoilerMaster() As FrmCaldaiaL1
-        BoardImages(2, 3, "<image key=""10/0/1/0"" hex=""" & String.Concat(Enumerable.Repeat("00", 12)) & String.Concat("CALDAIA UNO".Select(Function(c) Hex(AscW(c)))) & """/>", "0 1 3 2000001", "0 2 4 2000002")
+    ''' <summary>
+    ''' The generic master's window with its address list read from the board; moreImages are
+    ''' further board images.
+    ''' </summary>
+    Private Shared Function BoilerMaster(Optional ByVal moreImages As String = "") As FrmCaldaiaL1
+        BoardImages(2, 3, "<image key=""10/0/1/0"" hex=""" & String.Concat(Enumerable.Repeat("00", 12)) & String.Concat("CALDAIA UNO".Select(Function(c) Hex(AscW(c)))) & """/>" & moreImages, "0 1 3 2000001", "0 2 4 2000002")
         OpenMaster(2)
         Until(Function() IsOpen("FrmCaldaiaL1") AndAlso Frm.FrmInstallazione.PanelButtons.Enabled, "master window", 20)   ' the master button's work done
         PostUi(Sub() Frm.FrmCaldaiaL1.B_Leggi.PerformClick())
@@ -483,8 +486,8 @@ Public Class CaldaiaGITests
     End Sub
 
     ''' <summary>The plant controller's window opened from the generic master's address list.</summary>
-    Private Shared Function PlantController() As FrmGestioneImpianto
-        Dim f = BoilerMaster()
+    Private Shared Function PlantController(Optional ByVal moreImages As String = "") As FrmGestioneImpianto
+        Dim f = BoilerMaster(moreImages)
         OnUi(Sub() ClickCell(f.DGV_Ind, 0, 2))
         Until(Function() IsOpen("FrmGestioneImpianto"), "plant controller window")
         Return OnUi(Function() Frm.FrmGestioneImpianto)
@@ -530,16 +533,8 @@ Public Class CaldaiaGITests
     ' (10 by block) as the board keeps it.
     <Fact>
     Public Sub GI_ConfigCounterAbove32767()
-        BoardImages(2, 3, "<image key=""10/0/2/0"" hex=""" & String.Concat(Enumerable.Repeat("00", 28)) & "409C""/>", "0 1 3 2000001", "0 2 4 2000002")
-        OpenMaster(2)
-        Until(Function() IsOpen("FrmCaldaiaL1") AndAlso Frm.FrmInstallazione.PanelButtons.Enabled, "master window", 20)
-        PostUi(Sub() Frm.FrmCaldaiaL1.B_Leggi.PerformClick())
-        AnswerMessageBox(DialogResult.Yes)
-        Until(Function() Frm.FrmCaldaiaL1.DGV_Ind.RowCount = 3 AndAlso Not NoClose, "w6", 20)
-        OnUi(Sub() ClickCell(Frm.FrmCaldaiaL1.DGV_Ind, 0, 2))
-        Until(Function() IsOpen("FrmGestioneImpianto"), "plant controller window")
+        Dim g = PlantController("<image key=""10/0/2/0"" hex=""" & String.Concat(Enumerable.Repeat("00", 28)) & "409C""/>")
         Try
-            Dim g = OnUi(Function() Frm.FrmGestioneImpianto)
             OnUi(Sub() g.ButtonL.PerformClick())
             Until(Function() Not NoClose, "read", 20)
             Assert.Equal(40000L, OnUi(Function() g.CfgGen.ContatoreConfig))

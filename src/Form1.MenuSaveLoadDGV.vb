@@ -431,9 +431,9 @@ Lab1:
                     ' Every cell is written, hidden columns included, so field positions match
                     ' grid column indexes when LoadDGV reads them back.
                     For Each dgc In DGR.Cells
-                        ' Every cell must hold a value; GetType on Nothing throws here, outside
-                        ' any Try.
-                        Tipo = dgc.Value.GetType.Name
+                        ' A cell without a value (such as a status LoadDGV could not read) is
+                        ' written as empty text.
+                        Tipo = If(dgc.Value, "").GetType.Name
                         Select Case Tipo
                             Case "DataGridViewImageCell", "Bitmap"
                                 ' The first tag character gives M and the second gives S. The text
@@ -489,7 +489,7 @@ Lab1:
             For Each DGR In DGV.Rows
                 If DGR.Cells(2).Value = ID Then
                     For Each dgc In DGR.Cells
-                        Tipo = dgc.Value.GetType.Name
+                        Tipo = If(dgc.Value, "").GetType.Name
                         Select Case Tipo
                             Case "DataGridViewImageCell", "Bitmap"
                                 Select Case dgc.Tag
@@ -570,6 +570,7 @@ Lab1:
 
     Private Sub LoadDGV()
         Dim tmpFW As Image
+        Dim tmpTag As String
         Dim tmp() As String
 
         If File.Exists(FileGrd) Then
@@ -584,24 +585,31 @@ Lab1:
                 Select Case tmp(3)
                     Case "M=KO     "
                         tmpFW = My.Resources.FW_M0
+                        tmpTag = "0"
 
                     Case "M=OK     "
                         tmpFW = My.Resources.FW_M1
+                        tmpTag = "1"
 
                     Case "M=KO S=KO"
                         tmpFW = My.Resources.FW_M0_S0
+                        tmpTag = "00"
 
                     Case "M=KO S=OK"
                         tmpFW = My.Resources.FW_M0_S1
+                        tmpTag = "01"
 
                     Case "M=OK S=KO"
                         tmpFW = My.Resources.FW_M1_S0
+                        tmpTag = "10"
 
                     Case "M=OK S=OK"
                         tmpFW = My.Resources.FW_M1_S1
+                        tmpTag = "11"
 
                     Case Else
                         tmpFW = Nothing
+                        tmpTag = Nothing
 
                 End Select
 
@@ -620,6 +628,8 @@ Lab1:
                 Next
 
                 DGV.Rows.Add(DVGRow)
+                ' The status goes back into the Tag, as the list loader sets it, for SaveDVG to write.
+                DGV.Rows(DGV.RowCount - 1).Cells(3).Tag = tmpTag
             Next
 
         Else

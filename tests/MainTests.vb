@@ -95,6 +95,19 @@ Public Class MainTests
                  Assert.Equal("Ospedale", Frm.Form1.DGV("C4", RowOf("0000002")).Value)
              End Sub)
         Assert.Equal("DirDB=" & VarGlobal.DirDB, File.ReadAllText(Path.Combine(VarGlobal.DirDocuments, "FolderDB.ini")))
+        ' The grid file: read back and saved again it keeps each status; one it can't read is saved empty.
+        Dim grd = Path.Combine(TestEnv.Root, "grid.txt")
+        Dim run = Sub(m As String) OnUi(Sub() GetType(lorvaDex.Form1).GetMethod(m, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+                                                 .Invoke(Frm.Form1, If(m = "SaveDVG", {""}, Nothing)))
+        OnUi(Sub() GetType(lorvaDex.Form1).GetField("FileGrd", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Frm.Form1, grd))
+        run("SaveDVG")
+        Dim saved = File.ReadAllText(grd)
+        Assert.Contains(";M=KO     ;", saved)
+        run("LoadDGV") : run("SaveDVG")
+        Assert.Equal(saved, File.ReadAllText(grd))
+        File.WriteAllText(grd, saved.Replace("M=KO     ", "?"))
+        run("LoadDGV") : run("SaveDVG")
+        Assert.Equal(saved.Replace("M=KO     ", ""), File.ReadAllText(grd))
     End Sub
 
     <Fact>

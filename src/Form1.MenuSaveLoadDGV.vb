@@ -292,8 +292,8 @@ Lab1:
 
     ''' <summary>
     ''' Returns full paths of the databases to load. Without FileLst this is every .sdf in DirDB, or
-    ''' an empty array if the folder cannot be read. With FileLst it is only the entries that still
-    ''' exist and are new or changed.
+    ''' an empty array if the folder cannot be read. With FileLst it is the entries that still
+    ''' exist and are new or changed, and the .sdf files it does not name.
     ''' </summary>
     Private Function GetNewFileListDB() As String()
         Dim tmpnn As String() = New String(-1) {}
@@ -329,8 +329,7 @@ Lab1:
                     If fileinfo.Exists = True Then
                         ' A listed file is kept when it is not among the .sdf names read above, or
                         ' when its stored time differs from the file's current LastWriteTimeUtc.
-                        ' Unchanged listed files are dropped, and .sdf files missing from FileLst
-                        ' are not returned at all.
+                        ' Unchanged listed files are dropped.
                         If Array.IndexOf(tmpn, fileinfo.Name) < 0 Then ' se file lista non può essere in lista lo accetta
                             letti.Add(fileinfo.FullName)
 
@@ -339,6 +338,10 @@ Lab1:
 
                         End If
                     End If
+                Next
+                ' .sdf files added to the folder after FileLst was saved are new, so they are returned too.
+                For Each File As String In tmpnn
+                    If Not Righe1.Any(Function(R) R.Split(";")(0) = Path.GetFileName(File)) Then letti.Add(File)
                 Next
 
                 System.Array.Resize(tmpnn, letti.Count)

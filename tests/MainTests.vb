@@ -97,9 +97,10 @@ Public Class MainTests
         Assert.Equal("DirDB=" & VarGlobal.DirDB, File.ReadAllText(Path.Combine(VarGlobal.DirDocuments, "FolderDB.ini")))
         ' The grid file: read back and saved again it keeps each status; one it can't read is saved empty.
         Dim grd = Path.Combine(TestEnv.Root, "grid.txt")
-        Dim run = Sub(m As String) OnUi(Sub() GetType(lorvaDex.Form1).GetMethod(m, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
-                                                 .Invoke(Frm.Form1, If(m = "SaveDVG", {""}, Nothing)))
-        OnUi(Sub() GetType(lorvaDex.Form1).GetField("FileGrd", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Frm.Form1, grd))
+        Dim run = Function(m As String) OnUi(Function() GetType(lorvaDex.Form1).GetMethod(m, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+                                                          .Invoke(Frm.Form1, If(m = "SaveDVG", {""}, Nothing)))
+        Dim setFile = Sub(n As String, v As String) OnUi(Sub() GetType(lorvaDex.Form1).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Frm.Form1, v))
+        setFile("FileGrd", grd)
         run("SaveDVG")
         Dim saved = File.ReadAllText(grd)
         Assert.Contains(";M=KO     ;", saved)
@@ -108,6 +109,12 @@ Public Class MainTests
         File.WriteAllText(grd, saved.Replace("M=KO     ", "?"))
         run("LoadDGV") : run("SaveDVG")
         Assert.Equal(saved.Replace("M=KO     ", ""), File.ReadAllText(grd))
+        ' The list file names each plant file; of those, only one added after it is new.
+        setFile("FileLst", Path.Combine(TestEnv.Root, "list.txt"))
+        File.WriteAllText(Path.Combine(TestEnv.Root, "list.txt"), "")
+        run("SaveListDB")
+        Dim added = Plant("3333333", "0000003", 3, "Nuovo")
+        Assert.Equal({Path.GetFileName(added)}, CType(run("GetNewFileListDB"), String()).Select(Function(x) Path.GetFileName(x)))
     End Sub
 
     <Fact>

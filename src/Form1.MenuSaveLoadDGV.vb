@@ -377,8 +377,9 @@ Lab1:
 
         Try
             ' The hidden attribute is cleared first because overwriting a hidden file with
-            ' WriteAllLines throws UnauthorizedAccessException. It is set again after writing.
-            File.SetAttributes(FileLst, IO.FileAttributes.Normal)
+            ' WriteAllLines throws UnauthorizedAccessException. It is set again after writing. A
+            ' list not yet made has no attribute to clear.
+            If File.Exists(FileLst) Then File.SetAttributes(FileLst, IO.FileAttributes.Normal)
             File.WriteAllLines(FileLst, Response)
 
             If (File.GetAttributes(FileLst) And IO.FileAttributes.Hidden) <> IO.FileAttributes.Hidden Then

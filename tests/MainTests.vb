@@ -111,7 +111,6 @@ Public Class MainTests
         Assert.Equal(saved.Replace("M=KO     ", ""), File.ReadAllText(grd))
         ' The list file names each plant file; of those, only one added after it is new.
         setFile("FileLst", Path.Combine(TestEnv.Root, "list.txt"))
-        File.WriteAllText(Path.Combine(TestEnv.Root, "list.txt"), "")
         run("SaveListDB")
         Dim added = Plant("3333333", "0000003", 3, "Nuovo")
         Assert.Equal({Path.GetFileName(added)}, CType(run("GetNewFileListDB"), String()).Select(Function(x) Path.GetFileName(x)))

@@ -556,6 +556,9 @@ Lab1:
             End If
 
             Try
+                ' FileGrd is hidden once made, and overwriting a hidden file throws, so the
+                ' attribute is cleared first, as SaveListDB does; it is set again below.
+                File.SetAttributes(FileGrd, IO.FileAttributes.Normal)
                 File.WriteAllLines(FileGrd, RowsTMP)
 
                 If (File.GetAttributes(FileGrd) And IO.FileAttributes.Hidden) <> IO.FileAttributes.Hidden Then

@@ -173,6 +173,7 @@ Fine:
 
     Private Sub ComboBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.TextChanged, ComboBox1.SelectedIndexChanged
         LabelFWN.Text = Nothing
+        LabelFWN.AccessibleDescription = Nothing
         Select Case ComboBox1.Text
             Case QWE(47)    'FW Clima
                 Label91.Visible = False

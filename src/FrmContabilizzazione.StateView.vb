@@ -361,9 +361,10 @@ POI:
 
     Private Sub ComboBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.TextChanged, ComboBox1.SelectedIndexChanged
         LabelFWN.Text = Nothing
+        LabelFWN.AccessibleDescription = Nothing
 
         ' AccessibleDescription holds the full firmware path, while Text shows the formatted name.
-        ' Board code 0 is treated like 545.
+        ' Board code 0 is treated like 545; another board code leaves no firmware to send.
         Select Case ComboBox1.Text
             Case QWE(139)
                 Label66.Visible = False

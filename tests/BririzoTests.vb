@@ -891,10 +891,12 @@ Public Class BririzoTests
 
     ' Firmware of a metering unit by direct connection: file picked, sent in pages (17) to the
     ' unit itself, the unit switched back (probe) and its new version read with the configuration (10).
+    ' Its Kronos (board code 600) then has no firmware to send, not the file picked before.
     <Fact>
     Public Sub Contab_DirectFirmware()
         ShowMain(0)
-        StartBoard("<board matricola=""0000077"" masterType=""1"" device=""1"" fw=""2.1"" />")
+        StartBoard("<board matricola=""0000077"" masterType=""1"" device=""1"" fw=""2.1""><image key=""10/0/0/0"" hex=""" &
+                   New String("0"c, 100) & "01" & New String("0"c, 86) & "5802"" /></board>")
         Try
             OpenContabDirect()
             OnUi(Sub()
@@ -906,7 +908,11 @@ Public Class BririzoTests
             AnswerFileDialog(Function() Frm.FrmContabilizzazione.OpenFileDialog1, MhxFile("FW0544AA_23_05"))
             Assert.True(WaitFor(Function() Frm.FrmContabilizzazione.ButtonInviaFW.Enabled))
             Run(Function() Frm.FrmContabilizzazione.ButtonInviaFW, DialogResult.OK)
-            OnUi(Sub() Frm.FrmContabilizzazione.TabControl1.SelectedTab = Frm.FrmContabilizzazione.TP1)
+            OnUi(Sub()
+                     Frm.FrmContabilizzazione.ComboBox1.SelectedItem = "Kronos"
+                     Assert.Equal({"Kronos", "False"}, {Frm.FrmContabilizzazione.ComboBox1.Text, CStr(Frm.FrmContabilizzazione.ButtonInviaFW.Enabled)})
+                     Frm.FrmContabilizzazione.TabControl1.SelectedTab = Frm.FrmContabilizzazione.TP1
+                 End Sub)
             Run(Function() Frm.FrmContabilizzazione.ButtonL)
             OnUi(Sub() Assert.Equal("2.3.5", Frm.FrmContabilizzazione.TB6.Text))
         Finally

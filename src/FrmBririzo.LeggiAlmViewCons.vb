@@ -170,17 +170,17 @@ Partial Public Class FrmBririzo
         End If
         DGV_CM.Focus()
         Cursor = Cursors.WaitCursor
-        LabelShowData1.Text = "(" & Format(CDate(DGV_CDate.SelectedRows(0).Cells(0).Value), "dd/MM/yyyy HH:mm") & ")"
-        Form1.TabConsumiMasterTableAdapter.GetRow(DatabaseDataSet.TabConsumiMaster, CDate(DGV_CDate.SelectedRows(0).Cells(0).Value))
+        LabelShowData1.Text = "(" & Format(Date.ParseExact(DGV_CDate.SelectedRows(0).Cells(0).Value, "dd/MM/yyyy HH:mm:ss", Nothing), "dd/MM/yyyy HH:mm") & ")"
+        Form1.TabConsumiMasterTableAdapter.GetRow(DatabaseDataSet.TabConsumiMaster, Date.ParseExact(DGV_CDate.SelectedRows(0).Cells(0).Value, "dd/MM/yyyy HH:mm:ss", Nothing))
         ViewConsMaster()
         ' Below level 3 the full slave query is used. Otherwise a reduced query runs, the Rid2
         ' variant during a live reading.
         If Livello < 3 Then
-            Form1.TabConsumiSlaveTableAdapter.FillOrdDate(DatabaseDataSet.TabConsumiSlave, CDate(DGV_CDate.SelectedRows(0).Cells(0).Value))
+            Form1.TabConsumiSlaveTableAdapter.FillOrdDate(DatabaseDataSet.TabConsumiSlave, Date.ParseExact(DGV_CDate.SelectedRows(0).Cells(0).Value, "dd/MM/yyyy HH:mm:ss", Nothing))
         ElseIf ConsReading Then
-            Form1.TabConsumiSlaveTableAdapter.FillOrdDateRid2(DatabaseDataSet.TabConsumiSlave, CDate(DGV_CDate.SelectedRows(0).Cells(0).Value))
+            Form1.TabConsumiSlaveTableAdapter.FillOrdDateRid2(DatabaseDataSet.TabConsumiSlave, Date.ParseExact(DGV_CDate.SelectedRows(0).Cells(0).Value, "dd/MM/yyyy HH:mm:ss", Nothing))
         Else
-            Form1.TabConsumiSlaveTableAdapter.FillOrdDateRid(DatabaseDataSet.TabConsumiSlave, CDate(DGV_CDate.SelectedRows(0).Cells(0).Value))
+            Form1.TabConsumiSlaveTableAdapter.FillOrdDateRid(DatabaseDataSet.TabConsumiSlave, Date.ParseExact(DGV_CDate.SelectedRows(0).Cells(0).Value, "dd/MM/yyyy HH:mm:ss", Nothing))
         End If
         ViewConsSlave()
         ' Editing is allowed at level 3 or above outside a reading, or when the newest date is

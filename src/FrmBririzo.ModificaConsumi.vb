@@ -338,7 +338,7 @@ Fine:
 SkipAll:
                 If CostantiCheck.Livello = &H1 Then
                     'aggiorno tabella
-                    Form1.TabConsumiSlaveTableAdapter.FillOrdDate(Me.DatabaseDataSet.TabConsumiSlave, DGV_CDate.SelectedCells(0).Value)
+                    Form1.TabConsumiSlaveTableAdapter.FillOrdDate(Me.DatabaseDataSet.TabConsumiSlave, Date.ParseExact(DGV_CDate.SelectedCells(0).Value, "dd/MM/yyyy HH:mm:ss", Nothing))
                 End If
             End If
 Fine:

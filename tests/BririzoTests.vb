@@ -688,10 +688,12 @@ Public Class BririzoTests
     End Sub
 
     ' Consumption export: the selected reading written into a copy of the template workbook named,
-    ' like its D4, with the reading's hour and minutes.
+    ' like its D4, with the reading's hour and minutes. The reading is found under a month-first
+    ' culture too.
     <Fact>
     Public Sub Consumption_ExcelExport()
         OpenBririzo(seed:=AddressOf SeedReadings)
+        Dim culture = OnUi(Function() Thread.CurrentThread.CurrentCulture)
         Try
             ReadBack()
             OnUi(Sub()
@@ -699,12 +701,21 @@ Public Class BririzoTests
                      Raise(Frm.FrmBririzo.TP5, "OnEnter", EventArgs.Empty)
                  End Sub)
             Assert.True(WaitFor(Function() Frm.FrmBririzo.DGV_CS.RowCount = 1))
+            OnUi(Sub()
+                     Dim g = Frm.FrmBririzo.DGV_CDate
+                     Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+                     g.ClearSelection() : g.Rows(0).Selected = True
+                     Thread.CurrentThread.CurrentCulture = culture
+                     Assert.Equal("100", CStr(Frm.FrmBririzo.DGV_CM(2, 0).Value))
+                     g.ClearSelection() : g.Rows(1).Selected = True
+                 End Sub)
             Run(Function() Frm.FrmBririzo.B_Excel, DialogResult.OK)
             Dim x = File.ReadAllText(Path.Combine(VarGlobal.DirConsumption, Inst & "_" & Mst & "_02_03_2024 12-05.xls"))
             Assert.Contains(">" & Inst & "<", x)
             Assert.Contains(">12:05<", x)
             Assert.Contains(">0000011<", x)
         Finally
+            OnUi(Sub() Thread.CurrentThread.CurrentCulture = culture)
             CloseAll()
         End Try
     End Sub

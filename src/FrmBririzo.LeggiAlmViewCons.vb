@@ -61,6 +61,8 @@ Partial Public Class FrmBririzo
                                         NewAlmFound = True
                                         LastAlmDate = AlmDate
                                     End If
+                                    ' With no stored alarms, the first valid packet is the first new alarm.
+                                    If NewAlmFound AndAlso LastAlmDate = Nothing Then LastAlmDate = AlmDate
                                     ' A failed insert loses only that packet.
                                     If NewAlmFound Then Form1.TabAllarmiTableAdapter.Insert(Form1.DatabaseDataSet.TabInstallazione(0).IDMaster, LivAlm1, 0, AlmDate, LivAlm2, AlmCode)
                                 End If
@@ -83,8 +85,7 @@ Partial Public Class FrmBririzo
                 If DGV_Alm_S.RowCount > 1 Then DGV_Alm_S.FirstDisplayedScrollingRowIndex = DGV_Alm_S.Rows.Count - 1
             Catch
             End Try
-            ' LastAlmDate is the date of the first new alarm. When the grid started empty, it is
-            ' never assigned and keeps Date's default value.
+            ' LastAlmDate is the date of the first new alarm.
             UpdateXML(4, 5, , LastAlmDate)
         End If
 

@@ -334,9 +334,10 @@ Partial Public Class FrmVaporeL1
     ''' <summary>
     ''' gestisco il bottone invia 
     ''' </summary>
-    Private Sub LabelMHX_TextChanged(sender As Object, e As System.EventArgs) Handles LabelMHX.TextChanged
+    Private Sub LabelMHX_TextChanged(sender As Object, e As System.EventArgs) Handles LabelMHX.TextChanged, ListView1.VisibleChanged
         ' Sending needs a firmware file and, when the list is visible, at least one checked item.
-        ' A hidden list needs no selection.
+        ' A hidden list needs no selection. The list reads as hidden until its page is shown, so
+        ' the button is set again when it is.
         ButtonInviaFW.Enabled = ((LabelMHX.Text <> "") AndAlso ((ListView1.Visible = True AndAlso ListView1.CheckedIndices.Count > 0) OrElse ListView1.Visible = False))
     End Sub
 

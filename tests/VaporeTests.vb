@@ -477,12 +477,16 @@ Public Class VaporeTests
              End Sub)
     End Sub
 
-    ' Firmware: a steam firmware (.SREC named FW0766A…) is picked, the boards to update are ticked
-    ' in the list of steam units (the master and its steam slave) and sent with the board mask
-    ' (0x11); the send ends with the success message, the board takes the new version, and the
-    ' window's tabs work again.
+    ' Firmware: the one found in the firmware folder at open waits for a ticked board; a steam
+    ' firmware (.SREC named FW0766A…) is picked, the boards to update are ticked in the list of
+    ' steam units (the master and its steam slave) and sent with the board mask (0x11); the send
+    ' ends with the success message, the board takes the new version, and the window's tabs work
+    ' again.
     <Fact>
     Public Sub Firmware_SentToTheTickedBoards()
+        Dim found = Path.Combine(VarGlobal.DirApp, "Firmware", "FW0766AA_00B28.SREC")     ' the one the window finds at open
+        Directory.CreateDirectory(Path.GetDirectoryName(found))
+        File.WriteAllLines(found, {Rec(0, 0, "FW0766AA_00B28".Select(Function(c) CByte(AscW(c))))})
         OpenSteamMaster(True, Board)
         Try
             Dim d = Enumerable.Range(0, 16).Select(Function(x) CByte(x + 1)).ToArray
@@ -491,9 +495,10 @@ Public Class VaporeTests
             Dim srec = Path.Combine(TestEnv.Root, "FW0766AB_31.SREC")
             File.WriteAllLines(srec, {Rec(0, 0, "FW0766AB".Select(Function(c) CByte(AscW(c)))), Rec(1, &H800, p), Rec(1, &H4000, v), Rec(2, &H10000, d), Rec(9, 0, {})})
             OnUi(Sub() Frm.FrmVaporeL1.TabControl1.SelectedTab = Frm.FrmVaporeL1.TP_Firmware)
+            Assert.False(OnUi(Function() Frm.FrmVaporeL1.ButtonInviaFW.Enabled))     ' no board ticked yet
             PostUi(Sub() Frm.FrmVaporeL1.ButtonSelectFW.PerformClick())
             AnswerFileDialog(OnUi(Function() Frm.FrmVaporeL1.OpenFileDialog1), srec)
-            Assert.True(WaitFor(Function() Frm.FrmVaporeL1.LabelMHX.Text <> ""))
+            Assert.True(WaitFor(Function() Frm.FrmVaporeL1.LabelMHX.AccessibleDescription = srec))
             OnUi(Sub()
                      Dim f = Frm.FrmVaporeL1
                      Assert.True(f.ListView1.Visible)
@@ -511,6 +516,7 @@ Public Class VaporeTests
             Run(Function() Frm.FrmVaporeL1.ButtonL)
             Assert.NotEqual("1.0.26", OnUi(Function() Frm.FrmVaporeL1.L_FWB.Text))
         Finally
+            File.Delete(found)
             CloseAll()
         End Try
     End Sub

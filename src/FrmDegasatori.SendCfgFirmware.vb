@@ -188,17 +188,18 @@ Partial Public Class FrmDegasatori
         If SaveFileDialogCFG.ShowDialog = System.Windows.Forms.DialogResult.Cancel Then Exit Sub
         Application.DoEvents()
 
-        ' Identity fields are blanked before export so the file carries only parameters. They also
-        ' stay blank in the in-memory row afterwards.
-        DS_RowD(0).IDMaster = ""
-        DS_RowD(0).IndSlave1 = 0
-        DS_RowD(0).IndSlave2 = 0
-        DS_RowD(0).Matricola = ""
-        DS_RowD(0).ContatoreConfig = 0
-        DS_RowD(0).RevFW = ""
-        DS_RowD(0).Locazione = ""
+        ' Identity fields are blanked in a copy before export so the file carries only parameters,
+        ' and the in-memory row keeps them for the next save.
+        Dim DS As DatabaseDataSet.TabDegasatoreDataTable = DS_RowD.Copy
+        DS(0).IDMaster = ""
+        DS(0).IndSlave1 = 0
+        DS(0).IndSlave2 = 0
+        DS(0).Matricola = ""
+        DS(0).ContatoreConfig = 0
+        DS(0).RevFW = ""
+        DS(0).Locazione = ""
 
-        WriteXml(DS_RowD, SaveFileDialogCFG.FileName)
+        WriteXml(DS, SaveFileDialogCFG.FileName)
     End Sub
 
     Private Sub ButtonSelectFW_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonSelectFW.Click

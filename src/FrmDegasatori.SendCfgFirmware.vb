@@ -154,8 +154,9 @@ Partial Public Class FrmDegasatori
 
         RemoveDbNull(DS)
 
-        ' Identity fields come from the current Cfg, not the file, so loading a file never changes
-        ' them.
+        ' Identity fields come from the current row and Cfg, not the file, so loading a file never
+        ' changes them.
+        DS.Tables(TAB_DB)(0)("IDMaster") = DS_RowD(0).IDMaster
         DS.Tables(TAB_DB)(0)("IndSlave1") = Cfg.IndSlave1
         DS.Tables(TAB_DB)(0)("IndSlave2") = Cfg.IndSlave2
         DS.Tables(TAB_DB)(0)("Matricola") = Cfg.Matricola

@@ -265,16 +265,18 @@ Partial Public Class FrmVaporeL1
         Application.DoEvents()
         '
         'azzero alcune variabili che sono legate allo slave
-        DS_RowV(0).IDMaster = ""
-        DS_RowV(0).IndSlave1 = 0
-        DS_RowV(0).IndSlave2 = 0
-        DS_RowV(0).Matricola = ""
-        DS_RowV(0).ContatoreConfig = 0
-        DS_RowV(0).RevFW = ""
-        DS_RowV(0).Locazione = ""
+        ' They are blanked in a copy, so the in-memory row keeps them for the next save.
+        Dim DS As DatabaseDataSet.TabVaporeDataTable = DS_RowV.Copy
+        DS(0).IDMaster = ""
+        DS(0).IndSlave1 = 0
+        DS(0).IndSlave2 = 0
+        DS(0).Matricola = ""
+        DS(0).ContatoreConfig = 0
+        DS(0).RevFW = ""
+        DS(0).Locazione = ""
         '
         'scrivo il database su file
-        Functions.WriteXml(DS_RowV, SaveFileDialogCFG.FileName)
+        Functions.WriteXml(DS, SaveFileDialogCFG.FileName)
     End Sub
 
     ''' <summary>

@@ -692,6 +692,11 @@ Public Class VaporeTests
             Assert.True(WaitFor(Function() IO.File.Exists(file)))
             Assert.DoesNotContain(Matr, IO.File.ReadAllText(file))
             edit(9D)
+            OnUi(Sub()
+                     Dim t As New DatabaseDataSet.TabVaporeDataTable
+                     Frm.Form1.TabVaporeTableAdapter.GetDataSlave(t, 0, 0)
+                     Assert.Equal(Mst, t(0).IDMaster)       ' a save after the export keeps the master ID
+                 End Sub)
             PostUi(Sub() Frm.FrmVaporeL1.ButtonOF.PerformClick())
             AnswerFileDialog(OnUi(Function() Frm.FrmVaporeL1.OpenFileDialogCFG), file)
             Assert.NotNull(AnswerMessageBox(DialogResult.No))

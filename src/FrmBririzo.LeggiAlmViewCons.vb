@@ -171,17 +171,19 @@ Partial Public Class FrmBririzo
         End If
         DGV_CM.Focus()
         Cursor = Cursors.WaitCursor
-        LabelShowData1.Text = "(" & Format(Date.ParseExact(DGV_CDate.SelectedRows(0).Cells(0).Value, "dd/MM/yyyy HH:mm:ss", Nothing), "dd/MM/yyyy HH:mm") & ")"
-        Form1.TabConsumiMasterTableAdapter.GetRow(DatabaseDataSet.TabConsumiMaster, Date.ParseExact(DGV_CDate.SelectedRows(0).Cells(0).Value, "dd/MM/yyyy HH:mm:ss", Nothing))
+        ' The date is read back in the shape the list is filled with.
+        Dim DataSel As Date = Date.ParseExact(DGV_CDate.SelectedRows(0).Cells(0).Value, "dd/MM/yyyy HH:mm:ss", Nothing)
+        LabelShowData1.Text = "(" & Format(DataSel, "dd/MM/yyyy HH:mm") & ")"
+        Form1.TabConsumiMasterTableAdapter.GetRow(DatabaseDataSet.TabConsumiMaster, DataSel)
         ViewConsMaster()
         ' Below level 3 the full slave query is used. Otherwise a reduced query runs, the Rid2
         ' variant during a live reading.
         If Livello < 3 Then
-            Form1.TabConsumiSlaveTableAdapter.FillOrdDate(DatabaseDataSet.TabConsumiSlave, Date.ParseExact(DGV_CDate.SelectedRows(0).Cells(0).Value, "dd/MM/yyyy HH:mm:ss", Nothing))
+            Form1.TabConsumiSlaveTableAdapter.FillOrdDate(DatabaseDataSet.TabConsumiSlave, DataSel)
         ElseIf ConsReading Then
-            Form1.TabConsumiSlaveTableAdapter.FillOrdDateRid2(DatabaseDataSet.TabConsumiSlave, Date.ParseExact(DGV_CDate.SelectedRows(0).Cells(0).Value, "dd/MM/yyyy HH:mm:ss", Nothing))
+            Form1.TabConsumiSlaveTableAdapter.FillOrdDateRid2(DatabaseDataSet.TabConsumiSlave, DataSel)
         Else
-            Form1.TabConsumiSlaveTableAdapter.FillOrdDateRid(DatabaseDataSet.TabConsumiSlave, Date.ParseExact(DGV_CDate.SelectedRows(0).Cells(0).Value, "dd/MM/yyyy HH:mm:ss", Nothing))
+            Form1.TabConsumiSlaveTableAdapter.FillOrdDateRid(DatabaseDataSet.TabConsumiSlave, DataSel)
         End If
         ViewConsSlave()
         ' Editing is allowed at level 3 or above outside a reading, or when the newest date is
